@@ -1,0 +1,5 @@
+Public Module AuthConfig
+    Sub RegisterOpenAuth()
+
+    End Sub
+End Module

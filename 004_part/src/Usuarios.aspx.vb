@@ -1,0 +1,322 @@
+Imports Npgsql
+Imports System.Web
+Imports System.Web.UI
+Imports System
+Imports System.Web.UI.WebControls
+Imports System.Web.Services
+Imports System.Collections.Generic
+Imports System.Web.Script.Services
+Partial Class Usuarios
+    Inherits System.Web.UI.Page
+    Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+
+        Dim slqdr As String
+
+        MyBase.OnLoad(e)
+        If HttpContext.Current.Session("admin") Then
+        Else
+            Server.Transfer("Denegacion.aspx")
+        End If
+
+    End Sub
+    <WebMethod()> _
+    Public Shared Function SetUsuario(ByVal nombre As String, ByVal apellido As String, ByVal email As String, ByVal admin As String, ByVal activo As String, ByVal cajero As String) As String
+        Dim cmd As NpgsqlCommand
+        Dim result As Boolean
+        Dim StrError As String = ""
+        Dim codigos As String = ""
+        Dim cliente As NpgsqlConnection
+        Try
+
+            cliente = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            cliente.Open()
+            cmd = New NpgsqlCommand()
+            cmd.Connection = cliente
+            cmd.CommandText = "INSERT INTO usuario(nombre,apellido_p,mail,admin,activo,cajero,clave,reset_clave) values(@nombre,@apellido,@email,@admin,@activo,@cajero,@clave,@reset_clave)"
+            cmd.CommandType = CommandType.Text
+            cmd.Parameters.Add(New NpgsqlParameter("@nombre", nombre))
+            cmd.Parameters.Add(New NpgsqlParameter("@apellido", apellido))
+            cmd.Parameters.Add(New NpgsqlParameter("@email", email))
+            cmd.Parameters.Add(New NpgsqlParameter("@clave", BLL.Bll_metodo.encriptar(email)))
+            cmd.Parameters.Add(New NpgsqlParameter("@admin", CBool(admin)))
+            cmd.Parameters.Add(New NpgsqlParameter("@activo", CBool(activo)))
+            cmd.Parameters.Add(New NpgsqlParameter("@reset_clave", True))
+            cmd.Parameters.Add(New NpgsqlParameter("@cajero", CBool(cajero)))
+            cmd.ExecuteNonQuery()
+            cliente.Close()
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "0"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "Usuario: " + nombre & " Guardado Correctamente"
+            StrError = StrError & """}]"
+        Catch ex As Exception
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "1"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "No fue Posible Guardar Los Datos"
+            StrError = StrError & """}]"
+        End Try
+        SetUsuario = StrError
+    End Function
+    <WebMethod()> _
+    Public Shared Function getAll() As List(Of Usuario)
+        Dim StrError As String = ""
+        Dim rdr As NpgsqlDataReader
+        Dim cmd As NpgsqlCommand
+        Dim cliente As New NpgsqlConnection(DAL.Dal_Acces.conexion())
+        cliente.Open()
+        cmd = New NpgsqlCommand("SELECT * FROM usuario WHERE super_admin=false", cliente)
+        rdr = cmd.ExecuteReader()
+        Dim usuarios As New List(Of Usuario)()
+        Try
+            While rdr.Read()
+                usuarios.Add(New Usuario() With _
+                        {
+                            .Apellido = Trim(rdr("apellido_p").ToString()),
+                            .Nombre = Trim(rdr("nombre").ToString()),
+                            .Email = Trim(rdr("mail").ToString()),
+                            .Activo = If(CBool(rdr("activo")), "<span class='label label-primary'>Habilitado</span>", ""),
+                            .Identificador = rdr("id_usuario").ToString(),
+                            .Admin = If(CBool(rdr("admin")), "<span class='label label-success'>Es Administrador</span>", ""),
+                            .Cajero = If(CBool(rdr("cajero")), "<span class='label label-warning'>Es Cajero</span>", ""),
+                            .Conectado = If(Trim(rdr("sesion_id").ToString()) <> "", "<a href='#' onclick='disconect(" & Trim(rdr("id_usuario").ToString()) & ")' class='btn btn-danger btn-xs'>Desconectar</a>", "<a href='#' class='btn btn-danger disabled btn-xs'>Desconectar</a>")
+                        })
+            End While
+        Catch ex As Exception
+
+        End Try
+        cliente.Close()
+        getAll = usuarios
+    End Function
+    <WebMethod()> _
+    Public Shared Function GetUsuario(ByVal identificador As String) As List(Of Usuario)
+        Dim StrError As String = ""
+        Dim rdr As NpgsqlDataReader
+        Dim cmd As NpgsqlCommand
+        Dim cliente As New NpgsqlConnection(DAL.Dal_Acces.conexion())
+        cliente.Open()
+        cmd = New NpgsqlCommand("SELECT * FROM usuario where id_usuario=@id", cliente)
+        cmd.Parameters.Add(New NpgsqlParameter("@id", CInt(identificador)))
+        rdr = cmd.ExecuteReader()
+        Dim usuarios As New List(Of Usuario)()
+        Try
+            While rdr.Read()
+                usuarios.Add(New Usuario() With _
+                        {
+                            .Apellido = Trim(rdr("apellido_p").ToString()),
+                            .Nombre = Trim(rdr("nombre").ToString()),
+                            .Email = Trim(rdr("mail").ToString()),
+                            .Activo = CBool(rdr("activo")),
+                            .Cajero = CBool(rdr("cajero")),
+                            .Identificador = rdr("id_usuario").ToString(),
+                            .Admin = CBool(rdr("admin"))
+                        })
+            End While
+        Catch ex As Exception
+
+        End Try
+        cliente.Close()
+        GetUsuario = usuarios
+    End Function
+    <WebMethod()> _
+    Public Shared Function UpdateUsuario(ByVal identificador As Integer, ByVal nombre As String, ByVal apellido As String, ByVal email As String, ByVal admin As String, ByVal activo As String, ByVal cajero As String) As String
+        Dim cmd As NpgsqlCommand
+        Dim result As Boolean
+        Dim StrError As String = ""
+        Dim codigos As String = ""
+        Dim cliente As NpgsqlConnection
+        Try
+            cliente = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            cliente.Open()
+            cmd = New NpgsqlCommand()
+            cmd.Connection = cliente
+            cmd.CommandText = "UPDATE usuario SET nombre=@nombre,apellido_p=@apellido,mail=@email,admin=@admin,activo=@activo,cajero=@cajero where id_usuario=" & identificador
+            cmd.CommandType = CommandType.Text
+            cmd.Parameters.Add(New NpgsqlParameter("@nombre", nombre))
+            cmd.Parameters.Add(New NpgsqlParameter("@apellido", apellido))
+            cmd.Parameters.Add(New NpgsqlParameter("@email", email))
+            cmd.Parameters.Add(New NpgsqlParameter("@admin", admin))
+            cmd.Parameters.Add(New NpgsqlParameter("@activo", activo))
+            cmd.Parameters.Add(New NpgsqlParameter("@cajero", cajero))
+
+            cmd.ExecuteNonQuery()
+            cliente.Close()
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "0"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "Producto: " + nombre & " Actualizado Correctamente"
+            StrError = StrError & """}]"
+        Catch ex As Exception
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "1"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "No fue Posible Actualizar Los Datos"
+            StrError = StrError & """}]"
+        End Try
+        UpdateUsuario = StrError
+    End Function
+    <WebMethod()> _
+    Public Shared Function BajaUsuario(ByVal identificador As Integer) As String
+        Dim StrError As String = ""
+        Dim codigos As String = ""
+        Dim Con As NpgsqlConnection
+        Dim cmd As NpgsqlCommand
+        Dim Reader As NpgsqlDataReader
+        Dim Usuarios As List(Of Usuario)
+        Dim email As String = ""
+        Con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+        Try
+            Con.Open()
+            cmd = New NpgsqlCommand("SELECT * FROM usuario where id_usuario=" & identificador, Con)
+            Reader = cmd.ExecuteReader()
+            Usuarios = New List(Of Usuario)()
+            While Reader.Read()
+                email = Trim(Reader("mail").ToString())
+            End While
+            Con.Close()
+            Con.Open()
+            Dim cmd2 As NpgsqlCommand = New NpgsqlCommand()
+            cmd2.Connection = Con
+            cmd2.CommandText = "UPDATE usuario SET clave=@clave where id_usuario=" & identificador
+            cmd2.CommandType = CommandType.Text
+            cmd2.Parameters.Add(New NpgsqlParameter("@clave", BLL.Bll_metodo.encriptar(email)))
+
+            cmd2.ExecuteNonQuery()
+            Con.Close()
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "0"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "Usuario Actualizado Correctamente, Clave Reseteada"
+            StrError = StrError & """}]"
+        Catch ex As Exception
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "1"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "No fue Posible Actualizar Los Datos"
+            StrError = StrError & """}]"
+        End Try
+        BajaUsuario = StrError
+    End Function
+    <WebMethod()> _
+    Public Shared Function logOff(ByVal i As String) As String
+        Dim cmd As NpgsqlCommand
+        Dim result As Boolean
+        Dim StrError As String = ""
+        Dim codigos As String = ""
+        Dim cliente As NpgsqlConnection
+        Try
+            cliente = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            cliente.Open()
+            cmd = New NpgsqlCommand()
+            cmd.Connection = cliente
+            cmd.CommandText = "UPDATE usuario SET sesion_id=@sesion where id_usuario=@id"
+            cmd.CommandType = CommandType.Text
+            cmd.Parameters.Add(New NpgsqlParameter("@sesion", ""))
+            cmd.Parameters.Add(New NpgsqlParameter("@id", CInt(i)))
+            cmd.ExecuteNonQuery()
+            cliente.Close()
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "0"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "Usuario Desconectado Correctamente"
+            StrError = StrError & """}]"
+        Catch ex As Exception
+            StrError = "[{"
+            StrError = StrError & """Error"":"""
+            StrError = StrError & "1"","
+            StrError = StrError & """Descripcion"": """
+            StrError = StrError & "No fue Posible Desconectar el Usuario"
+            StrError = StrError & """}]"
+        End Try
+        logOff = StrError
+    End Function
+End Class
+Public Class Usuario
+
+    Public Property Nombre() As String
+        Get
+            Return m_Nombre
+        End Get
+        Set(ByVal value As String)
+            m_Nombre = value
+        End Set
+    End Property
+    Private m_Nombre As String
+
+    Public Property Apellido() As String
+        Get
+            Return m_Apellido
+        End Get
+        Set(ByVal value As String)
+            m_Apellido = value
+        End Set
+    End Property
+    Private m_Apellido As String
+
+    Public Property Email() As String
+        Get
+            Return m_Email
+        End Get
+        Set(ByVal value As String)
+            m_Email = value
+        End Set
+    End Property
+    Private m_Email As String
+
+    Public Property Activo() As String
+        Get
+            Return m_Activo
+        End Get
+        Set(ByVal value As String)
+            m_Activo = value
+        End Set
+    End Property
+    Private m_Activo As String
+
+    Public Property Admin() As String
+        Get
+            Return m_Admin
+        End Get
+        Set(ByVal value As String)
+            m_Admin = value
+        End Set
+    End Property
+    Private m_Admin As String
+
+    Public Property Conectado() As String
+        Get
+            Return m_Conectado
+        End Get
+        Set(ByVal value As String)
+            m_Conectado = value
+        End Set
+    End Property
+    Private m_Conectado As String
+    Public Property Identificador() As String
+        Get
+            Return m_Identificador
+        End Get
+        Set(ByVal value As String)
+            m_Identificador = value
+        End Set
+    End Property
+    Private m_Identificador As String
+
+    Public Property Cajero() As String
+        Get
+            Return m_Cajero
+        End Get
+        Set(ByVal value As String)
+            m_Cajero = value
+        End Set
+    End Property
+    Private m_Cajero As String
+
+End Class

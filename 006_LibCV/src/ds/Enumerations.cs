@@ -1,0 +1,8 @@
+using LiquidTechnologies.Runtime.Net20;
+
+namespace LibCV.ds
+{
+	public class Enumerations
+	{
+	}
+}
