@@ -7,7 +7,7 @@ Public Class Empresa2
     Public Property Giro As String
 End Class
 
-Public Class Usuario
+Partial Public Class Usuario
 
 End Class
 Public Class Emisor

@@ -1,0 +1,2 @@
+Partial Public Class Clientes
+End Class
