@@ -1,9 +1,7 @@
 using System.Runtime.CompilerServices;
 using LiquidTechnologies.Runtime.Net20;
-using LiquidTechnologies.Runtime.Net20.Conversions;
-using LiquidTechnologies.Runtime.Net20.Visitors;
-using LiquidTechnologies.Runtime.Net20.WhitespaceUtils;
-using LiquidTechnologies.Runtime.Net20.Validation;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
+using static LiquidTechnologies.Runtime.Net20.WhitespaceUtils;
 
 namespace DocumentoDTE.EnvioDTE_v10Lib
 {
@@ -34,9 +32,35 @@ namespace DocumentoDTE.EnvioDTE_v10Lib
    [CompilerGenerated()]
    [System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.MSInternal", "CA903:InternalNamespaceShouldNotContainPublicTypes")]
    [System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.Maintainability", "CA1506:AvoidExcessiveClassCoupling")]
-   public class XmlSimpleTypeCollection<T> : XmlTypeCollection<T> where T : XmlGeneratedClass
+   public class XmlSimpleTypeCollection<T> : XmlTypeCollection<T>
    {
       internal XmlSimpleTypeCollection(string elementName, string targetNamespace, ConversionType dataType, int minOccurs, int maxOccurs, string formatOverride, WhitespaceRule wsRule, PrimitiveRestrictions primValues) : base(elementName, targetNamespace, dataType, minOccurs, maxOccurs, formatOverride, wsRule, primValues)
+      {
+      }
+   }
+
+   /// <summary>
+   ///   A class that collects child elements of one class type together
+   /// </summary>
+   ///<typeparam name="T"></typeparam>
+   [CompilerGenerated()]
+   [System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.MSInternal", "CA903:InternalNamespaceShouldNotContainPublicTypes")]
+   public class XmlObjectCollection<T> : XmlTemplatedCollectionBase<T> where T : XmlObjectBase
+   {
+      internal XmlObjectCollection(string elementName, string targetNamespace, int minOccurs, int maxOccurs, bool isNillable) : base(elementName, targetNamespace, minOccurs, maxOccurs)
+      {
+      }
+   }
+
+   /// <summary>
+   ///   A class that collects enumerated values together, converting them with the named methods of the Enumerations class
+   /// </summary>
+   ///<typeparam name="T"></typeparam>
+   [CompilerGenerated()]
+   [System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.MSInternal", "CA903:InternalNamespaceShouldNotContainPublicTypes")]
+   public class XmlEnumTypeCollection<T> : XmlTemplatedCollectionBase<T>
+   {
+      internal XmlEnumTypeCollection(string elementName, string targetNamespace, int minOccurs, int maxOccurs, System.Type enumerations, string fromStringMethod, string toStringMethod) : base(elementName, targetNamespace, minOccurs, maxOccurs, enumerations, fromStringMethod, toStringMethod)
       {
       }
    }

@@ -1,7 +1,7 @@
 namespace DocumentoDTE.SiiDte {
     using LiquidTechnologies.Runtime.Net20;
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Aduana", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Aduana", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class Aduana : EnvioDTE_v10Lib.XmlCommonBase {
         
         protected bool m_IsValidCodModVenta;
@@ -297,7 +297,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("TotClauVenta", "http://www.sii.cl/SiiDte", "IsValidTotClauVenta", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("TotClauVenta", "http://www.sii.cl/SiiDte", "IsValidTotClauVenta", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]
         public decimal TotClauVenta {
             get {
                 if (!this.m_IsValidTotClauVenta) {
@@ -351,7 +351,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("NombreTransp", "http://www.sii.cl/SiiDte", "IsValidNombreTransp", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("NombreTransp", "http://www.sii.cl/SiiDte", "IsValidNombreTransp", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]
         public string NombreTransp {
             get {
                 if (!this.m_IsValidNombreTransp) {
@@ -379,7 +379,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("RUTCiaTransp", "http://www.sii.cl/SiiDte", "IsValidRUTCiaTransp", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("RUTCiaTransp", "http://www.sii.cl/SiiDte", "IsValidRUTCiaTransp", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
         public string RUTCiaTransp {
             get {
                 if (!this.m_IsValidRUTCiaTransp) {
@@ -407,7 +407,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("NomCiaTransp", "http://www.sii.cl/SiiDte", "IsValidNomCiaTransp", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("NomCiaTransp", "http://www.sii.cl/SiiDte", "IsValidNomCiaTransp", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]
         public string NomCiaTransp {
             get {
                 if (!this.m_IsValidNomCiaTransp) {
@@ -435,7 +435,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("IdAdicTransp", "http://www.sii.cl/SiiDte", "IsValidIdAdicTransp", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("IdAdicTransp", "http://www.sii.cl/SiiDte", "IsValidIdAdicTransp", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
         public string IdAdicTransp {
             get {
                 if (!this.m_IsValidIdAdicTransp) {
@@ -463,7 +463,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("Booking", "http://www.sii.cl/SiiDte", "IsValidBooking", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("Booking", "http://www.sii.cl/SiiDte", "IsValidBooking", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
         public string Booking {
             get {
                 if (!this.m_IsValidBooking) {
@@ -491,7 +491,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("Operador", "http://www.sii.cl/SiiDte", "IsValidOperador", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("Operador", "http://www.sii.cl/SiiDte", "IsValidOperador", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
         public string Operador {
             get {
                 if (!this.m_IsValidOperador) {
@@ -546,7 +546,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("IdAdicPtoEmb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoEmb", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("IdAdicPtoEmb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoEmb", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
         public string IdAdicPtoEmb {
             get {
                 if (!this.m_IsValidIdAdicPtoEmb) {
@@ -601,7 +601,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("IdAdicPtoDesemb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoDesemb", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("IdAdicPtoDesemb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoDesemb", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
         public string IdAdicPtoDesemb {
             get {
                 if (!this.m_IsValidIdAdicPtoDesemb) {
@@ -683,7 +683,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("PesoBruto", "http://www.sii.cl/SiiDte", "IsValidPesoBruto", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("PesoBruto", "http://www.sii.cl/SiiDte", "IsValidPesoBruto", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public decimal PesoBruto {
             get {
                 if (!this.m_IsValidPesoBruto) {
@@ -737,7 +737,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("PesoNeto", "http://www.sii.cl/SiiDte", "IsValidPesoNeto", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("PesoNeto", "http://www.sii.cl/SiiDte", "IsValidPesoNeto", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public decimal PesoNeto {
             get {
                 if (!this.m_IsValidPesoNeto) {
@@ -852,7 +852,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("MntFlete", "http://www.sii.cl/SiiDte", "IsValidMntFlete", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("MntFlete", "http://www.sii.cl/SiiDte", "IsValidMntFlete", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
         public decimal MntFlete {
             get {
                 if (!this.m_IsValidMntFlete) {
@@ -879,7 +879,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
         
-        [ElementInfoSeqPrimOpt("MntSeguro", "http://www.sii.cl/SiiDte", "IsValidMntSeguro", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("MntSeguro", "http://www.sii.cl/SiiDte", "IsValidMntSeguro", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
         public decimal MntSeguro {
             get {
                 if (!this.m_IsValidMntSeguro) {

@@ -2,10 +2,10 @@ namespace DocumentoDTE.SiiDte {
 
 	using System;
 	using LiquidTechnologies.Runtime.Net20;
-	using LiquidTechnologies.Runtime.Net20.Conversions;
+	using static LiquidTechnologies.Runtime.Net20.Conversions;
 	using DocumentoDTE.EnvioDTE_v10Lib;
 	
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Aduana", "http://www.sii.cl/SiiDte", true, false, ConversionType.type_none, null, false)]		
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Aduana", "http://www.sii.cl/SiiDte", true, false, ConversionType.None, null, false)]		
 	public class AduanaA : XmlCommonBase {
 	
 		public AduanaA() {		
@@ -291,7 +291,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("TotClauVenta", "http://www.sii.cl/SiiDte", "IsValidTotClauVenta", null, ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("TotClauVenta", "http://www.sii.cl/SiiDte", "IsValidTotClauVenta", null, ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]		
 		public decimal TotClauVenta {
 		
 			get {
@@ -351,7 +351,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("NombreTransp", "http://www.sii.cl/SiiDte", "IsValidNombreTransp", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("NombreTransp", "http://www.sii.cl/SiiDte", "IsValidNombreTransp", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]		
 		public string NombreTransp {
 		
 			get {
@@ -382,7 +382,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("RUTCiaTransp", "http://www.sii.cl/SiiDte", "IsValidRUTCiaTransp", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("RUTCiaTransp", "http://www.sii.cl/SiiDte", "IsValidRUTCiaTransp", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]		
 		public string RUTCiaTransp {
 		
 			get {
@@ -413,7 +413,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("NomCiaTransp", "http://www.sii.cl/SiiDte", "IsValidNomCiaTransp", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("NomCiaTransp", "http://www.sii.cl/SiiDte", "IsValidNomCiaTransp", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]		
 		public string NomCiaTransp {
 		
 			get {
@@ -444,7 +444,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("IdAdicTransp", "http://www.sii.cl/SiiDte", "IsValidIdAdicTransp", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("IdAdicTransp", "http://www.sii.cl/SiiDte", "IsValidIdAdicTransp", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
 		public string IdAdicTransp {
 		
 			get {
@@ -475,7 +475,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("Booking", "http://www.sii.cl/SiiDte", "IsValidBooking", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("Booking", "http://www.sii.cl/SiiDte", "IsValidBooking", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
 		public string Booking {
 		
 			get {
@@ -506,7 +506,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("Operador", "http://www.sii.cl/SiiDte", "IsValidOperador", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("Operador", "http://www.sii.cl/SiiDte", "IsValidOperador", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
 		public string Operador {
 		
 			get {
@@ -567,7 +567,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("IdAdicPtoEmb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoEmb", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("IdAdicPtoEmb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoEmb", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
 		public string IdAdicPtoEmb {
 		
 			get {
@@ -628,7 +628,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("IdAdicPtoDesemb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoDesemb", null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("IdAdicPtoDesemb", "http://www.sii.cl/SiiDte", "IsValidIdAdicPtoDesemb", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]		
 		public string IdAdicPtoDesemb {
 		
 			get {
@@ -719,7 +719,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("PesoBruto", "http://www.sii.cl/SiiDte", "IsValidPesoBruto", null, ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("PesoBruto", "http://www.sii.cl/SiiDte", "IsValidPesoBruto", null, ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]		
 		public decimal PesoBruto {
 		
 			get {
@@ -779,7 +779,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("PesoNeto", "http://www.sii.cl/SiiDte", "IsValidPesoNeto", null, ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("PesoNeto", "http://www.sii.cl/SiiDte", "IsValidPesoNeto", null, ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]		
 		public decimal PesoNeto {
 		
 			get {
@@ -907,7 +907,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("MntFlete", "http://www.sii.cl/SiiDte", "IsValidMntFlete", null, ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("MntFlete", "http://www.sii.cl/SiiDte", "IsValidMntFlete", null, ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]		
 		public decimal MntFlete {
 		
 			get {
@@ -937,7 +937,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 		}
 		
-		[ElementInfoSeqPrimOpt("MntSeguro", "http://www.sii.cl/SiiDte", "IsValidMntSeguro", null, ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]		
+		[ElementInfoSeqPrimOpt("MntSeguro", "http://www.sii.cl/SiiDte", "IsValidMntSeguro", null, ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]		
 		public decimal MntSeguro {
 		
 			get {

@@ -75,7 +75,7 @@ namespace DocumentoDTE.SiiDte
         }		
 
 
-        [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive("version", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+        [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive("version", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
         public  string Version
         {
             get { return m_Version; }
@@ -198,7 +198,7 @@ namespace DocumentoDTE.SiiDte
         }		
 
 
-        [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive("version", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+        [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive("version", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
         public  string Version
         {
             get { return m_Version; }
@@ -313,7 +313,7 @@ namespace DocumentoDTE.SiiDte
         }		
 
 
-        [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive("version", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+        [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive("version", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
         public  string Version
         {
             get { return m_Version; }

@@ -56,7 +56,7 @@ public class CampoFecha : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
     #region Properties
 
-    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
     public  string Name
     {
       get 
@@ -149,7 +149,7 @@ public class CampoFechaA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
     #region Properties
 
-    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
     public  string Name
     {
       get 

@@ -7,7 +7,7 @@ using LiquidTechnologies.Runtime.Net20;
 
 namespace DocumentoDTE.SiiDte
 {
-[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoNumero", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_decimal, null, false)]
+[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoNumero", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.Decimal, null, false)]
 public class CampoNumero : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 {
     protected bool m_IsValidName;
@@ -56,7 +56,7 @@ public class CampoNumero : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
     #region Properties
 
-    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
     public  string Name
     {
       get 
@@ -100,7 +100,7 @@ public class CampoNumero : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 namespace DocumentoDTE.SiiDte
 {
 
-[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoNumero", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_decimal, null, false)]
+[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoNumero", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.Decimal, null, false)]
 public class CampoNumeroA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 {
     protected bool m_IsValidName;
@@ -149,7 +149,7 @@ public class CampoNumeroA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
     #region Properties
 
-    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
     public  string Name
     {
       get 

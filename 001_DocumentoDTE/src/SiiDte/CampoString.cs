@@ -6,7 +6,7 @@ using LiquidTechnologies.Runtime.Net20;
 
 namespace DocumentoDTE.SiiDte
 {
-[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoString", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_string, null, false)]
+[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoString", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.String, null, false)]
 public class CampoString : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 {
     protected bool m_IsValidName;
@@ -55,7 +55,7 @@ public class CampoString : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
     #region Properties
 
-    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
     public  string Name
     {
       get 
@@ -99,7 +99,7 @@ public class CampoString : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 namespace DocumentoDTE.SiiDte
 {
 
-[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoString", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_string, null, false)]
+[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "campoString", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.String, null, false)]
 public class CampoStringA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 {
     protected bool m_IsValidName;
@@ -148,7 +148,7 @@ public class CampoStringA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
     #region Properties
 
-    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+    [AttributeInfoPrimitive("name", "", "IsValidName", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
     public  string Name
     {
       get 

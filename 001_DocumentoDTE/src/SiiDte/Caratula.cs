@@ -44,7 +44,7 @@ namespace DocumentoDTE.SiiDte
 				Registration.iRegistrationIndicator = 0;
 				// Parses "1.0" with whitespace collapsing, so the version starts as the decimal
 				// 1.0.
-				m_Version = Conversions.decimalFromString("1.0", WhitespaceUtils.WhitespaceRule.CollapseRule);
+				m_Version = Conversions.decimalFromString("1.0", WhitespaceUtils.WhitespaceRule.Collapse);
 				m_RutEmisor = "";
 				m_RutEnvia = "";
 				m_RutReceptor = "";
@@ -80,7 +80,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		
 			#region Attribute Properties
-			[AttributeInfoPrimitive("version", "", Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.CollapseRule, null, "", "-1", "-1", "", "", "", "", "-1")]
+			[AttributeInfoPrimitive("version", "", Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
 			public decimal Version {
 				set
 				{
@@ -93,7 +93,7 @@ namespace DocumentoDTE.SiiDte
 		
 			#endregion
 			#region Element Properties
-			[ElementInfoSeqPrimMnd("RutEmisor", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.PreserveRule, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+			[ElementInfoSeqPrimMnd("RutEmisor", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 			public string RutEmisor {
 				set {
 					value = WhitespaceUtils.Preserve(value);
@@ -106,7 +106,7 @@ namespace DocumentoDTE.SiiDte
 				get { return m_RutEmisor; }
 			}
 		
-			[ElementInfoSeqPrimMnd("RutEnvia", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.PreserveRule, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+			[ElementInfoSeqPrimMnd("RutEnvia", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 			public string RutEnvia {
 				set {
 					value = WhitespaceUtils.Preserve(value);
@@ -116,7 +116,7 @@ namespace DocumentoDTE.SiiDte
 				get { return m_RutEnvia; }
 			}
 		
-			[ElementInfoSeqPrimMnd("RutReceptor", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.PreserveRule, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+			[ElementInfoSeqPrimMnd("RutReceptor", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 			public string RutReceptor {
 				set {
 					value = WhitespaceUtils.Preserve(value);
@@ -126,7 +126,7 @@ namespace DocumentoDTE.SiiDte
 				get { return m_RutReceptor; }
 			}
 		
-			[ElementInfoSeqPrimMnd("FchResol", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.XmlDateTime, null, WhitespaceUtils.WhitespaceRule.CollapseRule, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+			[ElementInfoSeqPrimMnd("FchResol", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 			public XmlDateTime FchResol {
 				set {
 					CheckElementRestriction(3, value);
@@ -140,7 +140,7 @@ namespace DocumentoDTE.SiiDte
 			/// <summary>
 			/// The attribute sets a minimum of "0" for this number.
 			/// </summary>
-			[ElementInfoSeqPrimMnd("NroResol", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.CollapseRule, "", "-1", "-1", "0", "", "", "", "-1")]
+			[ElementInfoSeqPrimMnd("NroResol", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 			public BigInteger NroResol {
 				set {
 					CheckElementRestriction(4, value);
@@ -153,7 +153,7 @@ namespace DocumentoDTE.SiiDte
 			/// The attribute converts this value as UTC and limits it to the years 2000 through
 			/// 2050.
 			/// </summary>
-			[ElementInfoSeqPrimMnd("TmstFirmaEnv", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.XmlDateTimeUTC, null, WhitespaceUtils.WhitespaceRule.CollapseRule, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
+			[ElementInfoSeqPrimMnd("TmstFirmaEnv", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
 			public XmlDateTime TmstFirmaEnv {
 				set {
 					CheckElementRestriction(5, value);

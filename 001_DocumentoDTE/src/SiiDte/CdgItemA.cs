@@ -67,7 +67,7 @@ protected override string TargetNamespace
 
 
 
-[ElementInfoSeqPrimMnd(ElementName="TpoCodigo",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.PreserveAll,MinLen=-1,MaxLen=10,Conversion=Conversions.ConversionType.String)]
+[ElementInfoSeqPrimMnd(ElementName="TpoCodigo",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Preserve,MinLen=-1,MaxLen=10,Conversion=Conversions.ConversionType.String)]
 public String TpoCodigo
 {
 	get
@@ -86,7 +86,7 @@ public String TpoCodigo
 }
 
 
-[ElementInfoSeqPrimMnd(ElementName="VlrCodigo",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.PreserveAll,MinLen=-1,MaxLen=35,Conversion=Conversions.ConversionType.String)]
+[ElementInfoSeqPrimMnd(ElementName="VlrCodigo",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Preserve,MinLen=-1,MaxLen=35,Conversion=Conversions.ConversionType.String)]
 public String VlrCodigo
 {
 	get

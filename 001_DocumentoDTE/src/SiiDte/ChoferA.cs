@@ -6,7 +6,7 @@ using DocumentoDTE;
 using DocumentoDTE.EnvioDTE_v10Lib;
 
 namespace DocumentoDTE.SiiDte {
-[XmlObjectInfo(GroupType=XmlElementGroupType.Sequence,ElementType=XmlElementType.Mandatory,ElementName="Chofer",NamespaceName="http://www.sii.cl/SiiDte")]
+[XmlObjectInfo(GroupType=XmlElementGroupType.Sequence,ElementType=XmlElementType.Element,ElementName="Chofer",NamespaceName="http://www.sii.cl/SiiDte")]
 public class ChoferA : XmlCommonBase
 {
 
@@ -69,7 +69,7 @@ protected override string TargetNamespace
 
 
 
-[ElementInfoSeqPrimMnd(ElementName="RUTChofer",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.PreserveAll,MinLen=3,MaxLen=10,RegEx="[0-9]+-([0-9]|K)",Conversion=Conversions.ConversionType.String)]
+[ElementInfoSeqPrimMnd(ElementName="RUTChofer",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Preserve,MinLen=3,MaxLen=10,RegEx="[0-9]+-([0-9]|K)",Conversion=Conversions.ConversionType.String)]
 public String RUTChofer
 {
 	get
@@ -88,7 +88,7 @@ public String RUTChofer
 }
 
 
-[ElementInfoSeqPrimMnd(ElementName="NombreChofer",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.PreserveAll,MinLen=-1,MaxLen=30,Conversion=Conversions.ConversionType.String)]
+[ElementInfoSeqPrimMnd(ElementName="NombreChofer",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Preserve,MinLen=-1,MaxLen=30,Conversion=Conversions.ConversionType.String)]
 public String NombreChofer
 {
 	get

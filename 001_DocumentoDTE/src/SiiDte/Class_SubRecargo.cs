@@ -8,7 +8,7 @@ namespace DocumentoDTE.SiiDte
 	#region Classes
 
 	#region SubRecargo
-	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Undefined, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.ElementOnly, "SubRecargo", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Undefined, null, false)]
+	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "SubRecargo", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 	public class SubRecargo : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 		protected Enumerations.DineroPorcentajeType m_TipoRecargo;
@@ -74,7 +74,7 @@ namespace DocumentoDTE.SiiDte
 		/// Values should be of type decimal and have the following restrictions:
 		/// minInclusive 0.01, maxInclusive 9999999999999999.99
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("ValorRecargo", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.ToDecimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("ValorRecargo", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]
 		public decimal ValorRecargo
 		{
 			get {return m_ValorRecargo;}
@@ -95,7 +95,7 @@ namespace DocumentoDTE.SiiDte
 	}
 	#endregion
 	#region SubRecargoA
-	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Undefined, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.ElementOnly, "SubRecargo", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Undefined, null, false)]
+	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "SubRecargo", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 	public class SubRecargoA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 		protected Enumerations.SubRecargoA_TipoRecargo m_TipoRecargo;
@@ -161,7 +161,7 @@ namespace DocumentoDTE.SiiDte
 		/// Values should be of type decimal and have the following restrictions:
 		/// minInclusive 0.01, maxInclusive 9999999999999999.99
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("ValorRecargo", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.ToDecimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("ValorRecargo", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "9999999999999999.99", "", "", "-1")]
 		public decimal ValorRecargo
 		{
 			get {return m_ValorRecargo;}

@@ -4,7 +4,7 @@ using Enumerations = DocumentoDTE.SiiDte.Enumerations;
 
 namespace DocumentoDTE.SiiDte
 {
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Comisiones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Comisiones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class ComisionesA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     {
         protected BigInteger m_NroLinCom;
@@ -86,7 +86,7 @@ namespace DocumentoDTE.SiiDte
                 this.m_TipoMovim = value;
             }
         }
-        [ElementInfoSeqPrimMnd("Glosa", "http://www.sii.cl/SiiDte", null ,Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "60", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Glosa", "http://www.sii.cl/SiiDte", null ,Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "60", "", "", "", "", "-1")]
         public string Glosa
         {
             get
@@ -100,7 +100,7 @@ namespace DocumentoDTE.SiiDte
                 this.m_Glosa = value;
             }
         }
-		[ElementInfoSeqPrimOpt("TasaComision", "http://www.sii.cl/SiiDte", "IsValidTasaComision", null,  Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TasaComision", "http://www.sii.cl/SiiDte", "IsValidTasaComision", null,  Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1")]
         public decimal TasaComision
         {
             get
@@ -204,7 +204,7 @@ namespace DocumentoDTE.SiiDte
             return (XmlObjectBase)this;
         }
     }
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Comisiones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Comisiones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class ComisionesB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     {
         protected bool m_IsValidValComNeto;
@@ -363,7 +363,7 @@ namespace DocumentoDTE.SiiDte
             return (XmlObjectBase)this;
         }
     }
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Comisiones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Comisiones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class ComisionesC : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     {
         protected bool m_IsValidValComNeto;

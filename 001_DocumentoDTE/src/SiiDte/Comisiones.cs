@@ -6,7 +6,7 @@ using DocumentoDTE;
 using DocumentoDTE.EnvioDTE_v10Lib;
 
 namespace DocumentoDTE.SiiDte {
-[XmlObjectInfo(GroupType=XmlElementGroupType.Sequence,ElementType=XmlElementType.Mandatory,ElementName="Comisiones",NamespaceName="http://www.sii.cl/SiiDte")]
+[XmlObjectInfo(GroupType=XmlElementGroupType.Sequence,ElementType=XmlElementType.Element,ElementName="Comisiones",NamespaceName="http://www.sii.cl/SiiDte")]
 public class Comisiones : XmlCommonBase
 {
 
@@ -92,7 +92,7 @@ protected override string TargetNamespace
 
 
 
-[ElementInfoSeqPrimMnd(ElementName="NroLinCom",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Trim,Min="1",Max="20",Conversion=Conversions.ConversionType.BigInteger)]
+[ElementInfoSeqPrimMnd(ElementName="NroLinCom",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Collapse,Min="1",Max="20",Conversion=Conversions.ConversionType.type_integer)]
 public BigInteger NroLinCom
 {
 	get
@@ -125,7 +125,7 @@ public Enumerations.Comisiones_TipoMovim TipoMovim
 }
 
 
-[ElementInfoSeqPrimMnd(ElementName="Glosa",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.PreserveAll,MinLen=-1,MaxLen=60,Conversion=Conversions.ConversionType.String)]
+[ElementInfoSeqPrimMnd(ElementName="Glosa",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Preserve,MinLen=-1,MaxLen=60,Conversion=Conversions.ConversionType.String)]
 public String Glosa
 {
 	get
@@ -143,7 +143,7 @@ public String Glosa
 
 }
 
-[ElementInfoSeqPrimOpt(ElementName="TasaComision",Namespace="http://www.sii.cl/SiiDte",IsValidFlagPropertyName="IsValidTasaComision",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Trim,Min="0.01",Max="999.99",Conversion=Conversions.ConversionType.Decimal)]
+[ElementInfoSeqPrimOpt(ElementName="TasaComision",Namespace="http://www.sii.cl/SiiDte",IsValidFlagPropertyName="IsValidTasaComision",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Collapse,Min="0.01",Max="999.99",Conversion=Conversions.ConversionType.Decimal)]
 public decimal TasaComision
 {
 	get
@@ -181,7 +181,7 @@ public  bool IsValidTasaComision
 	}
 }
 
-[ElementInfoSeqPrimMnd(ElementName="ValComNeto",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Trim,Min="0",Conversion=Conversions.ConversionType.BigInteger)]
+[ElementInfoSeqPrimMnd(ElementName="ValComNeto",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Collapse,Min="0",Conversion=Conversions.ConversionType.type_integer)]
 public BigInteger ValComNeto
 {
 	get
@@ -197,7 +197,7 @@ public BigInteger ValComNeto
 
 }
 
-[ElementInfoSeqPrimMnd(ElementName="ValComExe",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Trim,Min="0",Conversion=Conversions.ConversionType.BigInteger)]
+[ElementInfoSeqPrimMnd(ElementName="ValComExe",Namespace="http://www.sii.cl/SiiDte",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Collapse,Min="0",Conversion=Conversions.ConversionType.type_integer)]
 public BigInteger ValComExe
 {
 	get
@@ -213,7 +213,7 @@ public BigInteger ValComExe
 
 }
 
-[ElementInfoSeqPrimOpt(ElementName="ValComIVA",Namespace="http://www.sii.cl/SiiDte",IsValidFlagPropertyName="IsValidValComIVA",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Trim,Min="0",Conversion=Conversions.ConversionType.BigInteger)]
+[ElementInfoSeqPrimOpt(ElementName="ValComIVA",Namespace="http://www.sii.cl/SiiDte",IsValidFlagPropertyName="IsValidValComIVA",WhitespaceRule=WhitespaceUtils.WhitespaceRule.Collapse,Min="0",Conversion=Conversions.ConversionType.type_integer)]
 public BigInteger ValComIVA
 {
 	get

@@ -88,7 +88,7 @@ public class DA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     /// 12345678-K matches it and 12345678-X does not. The values 3 and 10 also appear in the
     /// attribute.
     /// </summary>
-    [ElementInfoSeqPrimMnd("RE", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, 
+    [ElementInfoSeqPrimMnd("RE", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, 
         null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
     public string RE
     {
@@ -103,7 +103,7 @@ public class DA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
     
-    [ElementInfoSeqPrimMnd("RS", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, 
+    [ElementInfoSeqPrimMnd("RS", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, 
         null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "40", "", "", "", "", "-1")]
     public string RS
     {
@@ -141,7 +141,7 @@ public class DA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     /// The attribute declares a date type with the bounds 2000-01-01 and 2050-12-31, and collapses
     /// whitespace.
     /// </summary>
-    [ElementInfoSeqPrimMnd("FA", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_date, 
+    [ElementInfoSeqPrimMnd("FA", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, 
         null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
     public LiquidTechnologies.Runtime.Net20.XmlDateTime FA
     {

@@ -5,7 +5,7 @@ using LiquidTechnologies.Runtime.Net20;
 
 /// <summary>Provides a strong type wrapper for <c>DDB</c>.<para />DDB</summary>
 
-    [ XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Seq, XmlObjectBase.XmlElementType.Element, "DD", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+    [ XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "DD", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 public class DDB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 {
 
@@ -51,13 +51,13 @@ public class DDB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
       m_RE = "";
       m_TD = Enumerations.EXPType.n110;
       m_F = 0;
-      m_FE = new XmlDateTime(XmlDateTime.DateType.XsdDate);
+      m_FE = new XmlDateTime(XmlDateTime.DateType.Date);
       m_RR = "";
       m_RSR = "";
       m_MNT = 0;
       m_IT1 = "";
       m_CAF = new CAFB("CAF");
-      m_TSTED = new XmlDateTime(XmlDateTime.DateType.XsdDateTime);
+      m_TSTED = new XmlDateTime(XmlDateTime.DateType.DateTime);
     } // Init
 
     /// <summary>Returns a deep copy of this complex element</summary>
@@ -117,7 +117,7 @@ public class DDB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
       }
     } // TD
 
-    [ ElementInfoSeqPrimMnd("F", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.AtomicInt, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ ElementInfoSeqPrimMnd("F", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger F
     {
       get
@@ -175,7 +175,7 @@ public class DDB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
       }
     } // RSR
 
-    [ ElementInfoSeqPrimMnd("MNT", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.AtomicDecimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0000", "99999999999999.9999", "", "", "-1")]
+    [ ElementInfoSeqPrimMnd("MNT", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0000", "99999999999999.9999", "", "", "-1")]
     public decimal MNT
     {
       get
@@ -222,7 +222,7 @@ public class DDB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
       }
     } // CAF
 
-    [ ElementInfoSeqPrimMnd("TSTED", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.DateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
+    [ ElementInfoSeqPrimMnd("TSTED", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
     public XmlDateTime TSTED
     {
       get

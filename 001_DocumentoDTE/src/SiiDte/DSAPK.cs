@@ -2,7 +2,7 @@ using LiquidTechnologies.Runtime.Net20;
 
 namespace DocumentoDTE.SiiDte
 {
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.ExplicitGroup,XmlObjectBase.XmlElementType.Complex,"DSAPK","http://www.sii.cl/SiiDte", true, false, default(Conversions.ConversionType), null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None,XmlObjectBase.XmlElementType.Element,"DSAPK","http://www.sii.cl/SiiDte", true, false, default(Conversions.ConversionType), null, false)]
 
 	public class DSAPK : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{

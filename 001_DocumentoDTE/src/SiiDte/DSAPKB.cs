@@ -12,6 +12,7 @@ namespace DocumentoDTE.SiiDte
 
 using System ;
 using DocumentoDTE.EnvioDTE_v10Lib;
+using LiquidTechnologies.Runtime.Net20;
 
 #endregion
 
@@ -21,7 +22,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 	/// C# class that represents the XML element DSAPK
 	/// </summary>
 	 [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(
-		LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.none,
+		LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None,
 		XmlObjectBase.XmlElementType.Element,
 		"DSAPK", 
 		"http://www.sii.cl/SiiDte", 
@@ -94,7 +95,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"P", 
 		"http://www.sii.cl/SiiDte", 
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.AsciiCDATA,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 
@@ -122,7 +123,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"Q", 
 		"http://www.sii.cl/SiiDte", 
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.AsciiCDATA,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 
@@ -149,7 +150,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"G", 
 		"http://www.sii.cl/SiiDte", 
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.AsciiCDATA,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 
@@ -175,7 +176,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"Y", 
 		"http://www.sii.cl/SiiDte", 
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.AsciiCDATA,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 

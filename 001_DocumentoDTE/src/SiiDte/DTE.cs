@@ -4,7 +4,7 @@ using LiquidTechnologies.Runtime.Net20;
 using DocumentoDTE.EnvioDTE_v10Lib;
 namespace DocumentoDTE.SiiDte
 {
-[ XmlObjectInfo(  XmlObjectBase.XmlElementGroupType.Sequence , XmlObjectBase.XmlElementType.Element , "DTE" , "http://www.sii.cl/SiiDte" , false , false , Conversions.ConversionType.type_none , null , false)] 
+[ XmlObjectInfo(  XmlObjectBase.XmlElementGroupType.Sequence , XmlObjectBase.XmlElementType.Element , "DTE" , "http://www.sii.cl/SiiDte" , false , false , Conversions.ConversionType.None , null , false)] 
 	public class	DTE : XmlCommonBase
 	{
 		protected	decimal	m_Version ;
@@ -49,7 +49,7 @@ namespace DocumentoDTE.SiiDte
 			return obj;
 		}
 		protected	override string TargetNamespace{ get { return "http://www.sii.cl/SiiDte" ; } }
-		[AttributeInfoPrimitive("version" , "" , Conversions.ConversionType.type_decimal , null , WhitespaceUtils.WhitespaceRule.Collapse , null , "" , "-1" , "-1" , "" , "" , "" , "" , "-1")] 
+		[AttributeInfoPrimitive("version" , "" , Conversions.ConversionType.Decimal , null , WhitespaceUtils.WhitespaceRule.Collapse , null , "" , "-1" , "-1" , "" , "" , "" , "" , "-1")] 
 		 public	 decimal	Version
 		{   //member-start
 			get{ return m_Version ; }

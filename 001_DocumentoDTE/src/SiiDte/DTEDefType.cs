@@ -5,7 +5,7 @@ using LiquidTechnologies.Runtime.Net20;
 
 namespace DocumentoDTE.SiiDte
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "DTEDefType", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.type_none, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "DTEDefType", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DTEDefType : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 		protected decimal m_Version;
@@ -57,7 +57,7 @@ namespace DocumentoDTE.SiiDte
 				return "http://www.sii.cl/SiiDte";
 			}
 		}
-		[AttributeInfoPrimitive("version", "", Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[AttributeInfoPrimitive("version", "", Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Version
 		{
 			get
@@ -70,7 +70,7 @@ namespace DocumentoDTE.SiiDte
 					throw new LtInvalidStateException("The Property version is marked as read only and may only have the value '" + this.m_Version.ToString() + "'");
 			}
 		}
-		[ElementInfoSeqClsMnd("DTE_Choice", "", XmlObjectBase.XmlElementType.Pseudo, typeof(DTE_Choice), false)]
+		[ElementInfoSeqClsMnd("DTE_Choice", "", XmlObjectBase.XmlElementType.PseudoElement, typeof(DTE_Choice), false)]
 		public DTE_Choice DTE_Choice
 		{
 			get

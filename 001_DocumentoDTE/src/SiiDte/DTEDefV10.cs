@@ -4,7 +4,7 @@ using LiquidTechnologies.Runtime.Net20;
 using Conv = LiquidTechnologies.Runtime.Net20.Conversions;
 
 namespace DocumentoDTE.SiiDte {
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "Retenedor", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "Retenedor", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class Retenedor : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
         protected DocumentoDTE.SiiDte.Enumerations.Retenedor_IndAgente m_IndAgente;
@@ -69,7 +69,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimOpt("MntBaseFaena", "http://www.sii.cl/SiiDte", "IsValidMntBaseFaena", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("MntBaseFaena", "http://www.sii.cl/SiiDte", "IsValidMntBaseFaena", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
         public BigInteger MntBaseFaena {
             get {
                 if (m_IsValidMntBaseFaena == false) {
@@ -97,7 +97,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimOpt("MntMargComer", "http://www.sii.cl/SiiDte", "IsValidMntMargComer", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("MntMargComer", "http://www.sii.cl/SiiDte", "IsValidMntMargComer", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
         public BigInteger MntMargComer {
             get {
                 if (m_IsValidMntMargComer == false) {
@@ -125,7 +125,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimOpt("PrcConsFinal", "http://www.sii.cl/SiiDte", "IsValidPrcConsFinal", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("PrcConsFinal", "http://www.sii.cl/SiiDte", "IsValidPrcConsFinal", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
         public BigInteger PrcConsFinal {
             get {
                 if (m_IsValidPrcConsFinal == false) {
@@ -202,7 +202,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("D", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("D", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
         public BigInteger D {
             get {
                 return m_D;
@@ -214,7 +214,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("H", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("H", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
         public BigInteger H {
             get {
                 return m_H;
@@ -275,7 +275,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("D", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("D", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
         public BigInteger D {
             get {
                 return m_D;
@@ -287,7 +287,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("H", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("H", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
         public BigInteger H {
             get {
                 return m_H;
@@ -348,7 +348,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("D", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("D", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
         public BigInteger D {
             get {
                 return m_D;
@@ -360,7 +360,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("H", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Int, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("H", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
         public BigInteger H {
             get {
                 return m_H;
@@ -386,7 +386,7 @@ namespace DocumentoDTE.SiiDte {
 
 namespace DocumentoDTE.ds {
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "RSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "RSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
     public class RSAKeyValue : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
         protected BinaryData m_Modulus;
@@ -425,7 +425,7 @@ namespace DocumentoDTE.ds {
             }
         }
 
-        [ElementInfoSeqPrimMnd("Modulus", "http://www.w3.org/2000/09/xmldsig#", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Modulus", "http://www.w3.org/2000/09/xmldsig#", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData Modulus {
             get {
                 return m_Modulus;
@@ -437,7 +437,7 @@ namespace DocumentoDTE.ds {
             }
         }
 
-        [ElementInfoSeqPrimMnd("Exponent", "http://www.w3.org/2000/09/xmldsig#", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Exponent", "http://www.w3.org/2000/09/xmldsig#", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData Exponent {
             get {
                 return m_Exponent;
@@ -463,7 +463,7 @@ namespace DocumentoDTE.ds {
 
 namespace DocumentoDTE.SiiDte {
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "RSAPK", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "RSAPK", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class RSAPK : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
         protected BinaryData m_M;
@@ -502,7 +502,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("M", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("M", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData M {
             get {
                 return m_M;
@@ -514,7 +514,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("E", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("E", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData E {
             get {
                 return m_E;
@@ -537,7 +537,7 @@ namespace DocumentoDTE.SiiDte {
         }
     }
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "RSAPK", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "RSAPK", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class RSAPKA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
         protected BinaryData m_M;
@@ -576,7 +576,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("M", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("M", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData M {
             get {
                 return m_M;
@@ -588,7 +588,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("E", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("E", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData E {
             get {
                 return m_E;
@@ -611,7 +611,7 @@ namespace DocumentoDTE.SiiDte {
         }
     }
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "RSAPK", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "RSAPK", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class RSAPKB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
         protected BinaryData m_M;
@@ -650,7 +650,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("M", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("M", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData M {
             get {
                 return m_M;
@@ -662,7 +662,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqPrimMnd("E", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("E", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData E {
             get {
                 return m_E;
@@ -685,7 +685,7 @@ namespace DocumentoDTE.SiiDte {
         }
     }
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "SetDTE", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "SetDTE", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
     public class SetDTE : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
         protected string m_ID;
@@ -746,7 +746,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqClsMnd("Caratula", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.None, typeof(DocumentoDTE.SiiDte.Caratula), true)]
+        [ElementInfoSeqClsMnd("Caratula", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.Caratula), true)]
         public DocumentoDTE.SiiDte.Caratula Caratula {
             get {
                 return m_Caratula;
@@ -760,7 +760,7 @@ namespace DocumentoDTE.SiiDte {
             }
         }
 
-        [ElementInfoSeqClsMnd("SetDTE_Choice", "", XmlObjectBase.XmlElementType.XmlChoiceElement, typeof(DocumentoDTE.SiiDte.SetDTE_Choice), true)]
+        [ElementInfoSeqClsMnd("SetDTE_Choice", "", XmlObjectBase.XmlElementType.PseudoElement, typeof(DocumentoDTE.SiiDte.SetDTE_Choice), true)]
         public DocumentoDTE.SiiDte.SetDTE_Choice SetDTE_Choice {
             get {
                 return m_SetDTE_Choice;

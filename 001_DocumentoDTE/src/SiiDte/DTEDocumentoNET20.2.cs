@@ -3,7 +3,7 @@ using LiquidTechnologies.Runtime.Net20;
 namespace DocumentoDTE.SiiDte {
     #region XmlObjectInfo for element OtraMoneda
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "OtraMoneda", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "OtraMoneda", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 
     public class OtraMonedaA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
         protected Enumerations.TipMonType m_TpoMoneda;
@@ -80,7 +80,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element TpoCambio
 
-        [ElementInfoSeqPrimOpt("TpoCambio", "http://www.sii.cl/SiiDte", "IsValidTpoCambio", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("TpoCambio", "http://www.sii.cl/SiiDte", "IsValidTpoCambio", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "999999.9999", "", "", "-1")]
 
         public decimal TpoCambio {
             get {
@@ -115,7 +115,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element MntExeOtrMnda
 
-        [ElementInfoSeqPrimOpt("MntExeOtrMnda", "http://www.sii.cl/SiiDte", "IsValidMntExeOtrMnda", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("MntExeOtrMnda", "http://www.sii.cl/SiiDte", "IsValidMntExeOtrMnda", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal MntExeOtrMnda {
             get {
@@ -150,7 +150,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element MntTotOtrMnda
 
-        [ElementInfoSeqPrimMnd("MntTotOtrMnda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("MntTotOtrMnda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal MntTotOtrMnda {
             get {
@@ -255,7 +255,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element PrcOtrMon
 
-        [ElementInfoSeqPrimMnd("PrcOtrMon", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("PrcOtrMon", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
 
         public decimal PrcOtrMon {
             get {
@@ -272,7 +272,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element Moneda
 
-        [ElementInfoSeqPrimMnd("Moneda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "3", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Moneda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "3", "", "", "", "", "-1")]
 
         public string Moneda {
             get {
@@ -290,7 +290,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element FctConv
 
-        [ElementInfoSeqPrimOpt("FctConv", "http://www.sii.cl/SiiDte", "IsValidFctConv", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("FctConv", "http://www.sii.cl/SiiDte", "IsValidFctConv", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "999999.9999", "", "", "-1")]
 
         public decimal FctConv {
             get {
@@ -325,7 +325,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element DctoOtrMnda
 
-        [ElementInfoSeqPrimOpt("DctoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidDctoOtrMnda", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("DctoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidDctoOtrMnda", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal DctoOtrMnda {
             get {
@@ -360,7 +360,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element RecargoOtrMnda
 
-        [ElementInfoSeqPrimOpt("RecargoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidRecargoOtrMnda", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("RecargoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidRecargoOtrMnda", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal RecargoOtrMnda {
             get {
@@ -395,7 +395,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element MontoItemOtrMnda
 
-        [ElementInfoSeqPrimOpt("MontoItemOtrMnda", "http://www.sii.cl/SiiDte", "IsValidMontoItemOtrMnda", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("MontoItemOtrMnda", "http://www.sii.cl/SiiDte", "IsValidMontoItemOtrMnda", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal MontoItemOtrMnda {
             get {
@@ -515,7 +515,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element PrcOtrMon
 
-        [ElementInfoSeqPrimMnd("PrcOtrMon", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("PrcOtrMon", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal PrcOtrMon {
             get {
@@ -532,7 +532,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element Moneda
 
-        [ElementInfoSeqPrimMnd("Moneda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "3", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Moneda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "3", "", "", "", "", "-1")]
 
         public string Moneda {
             get {
@@ -550,7 +550,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element FctConv
 
-        [ElementInfoSeqPrimOpt("FctConv", "http://www.sii.cl/SiiDte", "IsValidFctConv", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("FctConv", "http://www.sii.cl/SiiDte", "IsValidFctConv", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "999999.9999", "", "", "-1")]
 
         public decimal FctConv {
             get {
@@ -585,7 +585,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element DctoOtrMnda
 
-        [ElementInfoSeqPrimOpt("DctoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidDctoOtrMnda", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("DctoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidDctoOtrMnda", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal DctoOtrMnda {
             get {
@@ -620,7 +620,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element RecargoOtrMnda
 
-        [ElementInfoSeqPrimOpt("RecargoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidRecargoOtrMnda", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("RecargoOtrMnda", "http://www.sii.cl/SiiDte", "IsValidRecargoOtrMnda", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal RecargoOtrMnda {
             get {
@@ -655,7 +655,7 @@ namespace DocumentoDTE.SiiDte {
 
         #region XmlElementInfo for element MontoItemOtrMnda
 
-        [ElementInfoSeqPrimMnd("MontoItemOtrMnda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("MontoItemOtrMnda", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
 
         public decimal MontoItemOtrMnda {
             get {
@@ -687,7 +687,7 @@ namespace DocumentoDTE.SiiDte {
 
     #region XmlObjectInfo for element Personalizados
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Personalizados", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Personalizados", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 
     public class Personalizados : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
         protected DocPersonalizado m_DocPersonalizado;
@@ -774,7 +774,7 @@ namespace DocumentoDTE.SiiDte {
 
     #region XmlObjectInfo for element Personalizados
 
-    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Personalizados", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Personalizados", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 
     public class PersonalizadosA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
         protected DocPersonalizadoA m_DocPersonalizado;

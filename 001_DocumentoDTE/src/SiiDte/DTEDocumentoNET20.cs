@@ -18,7 +18,7 @@ namespace DocumentoDTE.SiiDte
 	/// Holds either an RSAPKA or a DSAPKA, never both, and records which one is set in
 	/// _validElement; the attribute marks it as a choice pseudo-element rather than a real element.
 	/// </summary>
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.PseudoElement, "DA0_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.NotDefined, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.PseudoElement, "DA0_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DA0_Choice : XmlCommonBase
 	{
 		/// <summary>
@@ -210,7 +210,7 @@ namespace DocumentoDTE.SiiDte
 	/// Same one-of-two structure as DA0_Choice, but over RSAPKB and DSAPKB; DAB owns it where DAA
 	/// owns DA0_Choice.
 	/// </summary>
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.PseudoElement, "DA1_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.NotDefined, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.PseudoElement, "DA1_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DA1_Choice : XmlCommonBase
 	{
 		protected RSAPKB m_RSAPK;
@@ -383,7 +383,7 @@ namespace DocumentoDTE.SiiDte
 	/// position in the declared order: RE is 0, RS 1, FA 4 and IDK 6, while TD, RNG and DA0_Choice
 	/// fill positions 2, 3 and 5.
 	/// </summary>
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.SequenceOrAll, XmlObjectBase.XmlElementType.Element, "DA", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.NotDefined, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "DA", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DAA : XmlCommonBase
 	{
 		protected string m_RE;
@@ -544,7 +544,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimMnd("FA", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.XmlDate, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("FA", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public XmlDateTime FA
 		{
 			get { return m_FA; }
@@ -608,7 +608,7 @@ namespace DocumentoDTE.SiiDte
 	/// Same layout, checks and defaults as DAA, except that TD uses EXPType (default n110), RNG is
 	/// an RNGB and the choice is DA1_Choice. Both classes write the element name "DA".
 	/// </summary>
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.SequenceOrAll, XmlObjectBase.XmlElementType.Element, "DA", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.NotDefined, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "DA", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DAB : XmlCommonBase
 	{
 		protected string m_RE;
@@ -754,7 +754,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimMnd("FA", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.XmlDate, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("FA", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public XmlDateTime FA
 		{
 			get { return m_FA; }
@@ -815,7 +815,7 @@ namespace DocumentoDTE.SiiDte
 	/// Sequence element "DD" whose ten fields are checked by position 0 to 9 in declared order; it
 	/// owns a CAF and two date values, one date-only and one with a time.
 	/// </summary>
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.SequenceOrAll, XmlObjectBase.XmlElementType.Element, "DD", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.NotDefined, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "DD", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class DD : XmlCommonBase
 	{
 		protected string m_RE;
@@ -946,7 +946,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimMnd("F", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("F", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger F
 		{
 			get { return m_F; }
@@ -960,7 +960,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimMnd("FE", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.XmlDate, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("FE", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public XmlDateTime FE
 		{
 			get { return m_FE; }
@@ -1003,7 +1003,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimMnd("MNT", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.UInt64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("MNT", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Ulong, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public ulong MNT
 		{
 			get { return m_MNT; }
@@ -1050,7 +1050,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimMnd("TSTED", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.XmlDateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("TSTED", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
 		public XmlDateTime TSTED
 		{
 			get { return m_TSTED; }

@@ -217,7 +217,7 @@ namespace DocumentoDTE.SiiDte
 		/// Mandatory and without a flag: reads never throw and return 0 until set. The attribute
 		/// carries the limits 1 and 99 for the line number.
 		/// </summary>
-		[ElementInfoSeqPrimMnd("NroLinDet", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("NroLinDet", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
 		public BigInteger NroLinDet
 		{
 			get
@@ -237,7 +237,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Read-only: callers add or remove codes on the collection from Init directly.
 		/// </summary>
-		[ElementInfoSeqClsCol("CdgItem", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.NORMAL)]
+		[ElementInfoSeqClsCol("CdgItem", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CdgItem> CdgItem
 		{
 			get
@@ -286,7 +286,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Optional child object; null means the element is absent.
 		/// </summary>
-		[ElementInfoSeqClsOpt("Retenedor", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.NORMAL, typeof(Retenedor))]
+		[ElementInfoSeqClsOpt("Retenedor", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(Retenedor))]
 		public Retenedor Retenedor
 		{
 			get
@@ -512,7 +512,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Read-only collection; Init gave it the limits 0 and 5.
 		/// </summary>
-		[ElementInfoSeqClsCol("Subcantidad", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.NORMAL)]
+		[ElementInfoSeqClsCol("Subcantidad", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<Subcantidad> Subcantidad
 		{
 			get
@@ -523,7 +523,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Optional date with the limits 2000-01-01 and 2050-12-31 on the attribute.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("FchElabor", "http://www.sii.cl/SiiDte", "IsValidFchElabor", null, Conversions.ConversionType.XmlDateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("FchElabor", "http://www.sii.cl/SiiDte", "IsValidFchElabor", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public XmlDateTime FchElabor
 		{
 			get
@@ -561,7 +561,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Same date limits and in-place update as FchElabor.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("FchVencim", "http://www.sii.cl/SiiDte", "IsValidFchVencim", null, Conversions.ConversionType.XmlDateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("FchVencim", "http://www.sii.cl/SiiDte", "IsValidFchVencim", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public XmlDateTime FchVencim
 		{
 			get
@@ -665,7 +665,7 @@ namespace DocumentoDTE.SiiDte
 		/// Optional child object handled like Retenedor: null clears it, otherwise it is renamed
 		/// OtrMnda before being stored.
 		/// </summary>
-		[ElementInfoSeqClsOpt("OtrMnda", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.NORMAL, typeof(OtrMnda))]
+		[ElementInfoSeqClsOpt("OtrMnda", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(OtrMnda))]
 		public OtrMnda OtrMnda
 		{
 			get
@@ -723,7 +723,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Whole amount with only a lower limit of 1 on the attribute and no upper limit given.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("DescuentoMonto", "http://www.sii.cl/SiiDte", "IsValidDescuentoMonto", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("DescuentoMonto", "http://www.sii.cl/SiiDte", "IsValidDescuentoMonto", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger DescuentoMonto
 		{
 			get
@@ -757,7 +757,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Read-only collection; Init gave it the limits 0 and 5.
 		/// </summary>
-		[ElementInfoSeqClsCol("SubDscto", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.NORMAL)]
+		[ElementInfoSeqClsCol("SubDscto", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubDscto> SubDscto
 		{
 			get
@@ -802,7 +802,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Same lower limit of 1 and flag behaviour as DescuentoMonto.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("RecargoMonto", "http://www.sii.cl/SiiDte", "IsValidRecargoMonto", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("RecargoMonto", "http://www.sii.cl/SiiDte", "IsValidRecargoMonto", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger RecargoMonto
 		{
 			get
@@ -836,7 +836,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Read-only collection; Init gave it the limits 0 and 5.
 		/// </summary>
-		[ElementInfoSeqClsCol("SubRecargo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.NORMAL)]
+		[ElementInfoSeqClsCol("SubRecargo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubRecargo> SubRecargo
 		{
 			get
@@ -860,7 +860,7 @@ namespace DocumentoDTE.SiiDte
 		/// Mandatory amount with a lower limit of 0 on the attribute, so zero lies within it,
 		/// unlike the discount and surcharge amounts; reads return 0 until set.
 		/// </summary>
-		[ElementInfoSeqPrimMnd("MontoItem", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("MontoItem", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger MontoItem
 		{
 			get

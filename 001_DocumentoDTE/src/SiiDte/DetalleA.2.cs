@@ -150,7 +150,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the &lt;NroLinDet&gt; property value
 		/// </summary>	
-		[ElementInfoSeqPrimMndAttribute("NroLinDet", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
+		[ElementInfoSeqPrimMndAttribute("NroLinDet", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
 		public  LiquidTechnologies.Runtime.Net20.BigInteger NroLinDet
 		{
 			get
@@ -167,7 +167,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets the &lt;CdgItem[]&gt; property collection
 		/// </summary>	
-		[ElementInfoSeqClsColAttribute("CdgItem", "http://www.sii.cl/SiiDte", XmlElementType.ELEMENT_OPTIONAL_MULTIPLE)]
+		[ElementInfoSeqClsColAttribute("CdgItem", "http://www.sii.cl/SiiDte", XmlElementType.Element)]
 		public  XmlObjectCollection<CdgItemA> CdgItem
 		{
 			get
@@ -297,7 +297,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the QtyRef 	<QtyRef> property value
 		/// </summary>	
-		[ElementInfoSeqPrimOptAttribute("QtyRef", "http://www.sii.cl/SiiDte", "IsValidQtyRef", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Double, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
+		[ElementInfoSeqPrimOptAttribute("QtyRef", "http://www.sii.cl/SiiDte", "IsValidQtyRef", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
 		public  System.Decimal QtyRef
 		{
 			get
@@ -373,7 +373,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the PrcRef 	<PrcRef> property value
 		/// </summary>	
-		[ElementInfoSeqPrimOptAttribute("PrcRef", "http://www.sii.cl/SiiDte", "IsValidPrcRef", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Double, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
+		[ElementInfoSeqPrimOptAttribute("PrcRef", "http://www.sii.cl/SiiDte", "IsValidPrcRef", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
 		public  System.Decimal PrcRef
 		{
 			get
@@ -410,7 +410,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the QtyItem 	<QtyItem> property value
 		/// </summary>	
-		[ElementInfoSeqPrimOptAttribute("QtyItem", "http://www.sii.cl/SiiDte", "IsValidQtyItem", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Double, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
+		[ElementInfoSeqPrimOptAttribute("QtyItem", "http://www.sii.cl/SiiDte", "IsValidQtyItem", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
 		public  System.Decimal QtyItem
 		{
 			get
@@ -447,7 +447,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets the &lt;Subcantidad[]&gt; property collection
 		/// </summary>	
-		[ElementInfoSeqClsColAttribute("Subcantidad", "http://www.sii.cl/SiiDte", XmlElementType.ELEMENT_OPTIONAL_MULTIPLE)]
+		[ElementInfoSeqClsColAttribute("Subcantidad", "http://www.sii.cl/SiiDte", XmlElementType.Element)]
 		public  XmlObjectCollection<SubcantidadA> Subcantidad
 		{
 			get
@@ -459,7 +459,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the FchElabor 	<FchElabor> property value
 		/// </summary>				
-		[ElementInfoSeqPrimOptAttribute("FchElabor", "http://www.sii.cl/SiiDte", "IsValidFchElabor", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.XmlDate, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimOptAttribute("FchElabor", "http://www.sii.cl/SiiDte", "IsValidFchElabor", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public  LiquidTechnologies.Runtime.Net20.XmlDateTime FchElabor
 		{
 			get
@@ -497,7 +497,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the FchVencim 	<FchVencim> property value
 		/// </summary>				
-		[ElementInfoSeqPrimOptAttribute("FchVencim", "http://www.sii.cl/SiiDte", "IsValidFchVencim", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.XmlDate, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[ElementInfoSeqPrimOptAttribute("FchVencim", "http://www.sii.cl/SiiDte", "IsValidFchVencim", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public  LiquidTechnologies.Runtime.Net20.XmlDateTime FchVencim
 		{
 			get
@@ -574,7 +574,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the PrcItem 	<PrcItem> property value
 		/// </summary>	
-		[ElementInfoSeqPrimOptAttribute("PrcItem", "http://www.sii.cl/SiiDte", "IsValidPrcItem", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Double, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
+		[ElementInfoSeqPrimOptAttribute("PrcItem", "http://www.sii.cl/SiiDte", "IsValidPrcItem", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.000001", "999999999999.999999", "", "", "-1")]
 		public  System.Decimal PrcItem
 		{
 			get
@@ -623,7 +623,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the &lt;MontoItem&gt; property value
 		/// </summary>	
-		[ElementInfoSeqPrimMndAttribute("MontoItem", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMndAttribute("MontoItem", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public  LiquidTechnologies.Runtime.Net20.BigInteger MontoItem
 		{
 			get

@@ -508,7 +508,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// <para>XML Element &lt;CdgItem&gt;. Defined by element _20C90037E33F4294BB8F73C45479FCAE</para> 
 		/// </summary>
-		[ElementInfoSeqClsCol("CdgItem", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.ElementOrdered)]
+		[ElementInfoSeqClsCol("CdgItem", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CdgItemB> CdgItem
 		{
 			get 
@@ -558,7 +558,7 @@ namespace DocumentoDTE.SiiDte
 		/// <para>XML Element &lt;NmbItem&gt;. Defined by element _AA1FDA3332AA4036BAD8DC5F805B0CE9</para>
 		/// <remarks>This member is mandatory and must be set before serialization</remarks> 
 		/// </summary>
-		[ElementInfoSeqPrimMnd("NmbItem", "http://www.sii.cl/SiiDte", null, (Conversions.ConversionType)23, null, WhitespaceUtils.WhitespaceRule.PreserveAssumeNoWhiteSpace,"","-1","80","","","","","-1")]
+		[ElementInfoSeqPrimMnd("NmbItem", "http://www.sii.cl/SiiDte", null, (Conversions.ConversionType)23, null, WhitespaceUtils.WhitespaceRule.Preserve,"","-1","80","","","","","-1")]
 		public string NmbItem
 		{
 			get 
@@ -579,7 +579,7 @@ namespace DocumentoDTE.SiiDte
 		/// <remarks>Access is via the pair of elements DscItem and IsValidDscItem</remarks>
 		/// </summary>
 		[ElementInfoSeqPrimOpt("DscItem", "http://www.sii.cl/SiiDte", "IsValidDscItem", null, (Conversions.ConversionType)23, 
-			null, WhitespaceUtils.WhitespaceRule.PreserveAssumeNoWhiteSpace,"","-1","1000","","","","","-1")]
+			null, WhitespaceUtils.WhitespaceRule.Preserve,"","-1","1000","","","","","-1")]
 		public string DscItem
 		{
 			get 
@@ -654,7 +654,7 @@ namespace DocumentoDTE.SiiDte
 		/// <remarks>Access is via the pair of elements UnmdRef and IsValidUnmdRef</remarks>
 		/// </summary>
 		[ElementInfoSeqPrimOpt("UnmdRef", "http://www.sii.cl/SiiDte", "IsValidUnmdRef", null, (Conversions.ConversionType)23, 
-			null, WhitespaceUtils.WhitespaceRule.PreserveAssumeNoWhiteSpace,"","-1","4","","","","","-1")]
+			null, WhitespaceUtils.WhitespaceRule.Preserve,"","-1","4","","","","","-1")]
 		public string UnmdRef
 		{
 			get 
@@ -764,7 +764,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// <para>XML Element &lt;Subcantidad&gt;. Defined by element CBBA56C3A7D2474D895ACA9E395DD2B4</para> 
 		/// </summary>
-		[ElementInfoSeqClsCol("Subcantidad", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.ElementOrdered)]
+		[ElementInfoSeqClsCol("Subcantidad", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubcantidadB> Subcantidad
 		{
 			get 
@@ -853,7 +853,7 @@ namespace DocumentoDTE.SiiDte
 		/// <remarks>Access is via the pair of elements UnmdItem and IsValidUnmdItem</remarks>
 		/// </summary>
 		[ElementInfoSeqPrimOpt("UnmdItem", "http://www.sii.cl/SiiDte", "IsValidUnmdItem", null, (Conversions.ConversionType)23, 
-			null, WhitespaceUtils.WhitespaceRule.PreserveAssumeNoWhiteSpace,"","-1","4","","","","","-1")]
+			null, WhitespaceUtils.WhitespaceRule.Preserve,"","-1","4","","","","","-1")]
 		public string UnmdItem
 		{
 			get 
@@ -926,7 +926,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// <para>XML Element &lt;OtrMnda&gt;. Defined by element _334782DC4AED490D8A40698B56D22F4F</para> 
 		/// </summary>
-		[ElementInfoSeqClsOpt("OtrMnda", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.ElementOrdered, typeof(OtrMndaA))]
+		[ElementInfoSeqClsOpt("OtrMnda", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(OtrMndaA))]
 		public OtrMndaA OtrMnda
 		{
 			get 
@@ -1023,7 +1023,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// <para>XML Element &lt;SubDscto&gt;. Defined by element _F42C9A242E90425C921F3DB2E829DACF</para> 
 		/// </summary>
-		[ElementInfoSeqClsCol("SubDscto", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.ElementOrdered)]
+		[ElementInfoSeqClsCol("SubDscto", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubDsctoA> SubDscto
 		{
 			get 
@@ -1110,7 +1110,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// <para>XML Element &lt;SubRecargo&gt;. Defined by element _91CC18AC6EFA4414B3F75B96B5575A63</para> 
 		/// </summary>
-		[ElementInfoSeqClsCol("SubRecargo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.ElementOrdered)]
+		[ElementInfoSeqClsCol("SubRecargo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubRecargoA> SubRecargo
 		{
 			get 

@@ -65,7 +65,7 @@ namespace DocumentoDTE.SiiDte {
 				return "http://www.sii.cl/SiiDte";
 			}
 		}
-		[ElementInfoChoiceClsCol("DTE", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Normal)]
+		[ElementInfoChoiceClsCol("DTE", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public XmlObjectCollection<DTE> DTE { 
 			get { return m_DTE; }
 		}
@@ -75,7 +75,7 @@ namespace DocumentoDTE.SiiDte {
 			
 			ClearChoice(m_DTE.Count == 0? "" : "DTE");
 		}
-		[ElementInfoChoiceClsCol("DTEDefType", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Normal)]
+		[ElementInfoChoiceClsCol("DTEDefType", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public XmlObjectCollection<DTEDefType> DTEDefType { 
 			get { return m_DTEDefType; }
 		}
@@ -109,7 +109,7 @@ namespace DocumentoDTE.SiiDte {
 	}
 } namespace DocumentoDTE.ds { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "Signature", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Signature", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
 	public class Signature: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected SignedInfo m_SignedInfo;
@@ -150,7 +150,7 @@ namespace DocumentoDTE.SiiDte {
 				return "http://www.w3.org/2000/09/xmldsig#";
 			}
 		}
-		[ElementInfoSeqClsMnd("SignedInfo", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Normal, typeof(DocumentoDTE.ds.SignedInfo), true)]
+		[ElementInfoSeqClsMnd("SignedInfo", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.ds.SignedInfo), true)]
 		public SignedInfo SignedInfo { 
 			get { return m_SignedInfo; }
 			set {
@@ -159,7 +159,7 @@ namespace DocumentoDTE.SiiDte {
 				m_SignedInfo = value; 
 			}
 		}
-		[ElementInfoSeqPrimMnd("SignatureValue", "http://www.w3.org/2000/09/xmldsig#", null, Conversions.ConversionType.Base64Binary, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("SignatureValue", "http://www.w3.org/2000/09/xmldsig#", null, Conversions.ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BinaryData SignatureValue { 
 			get { return m_SignatureValue; }
 			set { 
@@ -167,7 +167,7 @@ namespace DocumentoDTE.SiiDte {
 				m_SignatureValue = value;
 			 }
 		}
-		[ElementInfoSeqClsMnd("KeyInfo", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Normal, typeof(DocumentoDTE.ds.KeyInfo), true)]
+		[ElementInfoSeqClsMnd("KeyInfo", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.ds.KeyInfo), true)]
 		public KeyInfo KeyInfo { 
 			get { return m_KeyInfo; }
 			set {
@@ -192,10 +192,10 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.ds { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "SignatureMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "SignatureMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
 	public class SignatureMethod: EnvioDTE_v10Lib.XmlCommonBase { 
 		
-		protected Enumerations.SignatureMethod_Algorithm m_Algorithm;
+		protected EnvioDTE_v10Lib.Enumerations.SignatureMethod_Algorithm m_Algorithm;
 	
 		public SignatureMethod() { 
 
@@ -211,7 +211,7 @@ namespace DocumentoDTE.SiiDte {
 		protected override void Init() 
 		{
 			Registration.iRegistrationIndicator = 0;
-			m_Algorithm = Enumerations.SignatureMethod_Algorithm.HttpColonSlashSlashwwwFullStopw3FullStoporgSlash2000Slash09SlashxmldsigHashrsaMinussha1;
+			m_Algorithm = EnvioDTE_v10Lib.Enumerations.SignatureMethod_Algorithm.HttpColonSlashSlashwwwFullStopw3FullStoporgSlash2000Slash09SlashxmldsigHashrsaMinussha1;
 		}
 
 		public override object Clone() {
@@ -225,7 +225,7 @@ namespace DocumentoDTE.SiiDte {
 				return "http://www.w3.org/2000/09/xmldsig#";
 			}
 		}
-		[AttributeInfoEnum("Algorithm", "", typeof(Enumerations), "SignatureMethod_AlgorithmFromString", "SignatureMethod_AlgorithmToString", null)]
+		[AttributeInfoEnum("Algorithm", "", typeof(EnvioDTE_v10Lib.Enumerations), "SignatureMethod_AlgorithmFromString", "SignatureMethod_AlgorithmToString", null)]
 		public DocumentoDTE.EnvioDTE_v10Lib.Enumerations.SignatureMethod_Algorithm Algorithm { 
 			get { return m_Algorithm; }
 			set {
@@ -248,7 +248,7 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.ds { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "SignedInfo", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "SignedInfo", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
 	public class SignedInfo: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected CanonicalizationMethod m_CanonicalizationMethod;
@@ -290,7 +290,7 @@ namespace DocumentoDTE.SiiDte {
 				return "http://www.w3.org/2000/09/xmldsig#";
 			}
 		}
-		[ElementInfoSeqClsMnd("CanonicalizationMethod", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Normal, typeof(DocumentoDTE.ds.CanonicalizationMethod), false)]
+		[ElementInfoSeqClsMnd("CanonicalizationMethod", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.ds.CanonicalizationMethod), false)]
 		public CanonicalizationMethod CanonicalizationMethod { 
 			get { return m_CanonicalizationMethod; }
 			set {
@@ -299,7 +299,7 @@ namespace DocumentoDTE.SiiDte {
 				m_CanonicalizationMethod = value; 
 			}
 		}
-		[ElementInfoSeqClsMnd("SignatureMethod", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Normal, typeof(DocumentoDTE.ds.SignatureMethod), false)]
+		[ElementInfoSeqClsMnd("SignatureMethod", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.ds.SignatureMethod), false)]
 		public SignatureMethod SignatureMethod { 
 			get { return m_SignatureMethod; }
 			set {
@@ -308,7 +308,7 @@ namespace DocumentoDTE.SiiDte {
 				m_SignatureMethod = value; 
 			}
 		}
-		[ElementInfoSeqClsMnd("Reference", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Normal, typeof(DocumentoDTE.ds.Reference), true)]
+		[ElementInfoSeqClsMnd("Reference", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.ds.Reference), true)]
 		public Reference Reference { 
 			get { return m_Reference; }
 			set {
@@ -333,7 +333,7 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.SiiDte { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "Subcantidad", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Subcantidad", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class Subcantidad: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected decimal m_SubQty;
@@ -402,7 +402,7 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.SiiDte { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "Subcantidad", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Subcantidad", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class SubcantidadA: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected decimal m_SubQty;
@@ -471,7 +471,7 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.SiiDte { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "Subcantidad", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Subcantidad", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class SubcantidadB: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected decimal m_SubQty;
@@ -571,7 +571,7 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.SiiDte { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "SubDscto", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "SubDscto", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class SubDscto: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected Enumerations.DineroPorcentajeType m_TipoDscto;
@@ -638,7 +638,7 @@ namespace DocumentoDTE.SiiDte {
 
 } namespace DocumentoDTE.SiiDte { 
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Normal, "SubDscto", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "SubDscto", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class SubDsctoA: EnvioDTE_v10Lib.XmlCommonBase { 
 		
 		protected Enumerations.SubDsctoA_TipoDscto m_TipoDscto;

@@ -14,6 +14,7 @@ namespace DocumentoDTE.SiiDte
 
 using System ;
 using DocumentoDTE.EnvioDTE_v10Lib;
+using LiquidTechnologies.Runtime.Net20;
 
 #endregion
 
@@ -23,7 +24,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 	/// C# class that represents the XML element DscRcgGlobal
 	/// </summary>
 	 [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(
-		LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.none,
+		LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None,
 		XmlObjectBase.XmlElementType.Element,
 		"DscRcgGlobal", 
 		"http://www.sii.cl/SiiDte", 
@@ -109,7 +110,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"NroLinDR", 
 		"http://www.sii.cl/SiiDte", 
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.BigIntegerString,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 
@@ -153,7 +154,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"http://www.sii.cl/SiiDte", 
 		"IsValidGlosaDR",
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.AsciiString,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve,
 		"", 
@@ -221,7 +222,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"ValorDR", 
 		"http://www.sii.cl/SiiDte", 
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.DecimalString,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 
@@ -249,7 +250,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 		"http://www.sii.cl/SiiDte", 
 		"IsValidValorDROtrMnda",
 		null,
-		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.DecimalString,
+		LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal,
 		null,
 		LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,
 		"", 

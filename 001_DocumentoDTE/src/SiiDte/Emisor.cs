@@ -20,7 +20,7 @@ namespace DocumentoDTE.SiiDte
 	using LiquidTechnologies.Runtime.Net20;
 	using System.Xml.XPath;
 
-	[XmlObjectInfo(XmlElementGroupType.Sequence, XmlElementType.Regular, "Emisor", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false )]
+	[XmlObjectInfo(XmlElementGroupType.Sequence, XmlElementType.Element, "Emisor", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false )]
 	public class Emisor : XmlCommonBase
 	{
 		/// <summary>
@@ -119,7 +119,7 @@ namespace DocumentoDTE.SiiDte
 			m_CorreoEmisor = "";
 			m_IsValidCorreoEmisor = false;
 		
-			m_Acteco = new XmlSimpleTypeCollection<BigInteger>( "Acteco", "http://www.sii.cl/SiiDte", Conversions.ConversionType.Integer, 1, 4, null, WhitespaceUtils.WhitespaceRule.Collapse, new PrimitiveRestrictions( "", "-1", "-1", "1", "", "", "", "-1") );
+			m_Acteco = new XmlSimpleTypeCollection<BigInteger>( "Acteco", "http://www.sii.cl/SiiDte", Conversions.ConversionType.type_integer, 1, 4, null, WhitespaceUtils.WhitespaceRule.Collapse, new PrimitiveRestrictions( "", "-1", "-1", "1", "", "", "", "-1") );
 			
 			// GuiaExport has no presence flag; null is its absent state.
 			m_GuiaExport = null;
@@ -288,7 +288,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_Acteco; }
 		}
 		 
-		[ElementInfoSeqClsOpt( "GuiaExport", "http://www.sii.cl/SiiDte", XmlElementType.Regular, typeof(GuiaExport) )]
+		[ElementInfoSeqClsOpt( "GuiaExport", "http://www.sii.cl/SiiDte", XmlElementType.Element, typeof(GuiaExport) )]
 		public GuiaExport GuiaExport
 		{
 			set
@@ -341,7 +341,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidSucursal; }
 		}
 		
-		[ElementInfoSeqPrimOpt( "CdgSIISucur", "http://www.sii.cl/SiiDte", "IsValidCdgSIISucur", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1" )]
+		[ElementInfoSeqPrimOpt( "CdgSIISucur", "http://www.sii.cl/SiiDte", "IsValidCdgSIISucur", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1" )]
 		public BigInteger CdgSIISucur
 		{
 			set

@@ -18,7 +18,7 @@ namespace DocumentoDTE.SiiDte
 	using DebuggerHiddenAttribute = System.Diagnostics.DebuggerHiddenAttribute;
 	using DebuggerStepThroughAttribute = System.Diagnostics.DebuggerStepThroughAttribute;
 	using LiquidTechnologies.Runtime.Net20;
-	using LiquidTechnologies.Runtime.Net20.Conversions;
+	using static LiquidTechnologies.Runtime.Net20.Conversions;
 	using NonSerializedAttribute = System.NonSerializedAttribute;
 	using ObsoleteAttribute = System.ObsoleteAttribute;
 	using SerializableAttribute = System.SerializableAttribute;
@@ -31,7 +31,7 @@ namespace DocumentoDTE.SiiDte
 	/// Declares the class as the element Emisor in the SII namespace, with its children handled as
 	/// an ordered sequence.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Emisor", "http://www.sii.cl/SiiDte", true, false, ConversionType.type_none, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Emisor", "http://www.sii.cl/SiiDte", true, false, ConversionType.None, null, false)]
 	public class EmisorA : XmlCommonBase
 	{
 		// ----- Element member variables -----
@@ -104,7 +104,7 @@ namespace DocumentoDTE.SiiDte
 			// The phone list holds 0 to 2 entries with whitespace preserved, each limited to 20
 			// characters by the restriction set, where -1 means no limit for that facet.
 			m_Telefono = new XmlSimpleTypeCollection<string>("Telefono", 
-				"http://www.sii.cl/SiiDte", ConversionType.type_string, 0, 2, 
+				"http://www.sii.cl/SiiDte", ConversionType.String, 0, 2, 
 				null, WhitespaceUtils.WhitespaceRule.Preserve, 
 				new LiquidTechnologies.Runtime.Net20.PrimitiveRestrictions("", 
 				"-1", "20", "", "", "", "", "-1"));
@@ -115,7 +115,7 @@ namespace DocumentoDTE.SiiDte
 			// collapsed and a minimum value of 1. A freshly initialised object therefore starts
 			// below the required count until a code is added.
 			m_Acteco = new XmlSimpleTypeCollection<BigInteger>("Acteco", 
-				"http://www.sii.cl/SiiDte", ConversionType.type_positiveInteger, 
+				"http://www.sii.cl/SiiDte", ConversionType.PositiveInteger, 
 				1, 4, null, WhitespaceUtils.WhitespaceRule.Collapse, 
 				new LiquidTechnologies.Runtime.Net20.PrimitiveRestrictions("", 
 				"-1", "-1", "1", "", "", "", "-1"));
@@ -193,7 +193,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the RUTEmisor of type xs:string
 		/// </summary>
-		[ElementInfoSeqPrimMnd("RUTEmisor", "http://www.sii.cl/SiiDte", null, ConversionType.type_string, 
+		[ElementInfoSeqPrimMnd("RUTEmisor", "http://www.sii.cl/SiiDte", null, ConversionType.String, 
 			null, WhitespaceUtils.WhitespaceRule.Preserve, @"[0-9]+-([0-9]|K)", "3", 
 			"10", "", "", "", "", "-1")]
 		public string RUTEmisor
@@ -228,7 +228,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the RznSoc of type xs:string
 		/// </summary>
-		[ElementInfoSeqPrimMnd("RznSoc", "http://www.sii.cl/SiiDte", null, ConversionType.type_string, 
+		[ElementInfoSeqPrimMnd("RznSoc", "http://www.sii.cl/SiiDte", null, ConversionType.String, 
 			null, WhitespaceUtils.WhitespaceRule.Preserve, @"", "1", "100", "", "", "", 
 			"", "-1")]
 		public string RznSoc
@@ -258,7 +258,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the GiroEmis of type xs:string
 		/// </summary>
-		[ElementInfoSeqPrimMnd("GiroEmis", "http://www.sii.cl/SiiDte", null, ConversionType.type_string, 
+		[ElementInfoSeqPrimMnd("GiroEmis", "http://www.sii.cl/SiiDte", null, ConversionType.String, 
 			null, WhitespaceUtils.WhitespaceRule.Preserve, @"", "1", "80", "", "", "", 
 			"", "-1")]
 		public string GiroEmis
@@ -308,7 +308,7 @@ namespace DocumentoDTE.SiiDte
 		/// Gets or sets the CorreoEmisor of type xs:string
 		/// </summary>
 		[ElementInfoSeqPrimOpt("CorreoEmisor", "http://www.sii.cl/SiiDte", "IsValidCorreoEmisor", 
-			null, ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+			null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
 			@"", "-1", "80", "", "", "", "", "-1")]
 		public string CorreoEmisor
 		{
@@ -394,7 +394,7 @@ namespace DocumentoDTE.SiiDte
 		/// Gets or sets the Sucursal of type xs:string
 		/// </summary>
 		[ElementInfoSeqPrimOpt("Sucursal", "http://www.sii.cl/SiiDte", 
-			"IsValidSucursal", null, ConversionType.type_string, null, 
+			"IsValidSucursal", null, ConversionType.String, null, 
 			WhitespaceUtils.WhitespaceRule.Preserve, @"", "-1", "20", "", "", "", 
 			"", "-1")]
 		public string Sucursal
@@ -457,7 +457,7 @@ namespace DocumentoDTE.SiiDte
 		/// Gets or sets the CdgSIISucur of type xs:positiveInteger
 		/// </summary>
 		[ElementInfoSeqPrimOpt("CdgSIISucur", "http://www.sii.cl/SiiDte", 
-			"IsValidCdgSIISucur", null, ConversionType.type_positiveInteger, null, 
+			"IsValidCdgSIISucur", null, ConversionType.PositiveInteger, null, 
 			WhitespaceUtils.WhitespaceRule.Collapse, @"", "-1", "-1", "1", "", "", 
 			"", "-1")]
 		public BigInteger CdgSIISucur
@@ -516,7 +516,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Gets or sets the DirOrigen of type xs:string
 		/// </summary>
-		[ElementInfoSeqPrimMnd("DirOrigen", "http://www.sii.cl/SiiDte", null, ConversionType.type_string, 
+		[ElementInfoSeqPrimMnd("DirOrigen", "http://www.sii.cl/SiiDte", null, ConversionType.String, 
 			null, WhitespaceUtils.WhitespaceRule.Preserve, @"", "-1", "70", "", "", "", 
 			"", "-1")]
 		public string DirOrigen
@@ -547,7 +547,7 @@ namespace DocumentoDTE.SiiDte
 		/// Gets or sets the CmnaOrigen of type xs:string
 		/// </summary>
 		[ElementInfoSeqPrimOpt("CmnaOrigen", "http://www.sii.cl/SiiDte", 
-			"IsValidCmnaOrigen", null, ConversionType.type_string, null, 
+			"IsValidCmnaOrigen", null, ConversionType.String, null, 
 			WhitespaceUtils.WhitespaceRule.Preserve, @"", "-1", "20", "", "", "", 
 			"", "-1")]
 		public string CmnaOrigen
@@ -607,7 +607,7 @@ namespace DocumentoDTE.SiiDte
 		/// Gets or sets the CiudadOrigen of type xs:string
 		/// </summary>
 		[ElementInfoSeqPrimOpt("CiudadOrigen", "http://www.sii.cl/SiiDte", 
-			"IsValidCiudadOrigen", null, ConversionType.type_string, null, 
+			"IsValidCiudadOrigen", null, ConversionType.String, null, 
 			WhitespaceUtils.WhitespaceRule.Preserve, @"", "-1", "20", "", "", "", 
 			"", "-1")]
 		public string CiudadOrigen
@@ -667,7 +667,7 @@ namespace DocumentoDTE.SiiDte
 		/// Gets or sets the CdgVendedor of type xs:string
 		/// </summary>
 		[ElementInfoSeqPrimOpt("CdgVendedor", "http://www.sii.cl/SiiDte", 
-			"IsValidCdgVendedor", null, ConversionType.type_string, null, 
+			"IsValidCdgVendedor", null, ConversionType.String, null, 
 			WhitespaceUtils.WhitespaceRule.Preserve, @"", "-1", "60", "", "", "", 
 			"", "-1")]
 		public string CdgVendedor

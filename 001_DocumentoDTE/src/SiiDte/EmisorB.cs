@@ -18,7 +18,7 @@ namespace DocumentoDTE.SiiDte {
 	/// Binds the type to the element name Emisor in the SiiDte namespace rather than to its class
 	/// name; the default constructor uses the same name.
 	/// </summary>
-	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.xegtNone, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, "Emisor", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.conNone, null, false)]
+	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "Emisor", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 	public class EmisorB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 		/// <summary>
 		/// The three mandatory strings have no validity flag, so an empty string is their unset
@@ -83,11 +83,11 @@ namespace DocumentoDTE.SiiDte {
 
 			m_GiroEmis	= "";
 
-			m_Telefono	=  new DocumentoDTE.EnvioDTE_v10Lib.XmlSimpleTypeCollection<String>("Telefono", this.TargetNamespace, Conversions.ConversionType.conString, 0, 2, null, WhitespaceUtils.WhitespaceRule.wrPreserve, new PrimitiveRestrictions("", "-1", "20", "", "", "", "", "-1"));
+			m_Telefono	=  new DocumentoDTE.EnvioDTE_v10Lib.XmlSimpleTypeCollection<String>("Telefono", this.TargetNamespace, Conversions.ConversionType.String, 0, 2, null, WhitespaceUtils.WhitespaceRule.Preserve, new PrimitiveRestrictions("", "-1", "20", "", "", "", "", "-1"));
 			m_CorreoEmisor	= "";
 			m_IsValidCorreoEmisor = false;
 
-			m_Acteco	=  new DocumentoDTE.EnvioDTE_v10Lib.XmlSimpleTypeCollection<LiquidTechnologies.Runtime.Net20.BigInteger>("Acteco", this.TargetNamespace, Conversions.ConversionType.conUnsignedLong, 1, 4, null, WhitespaceUtils.WhitespaceRule.wrCollapse, new PrimitiveRestrictions("", "-1", "-1", "1", "", "", "", "-1"));
+			m_Acteco	=  new DocumentoDTE.EnvioDTE_v10Lib.XmlSimpleTypeCollection<LiquidTechnologies.Runtime.Net20.BigInteger>("Acteco", this.TargetNamespace, Conversions.ConversionType.type_integer, 1, 4, null, WhitespaceUtils.WhitespaceRule.Collapse, new PrimitiveRestrictions("", "-1", "-1", "1", "", "", "", "-1"));
 			m_Sucursal	= "";
 			m_IsValidSucursal = false;
 			// Starts at zero, the same value the IsValidCdgSIISucur setter resets it to.
@@ -153,7 +153,7 @@ namespace DocumentoDTE.SiiDte {
 		/// The pattern argument is a regular expression: digits, a hyphen, then one digit or an
 		/// uppercase K, so 12345678-9 and 76543210-K both have the required shape.
 		/// </summary>
-		[ElementInfoSeqPrimMnd("RUTEmisor", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("RUTEmisor", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 		public string RUTEmisor {	get { return m_RUTEmisor;}
 			// Whitespace handling runs before the check here, so the restriction at index 0 sees
 			// the value that will be stored; if the check throws, m_RUTEmisor keeps its old value.
@@ -162,7 +162,7 @@ namespace DocumentoDTE.SiiDte {
 				m_RUTEmisor = (string)value; } }
 
 
-		[ElementInfoSeqPrimMnd("RznSoc", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "1", "100", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("RznSoc", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "100", "", "", "", "", "-1")]
 		public string RznSoc {	get { return m_RznSoc;}
 			set { value = WhitespaceUtils.Preserve(value);
 				// Restriction indices follow the element order of the properties: RUTEmisor 0,
@@ -173,7 +173,7 @@ namespace DocumentoDTE.SiiDte {
 				m_RznSoc = (string)value; } }
 
 
-		[ElementInfoSeqPrimMnd("GiroEmis", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "1", "80", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("GiroEmis", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "80", "", "", "", "", "-1")]
 		public string GiroEmis {	get { return m_GiroEmis;}
 			set { value = WhitespaceUtils.Preserve(value);
 				CheckElementRestriction(2, value);
@@ -191,7 +191,7 @@ namespace DocumentoDTE.SiiDte {
 		/// raises the flag and stores the value; if the check throws, both the flag and the value
 		/// stay as they were.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("CorreoEmisor", "http://www.sii.cl/SiiDte", "IsValidCorreoEmisor", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "80", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CorreoEmisor", "http://www.sii.cl/SiiDte", "IsValidCorreoEmisor", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "80", "", "", "", "", "-1")]
 		public string CorreoEmisor {	get { if (!m_IsValidCorreoEmisor) throw new LtInvalidStateException("The Property CorreoEmisor is not valid. Set CorreoEmisorValid = true"); return m_CorreoEmisor;}
 			set { CheckElementRestriction(4, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -213,7 +213,7 @@ namespace DocumentoDTE.SiiDte {
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlSimpleTypeCollection<LiquidTechnologies.Runtime.Net20.BigInteger> Acteco {	get { return m_Acteco; } }
 
 
-		[ElementInfoSeqPrimOpt("Sucursal", "http://www.sii.cl/SiiDte", "IsValidSucursal", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("Sucursal", "http://www.sii.cl/SiiDte", "IsValidSucursal", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string Sucursal {	get { if (!m_IsValidSucursal) throw new LtInvalidStateException("The Property Sucursal is not valid. Set SucursalValid = true"); return m_Sucursal;}
 			set { CheckElementRestriction(6, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -227,7 +227,7 @@ namespace DocumentoDTE.SiiDte {
 		/// This optional value is numeric: its setter has no whitespace step, and toggling its flag
 		/// resets it to zero instead of an empty string.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("CdgSIISucur", "http://www.sii.cl/SiiDte", "IsValidCdgSIISucur", null, Conversions.ConversionType.conUnsignedLong, null, WhitespaceUtils.WhitespaceRule.wrCollapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CdgSIISucur", "http://www.sii.cl/SiiDte", "IsValidCdgSIISucur", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger CdgSIISucur {	get { if (!m_IsValidCdgSIISucur) throw new LtInvalidStateException("The Property CdgSIISucur is not valid. Set CdgSIISucurValid = true"); return m_CdgSIISucur;}
 			set { CheckElementRestriction(7, value);
 			m_IsValidCdgSIISucur = true;
@@ -236,7 +236,7 @@ namespace DocumentoDTE.SiiDte {
 			set { if (value != m_IsValidCdgSIISucur) { CdgSIISucur = (LiquidTechnologies.Runtime.Net20.BigInteger)0; m_IsValidCdgSIISucur = value; } } }
 
 
-		[ElementInfoSeqPrimOpt("CodAdicSucur", "http://www.sii.cl/SiiDte", "IsValidCodAdicSucur", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CodAdicSucur", "http://www.sii.cl/SiiDte", "IsValidCodAdicSucur", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CodAdicSucur {	get { if (!m_IsValidCodAdicSucur) throw new LtInvalidStateException("The Property CodAdicSucur is not valid. Set CodAdicSucurValid = true"); return m_CodAdicSucur;}
 			set { CheckElementRestriction(8, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -246,7 +246,7 @@ namespace DocumentoDTE.SiiDte {
 			set { if (value != m_IsValidCodAdicSucur) { CodAdicSucur = ""; m_IsValidCodAdicSucur = value; } } }
 
 
-		[ElementInfoSeqPrimOpt("DirOrigen", "http://www.sii.cl/SiiDte", "IsValidDirOrigen", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "70", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("DirOrigen", "http://www.sii.cl/SiiDte", "IsValidDirOrigen", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
 		public string DirOrigen {	get { if (!m_IsValidDirOrigen) throw new LtInvalidStateException("The Property DirOrigen is not valid. Set DirOrigenValid = true"); return m_DirOrigen;}
 			set { CheckElementRestriction(9, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -256,7 +256,7 @@ namespace DocumentoDTE.SiiDte {
 			set { if (value != m_IsValidDirOrigen) { DirOrigen = ""; m_IsValidDirOrigen = value; } } }
 
 
-		[ElementInfoSeqPrimOpt("CmnaOrigen", "http://www.sii.cl/SiiDte", "IsValidCmnaOrigen", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CmnaOrigen", "http://www.sii.cl/SiiDte", "IsValidCmnaOrigen", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CmnaOrigen {	get { if (!m_IsValidCmnaOrigen) throw new LtInvalidStateException("The Property CmnaOrigen is not valid. Set CmnaOrigenValid = true"); return m_CmnaOrigen;}
 			set { CheckElementRestriction(10, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -266,7 +266,7 @@ namespace DocumentoDTE.SiiDte {
 			set { if (value != m_IsValidCmnaOrigen) { CmnaOrigen = ""; m_IsValidCmnaOrigen = value; } } }
 
 
-		[ElementInfoSeqPrimOpt("CiudadOrigen", "http://www.sii.cl/SiiDte", "IsValidCiudadOrigen", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CiudadOrigen", "http://www.sii.cl/SiiDte", "IsValidCiudadOrigen", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CiudadOrigen {	get { if (!m_IsValidCiudadOrigen) throw new LtInvalidStateException("The Property CiudadOrigen is not valid. Set CiudadOrigenValid = true"); return m_CiudadOrigen;}
 			set { CheckElementRestriction(11, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -276,7 +276,7 @@ namespace DocumentoDTE.SiiDte {
 			set { if (value != m_IsValidCiudadOrigen) { CiudadOrigen = ""; m_IsValidCiudadOrigen = value; } } }
 
 
-		[ElementInfoSeqPrimOpt("CdgVendedor", "http://www.sii.cl/SiiDte", "IsValidCdgVendedor", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "-1", "60", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CdgVendedor", "http://www.sii.cl/SiiDte", "IsValidCdgVendedor", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "60", "", "", "", "", "-1")]
 		public string CdgVendedor {	get { if (!m_IsValidCdgVendedor) throw new LtInvalidStateException("The Property CdgVendedor is not valid. Set CdgVendedorValid = true"); return m_CdgVendedor;}
 			set { CheckElementRestriction(12, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -289,7 +289,7 @@ namespace DocumentoDTE.SiiDte {
 		/// <summary>
 		/// This is the last optional element in the sequence and uses index 13.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("IdAdicEmisor", "http://www.sii.cl/SiiDte", "IsValidIdAdicEmisor", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "", "1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("IdAdicEmisor", "http://www.sii.cl/SiiDte", "IsValidIdAdicEmisor", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
 		public string IdAdicEmisor {	get { if (!m_IsValidIdAdicEmisor) throw new LtInvalidStateException("The Property IdAdicEmisor is not valid. Set IdAdicEmisorValid = true"); return m_IdAdicEmisor;}
 			set { CheckElementRestriction(13, value);
 			value = WhitespaceUtils.Preserve(value);

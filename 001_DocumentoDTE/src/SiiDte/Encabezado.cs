@@ -10,7 +10,7 @@ using LiquidTechnologies.Runtime.Net20;
 using DocumentoDTE.EnvioDTE_v10Lib;
 
 namespace DocumentoDTE.SiiDte {
-	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.xegtNone, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, "Encabezado", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.conNone, null, false)]
+	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "Encabezado", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 	public class Encabezado : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 		/// <summary>
 		/// Optional child elements mark absence with null, while optional string elements use the
@@ -83,11 +83,11 @@ namespace DocumentoDTE.SiiDte {
 		/// Later changes through the caller's reference therefore appear in this header, and one
 		/// instance given to two headers is shared between them.
 		/// </summary>
-		[ElementInfoSeqClsMnd("IdDoc", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, typeof(DocumentoDTE.SiiDte.IdDoc),true)]
+		[ElementInfoSeqClsMnd("IdDoc", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.IdDoc),true)]
 		public IdDoc IdDoc { get { return m_IdDoc;} set { Throw_IfPropertyIsNull(value, "IdDoc"); if(value != null) SetElementName((XmlObjectBase)value, "IdDoc"); m_IdDoc = value; } }
 
 
-		[ElementInfoSeqClsMnd("Emisor", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, typeof(DocumentoDTE.SiiDte.Emisor),true)]
+		[ElementInfoSeqClsMnd("Emisor", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.Emisor),true)]
 		public Emisor Emisor { get { return m_Emisor;} set { Throw_IfPropertyIsNull(value, "Emisor"); if(value != null) SetElementName((XmlObjectBase)value, "Emisor"); m_Emisor = value; } }
 
 
@@ -96,7 +96,7 @@ namespace DocumentoDTE.SiiDte {
 		/// its place after IdDoc 0 and Emisor 1, and the pattern asks for digits, a hyphen and one
 		/// digit or K; reading the value while it is unset throws.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("RUTMandante", "http://www.sii.cl/SiiDte", "IsValidRUTMandante", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("RUTMandante", "http://www.sii.cl/SiiDte", "IsValidRUTMandante", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 		public string RUTMandante {	get { if (!m_IsValidRUTMandante) throw new LtInvalidStateException("The Property RUTMandante is not valid. Set RUTMandanteValid = true"); return m_RUTMandante;}
 			set { CheckElementRestriction(2, value);
 			value = WhitespaceUtils.Preserve(value);
@@ -110,11 +110,11 @@ namespace DocumentoDTE.SiiDte {
 			set { if (value != m_IsValidRUTMandante) { RUTMandante = ""; m_IsValidRUTMandante = value; } } }
 
 
-		[ElementInfoSeqClsMnd("Receptor", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, typeof(DocumentoDTE.SiiDte.Receptor),true)]
+		[ElementInfoSeqClsMnd("Receptor", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.Receptor),true)]
 		public Receptor Receptor { get { return m_Receptor;} set { Throw_IfPropertyIsNull(value, "Receptor"); if(value != null) SetElementName((XmlObjectBase)value, "Receptor"); m_Receptor = value; } }
 
 
-		[ElementInfoSeqPrimOpt("RUTSolicita", "http://www.sii.cl/SiiDte", "IsValidRUTSolicita", null, Conversions.ConversionType.conString, null, WhitespaceUtils.WhitespaceRule.wrPreserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("RUTSolicita", "http://www.sii.cl/SiiDte", "IsValidRUTSolicita", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 		public string RUTSolicita {	get { if (!m_IsValidRUTSolicita) throw new LtInvalidStateException("The Property RUTSolicita is not valid. Set RUTSolicitaValid = true"); return m_RUTSolicita;}
 			// Index 4 comes from its place after Receptor at 3.
 			set { CheckElementRestriction(4, value);
@@ -129,15 +129,15 @@ namespace DocumentoDTE.SiiDte {
 		/// Optional child setter: null removes the element; any other object is renamed to
 		/// Transporte and stored as given.
 		/// </summary>
-		[ElementInfoSeqClsOpt("Transporte", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, typeof(DocumentoDTE.SiiDte.Transporte))]
+		[ElementInfoSeqClsOpt("Transporte", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.Transporte))]
 		public Transporte Transporte { get { return m_Transporte;} set { if(value == null) m_Transporte = null; else { SetElementName((XmlObjectBase)value, "Transporte"); m_Transporte = value;} } }
 
 
-		[ElementInfoSeqClsMnd("Totales", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, typeof(DocumentoDTE.SiiDte.Totales),true)]
+		[ElementInfoSeqClsMnd("Totales", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.Totales),true)]
 		public Totales Totales { get { return m_Totales;} set { Throw_IfPropertyIsNull(value, "Totales"); if(value != null) SetElementName((XmlObjectBase)value, "Totales"); m_Totales = value; } }
 
 
-		[ElementInfoSeqClsOpt("OtraMoneda", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.xetCompositeType, typeof(DocumentoDTE.SiiDte.OtraMoneda))]
+		[ElementInfoSeqClsOpt("OtraMoneda", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.OtraMoneda))]
 		public OtraMoneda OtraMoneda { get { return m_OtraMoneda;} set { if(value == null) m_OtraMoneda = null; else { SetElementName((XmlObjectBase)value, "OtraMoneda"); m_OtraMoneda = value;} } }
 
 

@@ -8,7 +8,7 @@ namespace DocumentoDTE.SiiDte
 {
 	using LiquidTechnologies.Runtime.Net20;
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Element, XmlObjectBase.XmlElementType.Complex, "EnvioDTE", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "EnvioDTE", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class EnvioDTE : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 
@@ -57,7 +57,7 @@ namespace DocumentoDTE.SiiDte
 			get { return "http://www.sii.cl/SiiDte"; }
 		}
 	
-		[AttributeInfoPrimitive("version", "", Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[AttributeInfoPrimitive("version", "", Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Version
 		{
 			get
@@ -77,7 +77,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqClsMnd("SetDTE", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex, typeof(DocumentoDTE.SiiDte.SetDTE), true)]
+		[ElementInfoSeqClsMnd("SetDTE", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.SetDTE), true)]
 		public DocumentoDTE.SiiDte.SetDTE SetDTE
 		{
 			get
@@ -93,7 +93,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqClsOpt("Signature", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Complex, typeof(DocumentoDTE.ds.Signature))]
+		[ElementInfoSeqClsOpt("Signature", "http://www.w3.org/2000/09/xmldsig#", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.ds.Signature))]
 		public DocumentoDTE.ds.Signature Signature
 		{
 			get

@@ -11,7 +11,7 @@ namespace DocumentoDTE.SiiDte
 {
 	using LiquidTechnologies.Runtime.Net20;
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Element, XmlObjectBase.XmlElementType.Complex, "Exportaciones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "Exportaciones", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class Exportaciones : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 
@@ -99,7 +99,7 @@ namespace DocumentoDTE.SiiDte
 			get { return "http://www.sii.cl/SiiDte"; }
 		}
 	
-		[AttributeInfoPrimitive("ID", "", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[AttributeInfoPrimitive("ID", "", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public string ID
 		{
 			get
@@ -117,7 +117,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqClsMnd("Encabezado", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex, typeof(DocumentoDTE.SiiDte.EncabezadoB), true)]
+		[ElementInfoSeqClsMnd("Encabezado", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.EncabezadoB), true)]
 		public DocumentoDTE.SiiDte.EncabezadoB Encabezado
 		{
 			get
@@ -135,7 +135,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqClsCol("Detalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex)]
+		[ElementInfoSeqClsCol("Detalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<DetalleB> Detalle
 		{
 			get
@@ -144,7 +144,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 
-		[ElementInfoSeqClsCol("SubTotInfo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex)]
+		[ElementInfoSeqClsCol("SubTotInfo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubTotInfoB> SubTotInfo
 		{
 			get
@@ -153,7 +153,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 
-		[ElementInfoSeqClsCol("DscRcgGlobal", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex)]
+		[ElementInfoSeqClsCol("DscRcgGlobal", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<DscRcgGlobalA> DscRcgGlobal
 		{
 			get
@@ -162,7 +162,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 
-		[ElementInfoSeqClsCol("Referencia", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex)]
+		[ElementInfoSeqClsCol("Referencia", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<ReferenciaB> Referencia
 		{
 			get
@@ -171,7 +171,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 
-		[ElementInfoSeqClsMnd("TED", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Complex, typeof(DocumentoDTE.SiiDte.TEDB), true)]
+		[ElementInfoSeqClsMnd("TED", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.TEDB), true)]
 		public DocumentoDTE.SiiDte.TEDB TED
 		{
 			get

@@ -9,7 +9,7 @@ namespace DocumentoDTE.SiiDte
 {
 	using LiquidTechnologies.Runtime.Net20;
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Element, XmlObjectBase.XmlElementType.Complex, "Extranjero", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "Extranjero", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class Extranjero : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 
@@ -62,7 +62,7 @@ namespace DocumentoDTE.SiiDte
 			get { return "http://www.sii.cl/SiiDte"; }
 		}
 	
-		[ElementInfoSeqPrimOpt("NumId", "http://www.sii.cl/SiiDte", "IsValidNumId", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("NumId", "http://www.sii.cl/SiiDte", "IsValidNumId", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
 		public string NumId
 		{
 			get
@@ -104,7 +104,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 
-		[ElementInfoSeqPrimOpt("Nacionalidad", "http://www.sii.cl/SiiDte", "IsValidNacionalidad", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "3", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("Nacionalidad", "http://www.sii.cl/SiiDte", "IsValidNacionalidad", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "3", "", "", "", "", "-1")]
 		public string Nacionalidad
 		{
 			get

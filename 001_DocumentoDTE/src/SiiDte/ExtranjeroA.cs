@@ -38,7 +38,7 @@ namespace DocumentoDTE.SiiDte
 	///		</xsd:complexType>
 	/// 
 	/// </summary>
-	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.SEQUENCE,  LT.XmlObjectBase.XmlElementType.ELEMENT, "Extranjero", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.TYPE_NONE, null, false)]
+	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.Sequence,  LT.XmlObjectBase.XmlElementType.Element, "Extranjero", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.None, null, false)]
 	public partial class ExtranjeroA : EDTE.XmlCommonBase
 	{
 		#region "[ Constructors ]"
@@ -144,7 +144,7 @@ namespace DocumentoDTE.SiiDte
 		///		Extranjero: Número Tributario de Extranjero /Documento de Identidad de Extranjero
 		/// 
 		/// </summary>
-		[LT.ElementInfoSeqPrimOpt("NumId", "http://www.sii.cl/SiiDte", "IsValidNumId", null, LT.Conversions.ConversionType.TYPE_STRING, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_PRESERVE, "", "1", "20", "", "", "", "", "-1")]
+		[LT.ElementInfoSeqPrimOpt("NumId", "http://www.sii.cl/SiiDte", "IsValidNumId", null, LT.Conversions.ConversionType.String, null, LT.WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
 		public string NumId
 		{
 			get {
@@ -217,7 +217,7 @@ namespace DocumentoDTE.SiiDte
 		///		Extranjero: Nacionalidad.  De acuerdo a la codificación del ISO 3166, la sigla a 3 letras.
 		/// 
 		/// </summary>
-		[LT.ElementInfoSeqPrimOpt("Nacionalidad", "http://www.sii.cl/SiiDte", "IsValidNacionalidad", null, LT.Conversions.ConversionType.TYPE_STRING, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_PRESERVE, "", "1", "3", "", "", "", "", "-1")]
+		[LT.ElementInfoSeqPrimOpt("Nacionalidad", "http://www.sii.cl/SiiDte", "IsValidNacionalidad", null, LT.Conversions.ConversionType.String, null, LT.WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "3", "", "", "", "", "-1")]
 		public string Nacionalidad
 		{
 			get {
@@ -285,7 +285,7 @@ namespace DocumentoDTE.SiiDte
 		///		Otros Identificadores del Receptor Extranjero
 		/// 
 		/// </summary>
-		[LT.ElementInfoSeqPrimOpt("IdAdicRecep", "http://www.sii.cl/SiiDte", "IsValidIdAdicRecep", null, LT.Conversions.ConversionType.TYPE_STRING, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_PRESERVE, "", "1", "20", "", "", "", "", "-1")]
+		[LT.ElementInfoSeqPrimOpt("IdAdicRecep", "http://www.sii.cl/SiiDte", "IsValidIdAdicRecep", null, LT.Conversions.ConversionType.String, null, LT.WhitespaceUtils.WhitespaceRule.Preserve, "", "1", "20", "", "", "", "", "-1")]
 		public string IdAdicRecep
 		{
 			get {

@@ -32,7 +32,7 @@ namespace DocumentoDTE.SiiDte
 	///		</xsd:complexType>
 	/// 
 	/// </summary>
-	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.SEQUENCE,  LT.XmlObjectBase.XmlElementType.ELEMENT, "FRMA", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.TYPE_BASE64, null, false)]
+	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.Sequence,  LT.XmlObjectBase.XmlElementType.Element, "FRMA", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.Base64, null, false)]
 	public partial class FRMA : EDTE.XmlCommonBase
 	{
 		#region "[ Constructors ]"
@@ -70,7 +70,7 @@ namespace DocumentoDTE.SiiDte
 			
 			// The fixed string goes through the collapse whitespace conversion once here, and
 			// every later Algoritmo assignment is compared with this stored result.
-			m_Algoritmo = LT.Conversions.stringFromString("SHA1withRSA", LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_COLLAPSE);
+			m_Algoritmo = LT.Conversions.stringFromString("SHA1withRSA", LT.WhitespaceUtils.WhitespaceRule.Collapse);
 			
 			// Content starts as empty binary data rather than null.
 			_primitiveValue = LT.BinaryData.Empty;
@@ -110,7 +110,7 @@ namespace DocumentoDTE.SiiDte
 		///		<xsd:attribute fixed="SHA1withRSA" name="algoritmo" type="SiiDte:string" use="fixed"/>
 		/// 
 		/// </summary>
-		[LT.AttributeInfoPrimitive("algoritmo", "", LT.Conversions.ConversionType.TYPE_STRING, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_PRESERVE, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[LT.AttributeInfoPrimitive("algoritmo", "", LT.Conversions.ConversionType.String, null, LT.WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Algoritmo
 		{
 			get {

@@ -32,7 +32,7 @@ namespace DocumentoDTE.SiiDte
 	///		</xsd:complexType>
 	/// 
 	/// </summary>
-	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.SEQUENCE,  LT.XmlObjectBase.XmlElementType.ELEMENT, "FRMA", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.TYPE_BASE64, null, false)]
+	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.Sequence,  LT.XmlObjectBase.XmlElementType.Element, "FRMA", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.Base64, null, false)]
 	public partial class FRMAA : EDTE.XmlCommonBase
 	{
 		#region "[ Constructors ]"
@@ -68,7 +68,7 @@ namespace DocumentoDTE.SiiDte
 			
 			// Collapse whitespace conversion applied once to the fixed value; the setter compares
 			// every later assignment with this stored result.
-			m_Algoritmo = LT.Conversions.stringFromString("SHA1withRSA", LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_COLLAPSE);
+			m_Algoritmo = LT.Conversions.stringFromString("SHA1withRSA", LT.WhitespaceUtils.WhitespaceRule.Collapse);
 			
 			// Empty binary data, not null, until content is assigned.
 			_primitiveValue = LT.BinaryData.Empty;
@@ -110,7 +110,7 @@ namespace DocumentoDTE.SiiDte
 		///		<xsd:attribute fixed="SHA1withRSA" name="algoritmo" type="SiiDte:string" use="fixed"/>
 		/// 
 		/// </summary>
-		[LT.AttributeInfoPrimitive("algoritmo", "", LT.Conversions.ConversionType.TYPE_STRING, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_PRESERVE, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[LT.AttributeInfoPrimitive("algoritmo", "", LT.Conversions.ConversionType.String, null, LT.WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Algoritmo
 		{
 			get {

@@ -32,7 +32,7 @@ namespace DocumentoDTE.SiiDte
 	///		</xsd:complexType>
 	/// 
 	/// </summary>
-	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.SEQUENCE,  LT.XmlObjectBase.XmlElementType.ELEMENT, "FRMA", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.TYPE_BASE64, null, false)]
+	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.Sequence,  LT.XmlObjectBase.XmlElementType.Element, "FRMA", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.Base64, null, false)]
 	public partial class FRMAB : EDTE.XmlCommonBase
 	{
 		#region "[ Constructors ]"
@@ -68,7 +68,7 @@ namespace DocumentoDTE.SiiDte
 			
 			// The fixed string is stored after the collapse whitespace conversion, and Algoritmo
 			// assignments must equal this exact result.
-			m_Algoritmo = LT.Conversions.stringFromString("SHA1withRSA", LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_COLLAPSE);
+			m_Algoritmo = LT.Conversions.stringFromString("SHA1withRSA", LT.WhitespaceUtils.WhitespaceRule.Collapse);
 			
 			// Starts with empty binary content.
 			_primitiveValue = LT.BinaryData.Empty;
@@ -109,7 +109,7 @@ namespace DocumentoDTE.SiiDte
 		///		<xsd:attribute fixed="SHA1withRSA" name="algoritmo" type="SiiDte:string" use="fixed"/>
 		/// 
 		/// </summary>
-		[LT.AttributeInfoPrimitive("algoritmo", "", LT.Conversions.ConversionType.TYPE_STRING, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_PRESERVE, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[LT.AttributeInfoPrimitive("algoritmo", "", LT.Conversions.ConversionType.String, null, LT.WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Algoritmo
 		{
 			get {

@@ -36,7 +36,7 @@ namespace DocumentoDTE.SiiDte
 	///		</xsd:complexType>
 	/// 
 	/// </summary>
-	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.SEQUENCE,  LT.XmlObjectBase.XmlElementType.ELEMENT, "FRMT", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.TYPE_BASE64, null, false)]
+	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.Sequence,  LT.XmlObjectBase.XmlElementType.Element, "FRMT", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.Base64, null, false)]
 	public partial class FRMTB : EDTE.XmlCommonBase
 	{
 		#region "[ Constructors ]"

@@ -51,7 +51,7 @@ namespace DocumentoDTE.SiiDte
 	///		</doc>
 	/// 
 	/// </summary>
-	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.SEQUENCE,  LT.XmlObjectBase.XmlElementType.ELEMENT, "GuiaExport", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.TYPE_NONE, null, false)]
+	[LT.XmlObjectInfo(LT.XmlObjectBase.XmlElementGroupType.Sequence,  LT.XmlObjectBase.XmlElementType.Element, "GuiaExport", "http://www.sii.cl/SiiDte", true, false, LT.Conversions.ConversionType.None, null, false)]
 	public partial class GuiaExport : EDTE.XmlCommonBase
 	{
 		#region "[ Constructors ]"
@@ -100,7 +100,7 @@ namespace DocumentoDTE.SiiDte
 			
 			// The DATE kind chosen here is kept for the object's lifetime, because the setter
 			// passes m_FchAut.Type back into SetDateTime.
-			m_FchAut = new LT.XmlDateTime(LT.XmlDateTime.DateType.DATE);
+			m_FchAut = new LT.XmlDateTime(LT.XmlDateTime.DateType.Date);
 			m_IsValidFchAut = false;
 			
 		}
@@ -215,7 +215,7 @@ namespace DocumentoDTE.SiiDte
 		///		Folio de la guía de despacho anterior
 		/// 
 		/// </summary>
-		[LT.ElementInfoSeqPrimOpt("FolioAut", "http://www.sii.cl/SiiDte", "IsValidFolioAut", null, LT.Conversions.ConversionType.TYPE_BIGINTEGER, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_COLLAPSE, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LT.ElementInfoSeqPrimOpt("FolioAut", "http://www.sii.cl/SiiDte", "IsValidFolioAut", null, LT.Conversions.ConversionType.type_integer, null, LT.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LT.BigInteger FolioAut
 		{
 			get {
@@ -276,7 +276,7 @@ namespace DocumentoDTE.SiiDte
 		///		Fecha de emisión de la guía de despacho (orgininal para las copias)
 		/// 
 		/// </summary>
-		[LT.ElementInfoSeqPrimOpt("FchAut", "http://www.sii.cl/SiiDte", "IsValidFchAut", null, LT.Conversions.ConversionType.TYPE_DATE, null, LT.WhitespaceUtils.WhitespaceRule.WHITESPACE_COLLAPSE, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[LT.ElementInfoSeqPrimOpt("FchAut", "http://www.sii.cl/SiiDte", "IsValidFchAut", null, LT.Conversions.ConversionType.Date, null, LT.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public LT.XmlDateTime FchAut
 		{
 			get {
@@ -316,7 +316,7 @@ namespace DocumentoDTE.SiiDte
 				
 					// This prop should be nillable but is not set
 					
-					FchAut = new LT.XmlDateTime(LT.XmlDateTime.DateType.DATE);
+					FchAut = new LT.XmlDateTime(LT.XmlDateTime.DateType.Date);
 					m_IsValidFchAut = value;
 				}
 			}

@@ -216,7 +216,7 @@ namespace DocumentoDTE.SiiDte
 		/// A mandatory integer. The attribute carries 1 as its lower bound, and the setter checks
 		/// each assigned value against it.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("Folio", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.IntegerType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("Folio", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger Folio
 		{
 			get
@@ -590,7 +590,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional integer whose attribute carries 1 as its lower bound, like Folio. Unlike the
 		/// enumerations, its setter validates the value.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("FmaPagExp", "http://www.sii.cl/SiiDte", "IsValidFmaPagExp", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.IntegerType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("FmaPagExp", "http://www.sii.cl/SiiDte", "IsValidFmaPagExp", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger FmaPagExp
 		{
 			get
@@ -670,7 +670,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional integer whose attribute lower bound is 0, so zero is a permitted amount
 		/// here, unlike FmaPagExp and TermPagoDias.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("MntCancel", "http://www.sii.cl/SiiDte", "IsValidMntCancel", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.IntegerType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"0", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("MntCancel", "http://www.sii.cl/SiiDte", "IsValidMntCancel", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"0", @"", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntCancel
 		{
 			get
@@ -708,7 +708,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional integer with attribute lower bound 0. It is checked at position 15 and
 		/// marked present only after the check.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("SaldoInsol", "http://www.sii.cl/SiiDte", "IsValidSaldoInsol", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.IntegerType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"0", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("SaldoInsol", "http://www.sii.cl/SiiDte", "IsValidSaldoInsol", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"0", @"", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger SaldoInsol
 		{
 			get
@@ -901,7 +901,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional string whose attribute sets a length limit of 20 and the Preserve whitespace
 		/// rule.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("NumCtaPago", "http://www.sii.cl/SiiDte", "IsValidNumCtaPago", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.StringType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", @"", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("NumCtaPago", "http://www.sii.cl/SiiDte", "IsValidNumCtaPago", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", @"", @"", @"", @"", "-1")]
 		public System.String NumCtaPago
 		{
 			get
@@ -944,7 +944,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional string with a length limit of 40 in its attribute. Validation runs before
 		/// whitespace handling, as for NumCtaPago.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("BcoPago", "http://www.sii.cl/SiiDte", "IsValidBcoPago", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.StringType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", @"", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("BcoPago", "http://www.sii.cl/SiiDte", "IsValidBcoPago", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", @"", @"", @"", @"", "-1")]
 		public System.String BcoPago
 		{
 			get
@@ -981,7 +981,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional string with a length limit of 4, the shortest of the string fields. It uses
 		/// Preserve whitespace handling like the others.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoCdg", "http://www.sii.cl/SiiDte", "IsValidTermPagoCdg", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.StringType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "4", @"", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoCdg", "http://www.sii.cl/SiiDte", "IsValidTermPagoCdg", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "4", @"", @"", @"", @"", "-1")]
 		public System.String TermPagoCdg
 		{
 			get
@@ -1017,7 +1017,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// An optional string with a length limit of 100, checked at position 24.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoGlosa", "http://www.sii.cl/SiiDte", "IsValidTermPagoGlosa", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.StringType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "100", @"", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoGlosa", "http://www.sii.cl/SiiDte", "IsValidTermPagoGlosa", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "100", @"", @"", @"", @"", "-1")]
 		public System.String TermPagoGlosa
 		{
 			get
@@ -1054,7 +1054,7 @@ namespace DocumentoDTE.SiiDte
 		/// An optional integer whose attribute carries 1 as its lower bound. It is reset to 0
 		/// through the setter when IsValidTermPagoDias changes.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoDias", "http://www.sii.cl/SiiDte", "IsValidTermPagoDias", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.IntegerType, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoDias", "http://www.sii.cl/SiiDte", "IsValidTermPagoDias", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger TermPagoDias
 		{
 			get

@@ -3,7 +3,7 @@ using LiquidTechnologies.Runtime.Net20;
 using DocumentoDTE.EnvioDTE_v10Lib;
 namespace DocumentoDTE.SiiDte
 {
-[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.sequence, XmlObjectBase.XmlElementType.classMember, @"IdDoc", @"http://www.sii.cl/SiiDte"
+[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, @"IdDoc", @"http://www.sii.cl/SiiDte"
 , true, false, default(Conversions.ConversionType), null, false)]
 public class IdDocA : XmlCommonBase
 {
@@ -67,7 +67,7 @@ public class IdDocA : XmlCommonBase
 		// Folio is a mandatory field of the struct IdDocA
 		m_Folio = (BigInteger)0 ;
 		// FchEmis is a mandatory field of the struct IdDocA
-		m_FchEmis = new XmlDateTime(XmlDateTime.DateType.XS_DATE);
+		m_FchEmis = new XmlDateTime(XmlDateTime.DateType.Date);
 		// IndServicio is an optional field of the struct IdDocA
 		m_IndServicio = Enumerations.IdDocA_IndServicio.n1;
 		m_IsValidIndServicio = false;
@@ -78,7 +78,7 @@ public class IdDocA : XmlCommonBase
 		m_FmaPago = Enumerations.IdDocA_FmaPago.n1;
 		m_IsValidFmaPago = false;
 		m_IsValidFchCancel = false;
-		m_FchCancel = new XmlDateTime(XmlDateTime.DateType.XS_DATE);
+		m_FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
 		m_IsValidMntCancel = false;
 		m_MntCancel = (BigInteger)0 ;
 		m_IsValidSaldoInsol = false;
@@ -86,9 +86,9 @@ public class IdDocA : XmlCommonBase
 		// MntPagos is a collection of the struct IdDocA
 		m_MntPagos = new XmlObjectCollection<MntPagosA>("MntPagos", "http://www.sii.cl/SiiDte", 0,30, false);
 		m_IsValidPeriodoDesde = false;
-		m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.XS_DATE);
+		m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
 		m_IsValidPeriodoHasta = false;
-		m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.XS_DATE);
+		m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
 		// MedioPago is an optional field of the struct IdDocA
 		m_MedioPago = Enumerations.MedioPagoType.CH;
 		m_IsValidMedioPago = false;
@@ -106,7 +106,7 @@ public class IdDocA : XmlCommonBase
 		m_IsValidTermPagoDias = false;
 		m_TermPagoDias = (BigInteger)0 ;
 		m_IsValidFchVenc = false;
-		m_FchVenc = new XmlDateTime(XmlDateTime.DateType.XS_DATE);
+		m_FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
 	}
 	public override Object Clone()
 	{
@@ -163,14 +163,14 @@ public class IdDocA : XmlCommonBase
 		set { m_TipoDTE = value;}
 	}
 	
-	[ElementInfoSeqPrimMnd(@"Folio", @"http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"1", @"", @"", @"", @"-1")]
+	[ElementInfoSeqPrimMnd(@"Folio", @"http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"1", @"", @"", @"", @"-1")]
 	public BigInteger Folio
 	{
 		get {return m_Folio;}
 		set {CheckElementRestriction(1, value); m_Folio = value;}
 	}
 	
-	[ElementInfoSeqPrimMnd(@"FchEmis", @"http://www.sii.cl/SiiDte", null, Conversions.ConversionType.WSE_Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
+	[ElementInfoSeqPrimMnd(@"FchEmis", @"http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
 	public XmlDateTime FchEmis
 	{
 		// See the ISO 8601 rules for expressing the xsd:dateTime
@@ -226,7 +226,7 @@ public class IdDocA : XmlCommonBase
 	// FchCancel is an optional field of the struct IdDocA
 	// A call the the FchCancel property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidFchCancel property
-	[ElementInfoSeqPrimOpt(@"FchCancel", @"http://www.sii.cl/SiiDte", @"IsValidFchCancel", null, Conversions.ConversionType.WSE_Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"FchCancel", @"http://www.sii.cl/SiiDte", @"IsValidFchCancel", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
 	public XmlDateTime FchCancel
 	{
 		// See the ISO 8601 rules for expressing the xsd:dateTime
@@ -236,13 +236,13 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidFchCancel
 	{
 		get { return m_IsValidFchCancel;} 
-		set { if (value != m_IsValidFchCancel) {FchCancel = new XmlDateTime(XmlDateTime.DateType.XS_DATE);; m_IsValidFchCancel = value; } }
+		set { if (value != m_IsValidFchCancel) {FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidFchCancel = value; } }
 	}
 	
 	// MntCancel is an optional field of the struct IdDocA
 	// A call the the MntCancel property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidMntCancel property
-	[ElementInfoSeqPrimOpt(@"MntCancel", @"http://www.sii.cl/SiiDte", @"IsValidMntCancel", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"0", @"", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"MntCancel", @"http://www.sii.cl/SiiDte", @"IsValidMntCancel", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"0", @"", @"", @"", @"-1")]
 	public BigInteger MntCancel
 	{
 		get {if(m_IsValidMntCancel==false) {throw new LtInvalidStateException("The Property MntCancel is not valid. Set MntCancelValid = true");} return m_MntCancel;} 
@@ -257,7 +257,7 @@ public class IdDocA : XmlCommonBase
 	// SaldoInsol is an optional field of the struct IdDocA
 	// A call the the SaldoInsol property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidSaldoInsol property
-	[ElementInfoSeqPrimOpt(@"SaldoInsol", @"http://www.sii.cl/SiiDte", @"IsValidSaldoInsol", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"0", @"", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"SaldoInsol", @"http://www.sii.cl/SiiDte", @"IsValidSaldoInsol", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"0", @"", @"", @"", @"-1")]
 	public BigInteger SaldoInsol
 	{
 		get {if(m_IsValidSaldoInsol==false) {throw new LtInvalidStateException("The Property SaldoInsol is not valid. Set SaldoInsolValid = true");} return m_SaldoInsol;} 
@@ -269,7 +269,7 @@ public class IdDocA : XmlCommonBase
 		set { if (value != m_IsValidSaldoInsol) {SaldoInsol = (BigInteger)0; m_IsValidSaldoInsol = value; } }
 	}
 	
-	[ElementInfoSeqClsCol(@"MntPagos", @"http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.classMember)]
+	[ElementInfoSeqClsCol(@"MntPagos", @"http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 	public XmlObjectCollection<MntPagosA> MntPagos
 	{
 		get {return m_MntPagos;}
@@ -277,7 +277,7 @@ public class IdDocA : XmlCommonBase
 	// PeriodoDesde is an optional field of the struct IdDocA
 	// A call the the PeriodoDesde property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidPeriodoDesde property
-	[ElementInfoSeqPrimOpt(@"PeriodoDesde", @"http://www.sii.cl/SiiDte", @"IsValidPeriodoDesde", null, Conversions.ConversionType.WSE_Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"PeriodoDesde", @"http://www.sii.cl/SiiDte", @"IsValidPeriodoDesde", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
 	public XmlDateTime PeriodoDesde
 	{
 		// See the ISO 8601 rules for expressing the xsd:dateTime
@@ -287,13 +287,13 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidPeriodoDesde
 	{
 		get { return m_IsValidPeriodoDesde;} 
-		set { if (value != m_IsValidPeriodoDesde) {PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.XS_DATE);; m_IsValidPeriodoDesde = value; } }
+		set { if (value != m_IsValidPeriodoDesde) {PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidPeriodoDesde = value; } }
 	}
 	
 	// PeriodoHasta is an optional field of the struct IdDocA
 	// A call the the PeriodoHasta property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidPeriodoHasta property
-	[ElementInfoSeqPrimOpt(@"PeriodoHasta", @"http://www.sii.cl/SiiDte", @"IsValidPeriodoHasta", null, Conversions.ConversionType.WSE_Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"PeriodoHasta", @"http://www.sii.cl/SiiDte", @"IsValidPeriodoHasta", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
 	public XmlDateTime PeriodoHasta
 	{
 		// See the ISO 8601 rules for expressing the xsd:dateTime
@@ -303,7 +303,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidPeriodoHasta
 	{
 		get { return m_IsValidPeriodoHasta;} 
-		set { if (value != m_IsValidPeriodoHasta) {PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.XS_DATE);; m_IsValidPeriodoHasta = value; } }
+		set { if (value != m_IsValidPeriodoHasta) {PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidPeriodoHasta = value; } }
 	}
 	
 	// MedioPago is an optional field of the struct IdDocA
@@ -399,7 +399,7 @@ public class IdDocA : XmlCommonBase
 	// TermPagoDias is an optional field of the struct IdDocA
 	// A call the the TermPagoDias property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidTermPagoDias property
-	[ElementInfoSeqPrimOpt(@"TermPagoDias", @"http://www.sii.cl/SiiDte", @"IsValidTermPagoDias", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"1", @"", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"TermPagoDias", @"http://www.sii.cl/SiiDte", @"IsValidTermPagoDias", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"1", @"", @"", @"", @"-1")]
 	public BigInteger TermPagoDias
 	{
 		get {if(m_IsValidTermPagoDias==false) {throw new LtInvalidStateException("The Property TermPagoDias is not valid. Set TermPagoDiasValid = true");} return m_TermPagoDias;} 
@@ -414,7 +414,7 @@ public class IdDocA : XmlCommonBase
 	// FchVenc is an optional field of the struct IdDocA
 	// A call the the FchVenc property will throw an exception if this element is not present.
 	// Before getting the value you can test using IsValidFchVenc property
-	[ElementInfoSeqPrimOpt(@"FchVenc", @"http://www.sii.cl/SiiDte", @"IsValidFchVenc", null, Conversions.ConversionType.WSE_Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
+	[ElementInfoSeqPrimOpt(@"FchVenc", @"http://www.sii.cl/SiiDte", @"IsValidFchVenc", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, @"", @"-1", @"-1", @"2000-01-01", @"2050-12-31", @"", @"", @"-1")]
 	public XmlDateTime FchVenc
 	{
 		// See the ISO 8601 rules for expressing the xsd:dateTime
@@ -424,7 +424,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidFchVenc
 	{
 		get { return m_IsValidFchVenc;} 
-		set { if (value != m_IsValidFchVenc) {FchVenc = new XmlDateTime(XmlDateTime.DateType.XS_DATE);; m_IsValidFchVenc = value; } }
+		set { if (value != m_IsValidFchVenc) {FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidFchVenc = value; } }
 	}
 	
 	public override string Namespace

@@ -17,7 +17,7 @@ namespace DocumentoDTE.SiiDte
 /// Maps the class to the element name "IdDoc" in the document namespace, the same name the
 /// parameterless constructor assigns.
 /// </summary>
-[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.None, "IdDoc", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.Base64String, null, false)]
+[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "IdDoc", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 {
     
@@ -323,7 +323,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
 
 
-    [ElementInfoSeqPrimMndAttribute("Folio", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimMndAttribute("Folio", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger Folio
     {
         get
@@ -344,7 +344,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     /// Mandatory date element with the DateTimeEscaped conversion; it has no flag, so it is always
     /// readable.
     /// </summary>
-    [ElementInfoSeqPrimMndAttribute("FchEmis", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.DateTimeEscaped, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+    [ElementInfoSeqPrimMndAttribute("FchEmis", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
     public XmlDateTime FchEmis
     {
         get
@@ -504,7 +504,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("FmaPagExp", "http://www.sii.cl/SiiDte", "IsValidFmaPagExp", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("FmaPagExp", "http://www.sii.cl/SiiDte", "IsValidFmaPagExp", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger FmaPagExp
     {
         get
@@ -542,7 +542,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 
 
 
-    [ElementInfoSeqPrimOptAttribute("FchCancel", "http://www.sii.cl/SiiDte", "IsValidFchCancel", null, Conversions.ConversionType.DateTimeEscaped, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("FchCancel", "http://www.sii.cl/SiiDte", "IsValidFchCancel", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
     public XmlDateTime FchCancel
     {
         get
@@ -580,7 +580,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("MntCancel", "http://www.sii.cl/SiiDte", "IsValidMntCancel", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "0", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("MntCancel", "http://www.sii.cl/SiiDte", "IsValidMntCancel", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "0", "", "", "", "-1")]
     public BigInteger MntCancel
     {
         get
@@ -614,7 +614,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("SaldoInsol", "http://www.sii.cl/SiiDte", "IsValidSaldoInsol", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "0", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("SaldoInsol", "http://www.sii.cl/SiiDte", "IsValidSaldoInsol", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "0", "", "", "", "-1")]
     public BigInteger SaldoInsol
     {
         get
@@ -654,7 +654,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     /// Read-only: callers add and remove entries on the returned collection, and Clone relies on
     /// this same instance existing after Init.
     /// </summary>
-    [ElementInfoSeqClsColAttribute("MntPagos", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.None)]
+    [ElementInfoSeqClsColAttribute("MntPagos", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
     public XmlObjectCollection<MntPagosB> MntPagos
     {
         get
@@ -663,7 +663,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
     
-    [ElementInfoSeqPrimOptAttribute("PeriodoDesde", "http://www.sii.cl/SiiDte", "IsValidPeriodoDesde", null, Conversions.ConversionType.DateTimeEscaped, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("PeriodoDesde", "http://www.sii.cl/SiiDte", "IsValidPeriodoDesde", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
     public XmlDateTime PeriodoDesde
     {
         get
@@ -699,7 +699,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("PeriodoHasta", "http://www.sii.cl/SiiDte", "IsValidPeriodoHasta", null, Conversions.ConversionType.DateTimeEscaped, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("PeriodoHasta", "http://www.sii.cl/SiiDte", "IsValidPeriodoHasta", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
     public XmlDateTime PeriodoHasta
     {
         get
@@ -805,7 +805,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     /// The attribute declares a collapse whitespace rule for this text element, together with the
     /// length figure "20".
     /// </summary>
-    [ElementInfoSeqPrimOptAttribute("NumCtaPago", "http://www.sii.cl/SiiDte", "IsValidNumCtaPago", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "20", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("NumCtaPago", "http://www.sii.cl/SiiDte", "IsValidNumCtaPago", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "20", "", "", "", "", "-1")]
     public string NumCtaPago
     {
         get
@@ -842,7 +842,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("BcoPago", "http://www.sii.cl/SiiDte", "IsValidBcoPago", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "40", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("BcoPago", "http://www.sii.cl/SiiDte", "IsValidBcoPago", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "40", "", "", "", "", "-1")]
     public string BcoPago
     {
         get
@@ -878,7 +878,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("TermPagoCdg", "http://www.sii.cl/SiiDte", "IsValidTermPagoCdg", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "4", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("TermPagoCdg", "http://www.sii.cl/SiiDte", "IsValidTermPagoCdg", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "4", "", "", "", "", "-1")]
     public string TermPagoCdg
     {
         get
@@ -914,7 +914,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("TermPagoGlosa", "http://www.sii.cl/SiiDte", "IsValidTermPagoGlosa", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "100", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("TermPagoGlosa", "http://www.sii.cl/SiiDte", "IsValidTermPagoGlosa", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "100", "", "", "", "", "-1")]
     public string TermPagoGlosa
     {
         get
@@ -951,7 +951,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("TermPagoDias", "http://www.sii.cl/SiiDte", "IsValidTermPagoDias", null, Conversions.ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("TermPagoDias", "http://www.sii.cl/SiiDte", "IsValidTermPagoDias", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger TermPagoDias
     {
         get
@@ -986,7 +986,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         }
     }
 
-    [ElementInfoSeqPrimOptAttribute("FchVenc", "http://www.sii.cl/SiiDte", "IsValidFchVenc", null, Conversions.ConversionType.DateTimeEscaped, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+    [ElementInfoSeqPrimOptAttribute("FchVenc", "http://www.sii.cl/SiiDte", "IsValidFchVenc", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
     public XmlDateTime FchVenc
     {
         get

@@ -17,7 +17,7 @@ namespace DocumentoDTE.SiiDte
 	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,
 		XmlObjectBase.XmlElementType.Element,
 		"ImpRetOtrMnda", "http://www.sii.cl/SiiDte", true, false,
-		Conversions.ConversionType.type_none, null, false)]
+		Conversions.ConversionType.None, null, false)]
 	public class ImpRetOtrMnda : XmlCommonBase
 	{
 
@@ -84,7 +84,7 @@ namespace DocumentoDTE.SiiDte
 
 		/// TasaImpOtrMnda
 		[ElementInfoSeqPrimOpt("TasaImpOtrMnda", "http://www.sii.cl/SiiDte", "IsValidTasaImpOtrMnda", null,
-			Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
+			Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
 			"", "-1", "-1", "0.01", "999.99", "", "", "-1")]
 		public Decimal TasaImpOtrMnda
 		{
@@ -124,7 +124,7 @@ namespace DocumentoDTE.SiiDte
 
         /// VlrImpOtrMnda
         [ElementInfoSeqPrimMnd("VlrImpOtrMnda", "http://www.sii.cl/SiiDte", null,
-			Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
+			Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
 			"", "-1", "-1", "0.0001", "99999999999999.9999", "", "", "-1")]
         public Decimal VlrImpOtrMnda
 		{

@@ -15,7 +15,7 @@ namespace DocumentoDTE.SiiDte
 	/// TargetNamespace and Namespace return. The default constructor uses this element name; the
 	/// string-argument constructor can give an instance a different one.
 	/// </summary>
-	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.cGETList, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.cXELElement,"Impresion", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cUnknown, null, false)]
+	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element,"Impresion", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 	[System.Diagnostics.CodeAnalysis.SuppressMessage("Microsoft.Naming", "CA1724:TypeNamesShouldNotMatchNamespaces", MessageId="Impresion")]
 	public class Impresion : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
@@ -188,11 +188,11 @@ namespace DocumentoDTE.SiiDte
 			m_IsValidPersonalizado_26 = false;
 			// Each date field gets its own new object rather than a shared one. The setters later
 			// change these objects in place, so a shared instance would tie the dates together.
-			m_Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.cNoneSet);
+			m_Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 			m_IsValidPersonalizado_27 = false;
-			m_Personalizado_28 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.cNoneSet);
+			m_Personalizado_28 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 			m_IsValidPersonalizado_28 = false;
-			m_Personalizado_29 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.cNoneSet);
+			m_Personalizado_29 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 			m_IsValidPersonalizado_29 = false;
 		}
 
@@ -292,7 +292,7 @@ namespace DocumentoDTE.SiiDte
 		/// and the cPreserve whitespace rule. The compiler does not check that string, so renaming
 		/// the IsValid property without editing this argument breaks the link.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_01", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_01", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_01", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_01", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_01
 		{
 			get 
@@ -351,7 +351,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_02", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_02", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_02", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_02", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_02
 		{
 			get 
@@ -394,7 +394,7 @@ namespace DocumentoDTE.SiiDte
 		/// exactly. Only the element name, the flag name in the attribute and the check position
 		/// change.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_03", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_03", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_03", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_03", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_03
 		{
 			get 
@@ -429,7 +429,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_04", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_04", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_04", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_04", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_04
 		{
 			get 
@@ -464,7 +464,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_05", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_05", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_05", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_05", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_05
 		{
 			get 
@@ -499,7 +499,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_06", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_06", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_06", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_06", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_06
 		{
 			get 
@@ -534,7 +534,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_07", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_07", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_07", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_07", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_07
 		{
 			get 
@@ -569,7 +569,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_08", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_08", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_08", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_08", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_08
 		{
 			get 
@@ -604,7 +604,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_09", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_09", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_09", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_09", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_09
 		{
 			get 
@@ -642,7 +642,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Personalizado_10 passes position 9, in keeping with the one-below-the-number rule.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_10", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_10", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_10", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_10", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_10
 		{
 			get 
@@ -677,7 +677,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_11", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_11", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_11", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_11", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_11
 		{
 			get 
@@ -712,7 +712,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_12", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_12", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_12", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_12", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_12
 		{
 			get 
@@ -747,7 +747,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_13", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_13", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_13", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_13", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_13
 		{
 			get 
@@ -782,7 +782,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_14", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_14", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_14", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_14", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_14
 		{
 			get 
@@ -817,7 +817,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_15", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_15", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_15", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_15", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_15
 		{
 			get 
@@ -852,7 +852,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_16", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_16", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_16", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_16", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_16
 		{
 			get 
@@ -887,7 +887,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_17", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_17", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_17", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_17", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_17
 		{
 			get 
@@ -922,7 +922,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_18", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_18", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_18", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_18", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_18
 		{
 			get 
@@ -957,7 +957,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_19", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_19", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_19", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_19", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_19
 		{
 			get 
@@ -996,7 +996,7 @@ namespace DocumentoDTE.SiiDte
 		/// Personalizado_20 is the last text element and passes position 19. The numeric elements
 		/// that follow continue the same sequence from 20.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_20", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_20", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cString, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cPreserve, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_20", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_20", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Personalizado_20
 		{
 			get 
@@ -1036,7 +1036,7 @@ namespace DocumentoDTE.SiiDte
 		/// Unlike the text setters, their setters call no WhitespaceUtils method, so no whitespace
 		/// step runs on assignment.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_21", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_21", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cInteger, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_21", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_21", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger Personalizado_21
 		{
 			get 
@@ -1074,7 +1074,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_22", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_22", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cInteger, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_22", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_22", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger Personalizado_22
 		{
 			get 
@@ -1108,7 +1108,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_23", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_23", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cInteger, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_23", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_23", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger Personalizado_23
 		{
 			get 
@@ -1146,7 +1146,7 @@ namespace DocumentoDTE.SiiDte
 		/// The decimal elements use the cDecimal conversion with the cCollapse rule. As with the
 		/// integers, the setter stores the value with no whitespace step.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_24", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_24", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cDecimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_24", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_24", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Personalizado_24
 		{
 			get 
@@ -1187,7 +1187,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_25", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_25", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cDecimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_25", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_25", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Personalizado_25
 		{
 			get 
@@ -1223,7 +1223,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_26", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_26", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cDecimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_26", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_26", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Personalizado_26
 		{
 			get 
@@ -1263,7 +1263,7 @@ namespace DocumentoDTE.SiiDte
 		/// also fill two arguments that every other element leaves empty; these are the only
 		/// metadata differences between the date elements and the rest.
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_27", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_27", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cDate, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_27", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_27", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.XmlDateTime Personalizado_27
 		{
 			get 
@@ -1302,14 +1302,14 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_27)
 				{ 
 					// Force new default value to be set
-					Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.cNoneSet);
+					Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					// Overwrites the true that the setter call just left. Without this write,
 					// switching presence off would not take effect.
 					m_IsValidPersonalizado_27 = value;
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_28", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_28", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cDate, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_28", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_28", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.XmlDateTime Personalizado_28
 		{
 			get 
@@ -1340,12 +1340,12 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_28)
 				{ 
 					// Force new default value to be set
-					Personalizado_28 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.cNoneSet);
+					Personalizado_28 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidPersonalizado_28 = value;
 				}
 			}
 		}
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_29", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_29", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.cDate, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.cCollapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Personalizado_29", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_29", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.XmlDateTime Personalizado_29
 		{
 			get 
@@ -1378,7 +1378,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_29)
 				{ 
 					// Force new default value to be set
-					Personalizado_29 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.cNoneSet);
+					Personalizado_29 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidPersonalizado_29 = value;
 				}
 			}

@@ -3,7 +3,7 @@ namespace DocumentoDTE.SiiDte {
     /// <summary>
     /// Machine generated representation of XmlSchemaComplexType 'ImpresionA'.
     /// </summary>
-    [global::LiquidTechnologies.Runtime.Net20.XmlObjectInfo((global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Undefined), (global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Undefined), "Impresion", "http://www.sii.cl/SiiDte", true, false, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Undefined, null, false)]
+    [global::LiquidTechnologies.Runtime.Net20.XmlObjectInfo((global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None), (global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element), "Impresion", "http://www.sii.cl/SiiDte", true, false, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
     public class ImpresionA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
         
         /// <summary>
@@ -1253,7 +1253,7 @@ namespace DocumentoDTE.SiiDte {
         /// <summary>
         /// Machine generated representation of the element named 'Personalizado_21'.
         /// </summary> 
-        [global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("Personalizado_21", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_21", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Integer, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("Personalizado_21", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_21", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public global::LiquidTechnologies.Runtime.Net20.BigInteger Personalizado_21 {
             get {
                 if (m_IsValidPersonalizado_21 == false) {
@@ -1289,7 +1289,7 @@ namespace DocumentoDTE.SiiDte {
         /// <summary>
         /// Machine generated representation of the element named 'Personalizado_22'.
         /// </summary> 
-        [global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("Personalizado_22", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_22", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Integer, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("Personalizado_22", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_22", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public global::LiquidTechnologies.Runtime.Net20.BigInteger Personalizado_22 {
             get {
                 if (m_IsValidPersonalizado_22 == false) {
@@ -1325,7 +1325,7 @@ namespace DocumentoDTE.SiiDte {
         /// <summary>
         /// Machine generated representation of the element named 'Personalizado_23'.
         /// </summary> 
-        [global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("Personalizado_23", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_23", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Integer, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("Personalizado_23", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_23", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public global::LiquidTechnologies.Runtime.Net20.BigInteger Personalizado_23 {
             get {
                 if (m_IsValidPersonalizado_23 == false) {

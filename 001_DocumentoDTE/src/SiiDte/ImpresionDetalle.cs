@@ -16,7 +16,7 @@ namespace DocumentoDTE.SiiDte
    /// Marks the type as a complex element named after the class, whose children form a sequence, in
    /// the same namespace that TargetNamespace and Namespace return.
    /// </summary>
-   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Complex, "ImpresionDetalle", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "ImpresionDetalle", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
    public class ImpresionDetalle : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
    {
       /// <summary>
@@ -274,7 +274,7 @@ namespace DocumentoDTE.SiiDte
       /// Mandatory element. Unlike the optional ones, its attribute names no validity property, and
       /// the setter only checks and stores.
       /// </summary>
-      [ElementInfoSeqPrimMnd("PersonNroLinDet", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+      [ElementInfoSeqPrimMnd("PersonNroLinDet", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
       public BigInteger PersonNroLinDet
       {
         get
@@ -293,7 +293,7 @@ namespace DocumentoDTE.SiiDte
       /// Optional string element. The third argument of the attribute names the flag property that
       /// says whether the element is present.
       /// </summary>
-      [ElementInfoSeqPrimOpt("DetPersonAFN_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_01", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonAFN_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_01", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
       public string DetPersonAFN_01
       {
         get
@@ -342,7 +342,7 @@ namespace DocumentoDTE.SiiDte
       /// <summary>
       /// Second string, with the same rules as the first and restriction index 2.
       /// </summary>
-      [ElementInfoSeqPrimOpt("DetPersonAFN_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_02", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonAFN_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_02", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
       public string DetPersonAFN_02
       {
         get
@@ -376,7 +376,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonAFN_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_03", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonAFN_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_03", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
       public string DetPersonAFN_03
       {
         get
@@ -409,7 +409,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonAFN_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_04", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonAFN_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_04", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
       public string DetPersonAFN_04
       {
         get
@@ -442,7 +442,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonAFN_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_05", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonAFN_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_05", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
       public string DetPersonAFN_05
       {
         get
@@ -475,7 +475,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonAFN_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_06", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.preserve, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonAFN_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_06", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]
       public string DetPersonAFN_06
       {
         get
@@ -512,7 +512,7 @@ namespace DocumentoDTE.SiiDte
       /// Optional BigInteger element. Its attribute uses the collapse whitespace rule, and unlike
       /// the string setters, its setter has no whitespace step.
       /// </summary>
-      [ElementInfoSeqPrimOpt("DetPersonNUE_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_01", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUE_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_01", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public BigInteger DetPersonNUE_01
       {
         get
@@ -546,7 +546,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUE_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_02", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUE_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_02", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public BigInteger DetPersonNUE_02
       {
         get
@@ -578,7 +578,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUE_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_03", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUE_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_03", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public BigInteger DetPersonNUE_03
       {
         get
@@ -610,7 +610,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUE_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_04", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUE_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_04", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public BigInteger DetPersonNUE_04
       {
         get
@@ -642,7 +642,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUE_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_05", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUE_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_05", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public BigInteger DetPersonNUE_05
       {
         get
@@ -674,7 +674,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUE_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_06", null, Conversions.ConversionType.Integer, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUE_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUE_06", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public BigInteger DetPersonNUE_06
       {
         get
@@ -711,7 +711,7 @@ namespace DocumentoDTE.SiiDte
       /// <summary>
       /// Optional decimal element, with the same flag and reset pattern and a reset value of 0.
       /// </summary>
-      [ElementInfoSeqPrimOpt("DetPersonNUD_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_01", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUD_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_01", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public decimal DetPersonNUD_01
       {
         get
@@ -745,7 +745,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUD_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_02", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUD_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_02", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public decimal DetPersonNUD_02
       {
         get
@@ -777,7 +777,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUD_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_03", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUD_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_03", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public decimal DetPersonNUD_03
       {
         get
@@ -809,7 +809,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUD_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_04", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUD_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_04", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public decimal DetPersonNUD_04
       {
         get
@@ -841,7 +841,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUD_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_05", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUD_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_05", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public decimal DetPersonNUD_05
       {
         get
@@ -873,7 +873,7 @@ namespace DocumentoDTE.SiiDte
       }
       }
       
-      [ElementInfoSeqPrimOpt("DetPersonNUD_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_06", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "", "", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonNUD_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_06", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
       public decimal DetPersonNUD_06
       {
         get
@@ -909,7 +909,7 @@ namespace DocumentoDTE.SiiDte
       /// Optional date element. Its attribute carries a lower and an upper date bound, which the
       /// other optional elements leave empty.
       /// </summary>
-      [ElementInfoSeqPrimOpt("DetPersonFEC_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_01", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonFEC_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_01", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
       public XmlDateTime DetPersonFEC_01
       {
         get
@@ -950,7 +950,7 @@ namespace DocumentoDTE.SiiDte
       /// Second date element, with the same bounds as the first and index 20, the last restriction
       /// index.
       /// </summary>
-      [ElementInfoSeqPrimOpt("DetPersonFEC_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_02", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
+      [ElementInfoSeqPrimOpt("DetPersonFEC_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_02", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
       public XmlDateTime DetPersonFEC_02
       {
         get

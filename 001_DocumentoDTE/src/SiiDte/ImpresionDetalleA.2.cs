@@ -9,7 +9,7 @@ namespace DocumentoDTE.SiiDte
    ///Generated From: C\contribución\dtes\EnviDte_v10_31.08.2010.xsd
    ///
    ///</summary>
-      [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "ImpresionDetalle", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+      [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "ImpresionDetalle", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
       public class ImpresionDetalleA : XmlCommonBase
       {
          protected BigInteger m_PersonNroLinDet;       
@@ -225,7 +225,7 @@ namespace DocumentoDTE.SiiDte
                }            
          
          
-            [ElementInfoSeqPrimOpt("DetPersonAFN_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_01", null, Conversions.ConversionType.type_normalizedString, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonAFN_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_01", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
                public string DetPersonAFN_01 { 
                   get {
                      if (!m_IsValidDetPersonAFN_01){
@@ -255,7 +255,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonAFN_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_02", null, Conversions.ConversionType.type_normalizedString, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonAFN_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_02", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
                public string DetPersonAFN_02 { 
                   get {
                      if (!m_IsValidDetPersonAFN_02){
@@ -285,7 +285,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonAFN_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_03", null, Conversions.ConversionType.type_normalizedString, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonAFN_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_03", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
                public string DetPersonAFN_03 { 
                   get {
                      if (!m_IsValidDetPersonAFN_03){
@@ -315,7 +315,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonAFN_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_04", null, Conversions.ConversionType.type_normalizedString, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonAFN_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_04", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
                public string DetPersonAFN_04 { 
                   get {
                      if (!m_IsValidDetPersonAFN_04){
@@ -345,7 +345,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonAFN_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_05", null, Conversions.ConversionType.type_normalizedString, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonAFN_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_05", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
                public string DetPersonAFN_05 { 
                   get {
                      if (!m_IsValidDetPersonAFN_05){
@@ -375,7 +375,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonAFN_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_06", null, Conversions.ConversionType.type_normalizedString, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonAFN_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonAFN_06", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "-1", "", "", "", "", "-1")]      
                public string DetPersonAFN_06 { 
                   get {
                      if (!m_IsValidDetPersonAFN_06){
@@ -579,7 +579,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonNUD_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_01", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonNUD_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_01", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
                public decimal DetPersonNUD_01 { 
                   get {
                      if (!m_IsValidDetPersonNUD_01){
@@ -608,7 +608,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonNUD_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_02", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonNUD_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_02", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
                public decimal DetPersonNUD_02 { 
                   get {
                      if (!m_IsValidDetPersonNUD_02){
@@ -637,7 +637,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonNUD_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_03", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonNUD_03", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_03", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
                public decimal DetPersonNUD_03 { 
                   get {
                      if (!m_IsValidDetPersonNUD_03){
@@ -666,7 +666,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonNUD_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_04", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonNUD_04", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_04", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
                public decimal DetPersonNUD_04 { 
                   get {
                      if (!m_IsValidDetPersonNUD_04){
@@ -695,7 +695,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonNUD_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_05", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonNUD_05", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_05", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
                public decimal DetPersonNUD_05 { 
                   get {
                      if (!m_IsValidDetPersonNUD_05){
@@ -724,7 +724,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonNUD_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_06", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonNUD_06", "http://www.sii.cl/SiiDte", "IsValidDetPersonNUD_06", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]      
                public decimal DetPersonNUD_06 { 
                   get {
                      if (!m_IsValidDetPersonNUD_06){
@@ -753,7 +753,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonFEC_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_01", null, Conversions.ConversionType.type_date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonFEC_01", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_01", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]      
                public XmlDateTime DetPersonFEC_01 { 
                   get {
                      if (!m_IsValidDetPersonFEC_01){
@@ -782,7 +782,7 @@ namespace DocumentoDTE.SiiDte
          
                   
          
-            [ElementInfoSeqPrimOpt("DetPersonFEC_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_02", null, Conversions.ConversionType.type_date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]      
+            [ElementInfoSeqPrimOpt("DetPersonFEC_02", "http://www.sii.cl/SiiDte", "IsValidDetPersonFEC_02", null, Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]      
                public XmlDateTime DetPersonFEC_02 { 
                   get {
                      if (!m_IsValidDetPersonFEC_02){

@@ -15,7 +15,7 @@ namespace DocumentoDTE.SiiDte
 	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,
 		XmlObjectBase.XmlElementType.Element,
 		"ImptoReten", "http://www.sii.cl/SiiDte", true, false,
-		Conversions.ConversionType.type_none, null, false)]
+		Conversions.ConversionType.None, null, false)]
 	public class ImptoReten : XmlCommonBase
 	{
 
@@ -80,7 +80,7 @@ namespace DocumentoDTE.SiiDte
 
 		/// TasaImp
 		[ElementInfoSeqPrimOpt("TasaImp", "http://www.sii.cl/SiiDte", "IsValidTasaImp", null,
-			Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
+			Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
 			"", "-1", "-1", "0.01", "100.00", "", "", "-1")]
 		public Decimal TasaImp
 		{

@@ -16,7 +16,7 @@ namespace DocumentoDTE.SiiDte
 	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,
 		XmlObjectBase.XmlElementType.Element,
 		"ImptoReten", "http://www.sii.cl/SiiDte", true, false,
-		Conversions.ConversionType.type_none, null, false)]
+		Conversions.ConversionType.None, null, false)]
 	public class ImptoRetenA : XmlCommonBase
 	{
 
@@ -81,7 +81,7 @@ namespace DocumentoDTE.SiiDte
 
 		/// TasaImp
 		[ElementInfoSeqPrimOpt("TasaImp", "http://www.sii.cl/SiiDte", "IsValidTasaImp", null,
-			Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
+			Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse,
 			"", "-1", "-1", "0.01", "999.99", "", "", "-1")]
 		public Decimal TasaImp
 		{

@@ -18,7 +18,7 @@ namespace DocumentoDTE.SiiDte
 	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,
 		XmlObjectBase.XmlElementType.Element,
 		"Liquidacion", "http://www.sii.cl/SiiDte", true, false,
-		Conversions.ConversionType.type_none, null, false)]
+		Conversions.ConversionType.None, null, false)]
 	public class Liquidacion : XmlCommonBase
 	{
 
@@ -103,7 +103,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 		/// ID
-		[AttributeInfoPrimitive("ID", "", Conversions.ConversionType.type_string, null,
+		[AttributeInfoPrimitive("ID", "", Conversions.ConversionType.String, null,
 			WhitespaceUtils.WhitespaceRule.Collapse, null,
 			"", "-1", "-1", "", "", "", "", "-1")]
 		public String ID

@@ -16,7 +16,7 @@ namespace DocumentoDTE.SiiDte
 	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,
 		XmlObjectBase.XmlElementType.Element,
 		"MntPagos", "http://www.sii.cl/SiiDte", true, false,
-		Conversions.ConversionType.type_none, null, false)]
+		Conversions.ConversionType.None, null, false)]
 	public class MntPagosA : XmlCommonBase
 	{
 
@@ -75,7 +75,7 @@ namespace DocumentoDTE.SiiDte
 
 		/// FchPago
         [ElementInfoSeqPrimMnd("FchPago", "http://www.sii.cl/SiiDte", null,
-			Conversions.ConversionType.type_date, null, WhitespaceUtils.WhitespaceRule.Collapse,
+			Conversions.ConversionType.Date, null, WhitespaceUtils.WhitespaceRule.Collapse,
 			"", "-1", "-1", "2000-01-01", "2050-12-31", "", "", "-1")]
         public XmlDateTime FchPago
 		{
@@ -105,7 +105,7 @@ namespace DocumentoDTE.SiiDte
 
 		/// GlosaPagos
 		[ElementInfoSeqPrimOpt("GlosaPagos", "http://www.sii.cl/SiiDte", "IsValidGlosaPagos", null,
-			Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve,
+			Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve,
 			"", "-1", "40", "", "", "", "", "-1")]
 		public String GlosaPagos
 		{

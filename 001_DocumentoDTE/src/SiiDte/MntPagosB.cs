@@ -10,8 +10,7 @@
 using System;
 using System.Xml.Schema;
 using LiquidTechnologies.Runtime.Net20;
-using LiquidTechnologies.Runtime.Net20.Conversions;
-using LiquidTechnologies.Runtime.Net20.CryptoUtils;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 
 namespace DocumentoDTE.SiiDte
 {
@@ -20,13 +19,13 @@ namespace DocumentoDTE.SiiDte
 	/// whose children form a sequence.
 	/// </summary>
 	[XmlObjectInfo(
-		XmlObjectBase.XmlElementGroupType.NotGrouped, 		// Element Group Type
-		XmlObjectBase.XmlElementType.NoneElements, 			// Element Type
+		XmlObjectBase.XmlElementGroupType.None, 		// Element Group Type
+		XmlObjectBase.XmlElementType.Element, 			// Element Type
 		"MntPagos", 	// Element Name
 		"http://www.sii.cl/SiiDte", 	// Namespace
 		true, 					// Contains Minimum Elements (used by Sequence)
 		false, 					// Is Mixed Content
-		ConversionType.Computed, 			// Built in conversion type
+		ConversionType.None, 			// Built in conversion type
 		null, 					// Basic Object XSD Type
 		false 					// Is List
 	)]
@@ -68,7 +67,7 @@ namespace DocumentoDTE.SiiDte
 		{		
 			EnvioDTE_v10Lib.Registration.iRegistrationIndicator = 0;
 
-		    m_FchPago = new XmlDateTime(XmlDateTime.DateType.Date_Type);
+		    m_FchPago = new XmlDateTime(XmlDateTime.DateType.Date);
 			m_MntPago = 0;
 			m_GlosaPagos = "";
 			m_IsValidGlosaPagos = false;
@@ -106,7 +105,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Date, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -135,9 +134,9 @@ namespace DocumentoDTE.SiiDte
 		[ElementInfoSeqPrimMnd("MntPago", 	// Element Name
 		                  "http://www.sii.cl/SiiDte", 	// Namespace
 		                  null, 	// Built in conversion type
-		                  ConversionType.BigInteger, 	// XSD Built in type
+		                  ConversionType.type_integer, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size

@@ -10,8 +10,7 @@
 using System;
 using System.Xml.Schema;
 using LiquidTechnologies.Runtime.Net20;
-using LiquidTechnologies.Runtime.Net20.Conversions;
-using LiquidTechnologies.Runtime.Net20.CryptoUtils;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 
 namespace DocumentoDTE.SiiDte
 {
@@ -20,13 +19,13 @@ namespace DocumentoDTE.SiiDte
 	/// element name with fewer children.
 	/// </summary>
 	[XmlObjectInfo(
-		XmlObjectBase.XmlElementGroupType.NotGrouped, 		// Element Group Type
-		XmlObjectBase.XmlElementType.NoneElements, 			// Element Type
+		XmlObjectBase.XmlElementGroupType.None, 		// Element Group Type
+		XmlObjectBase.XmlElementType.Element, 			// Element Type
 		"OtraMoneda", 	// Element Name
 		"http://www.sii.cl/SiiDte", 	// Namespace
 		true, 					// Contains Minimum Elements (used by Sequence)
 		false, 					// Is Mixed Content
-		ConversionType.Computed, 			// Built in conversion type
+		ConversionType.None, 			// Built in conversion type
 		null, 					// Basic Object XSD Type
 		false 					// Is List
 	)]
@@ -170,7 +169,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -231,7 +230,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -285,7 +284,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -338,7 +337,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -391,7 +390,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -444,7 +443,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -497,7 +496,7 @@ namespace DocumentoDTE.SiiDte
 		/// </summary>
 		[ElementInfoSeqClsCol("ImpRetOtrMnda", 	// Element Name
 		                  "http://www.sii.cl/SiiDte", 	// Namespace
-		                  XmlObjectBase.XmlElementType.NoneElements	// Collection Element Type
+		                  XmlObjectBase.XmlElementType.Element	// Collection Element Type
 		)]
 		public EnvioDTE_v10Lib.XmlObjectCollection<ImpRetOtrMnda> ImpRetOtrMnda
 		{
@@ -511,7 +510,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size
@@ -567,7 +566,7 @@ namespace DocumentoDTE.SiiDte
 		                  null, 	// Built in conversion type
 		                  ConversionType.Decimal, 	// XSD Built in type
 		                  null, 	// Basic .NET Type
-		                  WhitespaceUtils.WhitespaceRule.CollapseWS, 	// Whitespace Rule
+		                  WhitespaceUtils.WhitespaceRule.Collapse, 	// Whitespace Rule
 		                  "",	// Fixed Value
 		                  "-1", 	// Min size
 			              "-1", 	// Max size

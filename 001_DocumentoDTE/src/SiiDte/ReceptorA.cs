@@ -22,7 +22,7 @@ namespace DocumentoDTE.SiiDte
     /// Declares the XML element Receptor in the SiiDte namespace with a sequence content model,
     /// matching the Namespace and TargetNamespace overrides below.
     /// </summary>
-    [XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Receptor", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+    [XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Receptor", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
     public class ReceptorA : XmlCommonBase
     {        
         /// <summary>
@@ -125,7 +125,7 @@ namespace DocumentoDTE.SiiDte
         /// 3 and 10 in the length positions. For example, 12345678-K is ten characters long and
         /// matches the pattern.
         /// </summary>
-        [ElementInfoSeqPrimMndAttribute("RUTRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimMndAttribute("RUTRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
         public string RUTRecep
         {
@@ -149,7 +149,7 @@ namespace DocumentoDTE.SiiDte
         /// Optional field: the third argument names IsValidCdgIntRecep as the flag that marks the
         /// element present, and -1 and 20 sit where RUTRecep has 3 and 10.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("CdgIntRecep", "http://www.sii.cl/SiiDte", "IsValidCdgIntRecep", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("CdgIntRecep", "http://www.sii.cl/SiiDte", "IsValidCdgIntRecep", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "20", "", "", "", "", "-1")]
         public string CdgIntRecep
         {
@@ -204,7 +204,7 @@ namespace DocumentoDTE.SiiDte
         /// <summary>
         /// Mandatory field at index 2, with 100 in the position that holds RUTRecep's 10.
         /// </summary>
-        [ElementInfoSeqPrimMndAttribute("RznSocRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimMndAttribute("RznSocRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "100", "", "", "", "", "-1")]
         public string RznSocRecep
         {
@@ -222,7 +222,7 @@ namespace DocumentoDTE.SiiDte
         /// Mandatory field at index 3, with 40 in that same position; its setter works like
         /// RUTRecep's.
         /// </summary>
-        [ElementInfoSeqPrimMndAttribute("GiroRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimMndAttribute("GiroRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "40", "", "", "", "", "-1")]
         public string GiroRecep
         {
@@ -240,7 +240,7 @@ namespace DocumentoDTE.SiiDte
         /// Optional field at index 4 with flag IsValidContacto; its getter, setter and flag work
         /// like CdgIntRecep's.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("Contacto", "http://www.sii.cl/SiiDte", "IsValidContacto", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("Contacto", "http://www.sii.cl/SiiDte", "IsValidContacto", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "80", "", "", "", "", "-1")]
         public string Contacto
         {
@@ -283,7 +283,7 @@ namespace DocumentoDTE.SiiDte
         /// Optional field at index 5 with flag IsValidCorreoRecep and the same 80 in the length
         /// position as Contacto.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("CorreoRecep", "http://www.sii.cl/SiiDte", "IsValidCorreoRecep", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("CorreoRecep", "http://www.sii.cl/SiiDte", "IsValidCorreoRecep", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "80", "", "", "", "", "-1")]
         public string CorreoRecep
         {
@@ -324,7 +324,7 @@ namespace DocumentoDTE.SiiDte
         /// Mandatory field at index 6, with 70 in the length position, the same as the optional
         /// DirPostal.
         /// </summary>
-        [ElementInfoSeqPrimMndAttribute("DirRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimMndAttribute("DirRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "70", "", "", "", "", "-1")]
         public string DirRecep
         {
@@ -342,7 +342,7 @@ namespace DocumentoDTE.SiiDte
         /// Mandatory field at index 7, with 20 in the length position; it sits between DirRecep and
         /// the optional CiudadRecep in the sequence.
         /// </summary>
-        [ElementInfoSeqPrimMndAttribute("CmnaRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimMndAttribute("CmnaRecep", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "20", "", "", "", "", "-1")]
         public string CmnaRecep
         {
@@ -360,7 +360,7 @@ namespace DocumentoDTE.SiiDte
         /// Optional field at index 8 with flag IsValidCiudadRecep; it is the last field of the main
         /// address before the postal group.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("CiudadRecep", "http://www.sii.cl/SiiDte", "IsValidCiudadRecep", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("CiudadRecep", "http://www.sii.cl/SiiDte", "IsValidCiudadRecep", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "20", "", "", "", "", "-1")]
         public string CiudadRecep
         {
@@ -402,7 +402,7 @@ namespace DocumentoDTE.SiiDte
         /// Optional field at index 9 that starts the postal address group; each postal field has
         /// its own flag, so any subset of them can be present.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("DirPostal", "http://www.sii.cl/SiiDte", "IsValidDirPostal", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("DirPostal", "http://www.sii.cl/SiiDte", "IsValidDirPostal", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "70", "", "", "", "", "-1")]
         public string DirPostal
         {
@@ -444,7 +444,7 @@ namespace DocumentoDTE.SiiDte
         /// <summary>
         /// Optional field at index 10 with flag IsValidCmnaPostal and 20 in the length position.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("CmnaPostal", "http://www.sii.cl/SiiDte", "IsValidCmnaPostal", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("CmnaPostal", "http://www.sii.cl/SiiDte", "IsValidCmnaPostal", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "20", "", "", "", "", "-1")]
         public string CmnaPostal
         {
@@ -486,7 +486,7 @@ namespace DocumentoDTE.SiiDte
         /// <summary>
         /// Optional field at index 11, the last in the sequence, with flag IsValidCiudadPostal.
         /// </summary>
-        [ElementInfoSeqPrimOptAttribute("CiudadPostal", "http://www.sii.cl/SiiDte", "IsValidCiudadPostal", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, 
+        [ElementInfoSeqPrimOptAttribute("CiudadPostal", "http://www.sii.cl/SiiDte", "IsValidCiudadPostal", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, 
             "", "-1", "20", "", "", "", "", "-1")]
         public string CiudadPostal
         {

@@ -13,7 +13,7 @@ namespace DocumentoDTE.SiiDte
    using LiquidTechnologies.Runtime.Net20;
    using DocumentoDTE.EnvioDTE_v10Lib;
 
-   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.SEQUENCE, XmlObjectBase.XmlElementType.ELEMENT, "Referencia", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.Unknown, null, false)]
+   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Referencia", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
    public class ReferenciaB : XmlCommonBase
    {
       protected BigInteger m_NroLinRef;

@@ -1,6 +1,6 @@
 namespace DocumentoDTE.SiiDte {
 
-  [global::LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DscRcgGlobal", "http://www.sii.cl/SiiDte", true, false, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Unknown, null, false)]
+  [global::LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DscRcgGlobal", "http://www.sii.cl/SiiDte", true, false, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
   public class DscRcgGlobalA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
     protected global::LiquidTechnologies.Runtime.Net20.BigInteger m_NroLinDR;
@@ -212,7 +212,7 @@ namespace DocumentoDTE.SiiDte {
     }
   }
 
-  [global::LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Choice, global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Compositor, "DTE_Choice", "http://www.sii.cl/SiiDte", false, false, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Unknown, null, false)]
+  [global::LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Choice, global::LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.PseudoElement, "DTE_Choice", "http://www.sii.cl/SiiDte", false, false, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
   public class DTE_Choice : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase {
 
     protected DocumentoDTE.SiiDte.Documento m_Documento;

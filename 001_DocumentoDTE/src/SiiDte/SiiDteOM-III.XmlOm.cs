@@ -7,7 +7,7 @@
  * field across.
  */
 using LiquidTechnologies.Runtime.Net20;
-using LiquidTechnologies.Runtime.Net20.Conversions;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 
 namespace DocumentoDTE.SiiDte
 {
@@ -16,7 +16,7 @@ namespace DocumentoDTE.SiiDte
 	/// indexes passed to CheckElementRestriction follow that same order.
 	/// </summary>
 	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Receptor", "http://www.sii.cl/SiiDte", true, false,
-	ConversionType.type_none, null, false)]
+	ConversionType.None, null, false)]
 	public class Receptor : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 		/// <summary>
@@ -213,7 +213,7 @@ namespace DocumentoDTE.SiiDte
 		/// Mandatory. The attribute's pattern wants digits, a hyphen, then a digit or K (for
 		/// example 1234567-8), and the attribute lists 3 and 10 as the length bounds.
 		/// </summary>
-		[ElementInfoSeqPrimMndAttribute("RUTRecep", "http://www.sii.cl/SiiDte", null, ConversionType.type_string,
+		[ElementInfoSeqPrimMndAttribute("RUTRecep", "http://www.sii.cl/SiiDte", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 		public string RUTRecep { 
 			get{
@@ -231,7 +231,7 @@ namespace DocumentoDTE.SiiDte
 				}
 			}
 		
-		[ElementInfoSeqPrimOptAttribute("CdgIntRecep", "http://www.sii.cl/SiiDte", "IsValidCdgIntRecep", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("CdgIntRecep", "http://www.sii.cl/SiiDte", "IsValidCdgIntRecep", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CdgIntRecep { 
 			get{ 
@@ -273,7 +273,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Mandatory legal name; the attribute gives 100 as its length bound and no pattern.
 		/// </summary>
-		[ElementInfoSeqPrimMndAttribute("RznSocRecep", "http://www.sii.cl/SiiDte", null, ConversionType.type_string,
+		[ElementInfoSeqPrimMndAttribute("RznSocRecep", "http://www.sii.cl/SiiDte", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "100", "", "", "", "", "-1")]
 		public string RznSocRecep { 
 			get{
@@ -310,7 +310,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// Length bound 40, no pattern.
 		/// </summary>
-		[ElementInfoSeqPrimOptAttribute("GiroRecep", "http://www.sii.cl/SiiDte", "IsValidGiroRecep", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("GiroRecep", "http://www.sii.cl/SiiDte", "IsValidGiroRecep", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "40", "", "", "", "", "-1")]
 		public string GiroRecep { 
 			get{ 
@@ -348,7 +348,7 @@ namespace DocumentoDTE.SiiDte
 		/// The contact field and the e-mail field below share a length bound of 80; neither has a
 		/// pattern.
 		/// </summary>
-		[ElementInfoSeqPrimOptAttribute("Contacto", "http://www.sii.cl/SiiDte", "IsValidContacto", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("Contacto", "http://www.sii.cl/SiiDte", "IsValidContacto", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "80", "", "", "", "", "-1")]
 		public string Contacto { 
 			get{ 
@@ -378,7 +378,7 @@ namespace DocumentoDTE.SiiDte
 			}
 
 
-		[ElementInfoSeqPrimOptAttribute("CorreoRecep", "http://www.sii.cl/SiiDte", "IsValidCorreoRecep", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("CorreoRecep", "http://www.sii.cl/SiiDte", "IsValidCorreoRecep", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "80", "", "", "", "", "-1")]
 		public string CorreoRecep { 
 			get{ 
@@ -412,7 +412,7 @@ namespace DocumentoDTE.SiiDte
 		/// The street and postal address lines are bounded at 70, and the commune and city fields
 		/// at 20.
 		/// </summary>
-		[ElementInfoSeqPrimOptAttribute("DirRecep", "http://www.sii.cl/SiiDte", "IsValidDirRecep", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("DirRecep", "http://www.sii.cl/SiiDte", "IsValidDirRecep", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
 		public string DirRecep { 
 			get{ 
@@ -442,7 +442,7 @@ namespace DocumentoDTE.SiiDte
 			}
 
 
-		[ElementInfoSeqPrimOptAttribute("CmnaRecep", "http://www.sii.cl/SiiDte", "IsValidCmnaRecep", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("CmnaRecep", "http://www.sii.cl/SiiDte", "IsValidCmnaRecep", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CmnaRecep { 
 			get{ 
@@ -472,7 +472,7 @@ namespace DocumentoDTE.SiiDte
 			}
 
 
-		[ElementInfoSeqPrimOptAttribute("CiudadRecep", "http://www.sii.cl/SiiDte", "IsValidCiudadRecep", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("CiudadRecep", "http://www.sii.cl/SiiDte", "IsValidCiudadRecep", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CiudadRecep { 
 			get{ 
@@ -505,7 +505,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// The postal trio repeats the street-address trio with indexes 10 to 12.
 		/// </summary>
-		[ElementInfoSeqPrimOptAttribute("DirPostal", "http://www.sii.cl/SiiDte", "IsValidDirPostal", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("DirPostal", "http://www.sii.cl/SiiDte", "IsValidDirPostal", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
 		public string DirPostal { 
 			get{ 
@@ -535,7 +535,7 @@ namespace DocumentoDTE.SiiDte
 			}
 
 
-		[ElementInfoSeqPrimOptAttribute("CmnaPostal", "http://www.sii.cl/SiiDte", "IsValidCmnaPostal", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("CmnaPostal", "http://www.sii.cl/SiiDte", "IsValidCmnaPostal", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CmnaPostal { 
 			get{ 
@@ -565,7 +565,7 @@ namespace DocumentoDTE.SiiDte
 			}
 
 
-		[ElementInfoSeqPrimOptAttribute("CiudadPostal", "http://www.sii.cl/SiiDte", "IsValidCiudadPostal", null, ConversionType.type_string,
+		[ElementInfoSeqPrimOptAttribute("CiudadPostal", "http://www.sii.cl/SiiDte", "IsValidCiudadPostal", null, ConversionType.String,
 		null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CiudadPostal { 
 			get{ 

@@ -8,7 +8,7 @@ namespace DocumentoDTE.SiiDte
 	#region Classes
 
 	#region SubTotDTE
-	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Undefined, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.ElementOnly, "SubTotDTE", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Undefined, null, false)]
+	[LiquidTechnologies.Runtime.Net20.XmlObjectInfo(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "SubTotDTE", "http://www.sii.cl/SiiDte", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 	public class SubTotDTE : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 		protected Enumerations.DOCType m_TpoDTE;
@@ -74,7 +74,7 @@ namespace DocumentoDTE.SiiDte
 		/// Values should be of type BigInteger and have the following restrictions:
 		/// minInclusive 1
 		/// </summary>
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("NroDTE", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.ToInteger, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMnd("NroDTE", "http://www.sii.cl/SiiDte", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger NroDTE
 		{
 			get {return m_NroDTE;}

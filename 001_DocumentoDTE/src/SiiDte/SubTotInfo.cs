@@ -12,7 +12,7 @@ namespace DocumentoDTE.SiiDte
 {
 	using DocumentoDTE.EnvioDTE_v10Lib;
 	using LiquidTechnologies.Runtime.Net20;
-	using LiquidTechnologies.Runtime.Net20.Conversions;
+	using static LiquidTechnologies.Runtime.Net20.Conversions;
 	
 	
 	/// <summary>
@@ -118,7 +118,7 @@ namespace DocumentoDTE.SiiDte
 			// A new collection is built on each Init, so earlier line numbers are discarded. It is
 			// constructed with the bounds 0 and 60 and collapses whitespace when values are read
 			// as text.
-			m_LineasDeta = new XmlSimpleTypeCollection<BigInteger>("LineasDeta", "http://www.sii.cl/SiiDte", ConversionType.BigInteger, 0, 60, null, WhitespaceUtils.WhitespaceRule.Collapse, new PrimitiveRestrictions("", "-1", "-1", "1", "", "", "", "-1"));
+			m_LineasDeta = new XmlSimpleTypeCollection<BigInteger>("LineasDeta", "http://www.sii.cl/SiiDte", ConversionType.type_integer, 0, 60, null, WhitespaceUtils.WhitespaceRule.Collapse, new PrimitiveRestrictions("", "-1", "-1", "1", "", "", "", "-1"));
 		}
 		
 		/// <summary>
@@ -157,7 +157,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// There are no comments for property NroSTI in the schema.
 		/// </summary>
-		[ElementInfoSeqPrimMnd("NroSTI", "http://www.sii.cl/SiiDte", null, ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("NroSTI", "http://www.sii.cl/SiiDte", null, ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
 		public BigInteger NroSTI
 		{
 			get
@@ -197,7 +197,7 @@ namespace DocumentoDTE.SiiDte
 		/// <summary>
 		/// There are no comments for property OrdenSTI in the schema.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("OrdenSTI", "http://www.sii.cl/SiiDte", "IsValidOrdenSTI", null, ConversionType.BigInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("OrdenSTI", "http://www.sii.cl/SiiDte", "IsValidOrdenSTI", null, ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "99", "", "", "-1")]
 		public BigInteger OrdenSTI
 		{
 			get

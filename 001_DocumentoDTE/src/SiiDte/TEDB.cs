@@ -86,7 +86,7 @@ namespace DocumentoDTE.SiiDte
 
 		#region Attributes
 
-		[AttributeInfoPrimitive("version", "", Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
+		[AttributeInfoPrimitive("version", "", Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, null, "", "-1", "-1", "", "", "", "", "-1")]
 		public string Version {
 			get { return m_Version; }
 			set { 

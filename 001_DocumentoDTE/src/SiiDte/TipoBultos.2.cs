@@ -14,7 +14,7 @@ namespace DocumentoDTE.SiiDte
   /// The element name and namespace in this attribute match the default constructor's name and the
   /// Namespace and TargetNamespace overrides below.
   /// </summary>
-  [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Unspecified, XmlObjectBase.XmlElementType.Element, "TipoBultos", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+  [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "TipoBultos", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
   public class TipoBultos : EnvioDTE_v10Lib.XmlCommonBase
   {
     /// <summary>
@@ -101,7 +101,7 @@ namespace DocumentoDTE.SiiDte
     /// The attribute binds this property to its XML element and names IsValidCodTpoBultos as the
     /// flag that says whether the element is present.
     /// </summary>
-    [ElementInfoSeqPrimOpt("CodTpoBultos", "http://www.sii.cl/SiiDte", "IsValidCodTpoBultos", null, Conversions.ConversionType.type_positiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("CodTpoBultos", "http://www.sii.cl/SiiDte", "IsValidCodTpoBultos", null, Conversions.ConversionType.PositiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger CodTpoBultos
     {
       get
@@ -141,7 +141,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("CantBultos", "http://www.sii.cl/SiiDte", "IsValidCantBultos", null, Conversions.ConversionType.type_positiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("CantBultos", "http://www.sii.cl/SiiDte", "IsValidCantBultos", null, Conversions.ConversionType.PositiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger CantBultos
     {
       get
@@ -176,7 +176,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("Marcas", "http://www.sii.cl/SiiDte", "IsValidMarcas", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "255", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("Marcas", "http://www.sii.cl/SiiDte", "IsValidMarcas", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "255", "", "", "", "", "-1")]
     public string Marcas
     {
       get
@@ -214,7 +214,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("IdContainer", "http://www.sii.cl/SiiDte", "IsValidIdContainer", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "25", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("IdContainer", "http://www.sii.cl/SiiDte", "IsValidIdContainer", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "25", "", "", "", "", "-1")]
     public string IdContainer
     {
       get
@@ -252,7 +252,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("Sello", "http://www.sii.cl/SiiDte", "IsValidSello", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("Sello", "http://www.sii.cl/SiiDte", "IsValidSello", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
     public string Sello
     {
       get
@@ -288,7 +288,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("EmisorSello", "http://www.sii.cl/SiiDte", "IsValidEmisorSello", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("EmisorSello", "http://www.sii.cl/SiiDte", "IsValidEmisorSello", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
     public string EmisorSello
     {
       get

@@ -14,7 +14,7 @@ namespace DocumentoDTE.SiiDte
   /// The element name here is TipoBultos, not TipoBultosA, so this class writes the same element as
   /// TipoBultos.
   /// </summary>
-  [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Unspecified, XmlObjectBase.XmlElementType.Element, "TipoBultos", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+  [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "TipoBultos", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
   public class TipoBultosA : EnvioDTE_v10Lib.XmlCommonBase
   {
     /// <summary>
@@ -95,7 +95,7 @@ namespace DocumentoDTE.SiiDte
         return "http://www.sii.cl/SiiDte";
       }
     }
-    [ElementInfoSeqPrimOpt("CodTpoBultos", "http://www.sii.cl/SiiDte", "IsValidCodTpoBultos", null, Conversions.ConversionType.type_positiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("CodTpoBultos", "http://www.sii.cl/SiiDte", "IsValidCodTpoBultos", null, Conversions.ConversionType.PositiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger CodTpoBultos
     {
       get
@@ -134,7 +134,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("CantBultos", "http://www.sii.cl/SiiDte", "IsValidCantBultos", null, Conversions.ConversionType.type_positiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("CantBultos", "http://www.sii.cl/SiiDte", "IsValidCantBultos", null, Conversions.ConversionType.PositiveInteger, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
     public BigInteger CantBultos
     {
       get
@@ -169,7 +169,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("Marcas", "http://www.sii.cl/SiiDte", "IsValidMarcas", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "255", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("Marcas", "http://www.sii.cl/SiiDte", "IsValidMarcas", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "255", "", "", "", "", "-1")]
     public string Marcas
     {
       get
@@ -207,7 +207,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("IdContainer", "http://www.sii.cl/SiiDte", "IsValidIdContainer", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "25", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("IdContainer", "http://www.sii.cl/SiiDte", "IsValidIdContainer", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "25", "", "", "", "", "-1")]
     public string IdContainer
     {
       get
@@ -243,7 +243,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("Sello", "http://www.sii.cl/SiiDte", "IsValidSello", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("Sello", "http://www.sii.cl/SiiDte", "IsValidSello", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
     public string Sello
     {
       get
@@ -278,7 +278,7 @@ namespace DocumentoDTE.SiiDte
         }
       }
     }
-    [ElementInfoSeqPrimOpt("EmisorSello", "http://www.sii.cl/SiiDte", "IsValidEmisorSello", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
+    [ElementInfoSeqPrimOpt("EmisorSello", "http://www.sii.cl/SiiDte", "IsValidEmisorSello", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
     public string EmisorSello
     {
       get

@@ -255,7 +255,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MntNeto" of type "T_MntNeto"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("MntNeto", "http://www.sii.cl/SiiDte", "IsValidMntNeto", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("MntNeto", "http://www.sii.cl/SiiDte", "IsValidMntNeto", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MntNeto 
 	{
 		get 
@@ -308,7 +308,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MntExe" of type "T_MntNeto"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("MntExe", "http://www.sii.cl/SiiDte", "IsValidMntExe", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("MntExe", "http://www.sii.cl/SiiDte", "IsValidMntExe", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MntExe 
 	{
 		get 
@@ -351,7 +351,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MntBase" of type "T_MntNeto"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("MntBase", "http://www.sii.cl/SiiDte", "IsValidMntBase", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("MntBase", "http://www.sii.cl/SiiDte", "IsValidMntBase", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MntBase 
 	{
 		get 
@@ -393,7 +393,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MntMargenCom" of type "T_MntNeto"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("MntMargenCom", "http://www.sii.cl/SiiDte", "IsValidMntMargenCom", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("MntMargenCom", "http://www.sii.cl/SiiDte", "IsValidMntMargenCom", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MntMargenCom 
 	{
 		get 
@@ -435,7 +435,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "TasaIVA" of type "T_TasaIVA"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("TasaIVA", "http://www.sii.cl/SiiDte", "IsValidTasaIVA", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("TasaIVA", "http://www.sii.cl/SiiDte", "IsValidTasaIVA", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1")]
 	public decimal TasaIVA 
 	{
 		get 
@@ -481,7 +481,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "IVA" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("IVA", "http://www.sii.cl/SiiDte", "IsValidIVA", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("IVA", "http://www.sii.cl/SiiDte", "IsValidIVA", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger IVA 
 	{
 		get 
@@ -523,7 +523,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "IVAProp" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("IVAProp", "http://www.sii.cl/SiiDte", "IsValidIVAProp", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("IVAProp", "http://www.sii.cl/SiiDte", "IsValidIVAProp", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger IVAProp 
 	{
 		get 
@@ -565,7 +565,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "IVATerc" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("IVATerc", "http://www.sii.cl/SiiDte", "IsValidIVATerc", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("IVATerc", "http://www.sii.cl/SiiDte", "IsValidIVATerc", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger IVATerc 
 	{
 		get 
@@ -607,7 +607,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public ElementInfoSeqClsCol Element "ImptoReten" of type "ImptoReten"
 	//===========================================================================
-	[ElementInfoSeqClsColAttribute("ImptoReten", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.XmlElementTypeString )]
+	[ElementInfoSeqClsColAttribute("ImptoReten", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element )]
 	public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<ImptoReten> ImptoReten 
 	{
 		// Get-only, so callers add and remove entries on this returned collection rather than
@@ -621,7 +621,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "IVANoRet" of type "T_MontoNF"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("IVANoRet", "http://www.sii.cl/SiiDte", "IsValidIVANoRet", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "1", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("IVANoRet", "http://www.sii.cl/SiiDte", "IsValidIVANoRet", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger IVANoRet 
 	{
 		get 
@@ -665,7 +665,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "CredEC" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("CredEC", "http://www.sii.cl/SiiDte", "IsValidCredEC", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("CredEC", "http://www.sii.cl/SiiDte", "IsValidCredEC", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger CredEC 
 	{
 		get 
@@ -707,7 +707,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "GrntDep" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("GrntDep", "http://www.sii.cl/SiiDte", "IsValidGrntDep", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("GrntDep", "http://www.sii.cl/SiiDte", "IsValidGrntDep", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger GrntDep 
 	{
 		get 
@@ -749,7 +749,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Singular Element "Comisiones" of type "ComisionesB"
 	//===========================================================================
-	[ElementInfoSeqClsOpt("Comisiones", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.XmlElementTypeString, typeof(ComisionesB))]
+	[ElementInfoSeqClsOpt("Comisiones", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(ComisionesB))]
 	public ComisionesB Comisiones
 	{
 		set
@@ -779,7 +779,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MntTotal" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimMndAttribute("MntTotal", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "0", "", "", "", "-1")]
+	[ElementInfoSeqPrimMndAttribute("MntTotal", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MntTotal 
 	{
 		get 
@@ -802,7 +802,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MontoNF" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("MontoNF", "http://www.sii.cl/SiiDte", "IsValidMontoNF", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("MontoNF", "http://www.sii.cl/SiiDte", "IsValidMontoNF", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MontoNF 
 	{
 		get 
@@ -847,7 +847,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "MontoPeriodo" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("MontoPeriodo", "http://www.sii.cl/SiiDte", "IsValidMontoPeriodo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("MontoPeriodo", "http://www.sii.cl/SiiDte", "IsValidMontoPeriodo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger MontoPeriodo 
 	{
 		get 
@@ -889,7 +889,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "SaldoAnterior" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("SaldoAnterior", "http://www.sii.cl/SiiDte", "IsValidSaldoAnterior", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("SaldoAnterior", "http://www.sii.cl/SiiDte", "IsValidSaldoAnterior", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger SaldoAnterior 
 	{
 		get 
@@ -931,7 +931,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	//===========================================================================
 	// Public Scalar Element "VlrPagar" of type "T_PesoMex"
 	//===========================================================================
-	[ElementInfoSeqPrimOptAttribute("VlrPagar", "http://www.sii.cl/SiiDte", "IsValidVlrPagar", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.WhitespaceCollapse, "", "-1", "-1", "", "", "", "", "-1")]
+	[ElementInfoSeqPrimOptAttribute("VlrPagar", "http://www.sii.cl/SiiDte", "IsValidVlrPagar", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 	public LiquidTechnologies.Runtime.Net20.BigInteger VlrPagar 
 	{
 		get 

@@ -208,7 +208,7 @@ namespace DocumentoDTE.SiiDte
 		/// TasaIVA is the only decimal among the optional amounts, and its attribute bounds it to
 		/// 0.01 through 999.99. The integer amounts leave those bound slots empty.
 		/// </summary>
-		[ElementInfoSeqPrimOpt ( "TasaIVA", "http://www.sii.cl/SiiDte", "IsValidTasaIVA", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1" )]
+		[ElementInfoSeqPrimOpt ( "TasaIVA", "http://www.sii.cl/SiiDte", "IsValidTasaIVA", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1" )]
         public decimal TasaIVA
 		{
 			get
@@ -327,7 +327,7 @@ namespace DocumentoDTE.SiiDte
 		/// The attribute marks this as a collection element. Items are written from whatever the
 		/// collection holds, and the getter never returns null.
 		/// </summary>
-		[ElementInfoSeqClsCol ( "ImptoReten", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Normal )]
+		[ElementInfoSeqClsCol ( "ImptoReten", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element )]
 		public XmlObjectCollection<ImptoRetenA> ImptoReten
 		{
 			get
@@ -336,7 +336,7 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 
-		[ElementInfoSeqClsOpt ( "Comisiones", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Normal, typeof ( ComisionesC ) )]
+		[ElementInfoSeqClsOpt ( "Comisiones", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof ( ComisionesC ) )]
 		public ComisionesC Comisiones
 		{
 			get { return m_Comisiones ;}

@@ -76,7 +76,7 @@ namespace DocumentoDTE.SiiDte
             }
         }
 
-        [ElementInfoSeqPrimMnd ( "MntExe", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0000", "99999999999999.9999", "", "", "-1" )]
+        [ElementInfoSeqPrimMnd ( "MntExe", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0000", "99999999999999.9999", "", "", "-1" )]
         public decimal MntExe
         {
             get { return m_MntExe ;}
@@ -90,7 +90,7 @@ namespace DocumentoDTE.SiiDte
             }
         }
 
-        [ElementInfoSeqPrimMnd ( "MntTotal", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0000", "99999999999999.9999", "", "", "-1" )]
+        [ElementInfoSeqPrimMnd ( "MntTotal", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.0000", "99999999999999.9999", "", "", "-1" )]
         public decimal MntTotal
         {
             get { return m_MntTotal ;}

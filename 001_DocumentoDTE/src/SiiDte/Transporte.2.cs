@@ -7,7 +7,7 @@ namespace DocumentoDTE.SiiDte
 	using System;
 
 	#region	Code for Class Transporte
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Transporte", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.type_none, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence, XmlObjectBase.XmlElementType.Element, "Transporte", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public class Transporte : XmlCommonBase
 	{
 		protected bool	m_IsValidPatente;
@@ -85,7 +85,7 @@ namespace DocumentoDTE.SiiDte
 		protected override string TargetNamespace { get { return "http://www.sii.cl/SiiDte"; } } 
 
 		#region Code for property Patente
-		[ElementInfoSeqPrimOpt("Patente", "http://www.sii.cl/SiiDte", "IsValidPatente", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "8", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("Patente", "http://www.sii.cl/SiiDte", "IsValidPatente", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "8", "", "", "", "", "-1")]
 		public string Patente
 		{
 			get 
@@ -122,7 +122,7 @@ namespace DocumentoDTE.SiiDte
 		}
 		#endregion
 		#region Code for property RUTTrans
-		[ElementInfoSeqPrimOpt("RUTTrans", "http://www.sii.cl/SiiDte", "IsValidRUTTrans", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("RUTTrans", "http://www.sii.cl/SiiDte", "IsValidRUTTrans", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
 		public string RUTTrans
 		{
 			get 
@@ -176,7 +176,7 @@ namespace DocumentoDTE.SiiDte
 		}
 		#endregion
 		#region Code for property DirDest
-		[ElementInfoSeqPrimOpt("DirDest", "http://www.sii.cl/SiiDte", "IsValidDirDest", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("DirDest", "http://www.sii.cl/SiiDte", "IsValidDirDest", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "70", "", "", "", "", "-1")]
 		public string DirDest
 		{
 			get 
@@ -213,7 +213,7 @@ namespace DocumentoDTE.SiiDte
 		}
 		#endregion
 		#region Code for property CmnaDest
-		[ElementInfoSeqPrimOpt("CmnaDest", "http://www.sii.cl/SiiDte", "IsValidCmnaDest", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CmnaDest", "http://www.sii.cl/SiiDte", "IsValidCmnaDest", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CmnaDest
 		{
 			get 
@@ -250,7 +250,7 @@ namespace DocumentoDTE.SiiDte
 		}
 		#endregion
 		#region Code for property CiudadDest
-		[ElementInfoSeqPrimOpt("CiudadDest", "http://www.sii.cl/SiiDte", "IsValidCiudadDest", null, Conversions.ConversionType.type_string, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("CiudadDest", "http://www.sii.cl/SiiDte", "IsValidCiudadDest", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
 		public string CiudadDest
 		{
 			get 

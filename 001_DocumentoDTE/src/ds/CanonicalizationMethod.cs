@@ -6,6 +6,7 @@
 using System;
 using DocumentoDTE.EnvioDTE_v10Lib;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 
 
 
@@ -14,7 +15,7 @@ namespace DocumentoDTE.ds
 {
 	
 	
-	[XmlObjectInfoAttribute(XmlElementGroupType.NoElementGroup, XmlElementType.ElementLocalNoNamespace, "CanonicalizationMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlElementGroupType.None, XmlElementType.Element, "CanonicalizationMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, ConversionType.None, null, false)]
 	public class CanonicalizationMethod : XmlCommonBase
 	{
 		

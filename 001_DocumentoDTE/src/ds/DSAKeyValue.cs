@@ -6,13 +6,14 @@
  */
 using DocumentoDTE.EnvioDTE_v10Lib;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 
 
 
 
 namespace DocumentoDTE.ds
 {
-	[XmlObjectInfoAttribute(XmlElementGroupType.NoElementGroup, XmlElementType.ElementLocalNoNamespace, "DSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlElementGroupType.None, XmlElementType.Element, "DSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, ConversionType.None, null, false)]
 	public class DSAKeyValue : XmlCommonBase
 	{
 		
@@ -95,7 +96,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqPrimMnd("P", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BinaryBase64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("P", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BinaryData P
 		{
 			get
@@ -116,7 +117,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqPrimMnd("Q", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BinaryBase64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("Q", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BinaryData Q
 		{
 			get
@@ -135,7 +136,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqPrimMnd("G", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BinaryBase64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("G", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BinaryData G
 		{
 			get
@@ -154,7 +155,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqPrimMnd("Y", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BinaryBase64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("Y", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BinaryData Y
 		{
 			get

@@ -7,7 +7,7 @@ using DocumentoDTE;
 
 namespace DocumentoDTE.ds
 {
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Local, "DigestMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "DigestMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, null, false)]
 	public  class DigestMethod : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase 
 	{
 		// ----------
@@ -132,7 +132,7 @@ namespace DocumentoDTE.ds
 namespace DocumentoDTE.SiiDte
 {
 
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Local, "DocPersonalizado", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "DocPersonalizado", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public  class DocPersonalizado : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase 
 	{
 		// ----------
@@ -263,7 +263,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("campoString", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("campoString", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CampoString> CampoString
 		{
 			get 
@@ -274,7 +274,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("campoNumero", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("campoNumero", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CampoNumero> CampoNumero
 		{
 			get 
@@ -285,7 +285,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("campoFecha", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("campoFecha", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CampoFecha> CampoFecha
 		{
 			get 
@@ -296,7 +296,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsOptAttribute("Impresion", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local, typeof(Impresion))]
+		[ElementInfoSeqClsOptAttribute("Impresion", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(Impresion))]
 		public Impresion Impresion
 		{
 			get 
@@ -319,7 +319,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("ImpresionDetalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("ImpresionDetalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<ImpresionDetalle> ImpresionDetalle
 		{
 			get 
@@ -369,7 +369,7 @@ namespace DocumentoDTE.SiiDte
 namespace DocumentoDTE.SiiDte
 {
 
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Local, "DocPersonalizado", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "DocPersonalizado", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public  class DocPersonalizadoA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase 
 	{
 		// ----------
@@ -500,7 +500,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("campoString", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("campoString", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CampoStringA> CampoString
 		{
 			get 
@@ -511,7 +511,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("campoNumero", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("campoNumero", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CampoNumeroA> CampoNumero
 		{
 			get 
@@ -522,7 +522,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("campoFecha", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("campoFecha", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<CampoFechaA> CampoFecha
 		{
 			get 
@@ -533,7 +533,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsOptAttribute("Impresion", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local, typeof(ImpresionA))]
+		[ElementInfoSeqClsOptAttribute("Impresion", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(ImpresionA))]
 		public ImpresionA Impresion
 		{
 			get 
@@ -556,7 +556,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("ImpresionDetalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("ImpresionDetalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<ImpresionDetalleA> ImpresionDetalle
 		{
 			get 
@@ -606,7 +606,7 @@ namespace DocumentoDTE.SiiDte
 namespace DocumentoDTE.SiiDte
 {
 
-	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Local, "Documento", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "Documento", "http://www.sii.cl/SiiDte", true, false, Conversions.ConversionType.None, null, false)]
 	public  class Documento : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase 
 	{
 		// ----------
@@ -761,7 +761,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsMndAttribute("Encabezado", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local, typeof(Encabezado), true)]
+		[ElementInfoSeqClsMndAttribute("Encabezado", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(Encabezado), true)]
 		public Encabezado Encabezado
 		{
 			get 
@@ -781,7 +781,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("Detalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("Detalle", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<Detalle> Detalle
 		{
 			get 
@@ -792,7 +792,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("SubTotInfo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("SubTotInfo", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<SubTotInfo> SubTotInfo
 		{
 			get 
@@ -803,7 +803,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("DscRcgGlobal", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("DscRcgGlobal", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<DscRcgGlobal> DscRcgGlobal
 		{
 			get 
@@ -814,7 +814,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("Referencia", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("Referencia", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<Referencia> Referencia
 		{
 			get 
@@ -825,7 +825,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsColAttribute("Comisiones", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local)]
+		[ElementInfoSeqClsColAttribute("Comisiones", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element)]
 		public DocumentoDTE.EnvioDTE_v10Lib.XmlObjectCollection<Comisiones> Comisiones
 		{
 			get 
@@ -836,7 +836,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqClsMndAttribute("TED", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Local, typeof(TED), true)]
+		[ElementInfoSeqClsMndAttribute("TED", "http://www.sii.cl/SiiDte", XmlObjectBase.XmlElementType.Element, typeof(TED), true)]
 		public TED TED
 		{
 			get 
@@ -856,7 +856,7 @@ namespace DocumentoDTE.SiiDte
 
 
 
-		[ElementInfoSeqPrimMndAttribute("TmstFirma", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.DateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
+		[ElementInfoSeqPrimMndAttribute("TmstFirma", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_dateTime, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "2000-01-01T00:00:00", "2050-12-31T23:59:59", "", "", "-1")]
 		public XmlDateTime TmstFirma
 		{
 			get 

@@ -75,7 +75,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqClsMnd("KeyValue", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.ElementLocalNoNamespace, typeof(KeyValue), false)]
+		[ElementInfoSeqClsMnd("KeyValue", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.Element, typeof(KeyValue), false)]
 		public KeyValue KeyValue
 		{
 			get
@@ -98,7 +98,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqClsMnd("X509Data", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.ElementLocalNoNamespace, typeof(X509Data), true)]
+		[ElementInfoSeqClsMnd("X509Data", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.Element, typeof(X509Data), true)]
 		public X509Data X509Data
 		{
 			get

@@ -1,6 +1,6 @@
 namespace DocumentoDTE.ds
 {
-    [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.CHOICE, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.ELEMENT, "KeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.NONE, null, false)]
+    [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Choice, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "KeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
     public class KeyValue : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
     {
         #region Protected Members
@@ -70,7 +70,7 @@ namespace DocumentoDTE.ds
             }
         }
 
-        [LiquidTechnologies.Runtime.Net20.ElementInfoChoiceClsOptAttribute("RSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", DocumentoDTE.ds.RSAKeyValue.XmlElementType.ELEMENT, typeof(DocumentoDTE.ds.RSAKeyValue))]
+        [LiquidTechnologies.Runtime.Net20.ElementInfoChoiceClsOptAttribute("RSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", DocumentoDTE.ds.RSAKeyValue.XmlElementType.Element, typeof(DocumentoDTE.ds.RSAKeyValue))]
         public DocumentoDTE.ds.RSAKeyValue RSAKeyValue
         {
             get
@@ -93,7 +93,7 @@ namespace DocumentoDTE.ds
             }
         }
 
-        [LiquidTechnologies.Runtime.Net20.ElementInfoChoiceClsOptAttribute("DSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", DocumentoDTE.ds.DSAKeyValue.XmlElementType.ELEMENT, typeof(DocumentoDTE.ds.DSAKeyValue))]
+        [LiquidTechnologies.Runtime.Net20.ElementInfoChoiceClsOptAttribute("DSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", DocumentoDTE.ds.DSAKeyValue.XmlElementType.Element, typeof(DocumentoDTE.ds.DSAKeyValue))]
         public DocumentoDTE.ds.DSAKeyValue DSAKeyValue
         {
             get

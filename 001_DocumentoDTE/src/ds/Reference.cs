@@ -7,6 +7,7 @@
 using System;
 using DocumentoDTE.EnvioDTE_v10Lib;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 
 
 
@@ -15,7 +16,7 @@ namespace DocumentoDTE.ds
 {
 	
 	
-	[XmlObjectInfoAttribute(XmlElementGroupType.NoElementGroup, XmlElementType.ElementLocalNoNamespace, "Reference", "http://www.w3.org/2000/09/xmldsig#", true, false, ConversionType.None, null, false)]
+	[XmlObjectInfoAttribute(XmlElementGroupType.None, XmlElementType.Element, "Reference", "http://www.w3.org/2000/09/xmldsig#", true, false, ConversionType.None, null, false)]
 	public class Reference : XmlCommonBase
 	{
 		
@@ -107,7 +108,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Optional element
 		/// </summary>
-		[ElementInfoSeqClsOpt("Transforms", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.ElementLocalNoNamespace, typeof(Transforms))]
+		[ElementInfoSeqClsOpt("Transforms", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.Element, typeof(Transforms))]
 		public Transforms Transforms
 		{
 			get
@@ -132,7 +133,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqClsMnd("DigestMethod", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.ElementLocalNoNamespace, typeof(DigestMethod), false)]
+		[ElementInfoSeqClsMnd("DigestMethod", "http://www.w3.org/2000/09/xmldsig#", XmlElementType.Element, typeof(DigestMethod), false)]
 		public DigestMethod DigestMethod
 		{
 			get
@@ -155,7 +156,7 @@ namespace DocumentoDTE.ds
 		/// <summary>
 		/// Mandatory element
 		/// </summary>
-		[ElementInfoSeqPrimMnd("DigestValue", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BinaryBase64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("DigestValue", "http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BinaryData DigestValue
 		{
 			get

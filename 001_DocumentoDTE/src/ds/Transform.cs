@@ -27,7 +27,7 @@ namespace DocumentoDTE.ds
     /// practice should be to use a child element from the "http://www.w3.org/2000/09/
     /// xmldsig#" namespace.</para>
     /// </summary>
-    [XmlObjectInfo( XmlObjectBase.XmlElementGroupType.Null, XmlObjectBase.XmlElementType.Element, "Transform",  "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.type_none, (string)null, false)]
+    [XmlObjectInfo( XmlObjectBase.XmlElementGroupType.None, XmlObjectBase.XmlElementType.Element, "Transform",  "http://www.w3.org/2000/09/xmldsig#", true, false, Conversions.ConversionType.None, (string)null, false)]
     public class Transform : XmlCommonBase
     {
         protected  string m_Algorithm;
@@ -87,7 +87,7 @@ namespace DocumentoDTE.ds
         ///  Likewise if the Algorithm does not define any such content, the element 
         /// should be empty.</para>
         /// </summary>
-        [AttributeInfoPrimitive("Algorithm", "", Conversions.ConversionType.type_string,  null,  WhitespaceUtils.WhitespaceRule.Collapse,  null,  "",  "-1",  "-1", "", "", "", "", "-1")]
+        [AttributeInfoPrimitive("Algorithm", "", Conversions.ConversionType.String,  null,  WhitespaceUtils.WhitespaceRule.Collapse,  null,  "",  "-1",  "-1", "", "", "", "", "-1")]
         public string Algorithm
         {
             get

@@ -3,7 +3,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 
 namespace DocumentoDTE.ds
 {
-    [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence,LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "Transforms","http://www.w3.org/2000/09/xmldsig#",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+    [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence,LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "Transforms","http://www.w3.org/2000/09/xmldsig#",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
     public class Transforms : XmlCommonBase
     {
         /// <summary>Constructor</summary>
