@@ -2,7 +2,7 @@ namespace LibCV
 {
     namespace SiiLce
     {
-        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DocumentoCoCertif", "http://www.sii.cl/SiiLce", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DocumentoCoCertif", "http://www.sii.cl/SiiLce", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
         public class DocumentoCoCertif : LibroCV_v10Lib.XmlCommonBase
         {
             protected string m_ID;
@@ -54,7 +54,7 @@ namespace LibCV
                 get { return "http://www.sii.cl/SiiLce"; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("ID", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("ID", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
             public string ID
             {
                 get { return m_ID; }
@@ -66,7 +66,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("RutContribuyente", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("RutContribuyente", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
             public string RutContribuyente
             {
                 get { return m_RutContribuyente; }
@@ -78,7 +78,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("FchEmision", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("FchEmision", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
             public LiquidTechnologies.Runtime.Net20.XmlDateTime FchEmision
             {
                 get { return m_FchEmision; }
@@ -100,7 +100,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("RutFirmanteDistribuidor", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("RutFirmanteDistribuidor", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
             public string RutFirmanteDistribuidor
             {
                 get { return m_RutFirmanteDistribuidor; }
@@ -133,7 +133,7 @@ namespace LibCV
                 return this;
             }
         }
-        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DocumentoCal", "http://www.sii.cl/SiiLce", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DocumentoCal", "http://www.sii.cl/SiiLce", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
         public class DocumentoCal : LibroCV_v10Lib.XmlCommonBase
         {
             protected string m_ID;
@@ -189,7 +189,7 @@ namespace LibCV
                 get { return "http://www.sii.cl/SiiLce"; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("ID", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("ID", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
             public string ID
             {
                 get { return m_ID; }
@@ -201,7 +201,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("RutDistribuidor", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("RutDistribuidor", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Preserve, "[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
             public string RutDistribuidor
             {
                 get { return m_RutDistribuidor; }
@@ -234,7 +234,7 @@ namespace LibCV
                 set { m_TipoLCE = value; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("FchEmision", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("FchEmision", "http://www.sii.cl/SiiLce", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
             public LiquidTechnologies.Runtime.Net20.XmlDateTime FchEmision
             {
                 get { return m_FchEmision; }
@@ -283,7 +283,7 @@ namespace LibCV
 {
     namespace ds
     {
-        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DigestMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DigestMethod", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
         public class DigestMethod : LibroCV_v10Lib.XmlCommonBase
         {
             protected string m_Algorithm;
@@ -318,7 +318,7 @@ namespace LibCV
                 get { return "http://www.w3.org/2000/09/xmldsig#"; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("Algorithm", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("Algorithm", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
             public string Algorithm
             {
                 get { return m_Algorithm; }
@@ -345,7 +345,7 @@ namespace LibCV
 {
     namespace SiiDte
     {
-        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "EnvioLibro", "http://www.sii.cl/SiiDte", false, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "EnvioLibro", "http://www.sii.cl/SiiDte", false, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
         public class EnvioLibro : LibroCV_v10Lib.XmlCommonBase
         {
             protected string m_ID;
@@ -407,7 +407,7 @@ namespace LibCV
                 get { return "http://www.sii.cl/SiiDte"; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("ID", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitiveAttribute("ID", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
             public string ID
             {
                 get { return m_ID; }
@@ -470,7 +470,7 @@ namespace LibCV
                 get { return m_Detalle; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqClsOptAttribute("EnvioLibro_Choice", "", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Group, typeof(LibCV.SiiDte.EnvioLibro_Choice))]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqClsOptAttribute("EnvioLibro_Choice", "", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.PseudoElement, typeof(LibCV.SiiDte.EnvioLibro_Choice))]
             public LibCV.SiiDte.EnvioLibro_Choice EnvioLibro_Choice
             {
                 get { return m_EnvioLibro_Choice; }
@@ -512,7 +512,7 @@ namespace LibCV
 {
     namespace ds
     {
-        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+        [LiquidTechnologies.Runtime.Net20.XmlObjectInfoAttribute(LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.Sequence, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "DSAKeyValue", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
         public class DSAKeyValue : LibroCV_v10Lib.XmlCommonBase
         {
             protected LiquidTechnologies.Runtime.Net20.BinaryData m_P;
@@ -556,7 +556,7 @@ namespace LibCV
                 get { return "http://www.w3.org/2000/09/xmldsig#"; }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("P", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_base64Binary, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("P", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
             public LiquidTechnologies.Runtime.Net20.BinaryData P
             {
                 get { return m_P; }
@@ -567,7 +567,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("Q", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_base64Binary, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("Q", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
             public LiquidTechnologies.Runtime.Net20.BinaryData Q
             {
                 get { return m_Q; }
@@ -578,7 +578,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("G", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_base64Binary, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("G", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
             public LiquidTechnologies.Runtime.Net20.BinaryData G
             {
                 get { return m_G; }
@@ -589,7 +589,7 @@ namespace LibCV
                 }
             }
 
-            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("Y", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_base64Binary, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+            [LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("Y", "http://www.w3.org/2000/09/xmldsig#", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Base64, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
             public LiquidTechnologies.Runtime.Net20.BinaryData Y
             {
                 get { return m_Y; }

@@ -144,7 +144,7 @@ namespace LibCV.SiiDte
 			m_IndSinCosto = Enumerations.Detalle_IndSinCosto.n1;
 			m_IsValidIndSinCosto = false;
 			
-			m_FchDoc = new XmlDateTime(XmlDateTime.DateType.XSDDate);
+			m_FchDoc = new XmlDateTime(XmlDateTime.DateType.Date);
 			m_IsValidFchDoc = false;
 			
 			m_CdgSIISucur = 0;
@@ -469,7 +469,7 @@ namespace LibCV.SiiDte
 		/// Gets or sets the value of the NroDoc element.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("NroDoc", "http://www.sii.cl/SiiDte", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimMndAttribute("NroDoc", "http://www.sii.cl/SiiDte", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger NroDoc
 		{
 			get { return this.m_NroDoc; }
@@ -810,7 +810,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidFchDoc) 
 				{
-					this.FchDoc = new XmlDateTime(XmlDateTime.DateType.XSDDate);
+					this.FchDoc = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchDoc = value;
 				}
 			}
@@ -823,7 +823,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("CdgSIISucur", "http://www.sii.cl/SiiDte", "IsValidCdgSIISucur", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("CdgSIISucur", "http://www.sii.cl/SiiDte", "IsValidCdgSIISucur", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger CdgSIISucur
 		{
 			get
@@ -1020,7 +1020,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("FolioDocRef", "http://www.sii.cl/SiiDte", "IsValidFolioDocRef", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("FolioDocRef", "http://www.sii.cl/SiiDte", "IsValidFolioDocRef", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger FolioDocRef
 		{
 			get
@@ -1063,7 +1063,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntExe", "http://www.sii.cl/SiiDte", "IsValidMntExe", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntExe", "http://www.sii.cl/SiiDte", "IsValidMntExe", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntExe
 		{
 			get
@@ -1106,7 +1106,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntNeto", "http://www.sii.cl/SiiDte", "IsValidMntNeto", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntNeto", "http://www.sii.cl/SiiDte", "IsValidMntNeto", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntNeto
 		{
 			get
@@ -1149,7 +1149,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntIVA", "http://www.sii.cl/SiiDte", "IsValidMntIVA", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntIVA", "http://www.sii.cl/SiiDte", "IsValidMntIVA", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntIVA
 		{
 			get
@@ -1192,7 +1192,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntActivoFijo", "http://www.sii.cl/SiiDte", "IsValidMntActivoFijo", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntActivoFijo", "http://www.sii.cl/SiiDte", "IsValidMntActivoFijo", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntActivoFijo
 		{
 			get
@@ -1235,7 +1235,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntIVAActivoFijo", "http://www.sii.cl/SiiDte", "IsValidMntIVAActivoFijo", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntIVAActivoFijo", "http://www.sii.cl/SiiDte", "IsValidMntIVAActivoFijo", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntIVAActivoFijo
 		{
 			get
@@ -1288,7 +1288,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidIVAUsoComun", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidIVAUsoComun", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVAUsoComun
 		{
 			get
@@ -1331,7 +1331,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVAFueraPlazo", "http://www.sii.cl/SiiDte", "IsValidIVAFueraPlazo", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVAFueraPlazo", "http://www.sii.cl/SiiDte", "IsValidIVAFueraPlazo", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVAFueraPlazo
 		{
 			get
@@ -1374,7 +1374,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVAPropio", "http://www.sii.cl/SiiDte", "IsValidIVAPropio", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVAPropio", "http://www.sii.cl/SiiDte", "IsValidIVAPropio", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVAPropio
 		{
 			get
@@ -1417,7 +1417,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVATerceros", "http://www.sii.cl/SiiDte", "IsValidIVATerceros", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVATerceros", "http://www.sii.cl/SiiDte", "IsValidIVATerceros", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVATerceros
 		{
 			get
@@ -1460,7 +1460,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Ley18211", "http://www.sii.cl/SiiDte", "IsValidLey18211", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("Ley18211", "http://www.sii.cl/SiiDte", "IsValidLey18211", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger Ley18211
 		{
 			get
@@ -1513,7 +1513,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntSinCred", "http://www.sii.cl/SiiDte", "IsValidMntSinCred", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntSinCred", "http://www.sii.cl/SiiDte", "IsValidMntSinCred", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntSinCred
 		{
 			get
@@ -1556,7 +1556,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVARetTotal", "http://www.sii.cl/SiiDte", "IsValidIVARetTotal", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVARetTotal", "http://www.sii.cl/SiiDte", "IsValidIVARetTotal", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVARetTotal
 		{
 			get
@@ -1599,7 +1599,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVARetParcial", "http://www.sii.cl/SiiDte", "IsValidIVARetParcial", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVARetParcial", "http://www.sii.cl/SiiDte", "IsValidIVARetParcial", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVARetParcial
 		{
 			get
@@ -1642,7 +1642,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("CredEC", "http://www.sii.cl/SiiDte", "IsValidCredEC", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("CredEC", "http://www.sii.cl/SiiDte", "IsValidCredEC", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger CredEC
 		{
 			get
@@ -1685,7 +1685,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("DepEnvase", "http://www.sii.cl/SiiDte", "IsValidDepEnvase", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("DepEnvase", "http://www.sii.cl/SiiDte", "IsValidDepEnvase", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger DepEnvase
 		{
 			get
@@ -1752,7 +1752,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntTotal", "http://www.sii.cl/SiiDte", "IsValidMntTotal", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntTotal", "http://www.sii.cl/SiiDte", "IsValidMntTotal", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntTotal
 		{
 			get
@@ -1795,7 +1795,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVANoRetenido", "http://www.sii.cl/SiiDte", "IsValidIVANoRetenido", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("IVANoRetenido", "http://www.sii.cl/SiiDte", "IsValidIVANoRetenido", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger IVANoRetenido
 		{
 			get
@@ -1838,7 +1838,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntNoFact", "http://www.sii.cl/SiiDte", "IsValidMntNoFact", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntNoFact", "http://www.sii.cl/SiiDte", "IsValidMntNoFact", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntNoFact
 		{
 			get
@@ -1881,7 +1881,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntPeriodo", "http://www.sii.cl/SiiDte", "IsValidMntPeriodo", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("MntPeriodo", "http://www.sii.cl/SiiDte", "IsValidMntPeriodo", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger MntPeriodo
 		{
 			get
@@ -1924,7 +1924,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("PsjNac", "http://www.sii.cl/SiiDte", "IsValidPsjNac", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("PsjNac", "http://www.sii.cl/SiiDte", "IsValidPsjNac", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger PsjNac
 		{
 			get
@@ -1967,7 +1967,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("PsjInt", "http://www.sii.cl/SiiDte", "IsValidPsjInt", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("PsjInt", "http://www.sii.cl/SiiDte", "IsValidPsjInt", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger PsjInt
 		{
 			get
@@ -2010,7 +2010,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("TabPuros", "http://www.sii.cl/SiiDte", "IsValidTabPuros", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("TabPuros", "http://www.sii.cl/SiiDte", "IsValidTabPuros", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger TabPuros
 		{
 			get
@@ -2053,7 +2053,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("TabCigarrillos", "http://www.sii.cl/SiiDte", "IsValidTabCigarrillos", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("TabCigarrillos", "http://www.sii.cl/SiiDte", "IsValidTabCigarrillos", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger TabCigarrillos
 		{
 			get
@@ -2096,7 +2096,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("TabElaborado", "http://www.sii.cl/SiiDte", "IsValidTabElaborado", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("TabElaborado", "http://www.sii.cl/SiiDte", "IsValidTabElaborado", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger TabElaborado
 		{
 			get
@@ -2139,7 +2139,7 @@ namespace LibCV.SiiDte
 		/// otherwise an exception will be thrown.
 		/// </summary>
 		
-		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("ImpVehiculo", "http://www.sii.cl/SiiDte", "IsValidImpVehiculo", null , Conversions.ConversionType.Integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
+		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("ImpVehiculo", "http://www.sii.cl/SiiDte", "IsValidImpVehiculo", null , Conversions.ConversionType.type_integer, null , WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger ImpVehiculo
 		{
 			get

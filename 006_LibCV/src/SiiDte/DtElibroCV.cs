@@ -4,7 +4,7 @@ using LiquidTechnologies.Runtime.Net20;
 
 namespace LibCV.SiiDte
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice,XmlObjectBase.XmlElementType.PseudoElement,"EnvioLibro_Choice","http://www.sii.cl/SiiDte",false,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice,XmlObjectBase.XmlElementType.PseudoElement,"EnvioLibro_Choice","http://www.sii.cl/SiiDte",false,false,Conversions.ConversionType.None,null,false)]				
 	public  class EnvioLibro_Choice : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -67,7 +67,7 @@ namespace LibCV.SiiDte
 	
         protected override string TargetNamespace { get {return "http://www.sii.cl/SiiDte"; } }
 	    
-	    [ElementInfoChoiceClsOpt("LceCal","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Standard,typeof(LibCV.SiiLce.LceCal))]		
+	    [ElementInfoChoiceClsOpt("LceCal","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Element,typeof(LibCV.SiiLce.LceCal))]		
 		public LibCV.SiiLce.LceCal LceCal
 	    {
 	        get
@@ -90,7 +90,7 @@ namespace LibCV.SiiDte
 	    }
 	
 			
-	    [ElementInfoChoiceClsOpt("LceCoCertif","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Standard,typeof(LibCV.SiiLce.LceCoCertif))]		
+	    [ElementInfoChoiceClsOpt("LceCoCertif","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Element,typeof(LibCV.SiiLce.LceCoCertif))]		
 		public LibCV.SiiLce.LceCoCertif LceCoCertif
 	    {
 	        get
@@ -155,7 +155,7 @@ namespace LibCV.SiiDte
 	///		 ''. 
 	/// </summary>
 
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Standard,"Extranjero","http://www.sii.cl/SiiDte",true,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"Extranjero","http://www.sii.cl/SiiDte",true,false,Conversions.ConversionType.None,null,false)]				
 	public  class Extranjero : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -205,7 +205,7 @@ namespace LibCV.SiiDte
 	
         protected override string TargetNamespace { get {return "http://www.sii.cl/SiiDte"; } }
 	
-		[ElementInfoSeqPrimOpt("NumId","http://www.sii.cl/SiiDte","IsValidNumId",null,Conversions.ConversionType.DataType_String,null,WhitespaceUtils.WhitespaceRule.Preserve,"","1","20","","","","","-1")]				  
+		[ElementInfoSeqPrimOpt("NumId","http://www.sii.cl/SiiDte","IsValidNumId",null,Conversions.ConversionType.String,null,WhitespaceUtils.WhitespaceRule.Preserve,"","1","20","","","","","-1")]				  
 		public string NumId  
 		{ 
 			get
@@ -253,7 +253,7 @@ namespace LibCV.SiiDte
 			    }
 			}
 		}
-		[ElementInfoSeqPrimOpt("Nacionalidad","http://www.sii.cl/SiiDte","IsValidNacionalidad",null,Conversions.ConversionType.DataType_String,null,WhitespaceUtils.WhitespaceRule.Preserve,"","1","3","","","","","-1")]				  
+		[ElementInfoSeqPrimOpt("Nacionalidad","http://www.sii.cl/SiiDte","IsValidNacionalidad",null,Conversions.ConversionType.String,null,WhitespaceUtils.WhitespaceRule.Preserve,"","1","3","","","","","-1")]				  
 		public string Nacionalidad  
 		{ 
 			get
@@ -332,7 +332,7 @@ namespace LibCV.SiiDte
 
 namespace LibCV.SiiDte
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Standard,"IVANoRec","http://www.sii.cl/SiiDte",true,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"IVANoRec","http://www.sii.cl/SiiDte",true,false,Conversions.ConversionType.None,null,false)]				
 	public  class IVANoRec : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -393,7 +393,7 @@ namespace LibCV.SiiDte
 								
 			}
 		}
-		[ElementInfoSeqPrimMnd("MntIVANoRec","http://www.sii.cl/SiiDte",null,Conversions.ConversionType.DataType_BigInteger,null,WhitespaceUtils.WhitespaceRule.CompressAndTrim,"","-1","-1","0","","","","-1")]				  
+		[ElementInfoSeqPrimMnd("MntIVANoRec","http://www.sii.cl/SiiDte",null,Conversions.ConversionType.type_integer,null,WhitespaceUtils.WhitespaceRule.Collapse,"","-1","-1","0","","","","-1")]				  
 		public BigInteger MntIVANoRec  
 		{ 
 			get
@@ -496,7 +496,7 @@ namespace LibCV.ds
 	
         protected override string TargetNamespace { get {return "http://www.w3.org/2000/09/xmldsig#"; } }
 	
-		[ElementInfoSeqClsMnd("KeyValue","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(KeyValue),false)]		  
+		[ElementInfoSeqClsMnd("KeyValue","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(KeyValue),false)]		  
 		public KeyValue KeyValue  
 		{ 
 			get
@@ -514,7 +514,7 @@ namespace LibCV.ds
 			}
 		}
 					
-		[ElementInfoSeqClsMnd("X509Data","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(X509Data),true)]		  
+		[ElementInfoSeqClsMnd("X509Data","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(X509Data),true)]		  
 		public X509Data X509Data  
 		{ 
 			get
@@ -558,7 +558,7 @@ namespace LibCV.ds
 
 namespace LibCV.ds
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice,XmlObjectBase.XmlElementType.Standard,"KeyValue","http://www.w3.org/2000/09/xmldsig#",true,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice,XmlObjectBase.XmlElementType.Element,"KeyValue","http://www.w3.org/2000/09/xmldsig#",true,false,Conversions.ConversionType.None,null,false)]				
 	public  class KeyValue : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -621,7 +621,7 @@ namespace LibCV.ds
 	
         protected override string TargetNamespace { get {return "http://www.w3.org/2000/09/xmldsig#"; } }
 	    
-	    [ElementInfoChoiceClsOpt("RSAKeyValue","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(RSAKeyValue))]		
+	    [ElementInfoChoiceClsOpt("RSAKeyValue","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(RSAKeyValue))]		
 		public RSAKeyValue RSAKeyValue
 	    {
 	        get
@@ -647,7 +647,7 @@ namespace LibCV.ds
 	    }
 	
 			
-	    [ElementInfoChoiceClsOpt("DSAKeyValue","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(DSAKeyValue))]		
+	    [ElementInfoChoiceClsOpt("DSAKeyValue","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(DSAKeyValue))]		
 		public DSAKeyValue DSAKeyValue
 	    {
 	        get
@@ -709,7 +709,7 @@ namespace LibCV.ds
 
 namespace LibCV.SiiLce
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Standard,"LceCal","http://www.sii.cl/SiiLce",true,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"LceCal","http://www.sii.cl/SiiLce",true,false,Conversions.ConversionType.None,null,false)]				
 	public  class LceCal : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -730,7 +730,7 @@ namespace LibCV.SiiLce
 		{	
 			LibCV.LibroCV_v10Lib.Registration.iRegistrationIndicator = 0;
 
-			m_Version = Conversions.decimalFromString("1.0", LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.CompressAndTrim);
+			m_Version = Conversions.decimalFromString("1.0", LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse);
 			
 			m_DocumentoCal = new DocumentoCal("DocumentoCal");
 			
@@ -765,7 +765,7 @@ namespace LibCV.SiiLce
 	
         protected override string TargetNamespace { get {return "http://www.sii.cl/SiiLce"; } }
 	
-		[AttributeInfoPrimitive("version","",Conversions.ConversionType.DataType_Decimal,null,WhitespaceUtils.WhitespaceRule.CompressAndTrim,null,"","-1","-1","","","","","-1")]
+		[AttributeInfoPrimitive("version","",Conversions.ConversionType.Decimal,null,WhitespaceUtils.WhitespaceRule.Collapse,null,"","-1","-1","","","","","-1")]
 		public decimal Version  
 		{ 
 			get
@@ -782,7 +782,7 @@ namespace LibCV.SiiLce
 		    }
 		}
 		     
-		[ElementInfoSeqClsMnd("DocumentoCal","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Standard,typeof(DocumentoCal),true)]		  
+		[ElementInfoSeqClsMnd("DocumentoCal","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Element,typeof(DocumentoCal),true)]		  
 		public DocumentoCal DocumentoCal  
 		{ 
 			get
@@ -800,7 +800,7 @@ namespace LibCV.SiiLce
 			}
 		}
 					
-		[ElementInfoSeqClsOpt("Signature","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(LibCV.ds.Signature))]		
+		[ElementInfoSeqClsOpt("Signature","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(LibCV.ds.Signature))]		
 		public LibCV.ds.Signature Signature  
 		{ 
 			get
@@ -851,7 +851,7 @@ namespace LibCV.SiiLce
 
 namespace LibCV.SiiLce
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Standard,"LceCoCertif","http://www.sii.cl/SiiLce",true,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"LceCoCertif","http://www.sii.cl/SiiLce",true,false,Conversions.ConversionType.None,null,false)]				
 	public  class LceCoCertif : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -872,7 +872,7 @@ namespace LibCV.SiiLce
 		{	
 			LibCV.LibroCV_v10Lib.Registration.iRegistrationIndicator = 0;
 
-			m_Version = Conversions.decimalFromString("1.0", LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.CompressAndTrim);
+			m_Version = Conversions.decimalFromString("1.0", LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse);
 			
 			m_DocumentoCoCertif = new DocumentoCoCertif("DocumentoCoCertif");
 							
@@ -911,7 +911,7 @@ namespace LibCV.SiiLce
 	
         protected override string TargetNamespace { get {return "http://www.sii.cl/SiiLce"; } }
 	
-		[AttributeInfoPrimitive("version","",Conversions.ConversionType.DataType_Decimal,null,WhitespaceUtils.WhitespaceRule.CompressAndTrim,null,"","-1","-1","","","","","-1")]
+		[AttributeInfoPrimitive("version","",Conversions.ConversionType.Decimal,null,WhitespaceUtils.WhitespaceRule.Collapse,null,"","-1","-1","","","","","-1")]
 		public decimal Version  
 		{ 
 			get
@@ -928,7 +928,7 @@ namespace LibCV.SiiLce
 		    }
 		}
 		     
-		[ElementInfoSeqClsMnd("DocumentoCoCertif","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Standard,typeof(DocumentoCoCertif),true)]		  
+		[ElementInfoSeqClsMnd("DocumentoCoCertif","http://www.sii.cl/SiiLce",XmlObjectBase.XmlElementType.Element,typeof(DocumentoCoCertif),true)]		  
 		public DocumentoCoCertif DocumentoCoCertif  
 		{ 
 			get
@@ -946,7 +946,7 @@ namespace LibCV.SiiLce
 			}
 		}
 					
-		[ElementInfoSeqClsMnd("Signature","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(LibCV.ds.Signature),true)]		  
+		[ElementInfoSeqClsMnd("Signature","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(LibCV.ds.Signature),true)]		  
 		public LibCV.ds.Signature Signature  
 		{ 
 			get
@@ -991,7 +991,7 @@ namespace LibCV.SiiLce
 
 namespace LibCV.SiiDte
 {
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Standard,"LibroCompraVenta","http://www.sii.cl/SiiDte",true,false,Conversions.ConversionType.NONE,null,false)]				
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"LibroCompraVenta","http://www.sii.cl/SiiDte",true,false,Conversions.ConversionType.None,null,false)]				
 	public  class LibroCompraVenta : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
@@ -1012,7 +1012,7 @@ namespace LibCV.SiiDte
 		{	
 			LibCV.LibroCV_v10Lib.Registration.iRegistrationIndicator = 0;
 
-			m_Version = Conversions.decimalFromString("1.0", LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.CompressAndTrim);
+			m_Version = Conversions.decimalFromString("1.0", LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse);
 			
 			m_EnvioLibro = new EnvioLibro("EnvioLibro");
 							
@@ -1049,7 +1049,7 @@ namespace LibCV.SiiDte
 	
         protected override string TargetNamespace { get {return "http://www.sii.cl/SiiDte"; } }
 	
-		[AttributeInfoPrimitive("version","",Conversions.ConversionType.DataType_Decimal,null,WhitespaceUtils.WhitespaceRule.CompressAndTrim,null,"","-1","-1","","","","","-1")]
+		[AttributeInfoPrimitive("version","",Conversions.ConversionType.Decimal,null,WhitespaceUtils.WhitespaceRule.Collapse,null,"","-1","-1","","","","","-1")]
 		public decimal Version  
 		{ 
 			get
@@ -1066,7 +1066,7 @@ namespace LibCV.SiiDte
 		    }
 		}
 		     
-		[ElementInfoSeqClsMnd("EnvioLibro","http://www.sii.cl/SiiDte",XmlObjectBase.XmlElementType.Standard,typeof(EnvioLibro),true)]		  
+		[ElementInfoSeqClsMnd("EnvioLibro","http://www.sii.cl/SiiDte",XmlObjectBase.XmlElementType.Element,typeof(EnvioLibro),true)]		  
 		public EnvioLibro EnvioLibro  
 		{ 
 			get
@@ -1084,7 +1084,7 @@ namespace LibCV.SiiDte
 			}
 		}
 					
-		[ElementInfoSeqClsOpt("Signature","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Standard,typeof(LibCV.ds.Signature))]		
+		[ElementInfoSeqClsOpt("Signature","http://www.w3.org/2000/09/xmldsig#",XmlObjectBase.XmlElementType.Element,typeof(LibCV.ds.Signature))]		
 		public LibCV.ds.Signature Signature  
 		{ 
 			get

@@ -9,7 +9,7 @@ namespace LibCV.SiiDte
 	/// <summary>
 	/// Definition of class TotIVANoRec.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotIVANoRec","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotIVANoRec","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
 	public class TotIVANoRec : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	
@@ -193,7 +193,7 @@ namespace LibCV.SiiDte
 	/// <summary>
 	/// Definition of class TotIVANoRecA.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotIVANoRec","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotIVANoRec","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
 	public class TotIVANoRecA : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	
@@ -377,7 +377,7 @@ namespace LibCV.SiiDte
 	/// <summary>
 	/// Definition of class TotLiquidaciones.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotLiquidaciones","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotLiquidaciones","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
 	public class TotLiquidaciones : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	
@@ -607,7 +607,7 @@ namespace LibCV.SiiDte
 	/// <summary>
 	/// Definition of class TotLiquidacionesA.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotLiquidaciones","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotLiquidaciones","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
 	public class TotLiquidacionesA : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	
@@ -837,7 +837,7 @@ namespace LibCV.SiiDte
 	/// <summary>
 	/// Definition of class TotOtrosImp.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotOtrosImp","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotOtrosImp","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
 	public class TotOtrosImp : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	
@@ -978,7 +978,7 @@ namespace LibCV.SiiDte
 	/// <summary>
 	/// Definition of class TotOtrosImpA.
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotOtrosImp","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none,null,false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"TotOtrosImp","http://www.sii.cl/SiiDte",true,false,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None,null,false)]
 	public class TotOtrosImpA : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	
@@ -1091,7 +1091,7 @@ namespace LibCV.SiiDte
 			}
 		} 
 		
-		[ElementInfoSeqPrimOpt("FctImpAdic", "http://www.sii.cl/SiiDte", "IsValidFctImpAdic", null,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_decimal,null,LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,"","-1","-1","0.001","1.000","","","-1")]
+		[ElementInfoSeqPrimOpt("FctImpAdic", "http://www.sii.cl/SiiDte", "IsValidFctImpAdic", null,LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Decimal,null,LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse,"","-1","-1","0.001","1.000","","","-1")]
 		public decimal FctImpAdic
 		{
 			get

@@ -1,5 +1,6 @@
 using System;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib;
 
 
@@ -89,7 +90,7 @@ namespace LibCV.SiiDte
         /// <code><RutEmisor xsi:nil="true"/></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimMnd("RutEmisor", @"http://www.sii.cl/SiiDte", null, ConversionType.STRING_, null, WhitespaceUtils.WhitespaceRule.Preserve, @"[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("RutEmisor", @"http://www.sii.cl/SiiDte", null, ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, @"[0-9]+-([0-9]|K)", "3", "10", "", "", "", "", "-1")]
         public string RutEmisor
         {
             get { return m_RutEmisor; }
@@ -115,7 +116,7 @@ namespace LibCV.SiiDte
         /// <code><ValComNeto>230</ValComNeto></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimOpt("ValComNeto", @"http://www.sii.cl/SiiDte", "IsValidValComNeto", null, ConversionType.BIGINTEGER, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("ValComNeto", @"http://www.sii.cl/SiiDte", "IsValidValComNeto", null, ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BigInteger ValComNeto
         {
             get
@@ -165,7 +166,7 @@ namespace LibCV.SiiDte
         /// <code><ValComExe>230</ValComExe></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimOpt("ValComExe", @"http://www.sii.cl/SiiDte", "IsValidValComExe", null, ConversionType.BIGINTEGER, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("ValComExe", @"http://www.sii.cl/SiiDte", "IsValidValComExe", null, ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BigInteger ValComExe
         {
             get
@@ -215,7 +216,7 @@ namespace LibCV.SiiDte
         /// <code><ValComIVA>230</ValComIVA></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimOpt("ValComIVA", @"http://www.sii.cl/SiiDte", "IsValidValComIVA", null, ConversionType.BIGINTEGER, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("ValComIVA", @"http://www.sii.cl/SiiDte", "IsValidValComIVA", null, ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BigInteger ValComIVA
         {
             get

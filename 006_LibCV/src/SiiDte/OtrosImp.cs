@@ -1,5 +1,6 @@
 using System;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib;
 
 
@@ -104,7 +105,7 @@ namespace LibCV.SiiDte
         /// <code><TasaImp>17.3</TasaImp></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimOpt("TasaImp", @"http://www.sii.cl/SiiDte", "IsValidTasaImp", null, ConversionType.DECIMAL, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "100", "", "", "-1")]
+        [ElementInfoSeqPrimOpt("TasaImp", @"http://www.sii.cl/SiiDte", "IsValidTasaImp", null, ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "100", "", "", "-1")]
         public decimal TasaImp
         {
             get
@@ -154,7 +155,7 @@ namespace LibCV.SiiDte
         /// <code><MntImp>230</MntImp></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimMnd("MntImp", @"http://www.sii.cl/SiiDte", null, ConversionType.BIGINTEGER, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("MntImp", @"http://www.sii.cl/SiiDte", null, ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BigInteger MntImp
         {
             get { return m_MntImp; }

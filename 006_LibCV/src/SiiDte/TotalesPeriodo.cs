@@ -248,7 +248,7 @@ namespace LibCV.SiiDte
 			}
 		}
 		
-		[ElementInfoSeqPrimMnd("TotDoc", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("TotDoc", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotDoc
 		{
 			get
@@ -263,7 +263,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotAnulado", "http://www.sii.cl/SiiDte", "IsValidTotAnulado", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotAnulado", "http://www.sii.cl/SiiDte", "IsValidTotAnulado", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotAnulado
 		{
 			get
@@ -303,7 +303,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpExe", "http://www.sii.cl/SiiDte", "IsValidTotOpExe", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpExe", "http://www.sii.cl/SiiDte", "IsValidTotOpExe", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpExe
 		{
 			get
@@ -342,7 +342,7 @@ namespace LibCV.SiiDte
 			}
 		}
 		
-		[ElementInfoSeqPrimMnd("TotMntExe", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("TotMntExe", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotMntExe
 		{
 			get
@@ -356,7 +356,7 @@ namespace LibCV.SiiDte
 			}
 		}
 		
-		[ElementInfoSeqPrimMnd("TotMntNeto", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("TotMntNeto", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotMntNeto
 		{
 			get
@@ -371,7 +371,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpIVARec", "http://www.sii.cl/SiiDte", "IsValidTotOpIVARec", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpIVARec", "http://www.sii.cl/SiiDte", "IsValidTotOpIVARec", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpIVARec
 		{
 			get
@@ -410,7 +410,7 @@ namespace LibCV.SiiDte
 			}
 		}
 		
-		[ElementInfoSeqPrimMnd("TotMntIVA", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("TotMntIVA", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotMntIVA
 		{
 			get
@@ -425,7 +425,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpActivoFijo", "http://www.sii.cl/SiiDte", "IsValidTotOpActivoFijo", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpActivoFijo", "http://www.sii.cl/SiiDte", "IsValidTotOpActivoFijo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpActivoFijo
 		{
 			get
@@ -465,7 +465,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotMntActivoFijo", "http://www.sii.cl/SiiDte", "IsValidTotMntActivoFijo", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotMntActivoFijo", "http://www.sii.cl/SiiDte", "IsValidTotMntActivoFijo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotMntActivoFijo
 		{
 			get
@@ -505,7 +505,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotMntIVAActivoFijo", "http://www.sii.cl/SiiDte", "IsValidTotMntIVAActivoFijo", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotMntIVAActivoFijo", "http://www.sii.cl/SiiDte", "IsValidTotMntIVAActivoFijo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotMntIVAActivoFijo
 		{
 			get
@@ -554,7 +554,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpIVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidTotOpIVAUsoComun", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpIVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidTotOpIVAUsoComun", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpIVAUsoComun
 		{
 			get
@@ -594,7 +594,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidTotIVAUsoComun", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidTotIVAUsoComun", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotIVAUsoComun
 		{
 			get
@@ -634,7 +634,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("FctProp", "http://www.sii.cl/SiiDte", "IsValidFctProp", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "00.001", "99.999", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("FctProp", "http://www.sii.cl/SiiDte", "IsValidFctProp", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "00.001", "99.999", "", "", "-1")]
 		public decimal FctProp
 		{
 			get
@@ -674,7 +674,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotCredIVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidTotCredIVAUsoComun", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotCredIVAUsoComun", "http://www.sii.cl/SiiDte", "IsValidTotCredIVAUsoComun", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotCredIVAUsoComun
 		{
 			get
@@ -714,7 +714,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVAFueraPlazo", "http://www.sii.cl/SiiDte", "IsValidTotIVAFueraPlazo", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVAFueraPlazo", "http://www.sii.cl/SiiDte", "IsValidTotIVAFueraPlazo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotIVAFueraPlazo
 		{
 			get
@@ -754,7 +754,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVAPropio", "http://www.sii.cl/SiiDte", "IsValidTotIVAPropio", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVAPropio", "http://www.sii.cl/SiiDte", "IsValidTotIVAPropio", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotIVAPropio
 		{
 			get
@@ -794,7 +794,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVATerceros", "http://www.sii.cl/SiiDte", "IsValidTotIVATerceros", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVATerceros", "http://www.sii.cl/SiiDte", "IsValidTotIVATerceros", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotIVATerceros
 		{
 			get
@@ -834,7 +834,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotLey18211", "http://www.sii.cl/SiiDte", "IsValidTotLey18211", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotLey18211", "http://www.sii.cl/SiiDte", "IsValidTotLey18211", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotLey18211
 		{
 			get
@@ -883,7 +883,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotImpSinCredito", "http://www.sii.cl/SiiDte", "IsValidTotImpSinCredito", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotImpSinCredito", "http://www.sii.cl/SiiDte", "IsValidTotImpSinCredito", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotImpSinCredito
 		{
 			get
@@ -923,7 +923,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpIVARetTotal", "http://www.sii.cl/SiiDte", "IsValidTotOpIVARetTotal", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpIVARetTotal", "http://www.sii.cl/SiiDte", "IsValidTotOpIVARetTotal", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpIVARetTotal
 		{
 			get
@@ -963,7 +963,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVARetTotal", "http://www.sii.cl/SiiDte", "IsValidTotIVARetTotal", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVARetTotal", "http://www.sii.cl/SiiDte", "IsValidTotIVARetTotal", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotIVARetTotal
 		{
 			get
@@ -1003,7 +1003,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpIVARetParcial", "http://www.sii.cl/SiiDte", "IsValidTotOpIVARetParcial", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpIVARetParcial", "http://www.sii.cl/SiiDte", "IsValidTotOpIVARetParcial", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpIVARetParcial
 		{
 			get
@@ -1043,7 +1043,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVARetParcial", "http://www.sii.cl/SiiDte", "IsValidTotIVARetParcial", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVARetParcial", "http://www.sii.cl/SiiDte", "IsValidTotIVARetParcial", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotIVARetParcial
 		{
 			get
@@ -1083,7 +1083,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotCredEC", "http://www.sii.cl/SiiDte", "IsValidTotCredEC", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotCredEC", "http://www.sii.cl/SiiDte", "IsValidTotCredEC", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotCredEC
 		{
 			get
@@ -1123,7 +1123,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotDepEnvase", "http://www.sii.cl/SiiDte", "IsValidTotDepEnvase", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotDepEnvase", "http://www.sii.cl/SiiDte", "IsValidTotDepEnvase", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotDepEnvase
 		{
 			get
@@ -1183,7 +1183,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimMnd("TotMntTotal", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimMnd("TotMntTotal", "http://www.sii.cl/SiiDte", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotMntTotal
 		{
 			get
@@ -1198,7 +1198,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotOpIVANoRetenido", "http://www.sii.cl/SiiDte", "IsValidTotOpIVANoRetenido", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "1", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotOpIVANoRetenido", "http://www.sii.cl/SiiDte", "IsValidTotOpIVANoRetenido", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
 		public BigInteger TotOpIVANoRetenido
 		{
 			get
@@ -1238,7 +1238,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotIVANoRetenido", "http://www.sii.cl/SiiDte", "IsValidTotIVANoRetenido", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotIVANoRetenido", "http://www.sii.cl/SiiDte", "IsValidTotIVANoRetenido", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotIVANoRetenido
 		{
 			get
@@ -1278,7 +1278,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotMntNoFact", "http://www.sii.cl/SiiDte", "IsValidTotMntNoFact", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotMntNoFact", "http://www.sii.cl/SiiDte", "IsValidTotMntNoFact", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotMntNoFact
 		{
 			get
@@ -1318,7 +1318,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotMntPeriodo", "http://www.sii.cl/SiiDte", "IsValidTotMntPeriodo", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotMntPeriodo", "http://www.sii.cl/SiiDte", "IsValidTotMntPeriodo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
 		public BigInteger TotMntPeriodo
 		{
 			get
@@ -1358,7 +1358,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotPsjNac", "http://www.sii.cl/SiiDte", "IsValidTotPsjNac", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotPsjNac", "http://www.sii.cl/SiiDte", "IsValidTotPsjNac", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotPsjNac
 		{
 			get
@@ -1398,7 +1398,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotPsjInt", "http://www.sii.cl/SiiDte", "IsValidTotPsjInt", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotPsjInt", "http://www.sii.cl/SiiDte", "IsValidTotPsjInt", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotPsjInt
 		{
 			get
@@ -1438,7 +1438,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotTabPuros", "http://www.sii.cl/SiiDte", "IsValidTotTabPuros", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotTabPuros", "http://www.sii.cl/SiiDte", "IsValidTotTabPuros", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotTabPuros
 		{
 			get
@@ -1478,7 +1478,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotTabCigarrillos", "http://www.sii.cl/SiiDte", "IsValidTotTabCigarrillos", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotTabCigarrillos", "http://www.sii.cl/SiiDte", "IsValidTotTabCigarrillos", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotTabCigarrillos
 		{
 			get
@@ -1518,7 +1518,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotTabElaborado", "http://www.sii.cl/SiiDte", "IsValidTotTabElaborado", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotTabElaborado", "http://www.sii.cl/SiiDte", "IsValidTotTabElaborado", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotTabElaborado
 		{
 			get
@@ -1558,7 +1558,7 @@ namespace LibCV.SiiDte
 		}
 		
 	
-		[ElementInfoSeqPrimOpt("TotImpVehiculo", "http://www.sii.cl/SiiDte", "IsValidTotImpVehiculo", null, Conversions.ConversionType.IntegerEnc, null, WhitespaceUtils.WhitespaceRule.CollapseAndWarn, "", "-1", "-1", "0", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("TotImpVehiculo", "http://www.sii.cl/SiiDte", "IsValidTotImpVehiculo", null, Conversions.ConversionType.type_integer, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0", "", "", "", "-1")]
 		public BigInteger TotImpVehiculo
 		{
 			get

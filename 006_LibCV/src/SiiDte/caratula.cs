@@ -3,8 +3,8 @@ using LibCV.LibroCV_v10Lib;
 
 namespace LibCV.SiiDte
 {
-   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.XmlXsdNode, 
-		          XmlObjectBase.XmlElementType.XmlXsdComplexElement,
+   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, 
+		          XmlObjectBase.XmlElementType.Element,
                   "Caratula",
 				  "http://www.sii.cl/SiiDte",
 				  true, false,
@@ -42,8 +42,8 @@ namespace LibCV.SiiDte
 
 			m_RutEmisorLibro = "";
 			m_RutEnvia = "";
-			m_PeriodoTributario =   new XmlDateTime(XmlDateTime.DateType.TypeXSD_GYearMonth);
-			m_FchResol =   new XmlDateTime(XmlDateTime.DateType.TypeXSD_Date);
+			m_PeriodoTributario =   new XmlDateTime(XmlDateTime.DateType.gYearMonth);
+			m_FchResol =   new XmlDateTime(XmlDateTime.DateType.Date);
 			m_NroResol  =  (BigInteger) 0;
 			m_TipoOperacion = Enumerations.Caratula_TipoOperacion.COMPRA;
 			m_TipoLibro = Enumerations.Caratula_TipoLibro.MENSUAL;
@@ -87,7 +87,7 @@ namespace LibCV.SiiDte
 		[ElementInfoSeqPrimMnd("RutEmisorLibro"
 								    , "http://www.sii.cl/SiiDte" 
 							     , null
-							     , Conversions.ConversionType.XmlAnyURI 
+							     , Conversions.ConversionType.String 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Preserve 
 							     , "[0-9]+-([0-9]|K)" , "3" , "10" , "" , "" , "" , "" , "-1" )]
@@ -107,7 +107,7 @@ namespace LibCV.SiiDte
 		[ElementInfoSeqPrimMnd("RutEnvia"
 								    , "http://www.sii.cl/SiiDte" 
 							     , null
-							     , Conversions.ConversionType.XmlAnyURI 
+							     , Conversions.ConversionType.String 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Preserve 
 							     , "[0-9]+-([0-9]|K)" , "3" , "10" , "" , "" , "" , "" , "-1" )]
@@ -127,7 +127,7 @@ namespace LibCV.SiiDte
 		[ElementInfoSeqPrimMnd("PeriodoTributario"
 								    , "http://www.sii.cl/SiiDte" 
 							     , null
-							     , Conversions.ConversionType.XmlDateTimeXsdGYearMonth 
+							     , Conversions.ConversionType.type_gYearMonth 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Collapse 
 							     , "" , "-1" , "-1" , "" , "" , "" , "" , "-1" )]
@@ -146,7 +146,7 @@ namespace LibCV.SiiDte
 		[ElementInfoSeqPrimMnd("FchResol"
 								    , "http://www.sii.cl/SiiDte" 
 							     , null
-							     , Conversions.ConversionType.XmlDateTimeXsdDate 
+							     , Conversions.ConversionType.Date 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Collapse 
 							     , "" , "-1" , "-1" , "" , "" , "" , "" , "-1" )]
@@ -165,7 +165,7 @@ namespace LibCV.SiiDte
 		[ElementInfoSeqPrimMnd("NroResol"
 								    , "http://www.sii.cl/SiiDte" 
 							     , null
-							     , Conversions.ConversionType.XmlInteger 
+							     , Conversions.ConversionType.type_integer 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Collapse 
 							     , "" , "-1" , "-1" , "0" , "" , "" , "" , "-1" )]
@@ -227,7 +227,7 @@ namespace LibCV.SiiDte
 								    , "http://www.sii.cl/SiiDte" 
 							     , "IsValidNroSegmento" 
 							     , null
-							     , Conversions.ConversionType.XmlInteger 
+							     , Conversions.ConversionType.type_integer 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Collapse 
 							     , "" , "-1" , "-1" , "1" , "" , "" , "" , "-1" )]
@@ -265,7 +265,7 @@ namespace LibCV.SiiDte
 								    , "http://www.sii.cl/SiiDte" 
 							     , "IsValidFolioNotificacion" 
 							     , null
-							     , Conversions.ConversionType.XmlInteger 
+							     , Conversions.ConversionType.type_integer 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Collapse 
 							     , "" , "-1" , "-1" , "1" , "" , "" , "" , "-1" )]
@@ -303,7 +303,7 @@ namespace LibCV.SiiDte
 								    , "http://www.sii.cl/SiiDte" 
 							     , "IsValidCodAutRec" 
 							     , null
-							     , Conversions.ConversionType.XmlAnyURI 
+							     , Conversions.ConversionType.String 
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Preserve 
 							     , "" , "-1" , "10" , "" , "" , "" , "" , "-1" )]

@@ -3,8 +3,8 @@ using LibCV.LibroCV_v10Lib;
 
 namespace LibCV.ds
 {
-   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.XmlXsdNode, 
-		          XmlObjectBase.XmlElementType.XmlXsdComplexElement,
+   [XmlObjectInfo(XmlObjectBase.XmlElementGroupType.None, 
+		          XmlObjectBase.XmlElementType.Element,
                   "CanonicalizationMethod",
 				  "http://www.w3.org/2000/09/xmldsig#",
 				  true, false,
@@ -47,7 +47,7 @@ namespace LibCV.ds
 
 		[AttributeInfoPrimitive("Algorithm"
 								    , "" 
-							     , Conversions.ConversionType.XmlAnyURI
+							     , Conversions.ConversionType.String
 							     , null
                                  , WhitespaceUtils.WhitespaceRule.Collapse 
 							     , null

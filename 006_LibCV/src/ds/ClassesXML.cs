@@ -1,14 +1,12 @@
 #pragma warning disable 1591
 using System;
 using LiquidTechnologies.Runtime.Net20;
-using LiquidTechnologies.Runtime.Net20.Utils;
-using LiquidTechnologies.Runtime.Net20.Conversions;
-using LiquidTechnologies.Runtime.Net20.ErrorHandling;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib; 
 namespace LibCV.ds
 {
 #region Class Transform
-[LiquidTechnologies.Runtime.Net20.XmlObjectInfo( LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.None, "Transform", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+[LiquidTechnologies.Runtime.Net20.XmlObjectInfo( LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "Transform", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 public class Transform : LibCV.LibroCV_v10Lib.XmlCommonBase
 {
 #region Fields
@@ -66,7 +64,7 @@ protected override string TargetNamespace
 #region AttributeProperty
 
 #region Algorithm
-[LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive( "Algorithm", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_string, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1" )]
+[LiquidTechnologies.Runtime.Net20.AttributeInfoPrimitive( "Algorithm", "", LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.String, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1" )]
 public string Algorithm {
       get
       {
@@ -106,7 +104,7 @@ public override LiquidTechnologies.Runtime.Net20.XmlObjectBase GetBase()
 }
 #endregion //Class Transform
 #region Class Transforms
-[LiquidTechnologies.Runtime.Net20.XmlObjectInfo( LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.None, "Transforms", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_none, null, false)]
+[LiquidTechnologies.Runtime.Net20.XmlObjectInfo( LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementGroupType.None, LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, "Transforms", "http://www.w3.org/2000/09/xmldsig#", true, false, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.None, null, false)]
 public class Transforms : LibCV.LibroCV_v10Lib.XmlCommonBase
 {
 #region Fields
@@ -167,7 +165,7 @@ protected override string TargetNamespace
 #region ElementProperty
 
 #region Transform
-[LiquidTechnologies.Runtime.Net20.ElementInfoSeqClsMnd("Transform", "http://www.w3.org/2000/09/xmldsig#", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.None, typeof(LibCV.ds.Transform), false)]
+[LiquidTechnologies.Runtime.Net20.ElementInfoSeqClsMnd("Transform", "http://www.w3.org/2000/09/xmldsig#", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(LibCV.ds.Transform), false)]
 public LibCV.ds.Transform Transform {
       get
       {

@@ -1,5 +1,6 @@
 using System;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib;
 
 
@@ -73,7 +74,7 @@ namespace LibCV.ds
         /// <code><Modulus>AiGmVT+BEvCC2egN/SAXAN99/R3ahgeSKasB1Y/31UyFxhUULqk1e0D9twAAodt1ADSogtgZfReqWtE/078aWjuCINR9oqEk3AALAW+VNMwhm8vF4+dlLO8rsoOqErdlCPfWINLuK1k2Dy/V0pphnKhMSGgNCdwdLMPZS/809e9JJ0ZV56FMkbODAa/Yc7gvKJLY/BE+qm9IpDh2+Hp8GI6Z0ZivaBBS1HwhnAC0uPW1MIBGtqqzTFEgWQB54KY5uqEDZ/+T11VzjQ7Ij+oqzpF0AsHrSSJBYmQRh7RqroQ/wqbsvu+elnpCFE/RGfw7S+BvpXN0nSn0+kF8XgBTLw==</Modulus></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimMnd("Modulus", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BINARY, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Modulus", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData Modulus
         {
             get { return m_Modulus; }
@@ -98,7 +99,7 @@ namespace LibCV.ds
         /// <code><Exponent>AQAB</Exponent></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimMnd("Exponent", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BINARY, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("Exponent", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData Exponent
         {
             get { return m_Exponent; }

@@ -1,5 +1,6 @@
 using System;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib;
 
 
@@ -74,7 +75,7 @@ namespace LibCV.ds
         /// 
         /// Is an attribute of type: string
         /// </summary>
-        [AttributeInfoPrimitive("URI", "", ConversionType.STRING_, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
+        [AttributeInfoPrimitive("URI", "", ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Collapse, null, "", "-1", "-1", "", "", "", "", "-1")]
         public string URI
         {
             get { return m_URI; }
@@ -151,7 +152,7 @@ namespace LibCV.ds
         /// <code><DigestValue>cEJ/WIa8Vxm8t+gu8ouvx6V3zV4=</DigestValue></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimMnd("DigestValue", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BINARY, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("DigestValue", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData DigestValue
         {
             get { return m_DigestValue; }

@@ -1,5 +1,6 @@
 using System;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib;
 
 
@@ -110,7 +111,7 @@ namespace LibCV.ds
         /// </SignatureValue></code>
         /// </example>
         /// </summary>
-        [ElementInfoSeqPrimMnd("SignatureValue", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.BINARY, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
+        [ElementInfoSeqPrimMnd("SignatureValue", @"http://www.w3.org/2000/09/xmldsig#", null, ConversionType.Base64, null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "", "", "", "", "-1")]
         public BinaryData SignatureValue
         {
             get { return m_SignatureValue; }

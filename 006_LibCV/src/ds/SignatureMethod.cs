@@ -1,5 +1,6 @@
 using System;
 using LiquidTechnologies.Runtime.Net20;
+using static LiquidTechnologies.Runtime.Net20.Conversions;
 using LibCV.LibroCV_v10Lib;
 
 
@@ -12,7 +13,7 @@ namespace LibCV.ds
     public class SignatureMethod : XmlCommonBase
     {
         #region Fields - Internal use only
-        protected Enumerations.SignatureMethod_Algorithm m_Algorithm;
+        protected LibroCV_v10Lib.Enumerations.SignatureMethod_Algorithm m_Algorithm;
         #endregion
         #region Construction
         /// <summary>
@@ -37,7 +38,7 @@ namespace LibCV.ds
         {
             Registration.iRegistrationIndicator = 0;  //Used to register all classes to this library.
 
-            m_Algorithm = Enumerations.SignatureMethod_Algorithm.HttpColonSlashSlashwwwFullStopw3FullStoporgSlash2000Slash09SlashxmldsigHashrsaMinussha1;
+            m_Algorithm = LibroCV_v10Lib.Enumerations.SignatureMethod_Algorithm.HttpColonSlashSlashwwwFullStopw3FullStoporgSlash2000Slash09SlashxmldsigHashrsaMinussha1;
         }
 
         /// <summary>
@@ -62,7 +63,7 @@ namespace LibCV.ds
         /// Is an attribute of type: Enumerations.SignatureMethod_Algorithm
         /// </summary>
         [AttributeInfoEnum("Algorithm", "", typeof(LibCV.LibroCV_v10Lib.Enumerations), "SignatureMethod_AlgorithmFromString", "SignatureMethod_AlgorithmToString", null)]
-        public Enumerations.SignatureMethod_Algorithm Algorithm
+        public LibroCV_v10Lib.Enumerations.SignatureMethod_Algorithm Algorithm
         {
             get { return m_Algorithm; }
             set
