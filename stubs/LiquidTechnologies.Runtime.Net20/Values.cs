@@ -218,6 +218,16 @@ namespace LiquidTechnologies.Runtime.Net20
                 if (Limit(MinLength) >= 0 && length < Limit(MinLength)) Fail(name, text, "is shorter than " + MinLength);
                 if (Limit(MaxLength) >= 0 && length > Limit(MaxLength)) Fail(name, text, "is longer than " + MaxLength);
             }
+            XmlDateTime date = value as XmlDateTime;
+            if (date != null)
+            {
+                DateTime when = date.ToDateTime();
+                if (!string.IsNullOrEmpty(MinInclusive) && when < Date(MinInclusive)) Fail(name, text, "is before " + MinInclusive);
+                if (!string.IsNullOrEmpty(MaxInclusive) && when > Date(MaxInclusive)) Fail(name, text, "is after " + MaxInclusive);
+                if (!string.IsNullOrEmpty(MinExclusive) && when <= Date(MinExclusive)) Fail(name, text, "is not after " + MinExclusive);
+                if (!string.IsNullOrEmpty(MaxExclusive) && when >= Date(MaxExclusive)) Fail(name, text, "is not before " + MaxExclusive);
+                return;
+            }
             decimal number;
             if (!IsNumber(value, out number)) return;
             if (!string.IsNullOrEmpty(MinInclusive) && number < Bound(MinInclusive)) Fail(name, text, "is below " + MinInclusive);
@@ -240,6 +250,8 @@ namespace LiquidTechnologies.Runtime.Net20
         }
 
         private static decimal Bound(string facet) { return decimal.Parse(facet, NumberStyles.Float, CultureInfo.InvariantCulture); }
+
+        private static DateTime Date(string facet) { return XmlDateTime.Parse(facet, XmlDateTime.DateType.DateTime).ToDateTime(); }
 
         private static bool IsNumber(object value, out decimal number)
         {

@@ -125,7 +125,7 @@ namespace LiquidTechnologies.Runtime.Net20
             PropertyInfo primitive = GetType().GetProperty("PrimitiveValue");
             if (primitive != null)
             {
-                primitive.SetValue(this, ReadText(element.InnerText, primitive.PropertyType, WhitespaceUtils.WhitespaceRule.Preserve, primitive.GetValue(this, null)), null);
+                Set(new Member { Property = primitive }, ReadText(element.InnerText, primitive.PropertyType, WhitespaceUtils.WhitespaceRule.Preserve, primitive.GetValue(this, null)), null);
                 return;
             }
             List<XmlElement> children = element.ChildNodes.OfType<XmlElement>().ToList();
@@ -141,7 +141,7 @@ namespace LiquidTechnologies.Runtime.Net20
             {
                 XmlAttribute attr = element.GetAttributeNode(m.Spec.Name, m.Spec.Ns);
                 if (attr == null) continue;
-                m.Property.SetValue(this, ReadValue(m, attr.Value), null);
+                Set(m, ReadValue(m, attr.Value), null);
             }
         }
 
@@ -200,7 +200,7 @@ namespace LiquidTechnologies.Runtime.Net20
             {
                 XmlObjectBase child = Create(s.ClassType ?? m.Property.PropertyType, s.Name);
                 if (!child.ReadContent(children, ref pos)) return false;
-                m.Property.SetValue(this, child, null);
+                Set(m, child, null);
                 return true;
             }
             if (pos >= children.Count || !Matches(children[pos], s.Name, s.Ns)) return false;
@@ -209,11 +209,18 @@ namespace LiquidTechnologies.Runtime.Net20
             {
                 XmlObjectBase child = Create(s.ClassType ?? m.Property.PropertyType, s.Name);
                 child.FromXmlElement(element, XmlSerializationContext.Default);
-                m.Property.SetValue(this, child, null);
+                Set(m, child, null);
             }
             else
-                m.Property.SetValue(this, ReadValue(m, element.InnerText), null);
+                Set(m, ReadValue(m, element.InnerText), null);
             return true;
+        }
+
+        /// <summary>Sets a property through its setter (which checks the value), passing on what the setter throws.</summary>
+        private void Set(Member m, object value, object[] index)
+        {
+            try { m.Property.SetValue(this, value, index); }
+            catch (TargetInvocationException e) { throw e.InnerException; }
         }
 
         private object ReadValue(Member m, string text)
