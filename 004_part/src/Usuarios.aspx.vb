@@ -137,9 +137,9 @@ Partial Class Usuarios
             cmd.Parameters.Add(New NpgsqlParameter("@nombre", nombre))
             cmd.Parameters.Add(New NpgsqlParameter("@apellido", apellido))
             cmd.Parameters.Add(New NpgsqlParameter("@email", email))
-            cmd.Parameters.Add(New NpgsqlParameter("@admin", admin))
-            cmd.Parameters.Add(New NpgsqlParameter("@activo", activo))
-            cmd.Parameters.Add(New NpgsqlParameter("@cajero", cajero))
+            cmd.Parameters.Add(New NpgsqlParameter("@admin", CBool(admin)))
+            cmd.Parameters.Add(New NpgsqlParameter("@activo", CBool(activo)))
+            cmd.Parameters.Add(New NpgsqlParameter("@cajero", CBool(cajero)))
 
             cmd.ExecuteNonQuery()
             cliente.Close()
