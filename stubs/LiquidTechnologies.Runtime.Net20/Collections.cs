@@ -28,7 +28,7 @@ namespace LiquidTechnologies.Runtime.Net20
 
         public abstract void Clear();
 
-        protected void Changed()
+        private protected void Changed()
         {
             if (OnCollectionChange != null) OnCollectionChange(this, EventArgs.Empty);
         }
@@ -80,7 +80,7 @@ namespace LiquidTechnologies.Runtime.Net20
             Changed();
         }
 
-        protected virtual void CheckItem(T item)
+        private protected virtual void CheckItem(T item)
         {
             if (item == null) throw new LtInvalidValueException("A null item cannot be added to " + ElementName);
         }
@@ -117,7 +117,7 @@ namespace LiquidTechnologies.Runtime.Net20
             _rule = wsRule; _restrictions = primValues;
         }
 
-        protected override void CheckItem(T item)
+        private protected override void CheckItem(T item)
         {
             base.CheckItem(item);
             if (_restrictions != null) _restrictions.Check(ElementName, item);

@@ -140,7 +140,7 @@ namespace LiquidTechnologies.Runtime.Net20
 
         public static string Preserve(string value) { return value; }
 
-        public static string Replace(string value)
+        internal static string Replace(string value)
         {
             return value == null ? null : value.Replace('\t', ' ').Replace('\r', ' ').Replace('\n', ' ');
         }

@@ -106,14 +106,14 @@ namespace LiquidTechnologies.Runtime.Net20
 
         public static XmlDocument LoadXmlDocument(string xml, XmlSerializationContext context)
         {
-            XmlDocument doc = new XmlDocument();
+            XmlDocument doc = new XmlDocument { XmlResolver = null };
             doc.LoadXml(xml);
             return doc;
         }
 
         public static XmlDocument LoadXmlDocument(Stream stream, XmlSerializationContext context)
         {
-            XmlDocument doc = new XmlDocument();
+            XmlDocument doc = new XmlDocument { XmlResolver = null };
             doc.Load(stream);
             return doc;
         }
