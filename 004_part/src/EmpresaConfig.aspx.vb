@@ -54,7 +54,7 @@ Partial Class EmpresaConfig
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
         con.Open()
         Dim cmd As New NpgsqlCommand("SELECT id_direccion,direccion,comuna,ciudad FROM direccion WHERE id_empresa =@id_empresa", con)
-        cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", i))
+        cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(i)))
         Dim reader As NpgsqlDataReader = cmd.ExecuteReader
         Try
             htmlD &= "<em>Direcciones de la empresa seleccionada</em><br/><br/><P>"
@@ -90,7 +90,7 @@ Partial Class EmpresaConfig
         Try
             conA.Open()
             Dim cmdA As New NpgsqlCommand("SELECT acteco.id_acteco,acteco.codigo,acteco.descripcion FROM public.acteco WHERE acteco.id_empresa =@id_empresa", conA)
-            cmdA.Parameters.Add(New NpgsqlParameter("@id_empresa", i))
+            cmdA.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(i)))
             Dim readerA As NpgsqlDataReader = cmdA.ExecuteReader
             htmlA &= "<em>Actecos de la empresa seleccionada</em><br/><br/><P>"
             While readerA.Read
@@ -128,7 +128,7 @@ Partial Class EmpresaConfig
         Dim conD = New NpgsqlConnection(DAL.Dal_Acces.conexion())
         conD.Open()
         Dim cmdB As New NpgsqlCommand("SELECT * FROM empresas where id_empresa=@id_empresa", conD)
-        cmdB.Parameters.Add(New NpgsqlParameter("@id_empresa", r))
+        cmdB.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(r)))
         readerB = cmdB.ExecuteReader
         Try
             While readerB.Read
@@ -146,7 +146,7 @@ Partial Class EmpresaConfig
         conD.Close()
         conD.Open()
         Dim cmdA As New NpgsqlCommand("SELECT acteco.codigo,acteco.descripcion FROM public.acteco WHERE acteco.id_empresa =@id_empresa", conD)
-        cmdA.Parameters.Add(New NpgsqlParameter("@id_empresa", r))
+        cmdA.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(r)))
         readerA = cmdA.ExecuteReader
         Try
             htmlB = htmlB & "<h4>Acteco</h4>"
@@ -160,7 +160,7 @@ Partial Class EmpresaConfig
         conD.Close()
         conD.Open()
         Dim cmdC As New NpgsqlCommand("SELECT  direccion.direccion, direccion.ciudad,direccion.comuna FROM public.direccion WHERE direccion.id_empresa =@id_empresa", conD)
-        cmdC.Parameters.Add(New NpgsqlParameter("@id_empresa", r))
+        cmdC.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(r)))
         readerC = cmdC.ExecuteReader
         Try
             htmlB = htmlB & "<h4>Dirección</h4>"
@@ -174,7 +174,7 @@ Partial Class EmpresaConfig
         conD.Close()
         conD.Open()
         Dim cmdD As New NpgsqlCommand("SELECT  direccion.direccion, direccion.ciudad,direccion.comuna FROM public.direccion WHERE direccion.id_empresa =@id_empresa", conD)
-        cmdD.Parameters.Add(New NpgsqlParameter("@id_empresa", r))
+        cmdD.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(r)))
         readerD = cmdD.ExecuteReader
         Try
             htmlB = htmlB & "<h4>Documentos Habilitados</h4>"
@@ -212,7 +212,7 @@ Partial Class EmpresaConfig
         jsonResult &= "[{"
         con.Open()
         Dim cmd As New NpgsqlCommand("SELECT * FROM empresas where id_empresa=@id_empresa", con)
-        cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", id))
+        cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(id)))
         Dim reader As NpgsqlDataReader = cmd.ExecuteReader
         Try
             While reader.Read
@@ -422,7 +422,7 @@ Partial Class EmpresaConfig
             c_Sql.Parameters.Add(New NpgsqlParameter("@direccion", dir))
             c_Sql.Parameters.Add(New NpgsqlParameter("@ciudad", ciu))
             c_Sql.Parameters.Add(New NpgsqlParameter("@comuna", com))
-            c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", e))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(e)))
             c_Sql.ExecuteNonQuery()
             con.Close()
             jsonResult &= "[{"
@@ -470,7 +470,7 @@ Partial Class EmpresaConfig
             c_Sql.Parameters.Add(New NpgsqlParameter("@id_acteco", CDbl(ultid) + 1))
             c_Sql.Parameters.Add(New NpgsqlParameter("@codigo", dir))
             c_Sql.Parameters.Add(New NpgsqlParameter("@descripcion", com))
-            c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", e))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(e)))
             c_Sql.ExecuteNonQuery()
             con.Close()
             jsonResult &= "[{"
@@ -498,7 +498,7 @@ Partial Class EmpresaConfig
         con.Open()
         Try
             Dim cmd As New NpgsqlCommand("SELECT usuario_por_empresa.id, usuario.nombre, usuario.apellido_p, usuario.mail, usuario.activo, usuario.admin,usuario.sesion_id, usuario.cajero FROM public.usuario, public.usuario_por_empresa WHERE usuario_por_empresa.id_usuario = usuario.id_usuario AND usuario_por_empresa.id_empresa =@id_empresa", con)
-            cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", em))
+            cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(em)))
             Dim reader As NpgsqlDataReader = cmd.ExecuteReader
             titulo = "Usuarios Asignados a la empresa seleccionada"
             While reader.Read
@@ -537,7 +537,7 @@ Partial Class EmpresaConfig
         con.Open()
         Try
             Dim cmd As New NpgsqlCommand("SELECT usuario_por_empresa.id, usuario.nombre, usuario.apellido_p, usuario.mail, usuario.activo, usuario.admin,usuario.sesion_id, usuario.cajero FROM public.usuario, public.usuario_por_empresa WHERE usuario_por_empresa.id_usuario = usuario.id_usuario AND usuario_por_empresa.id_empresa =@id_empresa", con)
-            cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", em))
+            cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(em)))
             Dim reader As NpgsqlDataReader = cmd.ExecuteReader
             titulo = "Usuarios Asignados a la empresa seleccionada"
             While reader.Read
@@ -580,8 +580,8 @@ Partial Class EmpresaConfig
             c_Sql.Connection = con
             c_Sql.CommandText = strSQL
             c_Sql.CommandType = CommandType.Text
-            c_Sql.Parameters.Add(New NpgsqlParameter("@ide", ide))
-            c_Sql.Parameters.Add(New NpgsqlParameter("@idu", idu))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@ide", CInt(ide)))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@idu", CInt(idu)))
             c_Sql.ExecuteNonQuery()
             con.Close()
             jsonResult &= "[{"
@@ -607,7 +607,7 @@ Partial Class EmpresaConfig
         Try
             Dim c_conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
             Dim c_Sql As New NpgsqlCommand()
-            c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", id))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(id)))
             c_conn.Open()
             c_Sql.Connection = c_conn
             c_Sql.CommandText = "DELETE FROM acteco WHERE id_empresa=@id_empresa"
@@ -665,7 +665,7 @@ Partial Class EmpresaConfig
         Try
             Dim c_conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
             Dim c_Sql As New NpgsqlCommand()
-            c_Sql.Parameters.Add(New NpgsqlParameter("@id_elem", id_elem))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@id_elem", CInt(id_elem)))
             Select Case act
                 Case "1"
                     c_conn.Open()
@@ -851,8 +851,8 @@ Partial Class EmpresaConfig
             c_Sql.Connection = con
             c_Sql.CommandText = strSQL
             c_Sql.CommandType = CommandType.Text
-            c_Sql.Parameters.Add(New NpgsqlParameter("@ide", ide))
-            c_Sql.Parameters.Add(New NpgsqlParameter("@idu", idDte))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@ide", CInt(ide)))
+            c_Sql.Parameters.Add(New NpgsqlParameter("@idu", CInt(idDte)))
             c_Sql.ExecuteNonQuery()
             con.Close()
             jsonResult &= "[{"
@@ -880,7 +880,7 @@ Partial Class EmpresaConfig
         con.Open()
         Try
             Dim cmd As New NpgsqlCommand("SELECT documentos_por_empresa.id_documento_por_empresa, documento.codigo, documento.descripcion FROM public.documento, public.documentos_por_empresa WHERE documentos_por_empresa.id_documento = documento.id_documento AND documentos_por_empresa.id_empresa =@id_empresa", con)
-            cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", em))
+            cmd.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(em)))
             Dim reader As NpgsqlDataReader = cmd.ExecuteReader
             titulo = "Documentos Asignados a la empresa seleccionada"
             While reader.Read
