@@ -1,4 +1,4 @@
-<%@ Page %>
+<%@ Page Inherits="Denegacion" %>
 <!DOCTYPE html>
 <html>
 <head>

@@ -167,7 +167,7 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
     ''' <returns>string</returns>
     <WebMethod()> _
     Public Shared Function getEmpresasPorUsuario() As String
-        Dim selCompanyUser As New BLL.Emisor
+        Dim selCompanyUser As New Emisor
         Dim result As String = selCompanyUser.comboBuscador()
         Return result
     End Function
