@@ -246,27 +246,27 @@ Public Class VistaDocumento
                 .Encabezado.IdDoc = New DocumentoDTE.SiiDte.IdDocB
                 Select Case query.Form("documento")
                     Case "110"
-                        .Encabezado.IdDoc.TipoDTE = EXPType._110
+                        .Encabezado.IdDoc.TipoDTE = EXPType.n110
                     Case "111"
-                        .Encabezado.IdDoc.TipoDTE = EXPType._111
+                        .Encabezado.IdDoc.TipoDTE = EXPType.n111
                     Case "112"
-                        .Encabezado.IdDoc.TipoDTE = EXPType._112
+                        .Encabezado.IdDoc.TipoDTE = EXPType.n112
 
                 End Select
 
                 Select Case query.Form("indServicio")
                     ' el caso 1 es solo para guia
                     Case "1"
-                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.Item1
+                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.n3
                         ' casos 2 y 5 son solo para boleta
                     Case "2"
-                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.Item2
+                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.n4
                     Case "3"
-                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.Item1
+                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.n3
                     Case "4"
-                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.Item2
+                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.n4
                     Case "5"
-                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.Item3
+                        .Encabezado.IdDoc.IndServicio = IdDocB_IndServicio.n5
 
                 End Select
 
@@ -299,7 +299,7 @@ Public Class VistaDocumento
 
                 .Encabezado.Totales = New DocumentoDTE.SiiDte.TotalesB
 
-                .Encabezado.Totales.TpoMoneda = TipMonType.DOLAR_USA
+                .Encabezado.Totales.TpoMoneda = TipMonType.DOLARSpaceUSA
 
                 Dim totDoc, totExe As Decimal
 
@@ -340,15 +340,15 @@ Public Class VistaDocumento
 
                     Select Case TipoLinea(i)
                         Case "1"
-                            xitem.IndExe = DetalleB_IndExe._1
+                            xitem.IndExe = DetalleB_IndExe.n1
                         Case "2"
-                            xitem.IndExe = DetalleB_IndExe._2
+                            xitem.IndExe = DetalleB_IndExe.n2
                         Case "3"
-                            xitem.IndExe = DetalleB_IndExe._3
+                            xitem.IndExe = DetalleB_IndExe.n3
                         Case "4"
-                            xitem.IndExe = DetalleB_IndExe._4
+                            xitem.IndExe = DetalleB_IndExe.n4
                         Case "5"
-                            xitem.IndExe = DetalleB_IndExe._5
+                            xitem.IndExe = DetalleB_IndExe.n5
                     End Select
                     Dim totItem1, totItem2, totItem3 As Decimal
 
@@ -415,17 +415,17 @@ Public Class VistaDocumento
                     End If
 
                     If Trim(campos_Nuevos(3)) = "o" Then
-                        xitem_ref.IndGlobal = ReferenciaB_IndGlobal._1
+                        xitem_ref.IndGlobal = ReferenciaB_IndGlobal.n1
                     End If
                     Select Case Trim(campos_Nuevos(2))
                         Case "1"
-                            xitem_ref.CodRef = ReferenciaB_CodRef._1
+                            xitem_ref.CodRef = ReferenciaB_CodRef.n1
 
                         Case "2"
-                            xitem_ref.CodRef = ReferenciaB_CodRef._2
+                            xitem_ref.CodRef = ReferenciaB_CodRef.n2
 
                         Case "3"
-                            xitem_ref.CodRef = ReferenciaB_CodRef._3
+                            xitem_ref.CodRef = ReferenciaB_CodRef.n3
 
                     End Select
                     xitem_ref.RazonRef = Trim(campos_Nuevos(6))
@@ -850,18 +850,18 @@ Public Class VistaDocumento
                 Select Case query.Form("documento")
 
                     Case "33"
-                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType._33
+                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType.n33
                     Case "34"
-                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType._34
+                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType.n34
                     Case "52"
-                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType._52
+                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType.n52
                         conIva = True
                     Case "56"
-                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType._56
+                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType.n56
                     Case "61"
-                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType._61
+                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType.n61
                     Case "46"
-                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType._46
+                        .Encabezado.IdDoc.TipoDTE = DocumentoDTE.SiiDte.Enumerations.DTEType.n46
                         conRetencion = True
 
                 End Select
@@ -877,44 +877,44 @@ Public Class VistaDocumento
 
                 Select Case query.Form("TipoDespacho")
                     Case "1"
-                        .Encabezado.IdDoc.TipoDespacho = IdDoc_TipoDespacho._1
+                        .Encabezado.IdDoc.TipoDespacho = IdDoc_TipoDespacho.n1
                     Case "2"
-                        .Encabezado.IdDoc.TipoDespacho = IdDoc_TipoDespacho._2
+                        .Encabezado.IdDoc.TipoDespacho = IdDoc_TipoDespacho.n2
                     Case "3"
-                        .Encabezado.IdDoc.TipoDespacho = IdDoc_TipoDespacho._3
+                        .Encabezado.IdDoc.TipoDespacho = IdDoc_TipoDespacho.n3
 
                 End Select
 
                 Select Case query.Form("indTraslado")
                     Case "1"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._1
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n1
                     Case "2"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._2
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n2
                     Case "3"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._3
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n3
                     Case "4"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._4
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n4
                     Case "5"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._5
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n5
                     Case "6"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._6
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n6
                     Case "7"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._7
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n7
                     Case "8"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._8
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n8
                     Case "9"
-                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado._9
+                        .Encabezado.IdDoc.IndTraslado = IdDoc_IndTraslado.n9
                 End Select
 
                 .Encabezado.IdDoc.TpoImpresion = IdDoc_TpoImpresion.N
 
                 Select Case query.Form("inputCondicionPago")
                     Case "1"
-                        .Encabezado.IdDoc.FmaPago = IdDoc_FmaPago._1
+                        .Encabezado.IdDoc.FmaPago = IdDoc_FmaPago.n1
                     Case "2"
-                        .Encabezado.IdDoc.FmaPago = IdDoc_FmaPago._2
+                        .Encabezado.IdDoc.FmaPago = IdDoc_FmaPago.n2
                     Case "3"
-                        .Encabezado.IdDoc.FmaPago = IdDoc_FmaPago._3
+                        .Encabezado.IdDoc.FmaPago = IdDoc_FmaPago.n3
                 End Select
 
 
@@ -990,7 +990,7 @@ Public Class VistaDocumento
 
                 If conRetencion Then
                     Dim impuesto_retencion As New DocumentoDTE.SiiDte.ImptoReten
-                    impuesto_retencion.TipoImp = ImpAdicDTEType._15
+                    impuesto_retencion.TipoImp = ImpAdicDTEType.n15
                     impuesto_retencion.MontoImp = If(vlrF(query.Form("TotalIva")) <> "", Convert.ToInt32(vlrF(query.Form("TotalIva"))), 0)
                     impuesto_retencion.TasaImp = 19
 
@@ -1027,21 +1027,21 @@ Public Class VistaDocumento
 
                     Select Case TipoLinea(i)
                         Case "1"
-                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe._1
+                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe.n1
                         Case "2"
-                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe._2
+                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe.n2
                         Case "3"
-                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe._3
+                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe.n3
                         Case "4"
-                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe._4
+                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe.n4
                         Case "5"
-                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe._5
+                            item.IndExe = DocumentoDTE.SiiDte.Enumerations.Detalle_IndExe.n5
                     End Select
 
                     If conRetencion Then
                         item.Retenedor = New DocumentoDTE.SiiDte.Retenedor
                         item.Retenedor.IndAgente = DocumentoDTE.SiiDte.Enumerations.Retenedor_IndAgente.R
-                        item.CodImpAdic.Add(ImpAdicDTEType._15)
+                        item.CodImpAdic.Add(ImpAdicDTEType.n15)
                     End If
 
 
@@ -1103,15 +1103,15 @@ Public Class VistaDocumento
                         item_referencia.FchRef = New LiquidTechnologies.Runtime.Net20.XmlDateTime(New DateTime(Convert.ToInt32(Fecha(0)), Convert.ToInt32(Fecha(1)), Convert.ToInt32(Fecha(2))))
                     End If
                     If Trim(campos_Nuevos(3)) = "o" Then
-                        item_referencia.IndGlobal = DocumentoDTE.SiiDte.Enumerations.Referencia_IndGlobal._1
+                        item_referencia.IndGlobal = DocumentoDTE.SiiDte.Enumerations.Referencia_IndGlobal.n1
                     End If
                     Select Case Trim(campos_Nuevos(2))
                         Case "1"
-                            item_referencia.CodRef = DocumentoDTE.SiiDte.Enumerations.Referencia_CodRef._1
+                            item_referencia.CodRef = DocumentoDTE.SiiDte.Enumerations.Referencia_CodRef.n1
                         Case "2"
-                            item_referencia.CodRef = DocumentoDTE.SiiDte.Enumerations.Referencia_CodRef._2
+                            item_referencia.CodRef = DocumentoDTE.SiiDte.Enumerations.Referencia_CodRef.n2
                         Case "3"
-                            item_referencia.CodRef = DocumentoDTE.SiiDte.Enumerations.Referencia_CodRef._3
+                            item_referencia.CodRef = DocumentoDTE.SiiDte.Enumerations.Referencia_CodRef.n3
                     End Select
                     item_referencia.RazonRef = Trim(campos_Nuevos(6))
 
@@ -1462,7 +1462,7 @@ Public Class VistaDocumento
             command.CommandText = "INSERT INTO historial (DTE,id_usuario,id_empresa) values(@DTE,@id_usuario,@idem)"
             command.CommandType = Data.CommandType.Text
             command.Parameters.Add(New Npgsql.NpgsqlParameter("@DTE", DTE))
-            command.Parameters.Add(New Npgsql.NpgsqlParameter("@id_usuario", usuario))
+            command.Parameters.Add(New Npgsql.NpgsqlParameter("@id_usuario", CInt(usuario)))
             command.Parameters.Add(New Npgsql.NpgsqlParameter("@idem", CInt(id_empresa)))
             command.ExecuteNonQuery()
             connection.Close()
