@@ -121,7 +121,7 @@ Public Class Traza
             xslDoc.Transform(nav, Nothing, resultadoTransform)
             If resultadoEstadoComercial.ResultadoServicio.Estado = "0" Then
                 If resultadoEstadoComercial.ACKXml <> "" Then
-                    xslDoc.Transform(nav, Nothing, resultadoTransform)
+                    xslDoc.Transform(XmlReader.Create(New StringReader(resultadoEstadoComercial.ACKXml)), Nothing, resultadoTransform)
                 End If
 
             End If
