@@ -137,9 +137,10 @@ Public Class Servicio
         If falla IsNot Nothing Then Return ResultadoServicio.Falla("Documento rechazado: " & falla)
 
         Dim reparos As List(Of String) = BuscaReparos(registro)
-        registro.Evento("REC", "Recibido", "Documento recibido por el servicio")
         Dim folio As Long = Almacen.Guardar(carpeta, registro,
             Sub(f)
+                registro.Tracking.RemoveAll()
+                registro.Evento("REC", "Recibido", "Documento recibido por el servicio")
                 registro.Xml.SelectSingleNode("/Registro/Contenido//*[local-name()='IdDoc']/*[local-name()='Folio']").InnerText = f.ToString()
                 Timbrar(registro)
                 registro.Evento("TMB", "Timbrado", "Folio " & f & " asignado y timbre generado")
