@@ -1,6 +1,7 @@
 #!/usr/bin/env bash
 # Installs what is missing (Debian), builds the application, starts PostgreSQL and creates the database
-# from db/schema.sql and db/seed.sql when it is absent. Sourced by start.sh and test.sh.
+# from db/schema.sql and db/seed.sql when it is absent (FRESH_DB=1: anew, with empty stand-in stores).
+# Sourced by start.sh and test.sh.
 set -euo pipefail
 ROOT=$(cd "$(dirname "${BASH_SOURCE[0]}")/.." && pwd)
 need=()
@@ -20,6 +21,10 @@ cluster=$(pg_lsclusters -h | awk 'NR == 1 { print $1 " " $2 }')
 [ -n "$cluster" ] || { pg_createcluster 15 main >/dev/null; cluster="15 main"; }
 pg_ctlcluster $cluster start 2>/dev/null || true
 until su postgres -c "pg_isready -q -h 127.0.0.1"; do sleep 1; done
+if [ "${FRESH_DB:-}" = 1 ]; then
+  su postgres -c "dropdb --if-exists --force facturador"
+  rm -rf "$ROOT/web/App_Data"
+fi
 if ! su postgres -c "psql -tAc \"SELECT 1 FROM pg_database WHERE datname = 'facturador'\"" | grep -q 1; then
   su postgres -c "psql -q -c \"CREATE ROLE facturador LOGIN PASSWORD 'facturador'\"" 2>/dev/null || true
   su postgres -c "psql -q -c 'CREATE DATABASE facturador OWNER facturador'"

@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
-# The tests: installs what is missing, builds, starts PostgreSQL and the application, runs every test
+# The tests: installs what is missing, builds, starts PostgreSQL on a new database and the application, runs every test
 # project under Tests/ with the xunit console runner and prints "N passed, N failed".
-source "$(dirname "$0")/setup.sh"
+FRESH_DB=1 source "$(dirname "$0")/setup.sh"
 source "$ROOT/scripts/serve.sh"
 trap 'kill $(cat "$RUN/fastcgi.pid") $(cat "$RUN/nginx.pid") 2>/dev/null' EXIT
 dotnet build "$ROOT/006_LibCV/example/LibCVExample.csproj" -nologo -v q

@@ -152,8 +152,9 @@ Public Class DocumentoTests
             ' A guide that moves goods without a sale (traslado 5) sends only its document total.
             Assert.Contains("<h3>Documento Generado Correctamente: 52: Guía de Despacho Electrónica ,Folio: 1</h3>",
                             Utf8(Enviar(b, "VistaDocumento.aspx", Formulario(E.IdF, E.RutF, "52", DosLineas, {"300", "1000", "190", "1490"}, "indTraslado", "5"))))
-            Dim carpeta As String = Regex.Match(File.ReadAllText("/work/main/web/Web.config"), "key=""SignatureXDOC.Store"" value=""([^""]+)""").Groups(1).Value
-            Dim guia As String = File.ReadAllText(Path.Combine("/work/main/web", carpeta, E.RutF & "_52_1.xml"))
+            Dim web As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../web"))
+            Dim carpeta As String = Regex.Match(File.ReadAllText(Path.Combine(web, "Web.config")), "key=""SignatureXDOC.Store"" value=""([^""]+)""").Groups(1).Value
+            Dim guia As String = File.ReadAllText(Path.Combine(web, carpeta, E.RutF & "_52_1.xml"))
             Assert.Matches("<sii:Totales>\s*<sii:MntTotal>1490</sii:MntTotal>\s*<sii:VlrPagar>1490</sii:VlrPagar>\s*</sii:Totales>", guia)
         End Using
     End Sub
