@@ -160,8 +160,12 @@ namespace DocumentoDTE.Tests
             DTE dte = new DTE();
             dte.DTE_Choice.Exportaciones = exp;
 
-            DTE back = (DTE)ClassFactory.FromXml(dte.ToXml());
+            string xml = dte.ToXml();
+            DTE back = (DTE)ClassFactory.FromXml(xml);
 
+            // the export's dates are made as date-times: they are written as their elements declare, dates
+            Assert.Contains("<FchEmis>2024-06-10</FchEmis>", xml);
+            Assert.Contains("<FE>2024-06-10</FE>", xml);
             Exportaciones e = back.DTE_Choice.Exportaciones;
             Assert.Null(back.DTE_Choice.Documento);
             Assert.Equal("Exportaciones", back.DTE_Choice.ChoiceSelectedElement);

@@ -19,6 +19,7 @@ namespace LiquidTechnologies.Runtime.Net20
         internal Type ClassType, EnumsClass;
         internal string FromString, ToStringMethod;
         internal WhitespaceRule Rule = WhitespaceRule.Preserve;
+        internal ConversionType Conversion;
         internal string Pattern = "", MinLen = "-1", MaxLen = "-1", MinInc = "", MaxInc = "", MinExc = "", MaxExc = "", Fraction = "-1";
 
         internal MemberSpec(MemberKind kind, bool isElement, bool mandatory, string name, string ns)
@@ -43,6 +44,14 @@ namespace LiquidTechnologies.Runtime.Net20
         {
             EnumsClass = enumsClass; FromString = fromString; ToStringMethod = toString;
             return this;
+        }
+
+        /// <summary>How a date is written and read: as the declared conversion says, else as the value's own type.</summary>
+        internal XmlDateTime.DateType DateType(XmlDateTime.DateType own)
+        {
+            if (Conversion == ConversionType.Date) return XmlDateTime.DateType.Date;
+            if (Conversion == ConversionType.type_dateTime) return XmlDateTime.DateType.DateTime;
+            return Conversion == ConversionType.type_gYearMonth ? XmlDateTime.DateType.gYearMonth : own;
         }
 
         internal PrimitiveRestrictions Restrictions
@@ -83,12 +92,12 @@ namespace LiquidTechnologies.Runtime.Net20
         public ElementInfoSeqPrimMndAttribute(string name, string ns, string builtIn, ConversionType conversion, Type netType, WhitespaceRule rule, string pattern, string minLen, string maxLen, string minInc, string maxInc, string minExc, string maxExc, string fraction)
         {
             _spec.Name = name; _spec.Ns = ns ?? "";
-            _spec.Facets(rule, pattern, minLen, maxLen, minInc, maxInc, minExc, maxExc, fraction);
+            _spec.Facets(rule, pattern, minLen, maxLen, minInc, maxInc, minExc, maxExc, fraction).Conversion = conversion;
         }
 
         public string ElementName { get { return _spec.Name; } set { _spec.Name = value; } }
         public string Namespace { get { return _spec.Ns; } set { _spec.Ns = value ?? ""; } }
-        public ConversionType Conversion { get; set; }
+        public ConversionType Conversion { get { return _spec.Conversion; } set { _spec.Conversion = value; } }
         public WhitespaceRule WhitespaceRule { get { return _spec.Rule; } set { _spec.Rule = value; } }
         public string RegEx { get { return _spec.Pattern; } set { _spec.Pattern = value; } }
         public int MinLen { get { return int.Parse(_spec.MinLen); } set { _spec.MinLen = value.ToString(); } }
@@ -108,13 +117,13 @@ namespace LiquidTechnologies.Runtime.Net20
         public ElementInfoSeqPrimOptAttribute(string name, string ns, string isValidFlag, string builtIn, ConversionType conversion, Type netType, WhitespaceRule rule, string pattern, string minLen, string maxLen, string minInc, string maxInc, string minExc, string maxExc, string fraction)
         {
             _spec.Name = name; _spec.Ns = ns ?? ""; _spec.ValidFlag = isValidFlag;
-            _spec.Facets(rule, pattern, minLen, maxLen, minInc, maxInc, minExc, maxExc, fraction);
+            _spec.Facets(rule, pattern, minLen, maxLen, minInc, maxInc, minExc, maxExc, fraction).Conversion = conversion;
         }
 
         public string ElementName { get { return _spec.Name; } set { _spec.Name = value; } }
         public string Namespace { get { return _spec.Ns; } set { _spec.Ns = value ?? ""; } }
         public string IsValidFlagPropertyName { get { return _spec.ValidFlag; } set { _spec.ValidFlag = value; } }
-        public ConversionType Conversion { get; set; }
+        public ConversionType Conversion { get { return _spec.Conversion; } set { _spec.Conversion = value; } }
         public WhitespaceRule WhitespaceRule { get { return _spec.Rule; } set { _spec.Rule = value; } }
         public string RegEx { get { return _spec.Pattern; } set { _spec.Pattern = value; } }
         public int MinLen { get { return int.Parse(_spec.MinLen); } set { _spec.MinLen = value.ToString(); } }
@@ -244,12 +253,14 @@ namespace LiquidTechnologies.Runtime.Net20
         public AttributeInfoPrimitiveAttribute(string name, string ns, ConversionType conversion, Type netType, WhitespaceRule rule, string fixedValue, string pattern, string minLen, string maxLen, string minInc, string maxInc, string minExc, string maxExc, string fraction)
         {
             _spec = new MemberSpec(MemberKind.Primitive, false, true, name, ns).Facets(rule, pattern, minLen, maxLen, minInc, maxInc, minExc, maxExc, fraction);
+            _spec.Conversion = conversion;
         }
 
         public AttributeInfoPrimitiveAttribute(string name, string ns, string isValidFlag, ConversionType conversion, Type netType, WhitespaceRule rule, string fixedValue, string pattern, string minLen, string maxLen, string minInc, string maxInc, string minExc, string maxExc, string fraction)
         {
             _spec = new MemberSpec(MemberKind.Primitive, false, false, name, ns).Facets(rule, pattern, minLen, maxLen, minInc, maxInc, minExc, maxExc, fraction);
             _spec.ValidFlag = isValidFlag;
+            _spec.Conversion = conversion;
         }
     }
 

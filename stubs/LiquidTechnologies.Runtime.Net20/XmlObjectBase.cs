@@ -227,10 +227,8 @@ namespace LiquidTechnologies.Runtime.Net20
         {
             if (m.Spec.Kind == MemberKind.Enum)
                 return CallConverter(m.Spec.EnumsClass, m.Spec.FromString, WhitespaceUtils.Collapse(text));
-            object current = null;
-            if (m.Property.PropertyType == typeof(XmlDateTime))
-                current = DateTypeOf(m);
-            return ReadText(text, m.Property.PropertyType, m.Spec.Rule, current);
+            XmlDateTime current = m.Property.PropertyType == typeof(XmlDateTime) ? DateTypeOf(m) as XmlDateTime : null;
+            return ValueText.Read(text, m.Property.PropertyType, m.Spec.Rule, m.Spec.DateType(current != null ? current.Type : XmlDateTime.DateType.DateTime));
         }
 
         /// <summary>The XmlDateTime a property holds (read from its field, as an unset optional's getter throws).</summary>
@@ -345,7 +343,11 @@ namespace LiquidTechnologies.Runtime.Net20
         {
             if (m.Spec.Kind == MemberKind.Enum)
                 return (string)CallConverter(m.Spec.EnumsClass, m.Spec.ToStringMethod, value);
-            return ValueText.Write(value);
+            XmlDateTime date = value as XmlDateTime;
+            if (date == null) return ValueText.Write(value);
+            XmlDateTime declared = new XmlDateTime(date.Type);
+            declared.SetDateTime(date, m.Spec.DateType(date.Type));
+            return declared.ToString();
         }
 
         #endregion
