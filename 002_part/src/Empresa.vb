@@ -45,6 +45,7 @@ Public Class Emisor
         Dim dr As Npgsql.NpgsqlDataReader
         cn = New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
         cn.Open()
+        Try
         Dim usrSO() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
         cmd = New Npgsql.NpgsqlCommand("SELECT empresas.id_empresa,empresas.rut,empresas.razon_social FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario = @idUsuario", cn)
         cmd.Parameters.AddWithValue("idUsuario", CLng(usrSO(0)))
@@ -53,7 +54,9 @@ Public Class Emisor
         Do While dr.Read
             res &= "<option value='" & System.Web.HttpUtility.HtmlEncode(dr("rut").ToString().Replace("-", ".")) & "'>" & System.Web.HttpUtility.HtmlEncode(dr("rut").ToString() & " - " & dr("razon_social").ToString) & "</option>"
         Loop
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         comboBuscador = res
     End Function
     Public Function comboBuscadorId() As String
@@ -63,6 +66,7 @@ Public Class Emisor
         Dim dr As Npgsql.NpgsqlDataReader
         cn = New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
         cn.Open()
+        Try
         Dim usrSO() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
         cmd = New Npgsql.NpgsqlCommand("SELECT empresas.id_empresa,empresas.rut,empresas.razon_social FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario = @idUsuario", cn)
         cmd.Parameters.AddWithValue("idUsuario", CLng(usrSO(0)))
@@ -71,7 +75,9 @@ Public Class Emisor
         Do While dr.Read
             res &= "<option value='" & System.Web.HttpUtility.HtmlEncode(dr("id_empresa").ToString()) & "'>" & System.Web.HttpUtility.HtmlEncode(dr("rut").ToString() & " - " & dr("razon_social").ToString) & "</option>"
         Loop
-        cn.Close()
+        Finally
+            cn.Close()
+        End Try
         comboBuscadorId = res
     End Function
 End Class
