@@ -303,8 +303,8 @@ Public Class VistaDocumento
 
                 Dim totDoc, totExe As Decimal
 
-                totDoc = Decimal.Parse(vlrF(query.Form("TotalDocumento")), System.Globalization.CultureInfo.InvariantCulture)
-                totExe = Decimal.Parse(vlrF(query.Form("TotalExento")), System.Globalization.CultureInfo.InvariantCulture)
+                totDoc = If(vlrF(query.Form("TotalDocumento")) <> "", Decimal.Parse(vlrF(query.Form("TotalDocumento")), System.Globalization.CultureInfo.InvariantCulture), 0)
+                totExe = If(vlrF(query.Form("TotalExento")) <> "", Decimal.Parse(vlrF(query.Form("TotalExento")), System.Globalization.CultureInfo.InvariantCulture), 0)
 
 
                 .Encabezado.Totales.MntTotal = If(vlrF(query.Form("TotalDocumento")) <> "", totDoc, 0)
@@ -352,9 +352,9 @@ Public Class VistaDocumento
                     End Select
                     Dim totItem1, totItem2, totItem3 As Decimal
 
-                    totItem1 = Decimal.Parse(vlrF2(TotalesNetos(i)), System.Globalization.CultureInfo.InvariantCulture)
-                    totItem2 = Decimal.Parse(vlrF2(PrecioUnitario(i)), System.Globalization.CultureInfo.InvariantCulture)
-                    totItem3 = Decimal.Parse(vlrF2(Cantidades(i)), System.Globalization.CultureInfo.InvariantCulture)
+                    totItem1 = If(TotalesNetos(i) = "", 1, Decimal.Parse(vlrF2(TotalesNetos(i)), System.Globalization.CultureInfo.InvariantCulture))
+                    totItem2 = If(PrecioUnitario(i) = "", 1, Decimal.Parse(vlrF2(PrecioUnitario(i)), System.Globalization.CultureInfo.InvariantCulture))
+                    totItem3 = If(Cantidades(i) = "", 1, Decimal.Parse(vlrF2(Cantidades(i)), System.Globalization.CultureInfo.InvariantCulture))
 
                     xitem.DscItem = DescItems(i)
                     xitem.MontoItem = If(TotalesNetos(i) = "", 1, totItem1)
@@ -952,6 +952,9 @@ Public Class VistaDocumento
                 End If
 
                 If query.Form("RET") <> "" Then
+                    If .Encabezado.Transporte Is Nothing Then
+                        .Encabezado.Transporte = New DocumentoDTE.SiiDte.Transporte
+                    End If
                     .Encabezado.Transporte.RUTTrans = query.Form("RET")
 
                     If query.Form("DirRecept") <> "" Then
@@ -966,6 +969,9 @@ Public Class VistaDocumento
                 End If
 
                 If query.Form("RC") <> "" Then
+                    If .Encabezado.Transporte Is Nothing Then
+                        .Encabezado.Transporte = New DocumentoDTE.SiiDte.Transporte
+                    End If
                     .Encabezado.Transporte.Chofer = New DocumentoDTE.SiiDte.Chofer
                     .Encabezado.Transporte.Chofer.RUTChofer = query.Form("RC")
                     .Encabezado.Transporte.Chofer.NombreChofer = query.Form("NC")
@@ -1233,37 +1239,37 @@ Public Class VistaDocumento
         Dim TipoDoc As String = query.Form("documento")
         txt = "<table class='table table-responsive' >"
         txt += "<tr><td>"
-        txt += "<h3>" & razonSocial & "</h3>"
-        txt += "<p>" & sf.Item("GiroEmisor") & "</p>"
-        txt += "<p>" & sf.Item("DirEmisor") & "</p>"
+        txt += "<h3>" & Server.HtmlEncode(razonSocial) & "</h3>"
+        txt += "<p>" & Server.HtmlEncode(sf.Item("GiroEmisor")) & "</p>"
+        txt += "<p>" & Server.HtmlEncode(sf.Item("DirEmisor")) & "</p>"
         txt += "</td> <td class='well'>"
-        txt += "<h4>" & sf.Item("rutEmisor") & "</h4>"
+        txt += "<h4>" & Server.HtmlEncode(sf.Item("rutEmisor")) & "</h4>"
         txt += "<h4>" & BLL.Bll_traductor.ObtieneTipoDTE(TipoDoc) & "</h4>"
-        txt += "<h4>" & sf.Item("inputFolio") & "</h4>"
+        txt += "<h4>" & Server.HtmlEncode(sf.Item("inputFolio")) & "</h4>"
         txt += "</td></tr>"
 
 
         txt += "<tr><td>"
-        txt += "<P>Sucursal        : " & sf.Item("sucursal") & "</P>"
-        txt += "<P>Division               : " & sf.Item("division") & "</P>"
-        txt += "<P>Condicion de Venta              : " & sf.Item("") & "</P>"
+        txt += "<P>Sucursal        : " & Server.HtmlEncode(sf.Item("sucursal")) & "</P>"
+        txt += "<P>Division               : " & Server.HtmlEncode(sf.Item("division")) & "</P>"
+        txt += "<P>Condicion de Venta              : " & Server.HtmlEncode(sf.Item("")) & "</P>"
         txt += "<P>Indicador de Traslado  : " & BLL.Bll_traductor.ObtieneTipoIndT(sf.Item("indTraslado")) & "</P>"
         txt += "</td><td>"
-        txt += "<P>Fecha Emision           : " & sf.Item("fechaEmision") & "</P>"
+        txt += "<P>Fecha Emision           : " & Server.HtmlEncode(sf.Item("fechaEmision")) & "</P>"
         txt += "<P>Forma Pago              : " & BLL.Bll_traductor.ObtieneTipoFP(sf.Item("inputCondicionPago")) & "</P>"
-        txt += "<P>Fecha Vencimiento       : " & sf.Item("fechaVencimiento") & "</P>"
+        txt += "<P>Fecha Vencimiento       : " & Server.HtmlEncode(sf.Item("fechaVencimiento")) & "</P>"
         txt += "</td></tr>"
 
         txt += "<tr><td>"
-        txt += "</P>Rut Cliente            : " & sf.Item("RutRecept") & "</P>"
-        txt += "</P>Nombre           : " & sf.Item("rzonSocRecep") & "</P>"
-        txt += "</P>Giro             : " & sf.Item("giroRecept") & "</P>"
-        txt += "</P>Direccion              : " & sf.Item("DirRecept") & "</P>"
+        txt += "</P>Rut Cliente            : " & Server.HtmlEncode(sf.Item("RutRecept")) & "</P>"
+        txt += "</P>Nombre           : " & Server.HtmlEncode(sf.Item("rzonSocRecep")) & "</P>"
+        txt += "</P>Giro             : " & Server.HtmlEncode(sf.Item("giroRecept")) & "</P>"
+        txt += "</P>Direccion              : " & Server.HtmlEncode(sf.Item("DirRecept")) & "</P>"
         txt += "</td><td>"
-        txt += "</P>comuna                 : " & sf.Item("comuna") & "</P>"
-        txt += "</P>ciudad                 : " & sf.Item("ciudad") & "</P>"
-        txt += "</P>nacionalidad           : " & sf.Item("nacionalidad") & "</P>"
-        txt += "</P>Contacto               : " & sf.Item("Contacto") & "</P>"
+        txt += "</P>comuna                 : " & Server.HtmlEncode(sf.Item("comuna")) & "</P>"
+        txt += "</P>ciudad                 : " & Server.HtmlEncode(sf.Item("ciudad")) & "</P>"
+        txt += "</P>nacionalidad           : " & Server.HtmlEncode(sf.Item("nacionalidad")) & "</P>"
+        txt += "</P>Contacto               : " & Server.HtmlEncode(sf.Item("Contacto")) & "</P>"
         txt += "</td></tr>"
 
         txt += "<tr><td colspan='2'>"
@@ -1274,15 +1280,15 @@ Public Class VistaDocumento
         txt += "</td>"
         txt += "<td>"
         txt += "<table class='table table-responsive table-bordered table-striped' >"
-        txt += "<tr><td>Total No Facturable    </td><td nowrap> " & sf.Item("TotalNoFact") & "</td></tr>"
-        txt += "<tr><td>Total Exento           </td><td nowrap> " & sf.Item("TotalExento") & "</td></tr>"
-        txt += "<tr><td>Total Neto             </td><td nowrap> " & sf.Item("TotalNeto") & "</td></tr>"
-        txt += "<tr><td>Total Iva              </td><td nowrap> " & sf.Item("TotalIva") & "</td></tr>"
+        txt += "<tr><td>Total No Facturable    </td><td nowrap> " & Server.HtmlEncode(sf.Item("TotalNoFact")) & "</td></tr>"
+        txt += "<tr><td>Total Exento           </td><td nowrap> " & Server.HtmlEncode(sf.Item("TotalExento")) & "</td></tr>"
+        txt += "<tr><td>Total Neto             </td><td nowrap> " & Server.HtmlEncode(sf.Item("TotalNeto")) & "</td></tr>"
+        txt += "<tr><td>Total Iva              </td><td nowrap> " & Server.HtmlEncode(sf.Item("TotalIva")) & "</td></tr>"
         If TipoDoc = "46" Then
-            txt += "<tr><td>(-) 19% Iva Retenido             </td><td nowrap> " & sf.Item("ivaRet") & "</td></tr>"
+            txt += "<tr><td>(-) 19% Iva Retenido             </td><td nowrap> " & Server.HtmlEncode(sf.Item("ivaRet")) & "</td></tr>"
         End If
-        txt += "<tr><td>Total Documento        </td><td nowrap> " & sf.Item("TotalDocumento") & "</td></tr>"
-        txt += "<tr><td>Total A Pagar          </td><td nowrap> " & sf.Item("TotalPago") & "</td></tr>"
+        txt += "<tr><td>Total Documento        </td><td nowrap> " & Server.HtmlEncode(sf.Item("TotalDocumento")) & "</td></tr>"
+        txt += "<tr><td>Total A Pagar          </td><td nowrap> " & Server.HtmlEncode(sf.Item("TotalPago")) & "</td></tr>"
         txt += "</table>"
         txt += "</tr></table>"
 
@@ -1339,7 +1345,7 @@ Public Class VistaDocumento
                 textoReferencia += "<TR>"
                 textoReferencia += "<TD>" & BLL.Bll_traductor.ObtieneTipoDTE(Trim(campos_Nuevos(1))) & "</TD>"
                 textoReferencia += "<TD>" & BLL.Bll_traductor.ObtieneTipoREF(Trim(campos_Nuevos(2))) & "</TD>"
-                textoReferencia += "<TD>" & Replace(Trim(campos_Nuevos(3)), "o", "<i class='fa fa-check'></i>") & "</TD>"
+                textoReferencia += "<TD>" & Replace(Trim(campos_Nuevos(3)), "1", "<i class='fa fa-check'></i>") & "</TD>"
                 textoReferencia += "<TD>" & Trim(campos_Nuevos(4)) & "</TD>"
                 textoReferencia += "<TD>" & Trim(campos_Nuevos(5)) & "</TD>"
                 textoReferencia += "<TD>" & Trim(campos_Nuevos(6)) & "</TD>"
@@ -1420,13 +1426,13 @@ Public Class VistaDocumento
             textoEnvio += "<TR><TD>Tipo Linea</TD><TD>Código</TD><TD>Nombre</TD><TD>Descripción</TD><TD>Cantidad</TD><TD>Precio UN</TD><TD>TOTAL LINEA</TD><TR>"
             For i = 1 To nombreItems.Length - 1
                 textoEnvio += "<TR>"
-                textoEnvio += "<TD>" & TipoLinea(i) & "</TD>"
-                textoEnvio += "<TD>" & codigoItems(i) & "</TD>"
-                textoEnvio += "<TD>" & nombreItems(i) & "</TD>"
-                textoEnvio += "<TD>" & DescItems(i) & "</TD>"
-                textoEnvio += "<TD>" & Cantidades(i) & "</TD>"
-                textoEnvio += "<TD>" & PrecioUnitario(i) & "</TD>"
-                textoEnvio += "<TD>" & TotalesNetos(i) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(TipoLinea(i)) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(codigoItems(i)) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(nombreItems(i)) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(DescItems(i)) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(Cantidades(i)) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(PrecioUnitario(i)) & "</TD>"
+                textoEnvio += "<TD>" & Server.HtmlEncode(TotalesNetos(i)) & "</TD>"
                 textoEnvio += "</TR>"
             Next
             textoEnvio += "</table>"
@@ -1455,7 +1461,7 @@ Public Class VistaDocumento
     Public Shared Function setHistoricos(ByVal usuario As String, ByVal DTE As String, ByVal id_empresa As String) As Boolean
         Try
 
-            Dim connection As New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
+            Using connection As New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
             connection.Open()
             Dim command As New Npgsql.NpgsqlCommand()
             command.Connection = connection
@@ -1466,9 +1472,10 @@ Public Class VistaDocumento
             command.Parameters.Add(New Npgsql.NpgsqlParameter("@idem", CInt(id_empresa)))
             command.ExecuteNonQuery()
             connection.Close()
+            End Using
             Return True
         Catch ex As Exception
-            Return ex.Message.ToString
+            Return False
         End Try
     End Function
     Public Sub obtieneEmpresaPorRut(ByVal rut As String)
@@ -1511,7 +1518,7 @@ Public Class VistaDocumento
     Public Sub obtieneEmpresaPorId(ByVal id As String)
         Dim Mensaje As String = ""
 
-        Dim Conx As New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
+        Using Conx As New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
 
 
         Conx.Open()
@@ -1530,19 +1537,20 @@ Public Class VistaDocumento
                 claveAreaApuntada = Trim(DR.Item("clave_area").ToString)
                 rutaIntegracion = Trim(DR.Item("ruta_aplicacion").ToString)
                 identificadorEmpresa = Trim(DR.Item("id_empresa"))
-                nroResolucionEmpresa = Trim(DR.Item("nro_resolucion"))
+                nroResolucionEmpresa = Trim(DR.Item("nro_resolucion").ToString)
                 fechaResolucionEmpresa = Trim(DR.Item("fecha_resolucion").ToString)
-                llaveApi = Trim(DR.Item("llave_dte_box"))
+                llaveApi = Trim(DR.Item("llave_dte_box").ToString)
                 esProduccion = Trim(DR.Item("es_Produccion"))
 
 
             End While
 
         Catch ex As Exception
-
+            Throw
         End Try
 
         Conx.Close()
+        End Using
     End Sub
 
     Function invierteFecha(ByVal fecha As String) As String

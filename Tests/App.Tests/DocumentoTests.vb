@@ -166,7 +166,7 @@ Public Class DocumentoTests
             Dim vista As String = Utf8(Enviar(b, "VistaDocumento.aspx", Formulario(E.IdG, E.RutG, "33", DosLineas, {"300", "1000", "190", "1490"}, "esVista", "1")))
             For Each parte As String In {"<h3>Emisora Guia SpA</h3>", "<h4>33: Factura Electrónica</h4>", "</P>Nombre           : Cliente SpA</P>",
                                          "<TD>1</TD><TD></TD><TD>Libro</TD><TD></TD><TD>1</TD><TD>300</TD><TD>300</TD>",
-                                         "<TD>801: Orden de Compra / HES</TD><TD></TD><TD>1</TD><TD>4500</TD>", "<tr><td>Total Documento        </td><td nowrap> 1490</td></tr>"}
+                                         "<TD>801: Orden de Compra / HES</TD><TD></TD><TD><i class='fa fa-check'></i></TD><TD>4500</TD>", "<tr><td>Total Documento        </td><td nowrap> 1490</td></tr>"}
                 Assert.Contains(parte, vista)
             Next
             Assert.DoesNotContain("Documento Generado", vista)
