@@ -51,13 +51,14 @@ Public Class login
         Dim documento As String = ""
         Dim logado As Boolean = False
         Dim mCon As New NpgsqlConnection(Dal_Acces.conexion)
+        Dim almacenes As New List(Of UsuarioLogin)
+        Try
         mCon.Open()
         passCali = Bll_metodo.encriptar(password)
         Dim command As New NpgsqlCommand("SELECT * FROM usuario where mail=@mail AND clave=@clave", mCon)
         command.Parameters.Add(New NpgsqlParameter("@mail", If(usuario, "")))
         command.Parameters.Add(New NpgsqlParameter("@clave", If(passCali, "")))
         Dim dr As NpgsqlDataReader = command.ExecuteReader()
-        Dim almacenes As New List(Of UsuarioLogin)
         While dr.Read
             Try
                 id = Trim(dr("sesion_id").ToString)
@@ -67,6 +68,7 @@ Public Class login
                 token = "Perfil.aspx"
                 documento = "DocumentoFN.aspx"
             Catch ex As Exception
+                mensaje = "Su Usuario está deshabilitado"
             End Try
             If (mensaje = "" And id = HttpContext.Current.Session.SessionID) Or (mensaje = "" And id = "") Then
                 almacenes.Add(New UsuarioLogin With _
@@ -99,7 +101,9 @@ Public Class login
                 logado = False
             End If
         End While
-        mCon.Close()
+        Finally
+            mCon.Close()
+        End Try
 
         If logado = True Then
 
@@ -122,10 +126,14 @@ Public Class login
 
                 cmd.ExecuteNonQuery()
 
-                mCon.Close()
-
-
             Catch ex As Exception
+                almacenes.Clear()
+                almacenes.Add(New UsuarioLogin With {.Logado = False, .Descripcion = "No se pudo iniciar la sesión", .Redireccion = ""})
+                HttpContext.Current.Response.Cookies("FacturadorIdentificador").Value = ""
+                HttpContext.Current.Session.RemoveAll()
+                HttpContext.Current.Session.Abandon()
+            Finally
+                mCon.Close()
             End Try
         End If
 
@@ -137,15 +145,15 @@ Public Class login
 
     <WebMethod()> _
     Public Shared Function cerrar() As String
+        Dim usuario() As String = Split(Convert.ToString(HttpContext.Current.Session("id_usuario")), "-")
         HttpContext.Current.Server.ClearError()
         HttpContext.Current.Session.Abandon()
         HttpContext.Current.Session.RemoveAll()
         Dim direccion As String
-        Dim usuario() As String = Split(HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
 
+        Dim mCon As New NpgsqlConnection(Dal_Acces.conexion)
         Try
 
-            Dim mCon As New NpgsqlConnection(Dal_Acces.conexion)
             mCon.Open()
             Dim cmd As NpgsqlCommand = New NpgsqlCommand
 
@@ -158,9 +166,10 @@ Public Class login
             cmd.Parameters.Add( _
                 New NpgsqlParameter("@sesion", ""))
             cmd.ExecuteNonQuery()
-            mCon.Close()
 
         Catch ex As Exception
+        Finally
+            mCon.Close()
         End Try
 
         HttpContext.Current.Response.Cookies("FacturadorIdentificador").Value = ""
@@ -171,7 +180,7 @@ Public Class login
 
     <WebMethod()> _
     Public Shared Function usuario() As String
-        Dim datos As String = "[{ ""usuario"": """ & HttpContext.Current.Session("usuario").ToString & " " & HttpContext.Current.Session("apellido").ToString & """,""email"": """ & HttpContext.Current.Session("email").ToString & """ }]"
+        Dim datos As String = "[{ ""usuario"": """ & HttpUtility.JavaScriptStringEncode(Convert.ToString(HttpContext.Current.Session("usuario")) & " " & Convert.ToString(HttpContext.Current.Session("apellido"))) & """,""email"": """ & HttpUtility.JavaScriptStringEncode(Convert.ToString(HttpContext.Current.Session("email"))) & """ }]"
         Return datos
     End Function
 
