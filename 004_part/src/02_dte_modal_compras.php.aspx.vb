@@ -32,32 +32,34 @@ Public Class DTEemitidos
 
         'Consulta y arma la tabla
         Dim conn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
-        conn.Open()
         Dim tabla As String = ""
         Dim sql As String = ""
 
         Dim id_usuario As String() = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
 
         sql = ("SELECT (xpath('//TD/text()',dte::xml))[1]::varchar as tipo2," & _
-      "'<td>' || (xpath('//RE/text()',dte::xml))[1]::varchar || '<br />' || empresas.razon_social || " & _
-      "'</td >' as emisor," & _
+      "(xpath('//RE/text()',dte::xml))[1]::varchar as rut_emisor," & _
+      "empresas.razon_social as razon_emisor," & _
       "'<td>' || (xpath('//F/text()',dte::xml))[1]::varchar || '</td >' as folio1," & _
       "(xpath('//F/text()',dte::xml))[1]::varchar as folio2," & _
       "'<td>' || (xpath('//FE/text()',dte::xml))[1]::varchar || '</td >' as emision," & _
-      "'<td>' || (xpath('//RR/text()',dte::xml))[1]::varchar || '<br />' || (xpath('//RSR/text()',dte::xml))[1]::varchar || '</td >' as receptor," & _
+      "(xpath('//RR/text()',dte::xml))[1]::varchar as rut_receptor, (xpath('//RSR/text()',dte::xml))[1]::varchar as razon_receptor," & _
       "'<td>' || (xpath('//MNT/text()',dte::xml))[1]::varchar || '</td >' as monto," & _
       "'<td>' || usuario.nombre || ' ' || usuario.apellido_p || ' <br /> ' || usuario.mail || '</td >' as usuario," & _
       "historial.id_empresa " & _
-      "FROM public.usuario, public.historial INNER JOIN public.empresas on (historial.id_empresa=empresas.id_empresa) WHERE historial.id_usuario = Usuario.id_usuario and historial.id_empresa::text=@id ORDER BY id_historia DESC;")
+      "FROM public.usuario, public.historial INNER JOIN public.empresas on (historial.id_empresa=empresas.id_empresa) WHERE historial.id_usuario = Usuario.id_usuario and historial.id_empresa::text=@id " & _
+      "and exists (select 1 from public.usuario_por_empresa upe where upe.id_empresa = historial.id_empresa and upe.id_usuario::text=@id_usuario) ORDER BY id_historia DESC;")
 
         Dim cmd As NpgsqlCommand = New NpgsqlCommand(sql, conn)
         cmd.Parameters.AddWithValue("@id", id)
+        cmd.Parameters.AddWithValue("@id_usuario", id_usuario(0))
         Dim dr As NpgsqlDataReader
         Dim responseData As String = ""
         Dim xmlDoc As New XmlDocument()
 
         responseData = ""
         Try
+            conn.Open()
             dr = cmd.ExecuteReader()
             tabla += "<table class='table table-striped table-condensed small' id='hist' cellpadding='0' cellspacing='0' border='0' style='z-index:-1 !important;'  width='100%'>"
             tabla += "<thead><tr>" &
@@ -79,7 +81,7 @@ Public Class DTEemitidos
            "<th></th><th></th></tr></tfoot><tbody>"
 
             While dr.Read()
-                tabla += "<tr><td>" & BLL.Bll_traductor.ObtieneTipoDTE(dr("tipo2")) & "</td>" & dr("folio1") & dr("emision") & dr("emisor") & dr("receptor") & dr("monto") & dr("usuario")
+                tabla += "<tr><td>" & BLL.Bll_traductor.ObtieneTipoDTE(dr("tipo2")) & "</td>" & dr("folio1") & dr("emision") & "<td>" & HttpUtility.HtmlEncode(dr("rut_emisor").ToString) & "<br />" & HttpUtility.HtmlEncode(dr("razon_emisor").ToString) & "</td >" & "<td>" & HttpUtility.HtmlEncode(dr("rut_receptor").ToString) & "<br />" & HttpUtility.HtmlEncode(dr("razon_receptor").ToString) & "</td >" & dr("monto") & dr("usuario")
                 tabla += "<td><a runat='server' onclick='pop()' target='pdf' href='Pdf?f=" & dr("folio2") & "&i=" & dr("id_empresa") & "&t=" & dr("tipo2") & "&a=E' " &
                 "data-toggle='tooltip' data-placement='bottom' title='Obtener PDF'><i class='fa fa-file-pdf-o fa-2x'></i></a></td>"
                 tabla += "<td><a data-toggle='tooltip' data-placement='bottom' title='Consultar Estado/trazabilidad' onclick='setEmp(" & dr("id_empresa") & "," & dr("folio2") & "," & dr("tipo2") & ");'><i class='fa fa-list fa-2x'></i></a></td></tr>"
@@ -90,7 +92,7 @@ Public Class DTEemitidos
             responseData += """Error"":"""
             responseData += "0"","
             responseData += """Descripcion"": """
-            responseData += tabla
+            responseData += tabla.Replace("\", "\\")
             responseData += """}]"
         Catch ex As Exception
             responseData = "[{"
@@ -113,6 +115,7 @@ Public Class DTEemitidos
         Dim conn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
         conn.Open()
         Dim responseData As String = ""
+        Try
 
         Dim id_usuario As String() = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
 
@@ -126,7 +129,9 @@ Public Class DTEemitidos
             responseData += "<option value='" & dr("id_empresa").ToString & "'>" & Trim(dr("razon_social").ToString) & "</option>"
         End While
 
-        conn.Close()
+        Finally
+            conn.Close()
+        End Try
 
         empresaFiltro = responseData
     End Function
@@ -232,7 +237,7 @@ Public Class DTEemitidos
                 Next
                 tracking += "</tbody></table>"
             Catch ex As Exception
-
+                tracking = "No fue posible obtener la trazabilidad del documento"
             End Try
 
 
@@ -290,9 +295,9 @@ Public Class DTEemitidos
                 claveAreaApuntada = Trim(dr("clave_area").ToString)
                 rutaIntegracion = Trim(dr("ruta_aplicacion").ToString)
                 identificadorEmpresa = Trim(CType(dr("id_empresa"), String))
-                nroResolucionEmpresa = Trim(CType(dr("nro_resolucion"), String))
+                nroResolucionEmpresa = Trim(dr("nro_resolucion").ToString)
                 fechaResolucionEmpresa = Trim(dr("fecha_resolucion").ToString)
-                llaveApi = Trim(CType(dr("llave_dte_box"), String))
+                llaveApi = Trim(dr("llave_dte_box").ToString)
                 esProduccion = CBool(Trim(CType(dr("es_Produccion"), String)))
             End While
         Catch ex As Exception
@@ -336,6 +341,9 @@ Public Class Pdf
                 Dim grupo As DTEBoxCliente.GrupoBusqueda
                 Dim identificador As String = ""
 
+                If Not usuarioPerteneceEmpresa(Request.QueryString("i")) Then
+                    Throw New UnauthorizedAccessException()
+                End If
                 obtieneEmpresaPorId(Request.QueryString("i"))
 
 
@@ -426,6 +434,19 @@ Public Class Pdf
 
     End Sub
 
+    Private Function usuarioPerteneceEmpresa(ByVal id As String) As Boolean
+        Dim cookie As HttpCookie = Request.Cookies("FacturadorIdentificador")
+        If cookie Is Nothing Then Return False
+        Dim id_usuario As String() = Split(cookie.Value.ToString, "-")
+        Using conn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            conn.Open()
+            Dim cmd As NpgsqlCommand = New NpgsqlCommand("SELECT COUNT(*) FROM public.usuario_por_empresa WHERE id_empresa::text=@id AND id_usuario::text=@id_usuario", conn)
+            cmd.Parameters.AddWithValue("@id", id)
+            cmd.Parameters.AddWithValue("@id_usuario", id_usuario(0))
+            Return CLng(cmd.ExecuteScalar()) > 0
+        End Using
+    End Function
+
     Sub obtieneEmpresaPorId(ByVal id As String)
         Dim conn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
         conn.Open()
@@ -446,9 +467,9 @@ Public Class Pdf
                 claveAreaApuntada = Trim(dr("clave_area").ToString)
                 rutaIntegracion = Trim(dr("ruta_aplicacion").ToString)
                 identificadorEmpresa = Trim(CType(dr("id_empresa"), String))
-                nroResolucionEmpresa = Trim(CType(dr("nro_resolucion"), String))
+                nroResolucionEmpresa = Trim(dr("nro_resolucion").ToString)
                 fechaResolucionEmpresa = Trim(dr("fecha_resolucion").ToString)
-                llaveApi = Trim(CType(dr("llave_dte_box"), String))
+                llaveApi = Trim(dr("llave_dte_box").ToString)
                 esProduccion = CBool(Trim(CType(dr("es_Produccion"), String)))
             End While
         Catch ex As Exception
