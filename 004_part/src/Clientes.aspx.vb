@@ -14,15 +14,22 @@ Partial Class Clientes
         End If
     End Sub
 
+    Private Shared Sub ValidarAcceso()
+        If (System.Web.HttpContext.Current.Session("cajero")) Then
+            Throw New System.UnauthorizedAccessException()
+        End If
+    End Sub
 
-    <WebMethod()>
+
+    <WebMethod(EnableSession:=True)>
     Public Shared Function SetReceptor(ByVal rut As String, ByVal razon As String, ByVal direccion As String, ByVal ciudad As String, ByVal comuna As String, ByVal giro As String, ByVal mail As String, ByVal nacionalidad As String) As String
+        ValidarAcceso()
         Dim resultado As String = ""
         Dim msg As String = ""
 
 
         Try
-            Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            Using con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             con.Open()
 
             Dim cmd As New NpgsqlCommand()
@@ -45,12 +52,13 @@ Partial Class Clientes
             End With
 
             con.Close()
+            End Using
 
             resultado = "[{"
             resultado &= """Error"":"""
             resultado &= "0"","
             resultado &= """Descripcion"": """
-            resultado &= "Receptor: " & rut & " - " & razon & " Guardado Correctamente"
+            resultado &= "Receptor: " & rut & " - " & System.Web.HttpUtility.JavaScriptStringEncode(razon) & " Guardado Correctamente"
             resultado &= """}]"
         Catch ex As Exception
             resultado = "[{"
@@ -82,7 +90,7 @@ Partial Class Clientes
                                     .Id = Trim(sdr("id_receptor").ToString),
                                     .Rut = Trim(sdr("rut").ToString),
                                     .Razon = Trim(sdr("razon_social").ToString),
-                                    .Direccion = Trim(sdr("direccion")) & " - " & Trim(sdr("comuna")) & " - " & Trim(sdr("ciudad"))
+                                    .Direccion = Trim(sdr("direccion").ToString) & " - " & Trim(sdr("comuna").ToString) & " - " & Trim(sdr("ciudad").ToString)
                                     })
             End While
 
@@ -130,12 +138,13 @@ Partial Class Clientes
         Return resultado
     End Function
 
-    <WebMethod()>
+    <WebMethod(EnableSession:=True)>
     Public Shared Function UpdateReceptor(ByVal rut As String, ByVal razon As String, ByVal direccion As String, ByVal ciudad As String, ByVal comuna As String, ByVal giro As String, ByVal mail As String, ByVal nacionalidad As String) As String
+        ValidarAcceso()
         Dim resultado As String = ""
         Dim msg As String = ""
         Try
-            Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            Using con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             con.Open()
 
             Dim cmd As New NpgsqlCommand()
@@ -159,12 +168,13 @@ Partial Class Clientes
             End With
 
             con.Close()
+            End Using
 
             resultado = "[{"
             resultado &= """Error"":"""
             resultado &= "0"","
             resultado &= """Descripcion"": """
-            resultado &= "Receptor: " & rut & " - " & razon & " Actualizado Correctamente"
+            resultado &= "Receptor: " & rut & " - " & System.Web.HttpUtility.JavaScriptStringEncode(razon) & " Actualizado Correctamente"
             resultado &= """}]"
         Catch ex As Exception
             resultado = "[{"
@@ -178,13 +188,14 @@ Partial Class Clientes
         Return resultado
     End Function
 
-    <WebMethod()>
+    <WebMethod(EnableSession:=True)>
     Public Shared Function BajaReceptor(ByVal identificador As String) As String
+        ValidarAcceso()
 
         Dim resultado As String = ""
         Dim msg As String = ""
         Try
-            Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            Using con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             con.Open()
             Dim cmd As New NpgsqlCommand()
 
@@ -198,6 +209,7 @@ Partial Class Clientes
             End With
 
             con.Close()
+            End Using
 
             resultado = "[{"
             resultado &= """Error"":"""
@@ -217,8 +229,9 @@ Partial Class Clientes
         Return resultado
     End Function
 
-    <WebMethod()>
+    <WebMethod(EnableSession:=True)>
     Public Shared Function receptor(ByVal rut As String, ByVal razon As String, ByVal direccion As String, ByVal ciudad As String, ByVal comuna As String, ByVal giro As String, ByVal mail As String, ByVal nacionalidad As String) As String
+        ValidarAcceso()
 
         Dim resultado As String = ""
         Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
