@@ -123,10 +123,10 @@ Public Class Documento
 
         Dim conn As NpgsqlConnection
         conn = New NpgsqlConnection(Dal_Acces.conexion)
-        conn.Open()
 
         Dim cmd As NpgsqlCommand = New NpgsqlCommand("SELECT Documento.codigo,Documento.descripcion FROM public.documentos_por_empresa, public.documento, public.empresas WHERE documentos_por_empresa.id_documento = documento.id_documento AND empresas.id_empresa = documentos_por_empresa.id_empresa AND empresas.id_empresa = @id", conn)
         cmd.Parameters.AddWithValue("@id", CInt(id))
+        conn.Open()
         Dim rd As NpgsqlDataReader = cmd.ExecuteReader()
 
         s = "<option value='' selected='selected' disabled>- Selecciona Documento a Emitir -</option>"
@@ -373,7 +373,7 @@ Public Class Documento
         rd = cmd.ExecuteReader()
 
 
-        While rd.Read
+        If rd.Read Then
             result2 += """Rut"":"""
             result2 += Trim(rd("rut").ToString) + ""","
             result2 += """Giro"":"""
@@ -392,7 +392,9 @@ Public Class Documento
             result2 += """Email"":"""
             result2 += Trim(rd("email").ToString)
 
-        End While
+        Else
+            result2 += """Rut"":"""",""Giro"":"""",""Direccion"":"""",""Ciudad"":"""",""Comuna"":"""",""Razon"":"""",""Nacionalidad"":"""",""Email"":"""
+        End If
 
         conn.Close()
 

@@ -191,6 +191,7 @@ Public Class DocumentoTests
             Assert.Equal({"T1", "250", "1"}, {p("Codigo"), p("Precio"), p("Definicion")})
             b.Metodo("Clientes.aspx/SetReceptor", New With {.rut = rut, .razon = "Compradora SpA", .direccion = "Calle 9", .ciudad = "Santiago", .comuna = "Maipu", .giro = "Comercio", .mail = "c@c.cl", .nacionalidad = "CL"})
             Assert.Contains(rut, CType(b.Metodo("Documento.aspx/getClienteAutocomplete", New With {.identificador = rut, .esPorRut = "true"}), Object()))
+            Assert.Equal("", b.Metodo("Documento.aspx/getCliente", New With {.identificador = "00000000-0", .esPorRut = "true"})(0)("Rut"))
             Dim cliente As Object = b.Metodo("Documento.aspx/getCliente", New With {.identificador = rut, .esPorRut = True})(0)
             Assert.Equal({rut, "Compradora SpA", "Maipu"}, {cliente("Rut"), cliente("Razon"), cliente("Comuna")})
         End Using
