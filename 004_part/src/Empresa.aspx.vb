@@ -43,8 +43,15 @@ Class Empresa
 
 #Region "Métodos"
 
-    <WebMethod()>
+    Private Shared Function esAdministrador() As Boolean
+        Return CBool(HttpContext.Current.Session("admin")) OrElse CBool(HttpContext.Current.Session("super_admin"))
+    End Function
+
+    <WebMethod(EnableSession:=True)>
     Public Shared Function getEA() As String
+        If Not esAdministrador() Then
+            Return "[{""Error"":""1"",""Descripcion"": ""no fue posible obtener la información""}]"
+        End If
         Dim res As String = ""
         Dim cuerpo As String = ""
 
@@ -67,7 +74,7 @@ Class Empresa
             res += """Error"":"""
             res += "0"","
             res += """Descripcion"": """
-            res += cuerpo
+            res += HttpUtility.JavaScriptStringEncode(cuerpo)
             res += """}]"
         Catch ex As Exception
             res += "[{"
@@ -83,17 +90,22 @@ Class Empresa
         Return res
     End Function
 
-    <WebMethod()>
+    <WebMethod(EnableSession:=True)>
     Public Shared Function getE(ByVal r As String) As String
+        If Not esAdministrador() Then
+            Return "[{""Error"":""1"",""Descripcion"": ""no fue posible obtener la información""}]"
+        End If
         Dim res As String = ""
         Dim cuerpo As String = ""
         Dim l As String = ""
+        Dim fallo As Boolean = False
 
         '### Conexion a PostgreSQL
         Dim NpgsqlConn As NpgsqlConnection
         Dim cmd, cmd3, cmd2, cmd4 As NpgsqlCommand
         'Realiza la conexion a la base de datos
         NpgsqlConn = New NpgsqlConnection(Dal_Acces.conexion)
+        Try
         NpgsqlConn.Open()
 
         cmd3 = New NpgsqlCommand("SELECT * FROM empresas where id_empresa=@id_empresa", NpgsqlConn)
@@ -112,7 +124,7 @@ Class Empresa
                 cuerpo += "</p>"
             End While
         Catch ex As Exception
-
+            fallo = True
         End Try
         NpgsqlConn.Close()
 
@@ -167,12 +179,17 @@ Class Empresa
         End Try
         NpgsqlConn.Close()
 
+        Finally
+            NpgsqlConn.Close()
+        End Try
+
         Try
+            If fallo Then Throw New Exception()
             res += "[{"
             res += """Error"":"""
             res += "0"","
             res += """Descripcion"": """
-            res += cuerpo
+            res += HttpUtility.JavaScriptStringEncode(cuerpo)
             res += """}]"
         Catch ex As Exception
             res += "[{"
@@ -191,6 +208,7 @@ Class Empresa
         Dim res As String = ""
         Dim cuerpo As String = ""
         Dim l As String = ""
+        Dim fallo As Boolean = False
 
         '### Conexion a PostgreSQL
         Dim NpgsqlConn As NpgsqlConnection
@@ -215,7 +233,7 @@ Class Empresa
                 cuerpo += "</p>"
             End While
         Catch ex As Exception
-
+            fallo = True
         End Try
         NpgsqlConn.Close()
 
@@ -271,11 +289,12 @@ Class Empresa
         NpgsqlConn.Close()
 
         Try
+            If fallo Then Throw New Exception()
             res += "[{"
             res += """Error"":"""
             res += "0"","
             res += """Descripcion"": """
-            res += cuerpo
+            res += HttpUtility.JavaScriptStringEncode(cuerpo)
             res += """}]"
         Catch ex As Exception
             res += "[{"
