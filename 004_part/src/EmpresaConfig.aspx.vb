@@ -15,8 +15,15 @@ Partial Class EmpresaConfig
             Server.Transfer("Denegacion.aspx")
         End If
     End Sub
-    <System.Web.Services.WebMethod> _
+    Private Shared Function esSuperAdmin() As Boolean
+        Return HttpContext.Current.Session IsNot Nothing AndAlso CBool(HttpContext.Current.Session("super_admin"))
+    End Function
+    Private Shared Function sinPermiso() As String
+        Return "[{""Error"":""1"",""Descripcion"": ""Acceso denegado""}]"
+    End Function
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function getEA() As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlC As String = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -27,7 +34,7 @@ Partial Class EmpresaConfig
             htmlC &= "<em>Selecciona Empresa pra continuar configuración</em><br/>"
             While reader.Read
                 htmlC &= "<p>"
-                htmlC &= "<div class='radio'><label><input type='radio' name='empresa' id='" & reader("id_empresa").ToString & "' value='" & reader("id_empresa").ToString & "'><span class='cr'><i class='cr-icon fa fa-check fa-2x'></i></span>" & Trim(reader("rut").ToString) & " - " & Trim(reader("razon_social").ToString) & If(reader("xdoc").ToString = "False", " <span class='label label-primary'>GDExpress</span>", " <span class='label label-danger'>Signature</span>")
+                htmlC &= "<div class='radio'><label><input type='radio' name='empresa' id='" & reader("id_empresa").ToString & "' value='" & reader("id_empresa").ToString & "'><span class='cr'><i class='cr-icon fa fa-check fa-2x'></i></span>" & HttpUtility.HtmlEncode(Trim(reader("rut").ToString)) & " - " & HttpUtility.HtmlEncode(Trim(reader("razon_social").ToString)) & If(reader("xdoc").ToString = "False", " <span class='label label-primary'>GDExpress</span>", " <span class='label label-danger'>Signature</span>")
                 htmlC &= "</label></div></p>"
             End While
             jsonResult &= "[{"
@@ -47,8 +54,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function getED(ByVal i As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlD As String = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -82,8 +90,9 @@ Partial Class EmpresaConfig
         Return jsonResult
 
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function getEAc(ByVal i As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlA As String = ""
         Dim conA = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -106,6 +115,7 @@ Partial Class EmpresaConfig
             jsonResult &= """}]"
             conA.Close()
         Catch ex As Exception
+            conA.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -116,8 +126,9 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function getE(ByVal r As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlB As String = ""
         Dim readerA As Npgsql.NpgsqlDataReader
@@ -132,10 +143,10 @@ Partial Class EmpresaConfig
         readerB = cmdB.ExecuteReader
         Try
             While readerB.Read
-                htmlB = htmlB & "<h3>" & readerB("razon_social").ToString & "</h3>"
+                htmlB = htmlB & "<h3>" & HttpUtility.HtmlEncode(readerB("razon_social").ToString) & "</h3>"
                 htmlB &= "<p class='text-muted'>"
-                htmlB = htmlB & "Rut: " & Trim(readerB("rut").ToString) & "<br/>"
-                htmlB = htmlB & "Giro: " & Trim(readerB("giro").ToString) & "<br/>"
+                htmlB = htmlB & "Rut: " & HttpUtility.HtmlEncode(Trim(readerB("rut").ToString)) & "<br/>"
+                htmlB = htmlB & "Giro: " & HttpUtility.HtmlEncode(Trim(readerB("giro").ToString)) & "<br/>"
                 htmlB = htmlB & "Integración: " & Trim(readerB("xdoc").ToString) & "<br/>"
                 htmlB = htmlB & "Ambiente: " & Trim(readerB("es_produccion").ToString) & "<br/>"
                 htmlB &= "</p>"
@@ -173,14 +184,14 @@ Partial Class EmpresaConfig
         End Try
         conD.Close()
         conD.Open()
-        Dim cmdD As New NpgsqlCommand("SELECT  direccion.direccion, direccion.ciudad,direccion.comuna FROM public.direccion WHERE direccion.id_empresa =@id_empresa", conD)
+        Dim cmdD As New NpgsqlCommand("SELECT documento.codigo, documento.descripcion FROM public.documento, public.documentos_por_empresa WHERE documentos_por_empresa.id_documento = documento.id_documento AND documentos_por_empresa.id_empresa =@id_empresa", conD)
         cmdD.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(r)))
         readerD = cmdD.ExecuteReader
         Try
             htmlB = htmlB & "<h4>Documentos Habilitados</h4>"
             htmlB = htmlB & "<p class='text-muted'>"
             While readerD.Read
-                htmlB = htmlB & Trim(readerD("direccion").ToString) & " - " & Trim(readerD("comuna").ToString) & " - " & Trim(readerD("comuna").ToString) & "<br/>"
+                htmlB = htmlB & Trim(readerD("codigo").ToString) & " - " & Trim(readerD("descripcion").ToString) & "<br/>"
             End While
             htmlB = htmlB & "</p>"
         Catch ex As Exception
@@ -204,8 +215,9 @@ Partial Class EmpresaConfig
 
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function getEmp(ByVal id As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
 
         Dim jsonResult = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -219,27 +231,27 @@ Partial Class EmpresaConfig
                 jsonResult &= """Id"":"""
                 jsonResult = jsonResult & reader("id_empresa").ToString & ""","
                 jsonResult &= """Razon"":"""
-                jsonResult = jsonResult & Trim(reader("razon_social").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("razon_social").ToString)) & ""","
                 jsonResult &= """Rut"":"""
-                jsonResult = jsonResult & Trim(reader("rut").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("rut").ToString)) & ""","
                 jsonResult &= """Giro"":"""
-                jsonResult = jsonResult & Trim(reader("giro").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("giro").ToString)) & ""","
                 jsonResult &= """Xdoc"":"""
-                jsonResult = jsonResult & Trim(reader("xdoc").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("xdoc").ToString)) & ""","
                 jsonResult &= """Prod"":"""
-                jsonResult = jsonResult & Trim(reader("es_produccion").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("es_produccion").ToString)) & ""","
                 jsonResult &= """Area"":"""
-                jsonResult = jsonResult & Trim(reader("area").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("area").ToString)) & ""","
                 jsonResult &= """Clave"":"""
-                jsonResult = jsonResult & Trim(reader("clave_area").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("clave_area").ToString)) & ""","
                 jsonResult &= """Ruta"":"""
-                jsonResult = jsonResult & Trim(reader("ruta_aplicacion").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("ruta_aplicacion").ToString)) & ""","
                 jsonResult &= """llave"":"""
-                jsonResult = jsonResult & Trim(reader("llave_dte_box").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("llave_dte_box").ToString)) & ""","
                 jsonResult &= """Nro"":"""
-                jsonResult = jsonResult & Trim(reader("nro_resolucion").ToString) & ""","
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("nro_resolucion").ToString)) & ""","
                 jsonResult &= """Fecha"":"""
-                jsonResult = jsonResult & Trim(reader("fecha_resolucion").ToString) & ""
+                jsonResult = jsonResult & HttpUtility.JavaScriptStringEncode(Trim(reader("fecha_resolucion").ToString)) & ""
 
 
             End While
@@ -251,12 +263,13 @@ Partial Class EmpresaConfig
 
         End Try
         con.Close()
-        jsonResult &= """}]"
+        jsonResult &= If(jsonResult = "[{", "}]", """}]")
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function sE(ByVal r As String, ByVal rzn As String, ByVal g As String, ByVal s As String, ByVal p As String, ByVal a As String, ByVal c As String,
                               ByVal ip As String, ByVal ll As String, ByVal n As String, ByVal f As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim existe As Boolean = False
         Dim strSQL = ""
         Dim jsonResult = ""
@@ -328,8 +341,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function eUsr() As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlB As String = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -339,7 +353,7 @@ Partial Class EmpresaConfig
         Try
             htmlB &= "<option value='' selected='selected'>- Selecciona empresa -</option>"
             While reader.Read
-                htmlB &= "<option value='" & reader("id_empresa").ToString & "'>" & Trim(reader("rut").ToString) & " - " & Trim(reader("razon_social").ToString) & "</option>"
+                htmlB &= "<option value='" & reader("id_empresa").ToString & "'>" & HttpUtility.HtmlEncode(Trim(reader("rut").ToString)) & " - " & HttpUtility.HtmlEncode(Trim(reader("razon_social").ToString)) & "</option>"
             End While
 
             jsonResult &= "[{"
@@ -360,8 +374,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function asigE() As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlB As String = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -393,8 +408,9 @@ Partial Class EmpresaConfig
         Return jsonResult
 
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function sDir(ByVal e As String, ByVal dir As String, ByVal com As String, ByVal ciu As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim strSQL = ""
         Dim jsonResult = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -432,6 +448,7 @@ Partial Class EmpresaConfig
             jsonResult &= "Dirección Guardada"
             jsonResult &= """}]"
         Catch ex As Exception
+            con.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -441,8 +458,9 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function guardaActeco(ByVal e As String, ByVal dir As String, ByVal com As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim strSQL = ""
         Dim jsonResult = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -480,6 +498,7 @@ Partial Class EmpresaConfig
             jsonResult &= "Acteco Guardado"
             jsonResult &= """}]"
         Catch ex As Exception
+            con.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -489,8 +508,9 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function usuarioEmpresa(ByVal em As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim r_usr = ""
         Dim titulo = ""
         Dim jsonResult = ""
@@ -528,8 +548,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function dteEmpresa(ByVal em As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim r_usr = ""
         Dim titulo = ""
         Dim jsonResult = ""
@@ -567,8 +588,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function asignUsr(ByVal ide As String, ByVal idu As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim strSQL = ""
         Dim ultid As String = ""
@@ -591,6 +613,7 @@ Partial Class EmpresaConfig
             jsonResult &= "Usuario Asignado"
             jsonResult &= """}]"
         Catch ex As Exception
+            con.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -600,12 +623,14 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function delEm(ByVal id As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim strSQL = ""
+        Dim c_conn As NpgsqlConnection = Nothing
         Try
-            Dim c_conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            c_conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
             Dim c_Sql As New NpgsqlCommand()
             c_Sql.Parameters.Add(New NpgsqlParameter("@id_empresa", CInt(id)))
             c_conn.Open()
@@ -649,6 +674,7 @@ Partial Class EmpresaConfig
             jsonResult &= "Borrado correcto, Empresa Seleccionada / direcciones / actecos / relacion de usuarios"
             jsonResult &= """}]"
         Catch ex As Exception
+            If c_conn IsNot Nothing Then c_conn.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -658,12 +684,14 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function delDau(ByVal id_em As String, ByVal id_elem As String, ByVal act As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim razo = ""
+        Dim c_conn As NpgsqlConnection = Nothing
         Try
-            Dim c_conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            c_conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
             Dim c_Sql As New NpgsqlCommand()
             c_Sql.Parameters.Add(New NpgsqlParameter("@id_elem", CInt(id_elem)))
             Select Case act
@@ -727,6 +755,7 @@ Partial Class EmpresaConfig
             jsonResult &= "Borrado correcto, " & razo
             jsonResult &= """}]"
         Catch ex As Exception
+            If c_conn IsNot Nothing Then c_conn.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -736,8 +765,9 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function usrAll() As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim r_usr = ""
         Dim titulo = ""
         Dim jsonResult = ""
@@ -771,8 +801,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function usrDoc() As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim r_usr = ""
         Dim titulo = ""
         Dim jsonResult = ""
@@ -806,8 +837,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function docEmp() As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim htmlB As String = ""
         Dim con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
@@ -838,8 +870,9 @@ Partial Class EmpresaConfig
         con.Close()
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function asignDte(ByVal ide As String, ByVal idDte As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim jsonResult = ""
         Dim strSQL = ""
         Dim ultid As String = ""
@@ -862,6 +895,7 @@ Partial Class EmpresaConfig
             jsonResult &= "Documento Asignado"
             jsonResult &= """}]"
         Catch ex As Exception
+            con.Close()
             jsonResult &= "[{"
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
@@ -871,8 +905,9 @@ Partial Class EmpresaConfig
         End Try
         Return jsonResult
     End Function
-    <System.Web.Services.WebMethod> _
+    <System.Web.Services.WebMethod(EnableSession:=True)> _
     Public Shared Function docEmpre(ByVal em As String) As String
+        If Not esSuperAdmin() Then Return sinPermiso()
         Dim r_usr = ""
         Dim titulo = ""
         Dim jsonResult = ""

@@ -36,6 +36,7 @@ Public Class EmpresaTests
             s.Metodo(Config & "sDir", New With {.e = id, .dir = "Calle 1", .com = "Providencia", .ciu = "Santiago"})
             s.Metodo(Config & "guardaActeco", New With {.e = id, .dir = "620200", .com = "Consultoria"})
             s.Metodo(Config & "asignDte", New With {.ide = id, .idDte = "1"})
+            Assert.Contains("33 - Factura Electr", Texto(s, "getE", New With {.r = id}))
             admin = s.NuevoUsuario(admin:=True)
             usuario = s.NuevoUsuario()
             Dim destino As String = Nothing
@@ -45,6 +46,7 @@ Public Class EmpresaTests
             b.Ingresar(admin)
             Dim destino As String = Nothing
             Assert.Contains("<h1>Empresas</h1>", b.Pagina("Empresa.aspx", destino))
+            Assert.Equal("Acceso denegado", Texto(b, "delEm", New With {.id = id}))
             Assert.Contains("onclick='e(" & id & ");'>" & rut & "<br />Vista SpA</a>", b.Metodo("Empresa.aspx/getEA")(0)("Descripcion"))
             For Each metodo As String In {"getE", "getEPerfil"}
                 Dim ficha As String = b.Metodo("Empresa.aspx/" & metodo, New With {.r = id})(0)("Descripcion")
@@ -80,7 +82,7 @@ Public Class EmpresaTests
             e = s.Metodo(Config & "getEmp", New With {.id = id})(0)
             Assert.Equal({"Otra Razón", "True", "True"}, {e("Razon"), e("Xdoc"), e("Prod")})
             Dim ficha As String = Texto(s, "getE", New With {.r = id})
-            Assert.Contains("<h3>Otra Razón</h3>", ficha)
+            Assert.Contains("<h3>Otra Raz&#243;n</h3>", ficha)
             Assert.Equal(1, Regex.Matches(Texto(s, "eUsr"), Regex.Escape(rut)).Count)
             Assert.Contains("Borrado correcto", Texto(s, "delEm", New With {.id = id}))
             Assert.DoesNotContain(rut, Texto(s, "getEA"))
