@@ -14,14 +14,21 @@ Partial Class Productos
         End If
     End Sub
 
+    Private Shared Sub ValidarAcceso()
+        If (System.Web.HttpContext.Current.Session("cajero")) Then
+            Throw New System.UnauthorizedAccessException()
+        End If
+    End Sub
 
-    <WebMethod()>
+
+    <WebMethod(EnableSession:=True)>
     Public Shared Function SetProducto(ByVal definicion As String, ByVal nombre As String, ByVal codigo As String, ByVal precio As String, ByVal descripcion As String) As String
 
         Dim resultado As String = ""
         Dim msg As String = ""
+        ValidarAcceso()
         Try
-            Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            Using con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             con.Open()
             Dim cmd As New NpgsqlCommand()
 
@@ -39,13 +46,13 @@ Partial Class Productos
                 .ExecuteNonQuery()
             End With
 
-            con.Close()
+            End Using
 
             resultado = "[{"
             resultado &= """Error"":"""
             resultado &= "0"","
             resultado &= """Descripcion"": """
-            resultado &= "Producto: " & nombre & " Guardado Correctamente"
+            resultado &= "Producto: " & System.Web.HttpUtility.JavaScriptStringEncode(System.Web.HttpUtility.HtmlEncode(nombre)) & " Guardado Correctamente"
             resultado &= """}]"
         Catch ex As Exception
             resultado = "[{"
@@ -80,6 +87,8 @@ Partial Class Productos
                     definicion = "<span class='label label-success'>EXENTO</span>"
                 ElseIf pro_def = "2" Then
                     definicion = "<span class='label label-warning'>NO FACTURABLE</span>"
+                Else
+                    definicion = ""
                 End If
 
 
@@ -105,10 +114,11 @@ Partial Class Productos
     Public Shared Function GetProducto(ByVal identificador As String) As List(Of ProductoItem)
 
         Dim definicion As String = ""
+        Dim id_producto As Integer = CInt(identificador)
         Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
         con.Open()
         Dim stmt As NpgsqlCommand = New NpgsqlCommand("SELECT * FROM producto where id_producto=@id_producto", con)
-        stmt.Parameters.Add(New NpgsqlParameter("@id_producto", CInt(identificador)))
+        stmt.Parameters.Add(New NpgsqlParameter("@id_producto", id_producto))
         Dim sdr As NpgsqlDataReader = stmt.ExecuteReader()
 
         Dim resultado As New List(Of ProductoItem)
@@ -135,12 +145,13 @@ Partial Class Productos
     End Function
 
 
-    <WebMethod()>
+    <WebMethod(EnableSession:=True)>
     Public Shared Function UpdateProducto(ByVal identificador As Integer, ByVal definicion As String, ByVal nombre As String, ByVal codigo As String, ByVal precio As String, ByVal descripcion As String) As String
         Dim resultado As String = ""
         Dim msg As String = ""
+        ValidarAcceso()
         Try
-            Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            Using con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             con.Open()
             Dim cmd As New NpgsqlCommand()
 
@@ -159,13 +170,13 @@ Partial Class Productos
                 .ExecuteNonQuery()
             End With
 
-            con.Close()
+            End Using
 
             resultado = "[{"
             resultado &= """Error"":"""
             resultado &= "0"","
             resultado &= """Descripcion"": """
-            resultado &= "Producto: " & nombre & " Actualizado Correctamente"
+            resultado &= "Producto: " & System.Web.HttpUtility.JavaScriptStringEncode(System.Web.HttpUtility.HtmlEncode(nombre)) & " Actualizado Correctamente"
             resultado &= """}]"
         Catch ex As Exception
             resultado = "[{"
@@ -180,13 +191,14 @@ Partial Class Productos
     End Function
 
 
-    <WebMethod()>
+    <WebMethod(EnableSession:=True)>
     Public Shared Function BajaProducto(ByVal identificador As Integer) As String
 
         Dim resultado As String = ""
         Dim msg As String = ""
+        ValidarAcceso()
         Try
-            Dim con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
+            Using con As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             con.Open()
             Dim cmd As New NpgsqlCommand()
 
@@ -199,7 +211,7 @@ Partial Class Productos
                 .ExecuteNonQuery()
             End With
 
-            con.Close()
+            End Using
 
             resultado = "[{"
             resultado &= """Error"":"""
