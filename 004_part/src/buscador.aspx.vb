@@ -1,6 +1,7 @@
 Imports Npgsql
 Imports DAL
 Imports BLL
+Imports System.Web
 Imports System.Web.Security
 Imports System.Web.UI
 Imports DTEBoxCliente
@@ -141,7 +142,8 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                         btable &= footTableData() & "</div>"
                         rptable &= footTableData()
                     Catch ex As Exception
-
+                        btable = "Error al buscar documentos."
+                        rptable = ""
                     End Try
 
                 Else
@@ -152,7 +154,8 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
             End If
 
         Catch ex As Exception
-
+            btable = "Error al buscar documentos."
+            rptable = ""
         End Try
 
         btable &= rptable
@@ -282,12 +285,12 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
     Public Sub obtieneEmpresaPorRut(rut As String)
         Dim datos = ""
         Dim con As New NpgsqlConnection(Dal_Acces.conexion())
+        Try
         con.Open()
         'obtiene datos de la empresa
         Dim cmdEmp As New NpgsqlCommand("SELECT * FROM empresas where rut=@rut", con)
         cmdEmp.Parameters.AddWithValue("@rut", rut)
         Dim rdEmp As NpgsqlDataReader = cmdEmp.ExecuteReader
-        Try
             While rdEmp.Read
                 razonSocial = Trim(rdEmp("razon_Social").ToString)
                 rutEmpresa = Trim(rdEmp("rut").ToString)
@@ -297,15 +300,16 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                 claveAreaApuntada = Trim(rdEmp("clave_area").ToString)
                 rutaIntegracion = Trim(rdEmp("ruta_aplicacion").ToString)
                 identificadorEmpresa = CStr(rdEmp("id_empresa"))
-                nroResolucionEmpresa = rdEmp("nro_resolucion")
+                nroResolucionEmpresa = rdEmp("nro_resolucion").ToString
                 fechaResolucionEmpresa = rdEmp("fecha_resolucion").ToString
-                llaveApi = rdEmp("llave_dte_box")
+                llaveApi = rdEmp("llave_dte_box").ToString
                 esProduccion = Boolean.Parse(rdEmp("es_Produccion").ToString)
             End While
         Catch ex As Exception
-
+            Throw
+        Finally
+            con.Close()
         End Try
-        con.Close()
 
     End Sub
 
@@ -454,9 +458,9 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                         "<td>" & d.TipoDTE & "</td>" &
                         "<td>" & d.Folio.ToString & "</td>" &
                         "<td>" & d.FchEmis.ToString("dd/MM/yyyy") & "</td>" &
-                        "<td>" & d.RUTRecep & "</td>" &
-                        "<td>" & d.RUTEmisor & "</td>" &
-                        "<td>" & d.RznSoc & "</td>" &
+                        "<td>" & HttpUtility.HtmlEncode(d.RUTRecep) & "</td>" &
+                        "<td>" & HttpUtility.HtmlEncode(d.RUTEmisor) & "</td>" &
+                        "<td>" & HttpUtility.HtmlEncode(d.RznSoc) & "</td>" &
                         "<td>" & d.MntTotal & "</td>" &
                         "<td " & ico(d.AutorizadoSII, 6) & "</td>" &
                         "<td " & ico(d.Aprobado, 4) & "</td>" &
@@ -468,15 +472,15 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                     "</tr>" &
                     "<tr style='display:none'>" &
                         "<td style='text-align:right; padding-bottom: 10px !important;border-bottom: 1px solid #999;' colspan='14'>" &
-                            "<a runat='server' onclick='pop()' target='pdf' href='Pdf?f=" & d.Folio.ToString & "&i=" & id & "&r=" & d.RUTEmisor & "&t=" & d.TipoDTE & "&a=R' aria-hidden='true' data-toggle='tooltip' data-placement='bottom' title='' data-original-title='Vista previa de impresión'>" &
+                            "<a runat='server' onclick='pop()' target='pdf' href='Pdf?f=" & d.Folio.ToString & "&i=" & id & "&r=" & HttpUtility.HtmlEncode(d.RUTEmisor) & "&t=" & d.TipoDTE & "&a=R' aria-hidden='true' data-toggle='tooltip' data-placement='bottom' title='' data-original-title='Vista previa de impresión'>" &
                                 "<i class='fa fa-file-pdf-o fa-lg text-info' aria-hidden='true'></i>" &
                             "</a>" &
                             "&nbsp;&nbsp;" &
-                           "<a runat='server' onclick='pop2()' target='TRA' href='Traza?f=" & d.Folio.ToString & "&t=" & d.TipoDTE & "&g=R&re=" & d.RUTRecep & "&rr=" & d.RUTEmisor & "' aria-hidden='true' data-toggle='tooltip' data-placement='bottom' title='' data-original-title='Tracking del documento'>" &
+                           "<a runat='server' onclick='pop2()' target='TRA' href='Traza?f=" & d.Folio.ToString & "&t=" & d.TipoDTE & "&g=R&re=" & HttpUtility.HtmlEncode(d.RUTRecep) & "&rr=" & HttpUtility.HtmlEncode(d.RUTEmisor) & "' aria-hidden='true' data-toggle='tooltip' data-placement='bottom' title='' data-original-title='Tracking del documento'>" &
                                 "<i class='fa fa-list fa-lg text-info' aria-hidden='true'></i>" &
                             "</a>" &
                             "&nbsp;&nbsp;" &
-                            "<a href='javascript:void(0)' onclick='recepcion(""" & d.RUTEmisor.ToString() & """," & d.Folio & "," & d.TipoDTE & ")' aria-hidden='true' data-toggle='tooltip' data-placement='bottom' title='' data-original-title='Aceptar / Rechazar documento'>" &
+                            "<a href='javascript:void(0)' onclick='recepcion(""" & HttpUtility.HtmlEncode(HttpUtility.JavaScriptStringEncode(d.RUTEmisor.ToString())) & """," & d.Folio & "," & d.TipoDTE & ")' aria-hidden='true' data-toggle='tooltip' data-placement='bottom' title='' data-original-title='Aceptar / Rechazar documento'>" &
                                 "<i class='fa fa-thumbs-up fa-lg text-info' aria-hidden='true'></i>" &
                             "</a>" &
                             "&nbsp;&nbsp;" &
@@ -528,17 +532,17 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                         "<td>" & d.TipoDTE & "</td>" &
                         "<td>" & d.Folio & "</td>" &
                         "<td>" & d.FchEmis.ToString("dd/MM/yyyy") & "</td>" &
-                        "<td>" & d.RUTEmisor & "<td>" &
-                        d.RznSoc & "</td>" &
-                        "<td>" & d.RUTRecep & "</td>" &
-                        "<td>" & d.RznSocRecep & "</td>" &
+                        "<td>" & HttpUtility.HtmlEncode(d.RUTEmisor) & "<td>" &
+                        HttpUtility.HtmlEncode(d.RznSoc) & "</td>" &
+                        "<td>" & HttpUtility.HtmlEncode(d.RUTRecep) & "</td>" &
+                        "<td>" & HttpUtility.HtmlEncode(d.RznSocRecep) & "</td>" &
                         "<td>" & d.IVA & "</td>" &
                         "<td>" & d.MntExe & "</td>" &
                         "<td>" & d.MntNeto & "</td>" &
                         "<td>" & d.MntTotal & "</td>" &
                         "<td>" & d.AutorizadoSII & "</td>" &
                         "<td>" & d.Aprobado & "</td>" &
-                        "<tr>"
+                        "</tr>"
 
         ElseIf emitido = True Then
             tbody &= "<tr>" &
@@ -560,7 +564,7 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                         "<td>" & d.Recibido & "</td>" &
                         "<td>" & d.Aprobado & "</td>" &
                         "<td>" & d.Anulado & "</td>" &
-                        "<tr>"
+                        "</tr>"
         End If
         Return tbody
     End Function
