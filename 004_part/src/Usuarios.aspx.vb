@@ -19,8 +19,14 @@ Partial Class Usuarios
         End If
 
     End Sub
-    <WebMethod()> _
+    Private Shared Sub ValidarAcceso()
+        If Not CBool(HttpContext.Current.Session("admin")) Then
+            Throw New System.UnauthorizedAccessException()
+        End If
+    End Sub
+    <WebMethod(EnableSession:=True)> _
     Public Shared Function SetUsuario(ByVal nombre As String, ByVal apellido As String, ByVal email As String, ByVal admin As String, ByVal activo As String, ByVal cajero As String) As String
+        ValidarAcceso()
         Dim cmd As NpgsqlCommand
         Dim result As Boolean
         Dim StrError As String = ""
@@ -48,7 +54,7 @@ Partial Class Usuarios
             StrError = StrError & """Error"":"""
             StrError = StrError & "0"","
             StrError = StrError & """Descripcion"": """
-            StrError = StrError & "Usuario: " + nombre & " Guardado Correctamente"
+            StrError = StrError & "Usuario: " + HttpUtility.JavaScriptStringEncode(nombre) & " Guardado Correctamente"
             StrError = StrError & """}]"
         Catch ex As Exception
             StrError = "[{"
@@ -60,8 +66,9 @@ Partial Class Usuarios
         End Try
         SetUsuario = StrError
     End Function
-    <WebMethod()> _
+    <WebMethod(EnableSession:=True)> _
     Public Shared Function getAll() As List(Of Usuario)
+        ValidarAcceso()
         Dim StrError As String = ""
         Dim rdr As NpgsqlDataReader
         Dim cmd As NpgsqlCommand
@@ -90,8 +97,9 @@ Partial Class Usuarios
         cliente.Close()
         getAll = usuarios
     End Function
-    <WebMethod()> _
+    <WebMethod(EnableSession:=True)> _
     Public Shared Function GetUsuario(ByVal identificador As String) As List(Of Usuario)
+        ValidarAcceso()
         Dim StrError As String = ""
         Dim rdr As NpgsqlDataReader
         Dim cmd As NpgsqlCommand
@@ -120,8 +128,9 @@ Partial Class Usuarios
         cliente.Close()
         GetUsuario = usuarios
     End Function
-    <WebMethod()> _
+    <WebMethod(EnableSession:=True)> _
     Public Shared Function UpdateUsuario(ByVal identificador As Integer, ByVal nombre As String, ByVal apellido As String, ByVal email As String, ByVal admin As String, ByVal activo As String, ByVal cajero As String) As String
+        ValidarAcceso()
         Dim cmd As NpgsqlCommand
         Dim result As Boolean
         Dim StrError As String = ""
@@ -147,7 +156,7 @@ Partial Class Usuarios
             StrError = StrError & """Error"":"""
             StrError = StrError & "0"","
             StrError = StrError & """Descripcion"": """
-            StrError = StrError & "Producto: " + nombre & " Actualizado Correctamente"
+            StrError = StrError & "Producto: " + HttpUtility.JavaScriptStringEncode(nombre) & " Actualizado Correctamente"
             StrError = StrError & """}]"
         Catch ex As Exception
             StrError = "[{"
@@ -159,8 +168,9 @@ Partial Class Usuarios
         End Try
         UpdateUsuario = StrError
     End Function
-    <WebMethod()> _
+    <WebMethod(EnableSession:=True)> _
     Public Shared Function BajaUsuario(ByVal identificador As Integer) As String
+        ValidarAcceso()
         Dim StrError As String = ""
         Dim codigos As String = ""
         Dim Con As NpgsqlConnection
@@ -203,8 +213,9 @@ Partial Class Usuarios
         End Try
         BajaUsuario = StrError
     End Function
-    <WebMethod()> _
+    <WebMethod(EnableSession:=True)> _
     Public Shared Function logOff(ByVal i As String) As String
+        ValidarAcceso()
         Dim cmd As NpgsqlCommand
         Dim result As Boolean
         Dim StrError As String = ""

@@ -83,6 +83,7 @@ Public Class UsuariosTests
         Using b As New Navegador()
             b.Ingresar(usuario)
             Assert.Contains("<h1>Acceso denegado</h1>", b.Pagina("Usuarios.aspx", destino))
+            Assert.ThrowsAny(Of Exception)(Function() b.Metodo("Usuarios.aspx/getAll"))
             Assert.Contains("<h1>Productos</h1>", b.Pagina("Productos.aspx", destino))
         End Using
         Using b As New Navegador()
