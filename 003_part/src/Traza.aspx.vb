@@ -142,7 +142,7 @@ Public Class Traza
         Try
             While dr.Read
                 rutaIntegracion = Trim(dr("ruta_aplicacion").ToString)
-                llaveApi = Trim(dr("llave_dte_box"))
+                llaveApi = Trim(dr("llave_dte_box").ToString)
                 esProduccion = Trim(dr("es_Produccion"))
             End While
         Catch ex As Exception
