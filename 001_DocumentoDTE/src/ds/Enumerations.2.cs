@@ -1,8 +1,0 @@
-using LiquidTechnologies.Runtime.Net20;
-
-namespace DocumentoDTE.ds
-{
-  public class Enumerations
-  {
-  }
-}
