@@ -15,7 +15,7 @@ if [ ${#need[@]} -gt 0 ]; then
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null
 fi
 
-dotnet build "$ROOT/002_part/src/App.vbproj" -nologo -v q
+dotnet build "$ROOT/App/src/App.vbproj" -nologo -v q
 
 cluster=$(pg_lsclusters -h | awk 'NR == 1 { print $1 " " $2 }')
 [ -n "$cluster" ] || { pg_createcluster 15 main >/dev/null; cluster="15 main"; }

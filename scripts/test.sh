@@ -4,7 +4,7 @@
 FRESH_DB=1 source "$(dirname "$0")/setup.sh"
 source "$ROOT/scripts/serve.sh"
 trap 'kill $(cat "$RUN/fastcgi.pid") $(cat "$RUN/nginx.pid") 2>/dev/null' EXIT
-dotnet build "$ROOT/006_LibCV/example/LibCVExample.csproj" -nologo -v q
+dotnet build "$ROOT/LibCV/example/LibCVExample.csproj" -nologo -v q
 passed=0; failed=0
 for proj in "$ROOT"/Tests/*/*.Tests.*proj; do
   name=$(basename "${proj%.*}")
