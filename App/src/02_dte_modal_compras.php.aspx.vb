@@ -245,7 +245,7 @@ Public Class DTEemitidos
 
         If (estadoFiscalObj.ResultadoServicio.Estado = 0) Then
             respuesta += """Tracking"":"""
-            respuesta += tracking.Replace(vbCrLf, "") & """,".ToString
+            respuesta += tracking.Replace(vbCrLf, "") & ""","
             respuesta += """TrackId"":"""
             respuesta += "Documento " & CInt(tipoDocumentoEnviado) & " : Folio " & System.Web.HttpContext.Current.Session("folio") & "   "
             Dim estado As String = Trim(estadoFiscalObj.Estado.Replace(vbCrLf, ""))
@@ -264,7 +264,7 @@ Public Class DTEemitidos
 
         Else
             respuesta += """Tracking"":"""
-            respuesta += """,".ToString
+            respuesta += ""","
             respuesta += """TrackId"":"""
             respuesta += "no fue posible obtener informacion del documento, intentelo más tarde""}]"
         End If

@@ -259,7 +259,7 @@ Partial Class EmpresaConfig
             jsonResult &= """Error"":"""
             jsonResult &= "1"","
             jsonResult &= """Descripcion"": """
-            jsonResult &= ex.Message.ToString
+            jsonResult &= ex.Message
 
         End Try
         con.Close()

@@ -39,7 +39,7 @@ Public Class VistaDocumento
                 Response.Write(generaDocumento(Request))
             End If
         Catch ex As Exception
-            Response.Write(ex.Message.ToString)
+            Response.Write(ex.Message)
         End Try
     End Sub
 
@@ -191,7 +191,7 @@ Public Class VistaDocumento
                 Tpd = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
                 setHistoricos(Tpd(0).ToString, Cab(0).InnerXml, identificadorEmpresa)
             Catch ex As Exception
-                respuesta = ex.Message.ToString
+                respuesta = ex.Message
                 Return respuesta
             End Try
             valor = "<h3>Documento Generado Correctamente: " & BLL.Bll_traductor.ObtieneTipoDTE(Tip(0).InnerText) & " ,Folio: " & Fol(0).InnerText & "</h3>"
@@ -532,7 +532,7 @@ Public Class VistaDocumento
 
         Catch ex As Exception
 
-            respuesta = ex.Message.ToString & " error en generacion del documento"
+            respuesta = ex.Message & " error en generacion del documento"
 
         End Try
 
@@ -769,7 +769,7 @@ Public Class VistaDocumento
 
         Catch ex As Exception
 
-            respuesta = ex.Message.ToString & " error en generacion del documento"
+            respuesta = ex.Message & " error en generacion del documento"
 
         End Try
 
@@ -1226,7 +1226,7 @@ Public Class VistaDocumento
 
         Catch ex As Exception
 
-            respuesta = ex.Message.ToString & " error en generacion del documento"
+            respuesta = ex.Message & " error en generacion del documento"
 
         End Try
         Return respuesta

@@ -77,7 +77,7 @@ Public Class login
                           .Descripcion = CStr(dr("nombre")),
                           .Redireccion = token
                           })
-                HttpContext.Current.Response.Cookies("FacturadorIdentificador").Value = dr("id_usuario") & "-" & HttpContext.Current.Session.SessionID.ToString
+                HttpContext.Current.Response.Cookies("FacturadorIdentificador").Value = dr("id_usuario") & "-" & HttpContext.Current.Session.SessionID
                 HttpContext.Current.Session("super_admin") = dr("super_admin")
                 HttpContext.Current.Session("admin") = dr("admin")
                 HttpContext.Current.Session("cajero") = dr("cajero")
@@ -122,7 +122,7 @@ Public Class login
 
 
                 cmd.Parameters.Add( _
-                    New NpgsqlParameter("@sesion", HttpContext.Current.Session.SessionID.ToString))
+                    New NpgsqlParameter("@sesion", HttpContext.Current.Session.SessionID))
 
                 cmd.ExecuteNonQuery()
 
