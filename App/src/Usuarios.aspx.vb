@@ -29,15 +29,15 @@ Partial Class Usuarios
         ValidarAcceso()
         Dim cmd As NpgsqlCommand
         Dim result As Boolean
-        Dim StrError As String = ""
+        Dim respuesta As String = ""
         Dim codigos As String = ""
-        Dim cliente As NpgsqlConnection
+        Dim conn As NpgsqlConnection
         Try
 
-            cliente = New NpgsqlConnection(DAL.Dal_Acces.conexion())
-            cliente.Open()
+            conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            conn.Open()
             cmd = New NpgsqlCommand()
-            cmd.Connection = cliente
+            cmd.Connection = conn
             cmd.CommandText = "INSERT INTO usuario(nombre,apellido_p,mail,admin,activo,cajero,clave,reset_clave) values(@nombre,@apellido,@email,@admin,@activo,@cajero,@clave,@reset_clave)"
             cmd.CommandType = CommandType.Text
             cmd.Parameters.Add(New NpgsqlParameter("@nombre", nombre))
@@ -49,32 +49,32 @@ Partial Class Usuarios
             cmd.Parameters.Add(New NpgsqlParameter("@reset_clave", True))
             cmd.Parameters.Add(New NpgsqlParameter("@cajero", CBool(cajero)))
             cmd.ExecuteNonQuery()
-            cliente.Close()
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "0"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "Usuario: " + HttpUtility.JavaScriptStringEncode(nombre) & " Guardado Correctamente"
-            StrError = StrError & """}]"
+            conn.Close()
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "0"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "Usuario: " + HttpUtility.JavaScriptStringEncode(nombre) & " Guardado Correctamente"
+            respuesta = respuesta & """}]"
         Catch ex As Exception
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "1"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "No fue Posible Guardar Los Datos"
-            StrError = StrError & """}]"
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "1"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "No fue Posible Guardar Los Datos"
+            respuesta = respuesta & """}]"
         End Try
-        SetUsuario = StrError
+        SetUsuario = respuesta
     End Function
     <WebMethod(EnableSession:=True)> _
     Public Shared Function getAll() As List(Of Usuario)
         ValidarAcceso()
-        Dim StrError As String = ""
+        Dim respuesta As String = ""
         Dim rdr As NpgsqlDataReader
         Dim cmd As NpgsqlCommand
-        Dim cliente As New NpgsqlConnection(DAL.Dal_Acces.conexion())
-        cliente.Open()
-        cmd = New NpgsqlCommand("SELECT * FROM usuario WHERE super_admin=false", cliente)
+        Dim conn As New NpgsqlConnection(DAL.Dal_Acces.conexion())
+        conn.Open()
+        cmd = New NpgsqlCommand("SELECT * FROM usuario WHERE super_admin=false", conn)
         rdr = cmd.ExecuteReader()
         Dim usuarios As New List(Of Usuario)()
         Try
@@ -94,18 +94,18 @@ Partial Class Usuarios
         Catch ex As Exception
 
         End Try
-        cliente.Close()
+        conn.Close()
         getAll = usuarios
     End Function
     <WebMethod(EnableSession:=True)> _
     Public Shared Function GetUsuario(ByVal identificador As String) As List(Of Usuario)
         ValidarAcceso()
-        Dim StrError As String = ""
+        Dim respuesta As String = ""
         Dim rdr As NpgsqlDataReader
         Dim cmd As NpgsqlCommand
-        Dim cliente As New NpgsqlConnection(DAL.Dal_Acces.conexion())
-        cliente.Open()
-        cmd = New NpgsqlCommand("SELECT * FROM usuario where id_usuario=@id", cliente)
+        Dim conn As New NpgsqlConnection(DAL.Dal_Acces.conexion())
+        conn.Open()
+        cmd = New NpgsqlCommand("SELECT * FROM usuario where id_usuario=@id", conn)
         cmd.Parameters.Add(New NpgsqlParameter("@id", CInt(identificador)))
         rdr = cmd.ExecuteReader()
         Dim usuarios As New List(Of Usuario)()
@@ -125,7 +125,7 @@ Partial Class Usuarios
         Catch ex As Exception
 
         End Try
-        cliente.Close()
+        conn.Close()
         GetUsuario = usuarios
     End Function
     <WebMethod(EnableSession:=True)> _
@@ -133,14 +133,14 @@ Partial Class Usuarios
         ValidarAcceso()
         Dim cmd As NpgsqlCommand
         Dim result As Boolean
-        Dim StrError As String = ""
+        Dim respuesta As String = ""
         Dim codigos As String = ""
-        Dim cliente As NpgsqlConnection
+        Dim conn As NpgsqlConnection
         Try
-            cliente = New NpgsqlConnection(DAL.Dal_Acces.conexion())
-            cliente.Open()
+            conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            conn.Open()
             cmd = New NpgsqlCommand()
-            cmd.Connection = cliente
+            cmd.Connection = conn
             cmd.CommandText = "UPDATE usuario SET nombre=@nombre,apellido_p=@apellido,mail=@email,admin=@admin,activo=@activo,cajero=@cajero where id_usuario=" & identificador
             cmd.CommandType = CommandType.Text
             cmd.Parameters.Add(New NpgsqlParameter("@nombre", nombre))
@@ -151,27 +151,27 @@ Partial Class Usuarios
             cmd.Parameters.Add(New NpgsqlParameter("@cajero", CBool(cajero)))
 
             cmd.ExecuteNonQuery()
-            cliente.Close()
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "0"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "Producto: " + HttpUtility.JavaScriptStringEncode(nombre) & " Actualizado Correctamente"
-            StrError = StrError & """}]"
+            conn.Close()
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "0"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "Producto: " + HttpUtility.JavaScriptStringEncode(nombre) & " Actualizado Correctamente"
+            respuesta = respuesta & """}]"
         Catch ex As Exception
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "1"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "No fue Posible Actualizar Los Datos"
-            StrError = StrError & """}]"
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "1"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "No fue Posible Actualizar Los Datos"
+            respuesta = respuesta & """}]"
         End Try
-        UpdateUsuario = StrError
+        UpdateUsuario = respuesta
     End Function
     <WebMethod(EnableSession:=True)> _
     Public Shared Function BajaUsuario(ByVal identificador As Integer) As String
         ValidarAcceso()
-        Dim StrError As String = ""
+        Dim respuesta As String = ""
         Dim codigos As String = ""
         Dim Con As NpgsqlConnection
         Dim cmd As NpgsqlCommand
@@ -197,56 +197,56 @@ Partial Class Usuarios
 
             cmd2.ExecuteNonQuery()
             Con.Close()
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "0"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "Usuario Actualizado Correctamente, Clave Reseteada"
-            StrError = StrError & """}]"
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "0"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "Usuario Actualizado Correctamente, Clave Reseteada"
+            respuesta = respuesta & """}]"
         Catch ex As Exception
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "1"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "No fue Posible Actualizar Los Datos"
-            StrError = StrError & """}]"
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "1"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "No fue Posible Actualizar Los Datos"
+            respuesta = respuesta & """}]"
         End Try
-        BajaUsuario = StrError
+        BajaUsuario = respuesta
     End Function
     <WebMethod(EnableSession:=True)> _
     Public Shared Function logOff(ByVal i As String) As String
         ValidarAcceso()
         Dim cmd As NpgsqlCommand
         Dim result As Boolean
-        Dim StrError As String = ""
+        Dim respuesta As String = ""
         Dim codigos As String = ""
-        Dim cliente As NpgsqlConnection
+        Dim conn As NpgsqlConnection
         Try
-            cliente = New NpgsqlConnection(DAL.Dal_Acces.conexion())
-            cliente.Open()
+            conn = New NpgsqlConnection(DAL.Dal_Acces.conexion())
+            conn.Open()
             cmd = New NpgsqlCommand()
-            cmd.Connection = cliente
+            cmd.Connection = conn
             cmd.CommandText = "UPDATE usuario SET sesion_id=@sesion where id_usuario=@id"
             cmd.CommandType = CommandType.Text
             cmd.Parameters.Add(New NpgsqlParameter("@sesion", ""))
             cmd.Parameters.Add(New NpgsqlParameter("@id", CInt(i)))
             cmd.ExecuteNonQuery()
-            cliente.Close()
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "0"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "Usuario Desconectado Correctamente"
-            StrError = StrError & """}]"
+            conn.Close()
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "0"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "Usuario Desconectado Correctamente"
+            respuesta = respuesta & """}]"
         Catch ex As Exception
-            StrError = "[{"
-            StrError = StrError & """Error"":"""
-            StrError = StrError & "1"","
-            StrError = StrError & """Descripcion"": """
-            StrError = StrError & "No fue Posible Desconectar el Usuario"
-            StrError = StrError & """}]"
+            respuesta = "[{"
+            respuesta = respuesta & """Error"":"""
+            respuesta = respuesta & "1"","
+            respuesta = respuesta & """Descripcion"": """
+            respuesta = respuesta & "No fue Posible Desconectar el Usuario"
+            respuesta = respuesta & """}]"
         End Try
-        logOff = StrError
+        logOff = respuesta
     End Function
 End Class
 Public Class Usuario
