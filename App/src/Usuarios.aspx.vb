@@ -31,6 +31,7 @@ Partial Class Usuarios
         Dim result As Boolean
         Dim respuesta As String = ""
         Dim codigos As String = ""
+        Dim clave As String = Guid.NewGuid().ToString("N").Substring(0, 10)
         Dim conn As NpgsqlConnection
         Try
 
@@ -43,7 +44,7 @@ Partial Class Usuarios
             cmd.Parameters.Add(New NpgsqlParameter("@nombre", nombre))
             cmd.Parameters.Add(New NpgsqlParameter("@apellido", apellido))
             cmd.Parameters.Add(New NpgsqlParameter("@email", email))
-            cmd.Parameters.Add(New NpgsqlParameter("@clave", BLL.Bll_metodo.encriptar(email)))
+            cmd.Parameters.Add(New NpgsqlParameter("@clave", BLL.Bll_metodo.encriptar(clave)))
             cmd.Parameters.Add(New NpgsqlParameter("@admin", CBool(admin)))
             cmd.Parameters.Add(New NpgsqlParameter("@activo", CBool(activo)))
             cmd.Parameters.Add(New NpgsqlParameter("@reset_clave", True))
@@ -54,7 +55,7 @@ Partial Class Usuarios
             respuesta = respuesta & """Error"":"""
             respuesta = respuesta & "0"","
             respuesta = respuesta & """Descripcion"": """
-            respuesta = respuesta & "Usuario: " + HttpUtility.JavaScriptStringEncode(nombre) & " Guardado Correctamente"
+            respuesta = respuesta & "Usuario: " + HttpUtility.JavaScriptStringEncode(nombre) & " Guardado Correctamente, Clave: " & clave
             respuesta = respuesta & """}]"
         Catch ex As Exception
             respuesta = "[{"
@@ -178,6 +179,7 @@ Partial Class Usuarios
         Dim Reader As NpgsqlDataReader
         Dim Usuarios As List(Of Usuario)
         Dim email As String = ""
+        Dim clave As String = Guid.NewGuid().ToString("N").Substring(0, 10)
         Con = New NpgsqlConnection(DAL.Dal_Acces.conexion())
         Try
             Con.Open()
@@ -193,7 +195,7 @@ Partial Class Usuarios
             cmd2.Connection = Con
             cmd2.CommandText = "UPDATE usuario SET clave=@clave where id_usuario=" & identificador
             cmd2.CommandType = CommandType.Text
-            cmd2.Parameters.Add(New NpgsqlParameter("@clave", BLL.Bll_metodo.encriptar(email)))
+            cmd2.Parameters.Add(New NpgsqlParameter("@clave", BLL.Bll_metodo.encriptar(clave)))
 
             cmd2.ExecuteNonQuery()
             Con.Close()
@@ -201,7 +203,7 @@ Partial Class Usuarios
             respuesta = respuesta & """Error"":"""
             respuesta = respuesta & "0"","
             respuesta = respuesta & """Descripcion"": """
-            respuesta = respuesta & "Usuario Actualizado Correctamente, Clave Reseteada"
+            respuesta = respuesta & "Usuario Actualizado Correctamente, Clave Reseteada: " & clave
             respuesta = respuesta & """}]"
         Catch ex As Exception
             respuesta = "[{"

@@ -12,6 +12,7 @@ Public Class Navegador
     Public Const Administrador As String = "admin@facturador.cl"
     Public ReadOnly Cookies As New CookieContainer()
     Private Shared ReadOnly Json As New JavaScriptSerializer()
+    Private Shared ReadOnly Claves As New Dictionary(Of String, String)()
 
     ''' <summary>Calls a page method and returns its "d"; text that holds JSON comes back parsed.</summary>
     Public Function Metodo(ByVal ruta As String, Optional ByVal parametros As Object = Nothing) As Object
@@ -35,7 +36,7 @@ Public Class Navegador
     End Function
 
     Public Function Ingresar(ByVal mail As String, Optional ByVal clave As String = Nothing) As Object
-        Dim r As Object = Metodo("login.aspx/conectar", New With {.usuario = mail, .password = If(clave, mail)})
+        Dim r As Object = Metodo("login.aspx/conectar", New With {.usuario = mail, .password = If(clave, Claves(mail))})
         Return If(r.Length = 0, Nothing, r(0))
     End Function
 
@@ -44,11 +45,12 @@ Public Class Navegador
         Return If(c Is Nothing, Nothing, c.Value)
     End Function
 
-    ''' <summary>Creates a user through Usuarios.SetUsuario (as the given admin); the new user's password is the mail.</summary>
+    ''' <summary>Creates a user through Usuarios.SetUsuario (as the given admin); the new user's password is the one its answer gives.</summary>
     Public Function NuevoUsuario(Optional ByVal admin As Boolean = False, Optional ByVal activo As Boolean = True, Optional ByVal cajero As Boolean = False) As String
         Dim mail As String = "u" & Guid.NewGuid().ToString("N").Substring(0, 10) & "@prueba.cl"
-        Metodo("Usuarios.aspx/SetUsuario", New With {.nombre = "Prueba", .apellido = "Uno", .email = mail,
+        Dim r As Object = Metodo("Usuarios.aspx/SetUsuario", New With {.nombre = "Prueba", .apellido = "Uno", .email = mail,
                 .admin = admin.ToString().ToLower(), .activo = activo.ToString().ToLower(), .cajero = cajero.ToString().ToLower()})
+        Claves(mail) = CStr(r(0)("Descripcion")).Split(" "c).Last()
         Return mail
     End Function
 

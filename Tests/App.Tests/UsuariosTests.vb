@@ -23,11 +23,13 @@ Public Class UsuariosTests
 
     <Fact>
     Public Sub Un_admin_crea_ve_actualiza_y_resetea_la_clave_de_un_usuario()
-        Dim mail As String = "n" & Guid.NewGuid().ToString("N").Substring(0, 10) & "@prueba.cl", id As String
+        Dim mail As String = "n" & Guid.NewGuid().ToString("N").Substring(0, 10) & "@prueba.cl", id As String, clave As String
         Using a As New Navegador()
             a.Ingresar(Admin())
             Dim datos = New With {.nombre = "Luis", .apellido = "Soto", .email = mail, .admin = "false", .activo = "true", .cajero = "false"}
-            Assert.Equal("Usuario: Luis Guardado Correctamente", a.Metodo("Usuarios.aspx/SetUsuario", datos)(0)("Descripcion"))
+            Dim creado As String = a.Metodo("Usuarios.aspx/SetUsuario", datos)(0)("Descripcion")
+            Assert.StartsWith("Usuario: Luis Guardado Correctamente, Clave: ", creado)
+            clave = creado.Split(" "c).Last()
             Assert.Equal("1", a.Metodo("Usuarios.aspx/SetUsuario", datos)(0)("Error"))
             id = IdDe(a, mail)
             Dim u As Object = a.Metodo("Usuarios.aspx/GetUsuario", New With {.identificador = id})(0)
@@ -38,16 +40,20 @@ Public Class UsuariosTests
             Assert.Equal({"Luisa", "True", "True"}, {u("Nombre"), u("Admin"), u("Cajero")})
         End Using
         Using b As New Navegador()
-            Assert.True(b.Ingresar(mail)("Logado"))
+            Assert.Null(b.Ingresar(mail, mail))
+            Assert.True(b.Ingresar(mail, clave)("Logado"))
             b.Metodo("Perfil.aspx/upUsuario", New With {.nombre = "Luisa", .clave = "propia", .apellido = "Soto"})
         End Using
         Using a As New Navegador()
             a.Ingresar(Admin())
-            Assert.Equal("Usuario Actualizado Correctamente, Clave Reseteada", a.Metodo("Usuarios.aspx/BajaUsuario", New With {.identificador = CInt(id)})(0)("Descripcion"))
+            Dim reseteo As String = a.Metodo("Usuarios.aspx/BajaUsuario", New With {.identificador = CInt(id)})(0)("Descripcion")
+            Assert.StartsWith("Usuario Actualizado Correctamente, Clave Reseteada: ", reseteo)
+            clave = reseteo.Split(" "c).Last()
         End Using
         Using b As New Navegador()
             Assert.Null(b.Ingresar(mail, "propia"))
-            Assert.True(b.Ingresar(mail)("Logado"))
+            Assert.Null(b.Ingresar(mail, mail))
+            Assert.True(b.Ingresar(mail, clave)("Logado"))
         End Using
     End Sub
 
