@@ -35,7 +35,7 @@ Public Class DTEemitidos
         Dim tabla As String = ""
         Dim sql As String = ""
 
-        Dim id_usuario As String() = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
+        Dim id_usuario As String() = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
 
         sql = ("SELECT (xpath('//TD/text()',dte::xml))[1]::varchar as tipo2," & _
       "(xpath('//RE/text()',dte::xml))[1]::varchar as rut_emisor," & _
@@ -117,7 +117,7 @@ Public Class DTEemitidos
         Dim responseData As String = ""
         Try
 
-        Dim id_usuario As String() = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
+        Dim id_usuario As String() = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
 
         Dim cmd As NpgsqlCommand = New NpgsqlCommand("SELECT empresas.id_empresa,empresas.rut,empresas.razon_social FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario::text =@id_usuario", conn)
         cmd.Parameters.AddWithValue("@id_usuario", id_usuario(0))
@@ -280,8 +280,9 @@ Public Class DTEemitidos
         conn.Open()
         Dim responseData As String = ""
 
-        Dim cmd As NpgsqlCommand = New NpgsqlCommand("SELECT * FROM empresas where id_empresa::text=@id", conn)
+        Dim cmd As NpgsqlCommand = New NpgsqlCommand("SELECT * FROM empresas where id_empresa::text=@id and exists (select 1 from public.usuario_por_empresa upe where upe.id_empresa = empresas.id_empresa and upe.id_usuario::text=@id_usuario)", conn)
         cmd.Parameters.AddWithValue("@id", id)
+        cmd.Parameters.AddWithValue("@id_usuario", Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")))
         Dim dr As NpgsqlDataReader
         dr = cmd.ExecuteReader()
 
@@ -437,7 +438,7 @@ Public Class Pdf
     Private Function usuarioPerteneceEmpresa(ByVal id As String) As Boolean
         Dim cookie As HttpCookie = Request.Cookies("FacturadorIdentificador")
         If cookie Is Nothing Then Return False
-        Dim id_usuario As String() = Split(cookie.Value.ToString, "-")
+        Dim id_usuario As String() = Split(Convert.ToString(Session("id_usuario")), "-")
         Using conn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
             conn.Open()
             Dim cmd As NpgsqlCommand = New NpgsqlCommand("SELECT COUNT(*) FROM public.usuario_por_empresa WHERE id_empresa::text=@id AND id_usuario::text=@id_usuario", conn)

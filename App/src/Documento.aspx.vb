@@ -69,7 +69,7 @@ Public Class Documento
 
 
         Dim cmdEmpresas As NpgsqlCommand = New NpgsqlCommand("SELECT empresas.id_empresa,empresas.rut,empresas.razon_social FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario = @id_usuario", conn)
-        cmdEmpresas.Parameters.AddWithValue("@id_usuario", CInt(Split(HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")(0)))
+        cmdEmpresas.Parameters.AddWithValue("@id_usuario", CInt(HttpContext.Current.Session("id_usuario")))
         Dim rdEmpresas As NpgsqlDataReader = cmdEmpresas.ExecuteReader()
 
         s = "<option value='' selected='selected' disabled>- Selecciona empresa -</option>"

@@ -46,7 +46,7 @@ Public Class Emisor
         cn = New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
         cn.Open()
         Try
-        Dim usrSO() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
+        Dim usrSO() As String = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
         cmd = New Npgsql.NpgsqlCommand("SELECT empresas.id_empresa,empresas.rut,empresas.razon_social FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario = @idUsuario", cn)
         cmd.Parameters.AddWithValue("idUsuario", CLng(usrSO(0)))
         dr = cmd.ExecuteReader
@@ -67,7 +67,7 @@ Public Class Emisor
         cn = New Npgsql.NpgsqlConnection(DAL.Dal_Acces.conexion())
         cn.Open()
         Try
-        Dim usrSO() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
+        Dim usrSO() As String = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
         cmd = New Npgsql.NpgsqlCommand("SELECT empresas.id_empresa,empresas.rut,empresas.razon_social FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario = @idUsuario", cn)
         cmd.Parameters.AddWithValue("idUsuario", CLng(usrSO(0)))
         dr = cmd.ExecuteReader

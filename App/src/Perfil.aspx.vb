@@ -14,7 +14,7 @@ Partial Public Class Perfil
         Dim usr As String = ""
         Dim cn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
         cn.Open()
-        Dim Identificador() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
+        Dim Identificador() As String = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
         Dim cmdd As New NpgsqlCommand("SELECT * FROM usuario where id_usuario=@id_usuario", cn)
         cmdd.Parameters.Add(New NpgsqlParameter("@id_usuario", CLng(Identificador(0))))
 
@@ -56,7 +56,7 @@ Partial Public Class Perfil
         Dim empresas As String = ""
         Dim cn As New NpgsqlConnection(DAL.Dal_Acces.conexion)
         cn.Open()
-        Dim Identificador() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
+        Dim Identificador() As String = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
         Dim cmdd As New NpgsqlCommand("SELECT empresas.razon_social,empresas.rut,empresas.xdoc,empresas.es_produccion FROM public.usuario_por_empresa usr, public.empresas WHERE usr.id_empresa = empresas.id_empresa AND usr.id_usuario =@id_usuario", cn)
         cmdd.Parameters.Add(New NpgsqlParameter("@id_usuario", CLng(Identificador(0))))
         Dim rdr As NpgsqlDataReader = cmdd.ExecuteReader()
@@ -75,7 +75,7 @@ Partial Public Class Perfil
     Public Shared Function upUsuario(nombre As String, clave As String, apellido As String) As String
         Dim jSonS As String = ""
         Dim sql As String = ""
-        Dim Identificador() As String = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString(), "-")
+        Dim Identificador() As String = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
 
         Try
             Dim cn As New NpgsqlConnection(DAL.Dal_Acces.conexion)

@@ -136,8 +136,9 @@ Public Class Traza
         Dim token As String = ""
         Dim mCon As New NpgsqlConnection(Dal_Acces.conexion)
         mCon.Open()
-        Dim command As New NpgsqlCommand("SELECT ruta_aplicacion,llave_dte_box,es_Produccion FROM empresas where rut=@rut", mCon)
+        Dim command As New NpgsqlCommand("SELECT ruta_aplicacion,llave_dte_box,es_Produccion FROM empresas where rut=@rut and exists (select 1 from public.usuario_por_empresa upe where upe.id_empresa = empresas.id_empresa and upe.id_usuario::text=@id_usuario)", mCon)
         command.Parameters.Add(New NpgsqlParameter("@rut", If(emisor, "")))
+        command.Parameters.Add(New NpgsqlParameter("@id_usuario", Convert.ToString(Session("id_usuario"))))
         Dim dr As NpgsqlDataReader = command.ExecuteReader()
         Try
             While dr.Read

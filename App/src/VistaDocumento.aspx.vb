@@ -188,7 +188,7 @@ Public Class VistaDocumento
 
             finOP = System.Xml.Linq.XElement.Parse(Cab(0).InnerXml)
             Try
-                Tpd = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
+                Tpd = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
                 setHistoricos(Tpd(0).ToString, Cab(0).InnerXml, identificadorEmpresa)
             Catch ex As Exception
                 respuesta = ex.Message
@@ -522,7 +522,7 @@ Public Class VistaDocumento
 
                     respuesta = "<h3>Documento Generado Correctamente: " & BLL.Bll_traductor.ObtieneTipoDTE(valor_del_tag2.GetElementsByTagName("TD").Item(0).InnerText) & " , Folio " & valor_del_tag2.GetElementsByTagName("F").Item(0).InnerText & "</h3>"
                     Dim arrayIdentificador As String()
-                    arrayIdentificador = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
+                    arrayIdentificador = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
                     setHistoricos(arrayIdentificador(0), resultado.TED, identificadorEmpresa)
                 Else
                     respuesta = "Error en la generación: " & resultado.ResultadoServicio.Descripcion
@@ -761,7 +761,7 @@ Public Class VistaDocumento
 
                 respuesta = "<h3>Documento Generado Correctamente: " & BLL.Bll_traductor.ObtieneTipoDTE(valor_del_tag2.GetElementsByTagName("TD").Item(0).InnerText) & " ,Folio" & valor_del_tag2.GetElementsByTagName("F").Item(0).InnerText & "</h3>"
                 Dim arrayIdentificador As String()
-                arrayIdentificador = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
+                arrayIdentificador = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
                 setHistoricos(arrayIdentificador(0), resultado.TED, identificadorEmpresa)
             Else
                 respuesta = "Error en la generación: " & resultado.ResultadoServicio.Descripcion
@@ -1213,7 +1213,7 @@ Public Class VistaDocumento
 
                     respuesta = "<h3>Documento Generado Correctamente: " & BLL.Bll_traductor.ObtieneTipoDTE(valor_del_tag2.GetElementsByTagName("TD").Item(0).InnerText) & " ,Folio" & valor_del_tag2.GetElementsByTagName("F").Item(0).InnerText & "</h3>"
                     Dim arrayIdentificador As String()
-                    arrayIdentificador = Split(System.Web.HttpContext.Current.Request.Cookies("FacturadorIdentificador").Value.ToString, "-")
+                    arrayIdentificador = Split(Convert.ToString(System.Web.HttpContext.Current.Session("id_usuario")), "-")
                     setHistoricos(arrayIdentificador(0), resultado.TED, identificadorEmpresa)
 
 
@@ -1522,8 +1522,9 @@ Public Class VistaDocumento
 
 
         Conx.Open()
-        Dim Cmd As New Npgsql.NpgsqlCommand("SELECT * FROM empresas where id_empresa=@id", Conx)
+        Dim Cmd As New Npgsql.NpgsqlCommand("SELECT * FROM empresas where id_empresa=@id and exists (select 1 from public.usuario_por_empresa upe where upe.id_empresa = empresas.id_empresa and upe.id_usuario::text=@id_usuario)", Conx)
         Cmd.Parameters.AddWithValue("@id", CInt(id))
+        Cmd.Parameters.AddWithValue("@id_usuario", Convert.ToString(Session("id_usuario")))
         Dim DR As Npgsql.NpgsqlDataReader = Cmd.ExecuteReader
         Try
             While DR.Read

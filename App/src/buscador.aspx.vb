@@ -288,8 +288,9 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
         Try
         con.Open()
         'obtiene datos de la empresa
-        Dim cmdEmp As New NpgsqlCommand("SELECT * FROM empresas where rut=@rut", con)
+        Dim cmdEmp As New NpgsqlCommand("SELECT * FROM empresas where rut=@rut and exists (select 1 from public.usuario_por_empresa upe where upe.id_empresa = empresas.id_empresa and upe.id_usuario::text=@id_usuario)", con)
         cmdEmp.Parameters.AddWithValue("@rut", rut)
+        cmdEmp.Parameters.AddWithValue("@id_usuario", Convert.ToString(HttpContext.Current.Session("id_usuario")))
         Dim rdEmp As NpgsqlDataReader = cmdEmp.ExecuteReader
             While rdEmp.Read
                 razonSocial = Trim(rdEmp("razon_Social").ToString)
