@@ -199,7 +199,7 @@ Public Class DTEemitidos
 
 
         '----Servicio
-        Dim Servicio As New DTEBoxCliente.Servicio("http://" & DTEemitidos.rutaIntegracion & "/api/Core.svc/Core", DTEemitidos.llaveApi)
+        Dim Servicio As New DTEBoxCliente.Servicio("https://" & DTEemitidos.rutaIntegracion & "/api/Core.svc/Core", DTEemitidos.llaveApi)
         estadoFiscalObj = Servicio.EstadoFiscal(ambienteEnviado, DTEBoxCliente.GrupoBusqueda.Emitido, DTEemitidos.rutEmpresa, tipoDocumentoEnviado, System.Web.HttpContext.Current.Session("folio"))
         trackingObj = Servicio.ObtenerTracking(ambienteEnviado, DTEBoxCliente.GrupoBusqueda.Emitido, DTEemitidos.rutEmpresa, tipoDocumentoEnviado, System.Web.HttpContext.Current.Session("folio"))
 
@@ -405,7 +405,7 @@ Public Class Pdf
                     ' llave de integración 
                     ' y realizar la petición
                     folderName = "" & tipoDte & "_" & folioDte & "_" & folderNameAux & ".pdf"
-                    url = "http://" & rutaIntegracion & "/api/Core.svc/Core"
+                    url = "https://" & rutaIntegracion & "/api/Core.svc/Core"
                     key = llaveApi
 
 

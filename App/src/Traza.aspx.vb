@@ -58,7 +58,7 @@ Public Class Traza
         Dim ambienteDTE As DTEBoxCliente.Ambiente
         Dim grupo As DTEBoxCliente.GrupoBusqueda
 
-        Dim ruta As String = "http://" & rutaIntegracion & "/api/Core.svc/Core"
+        Dim ruta As String = "https://" & rutaIntegracion & "/api/Core.svc/Core"
 
         If esProduccion = True Then
             ambienteDTE = DTEBoxCliente.Ambiente.Produccion

@@ -502,7 +502,7 @@ Public Class VistaDocumento
                 NumeroResolucion = If(nroResolucionEmpresa = "", 0, CInt(nroResolucionEmpresa))
                 tipo_pdf = DTEBoxCliente.TipoPdf417.Estandar
 
-                UrlS = "http://" & rutaIntegracion & "/api/Core.svc/Core"
+                UrlS = "https://" & rutaIntegracion & "/api/Core.svc/Core"
                 CodigoS = llaveApi
 
                 Dim servicio As New Servicio(UrlS, CodigoS)
@@ -741,7 +741,7 @@ Public Class VistaDocumento
             tipo_pdf = DTEBoxCliente.TipoPdf417.Estandar
 
             Dim Url As String
-            Url = "http://" & rutaIntegracion & "/api/Core.svc/Core"
+            Url = "https://" & rutaIntegracion & "/api/Core.svc/Core"
             Dim Codigo As String
             Codigo = llaveApi
 
@@ -1193,7 +1193,7 @@ Public Class VistaDocumento
                 NumeroResolucion = If(nroResolucionEmpresa = "", 0, CInt(nroResolucionEmpresa))
                 tipo_pdf = DTEBoxCliente.TipoPdf417.Estandar
 
-                UrlS = "http://" & rutaIntegracion & "/api/Core.svc/Core"
+                UrlS = "https://" & rutaIntegracion & "/api/Core.svc/Core"
                 CodigoS = llaveApi
 
                 Dim servicio As New Servicio(UrlS, CodigoS)

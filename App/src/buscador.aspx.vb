@@ -73,7 +73,7 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
                 Case True
                     ambienteBusqueda = Ambiente.Produccion
             End Select
-            Dim API As String = "http://" & dtc.rutaIntegracion & "/api/Core.svc/Core"
+            Dim API As String = "https://" & dtc.rutaIntegracion & "/api/Core.svc/Core"
             Dim KEY As String = Trim(dtc.llaveApi)
             'inicializo el servicio
             Dim servicio As New DTEBoxCliente.Servicio(API, KEY)
@@ -588,7 +588,7 @@ Public Class DTEbuscador : Inherits System.Web.UI.Page
         Dim r As String = ""
         Dim d As New DTEbuscador()
         d.obtieneEmpresaPorRut(re.Replace(".", "-"))
-        Dim URI = "http://" & d.rutaIntegracion & "/api/Core.svc/Core"
+        Dim URI = "https://" & d.rutaIntegracion & "/api/Core.svc/Core"
         Dim LLAVE = d.llaveApi.Trim
         Dim servicio As New DTEBoxCliente.Servicio(URI, LLAVE)
 
