@@ -807,7 +807,7 @@ namespace DocumentoDTE
 				{
 					if (value != m_IsValidRUTOtr)
 					{
-						RUTOtr = "";
+						m_RUTOtr = "";
 						m_IsValidRUTOtr = value;
 					}
 				}

@@ -264,7 +264,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodModVenta) {
-                    this.CodModVenta = (BigInteger)0;
+                    this.m_CodModVenta = (BigInteger)0;
                     this.m_IsValidCodModVenta = value;
                 }
             }
@@ -291,7 +291,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodClauVenta) {
-                    this.CodClauVenta = (BigInteger)0;
+                    this.m_CodClauVenta = (BigInteger)0;
                     this.m_IsValidCodClauVenta = value;
                 }
             }
@@ -318,7 +318,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidTotClauVenta) {
-                    this.TotClauVenta = 0m;
+                    this.m_TotClauVenta = 0m;
                     this.m_IsValidTotClauVenta = value;
                 }
             }
@@ -345,7 +345,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodViaTransp) {
-                    this.CodViaTransp = (BigInteger)0;
+                    this.m_CodViaTransp = (BigInteger)0;
                     this.m_IsValidCodViaTransp = value;
                 }
             }
@@ -401,7 +401,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidRUTCiaTransp) {
-                    this.RUTCiaTransp = "";
+                    this.m_RUTCiaTransp = "";
                     this.m_IsValidRUTCiaTransp = value;
                 }
             }
@@ -457,7 +457,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidIdAdicTransp) {
-                    this.IdAdicTransp = "";
+                    this.m_IdAdicTransp = "";
                     this.m_IsValidIdAdicTransp = value;
                 }
             }
@@ -485,7 +485,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidBooking) {
-                    this.Booking = "";
+                    this.m_Booking = "";
                     this.m_IsValidBooking = value;
                 }
             }
@@ -513,7 +513,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidOperador) {
-                    this.Operador = "";
+                    this.m_Operador = "";
                     this.m_IsValidOperador = value;
                 }
             }
@@ -540,7 +540,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodPtoEmbarque) {
-                    this.CodPtoEmbarque = (BigInteger)0;
+                    this.m_CodPtoEmbarque = (BigInteger)0;
                     this.m_IsValidCodPtoEmbarque = value;
                 }
             }
@@ -568,7 +568,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidIdAdicPtoEmb) {
-                    this.IdAdicPtoEmb = "";
+                    this.m_IdAdicPtoEmb = "";
                     this.m_IsValidIdAdicPtoEmb = value;
                 }
             }
@@ -595,7 +595,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodPtoDesemb) {
-                    this.CodPtoDesemb = (BigInteger)0;
+                    this.m_CodPtoDesemb = (BigInteger)0;
                     this.m_IsValidCodPtoDesemb = value;
                 }
             }
@@ -623,7 +623,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidIdAdicPtoDesemb) {
-                    this.IdAdicPtoDesemb = "";
+                    this.m_IdAdicPtoDesemb = "";
                     this.m_IsValidIdAdicPtoDesemb = value;
                 }
             }
@@ -650,7 +650,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidTara) {
-                    this.Tara = (BigInteger)0;
+                    this.m_Tara = (BigInteger)0;
                     this.m_IsValidTara = value;
                 }
             }
@@ -677,7 +677,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodUnidMedTara) {
-                    this.CodUnidMedTara = (BigInteger)0;
+                    this.m_CodUnidMedTara = (BigInteger)0;
                     this.m_IsValidCodUnidMedTara = value;
                 }
             }
@@ -731,7 +731,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodUnidPesoBruto) {
-                    this.CodUnidPesoBruto = (BigInteger)0;
+                    this.m_CodUnidPesoBruto = (BigInteger)0;
                     this.m_IsValidCodUnidPesoBruto = value;
                 }
             }
@@ -785,7 +785,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodUnidPesoNeto) {
-                    this.CodUnidPesoNeto = (BigInteger)0;
+                    this.m_CodUnidPesoNeto = (BigInteger)0;
                     this.m_IsValidCodUnidPesoNeto = value;
                 }
             }
@@ -812,7 +812,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidTotItems) {
-                    this.TotItems = (BigInteger)0;
+                    this.m_TotItems = (BigInteger)0;
                     this.m_IsValidTotItems = value;
                 }
             }
@@ -839,7 +839,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidTotBultos) {
-                    this.TotBultos = (BigInteger)0;
+                    this.m_TotBultos = (BigInteger)0;
                     this.m_IsValidTotBultos = value;
                 }
             }
@@ -873,7 +873,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidMntFlete) {
-                    this.MntFlete = 0m;
+                    this.m_MntFlete = 0m;
                     this.m_IsValidMntFlete = value;
                 }
             }
@@ -900,7 +900,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidMntSeguro) {
-                    this.MntSeguro = 0m;
+                    this.m_MntSeguro = 0m;
                     this.m_IsValidMntSeguro = value;
                 }
             }
@@ -927,7 +927,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodPaisRecep) {
-                    this.CodPaisRecep = (BigInteger)0;
+                    this.m_CodPaisRecep = (BigInteger)0;
                     this.m_IsValidCodPaisRecep = value;
                 }
             }
@@ -954,7 +954,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidCodPaisDestin) {
-                    this.CodPaisDestin = (BigInteger)0;
+                    this.m_CodPaisDestin = (BigInteger)0;
                     this.m_IsValidCodPaisDestin = value;
                 }
             }

@@ -288,7 +288,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 		// Changing the flag goes through the value setter first. Going from false to true stores 0
 		// and marks it present. Going from true to false stores 0, then clears the flag. Assigning
 		// the flag the value it already has changes nothing, so an existing value is kept.
-		set { if (value != m_IsValidCodModVenta) { CodModVenta = 0; m_IsValidCodModVenta = value; } }
+		set { if (value != m_IsValidCodModVenta) { m_CodModVenta = 0; m_IsValidCodModVenta = value; } }
 	}
 
 	/// <summary>
@@ -318,7 +318,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 		get { return m_IsValidCodClauVenta; }
 		// Turning the flag on for an absent code leaves a present value of 0, and a real value has
 		// to be written after that.
-		set { if (value != m_IsValidCodClauVenta) { CodClauVenta = 0; m_IsValidCodClauVenta = value; } }
+		set { if (value != m_IsValidCodClauVenta) { m_CodClauVenta = 0; m_IsValidCodClauVenta = value; } }
 	}
 
 	/// <summary>
@@ -347,7 +347,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 		get { return m_IsValidTotClauVenta; }
 		// The reset goes through the setter with default(decimal), which is 0m. The index 2 check
 		// therefore sees 0 before the flag takes its new value.
-		set { if (value != m_IsValidTotClauVenta) { TotClauVenta = default(decimal); m_IsValidTotClauVenta = value; } }
+		set { if (value != m_IsValidTotClauVenta) { m_TotClauVenta = default(decimal); m_IsValidTotClauVenta = value; } }
 	}
 
 	/// <summary>
@@ -374,7 +374,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodViaTransp
 	{
 		get { return m_IsValidCodViaTransp; }
-		set { if (value != m_IsValidCodViaTransp) { CodViaTransp = 0; m_IsValidCodViaTransp = value; } }
+		set { if (value != m_IsValidCodViaTransp) { m_CodViaTransp = 0; m_IsValidCodViaTransp = value; } }
 	}
 
 	/// <summary>
@@ -436,7 +436,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 		get { return m_IsValidRUTCiaTransp; }
 		// Toggling the flag stores "" through the setter, and the check at index 5 sees that empty
 		// string first.
-		set { if (value != m_IsValidRUTCiaTransp) { RUTCiaTransp = ""; m_IsValidRUTCiaTransp = value; } }
+		set { if (value != m_IsValidRUTCiaTransp) { m_RUTCiaTransp = ""; m_IsValidRUTCiaTransp = value; } }
 	}
 
 	/// <summary>
@@ -491,7 +491,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidIdAdicTransp
 	{
 		get { return m_IsValidIdAdicTransp; }
-		set { if (value != m_IsValidIdAdicTransp) { IdAdicTransp = ""; m_IsValidIdAdicTransp = value; } }
+		set { if (value != m_IsValidIdAdicTransp) { m_IdAdicTransp = ""; m_IsValidIdAdicTransp = value; } }
 	}
 
 	/// <summary>
@@ -519,7 +519,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidBooking
 	{
 		get { return m_IsValidBooking; }
-		set { if (value != m_IsValidBooking) { Booking = ""; m_IsValidBooking = value; } }
+		set { if (value != m_IsValidBooking) { m_Booking = ""; m_IsValidBooking = value; } }
 	}
 
 	/// <summary>
@@ -545,7 +545,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	{
 		get { return m_IsValidOperador; }
 		// Same toggle as the other strings: the new state always starts from "".
-		set { if (value != m_IsValidOperador) { Operador = ""; m_IsValidOperador = value; } }
+		set { if (value != m_IsValidOperador) { m_Operador = ""; m_IsValidOperador = value; } }
 	}
 
 	/// <summary>
@@ -571,7 +571,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodPtoEmbarque
 	{
 		get { return m_IsValidCodPtoEmbarque; }
-		set { if (value != m_IsValidCodPtoEmbarque) { CodPtoEmbarque = 0; m_IsValidCodPtoEmbarque = value; } }
+		set { if (value != m_IsValidCodPtoEmbarque) { m_CodPtoEmbarque = 0; m_IsValidCodPtoEmbarque = value; } }
 	}
 
 	/// <summary>
@@ -597,7 +597,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidIdAdicPtoEmb
 	{
 		get { return m_IsValidIdAdicPtoEmb; }
-		set { if (value != m_IsValidIdAdicPtoEmb) { IdAdicPtoEmb = ""; m_IsValidIdAdicPtoEmb = value; } }
+		set { if (value != m_IsValidIdAdicPtoEmb) { m_IdAdicPtoEmb = ""; m_IsValidIdAdicPtoEmb = value; } }
 	}
 
 	/// <summary>
@@ -621,7 +621,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodPtoDesemb
 	{
 		get { return m_IsValidCodPtoDesemb; }
-		set { if (value != m_IsValidCodPtoDesemb) { CodPtoDesemb = 0; m_IsValidCodPtoDesemb = value; } }
+		set { if (value != m_IsValidCodPtoDesemb) { m_CodPtoDesemb = 0; m_IsValidCodPtoDesemb = value; } }
 	}
 
 	/// <summary>
@@ -646,7 +646,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidIdAdicPtoDesemb
 	{
 		get { return m_IsValidIdAdicPtoDesemb; }
-		set { if (value != m_IsValidIdAdicPtoDesemb) { IdAdicPtoDesemb = ""; m_IsValidIdAdicPtoDesemb = value; } }
+		set { if (value != m_IsValidIdAdicPtoDesemb) { m_IdAdicPtoDesemb = ""; m_IsValidIdAdicPtoDesemb = value; } }
 	}
 
 	/// <summary>
@@ -672,7 +672,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidTara
 	{
 		get { return m_IsValidTara; }
-		set { if (value != m_IsValidTara) { Tara = 0; m_IsValidTara = value; } }
+		set { if (value != m_IsValidTara) { m_Tara = 0; m_IsValidTara = value; } }
 	}
 
 	/// <summary>
@@ -697,7 +697,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodUnidMedTara
 	{
 		get { return m_IsValidCodUnidMedTara; }
-		set { if (value != m_IsValidCodUnidMedTara) { CodUnidMedTara = 0; m_IsValidCodUnidMedTara = value; } }
+		set { if (value != m_IsValidCodUnidMedTara) { m_CodUnidMedTara = 0; m_IsValidCodUnidMedTara = value; } }
 	}
 
 	/// <summary>
@@ -747,7 +747,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodUnidPesoBruto
 	{
 		get { return m_IsValidCodUnidPesoBruto; }
-		set { if (value != m_IsValidCodUnidPesoBruto) { CodUnidPesoBruto = 0; m_IsValidCodUnidPesoBruto = value; } }
+		set { if (value != m_IsValidCodUnidPesoBruto) { m_CodUnidPesoBruto = 0; m_IsValidCodUnidPesoBruto = value; } }
 	}
 
 	/// <summary>
@@ -797,7 +797,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodUnidPesoNeto
 	{
 		get { return m_IsValidCodUnidPesoNeto; }
-		set { if (value != m_IsValidCodUnidPesoNeto) { CodUnidPesoNeto = 0; m_IsValidCodUnidPesoNeto = value; } }
+		set { if (value != m_IsValidCodUnidPesoNeto) { m_CodUnidPesoNeto = 0; m_IsValidCodUnidPesoNeto = value; } }
 	}
 
 	/// <summary>
@@ -822,7 +822,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidTotItems
 	{
 		get { return m_IsValidTotItems; }
-		set { if (value != m_IsValidTotItems) { TotItems = 0; m_IsValidTotItems = value; } }
+		set { if (value != m_IsValidTotItems) { m_TotItems = 0; m_IsValidTotItems = value; } }
 	}
 
 	/// <summary>
@@ -848,7 +848,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidTotBultos
 	{
 		get { return m_IsValidTotBultos; }
-		set { if (value != m_IsValidTotBultos) { TotBultos = 0; m_IsValidTotBultos = value; } }
+		set { if (value != m_IsValidTotBultos) { m_TotBultos = 0; m_IsValidTotBultos = value; } }
 	}
 
 	/// <summary>
@@ -888,7 +888,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidMntFlete
 	{
 		get { return m_IsValidMntFlete; }
-		set { if (value != m_IsValidMntFlete) { MntFlete = default(decimal); m_IsValidMntFlete = value; } }
+		set { if (value != m_IsValidMntFlete) { m_MntFlete = default(decimal); m_IsValidMntFlete = value; } }
 	}
 
 	/// <summary>
@@ -914,7 +914,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	{
 		get { return m_IsValidMntSeguro; }
 		// Dropping the amount resets it to 0m through the setter before the flag is cleared.
-		set { if (value != m_IsValidMntSeguro) { MntSeguro = default(decimal); m_IsValidMntSeguro = value; } }
+		set { if (value != m_IsValidMntSeguro) { m_MntSeguro = default(decimal); m_IsValidMntSeguro = value; } }
 	}
 
 	/// <summary>
@@ -940,7 +940,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodPaisRecep
 	{
 		get { return m_IsValidCodPaisRecep; }
-		set { if (value != m_IsValidCodPaisRecep) { CodPaisRecep = 0; m_IsValidCodPaisRecep = value; } }
+		set { if (value != m_IsValidCodPaisRecep) { m_CodPaisRecep = 0; m_IsValidCodPaisRecep = value; } }
 	}
 
 	[global::LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOptAttribute("CodPaisDestin", "http://www.sii.cl/SiiDte", "IsValidCodPaisDestin", null, global::LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.ConversionTypeBigInteger, null, global::LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "1", "", "", "", "-1")]
@@ -964,7 +964,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 		get { return m_IsValidCodPaisDestin; }
 		// As with every flag, assigning the value it already has changes nothing, so an existing
 		// code is kept.
-		set { if (value != m_IsValidCodPaisDestin) { CodPaisDestin = 0; m_IsValidCodPaisDestin = value; } }
+		set { if (value != m_IsValidCodPaisDestin) { m_CodPaisDestin = 0; m_IsValidCodPaisDestin = value; } }
 	}
 
 	public override global::System.String Namespace

@@ -255,7 +255,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodModVenta) {
-					CodModVenta = 0;
+					m_CodModVenta = 0;
 					m_IsValidCodModVenta = value;
 				}
 			}
@@ -285,7 +285,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodClauVenta) {
-					CodClauVenta = 0;
+					m_CodClauVenta = 0;
 					m_IsValidCodClauVenta = value;
 				}
 			}
@@ -315,7 +315,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidTotClauVenta) {
-					TotClauVenta = 0;
+					m_TotClauVenta = 0;
 					m_IsValidTotClauVenta = value;
 				}
 			}
@@ -345,7 +345,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodViaTransp) {
-					CodViaTransp = 0;
+					m_CodViaTransp = 0;
 					m_IsValidCodViaTransp = value;
 				}
 			}
@@ -407,7 +407,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidRUTCiaTransp) {
-					RUTCiaTransp = "";
+					m_RUTCiaTransp = "";
 					m_IsValidRUTCiaTransp = value;
 				}
 			}
@@ -469,7 +469,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidIdAdicTransp) {
-					IdAdicTransp = "";
+					m_IdAdicTransp = "";
 					m_IsValidIdAdicTransp = value;
 				}
 			}
@@ -500,7 +500,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidBooking) {
-					Booking = "";
+					m_Booking = "";
 					m_IsValidBooking = value;
 				}
 			}
@@ -531,7 +531,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidOperador) {
-					Operador = "";
+					m_Operador = "";
 					m_IsValidOperador = value;
 				}
 			}
@@ -561,7 +561,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodPtoEmbarque) {
-					CodPtoEmbarque = 0;
+					m_CodPtoEmbarque = 0;
 					m_IsValidCodPtoEmbarque = value;
 				}
 			}
@@ -592,7 +592,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidIdAdicPtoEmb) {
-					IdAdicPtoEmb = "";
+					m_IdAdicPtoEmb = "";
 					m_IsValidIdAdicPtoEmb = value;
 				}
 			}
@@ -622,7 +622,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodPtoDesemb) {
-					CodPtoDesemb = 0;
+					m_CodPtoDesemb = 0;
 					m_IsValidCodPtoDesemb = value;
 				}
 			}
@@ -653,7 +653,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidIdAdicPtoDesemb) {
-					IdAdicPtoDesemb = "";
+					m_IdAdicPtoDesemb = "";
 					m_IsValidIdAdicPtoDesemb = value;
 				}
 			}
@@ -683,7 +683,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidTara) {
-					Tara = 0;
+					m_Tara = 0;
 					m_IsValidTara = value;
 				}
 			}
@@ -713,7 +713,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodUnidMedTara) {
-					CodUnidMedTara = 0;
+					m_CodUnidMedTara = 0;
 					m_IsValidCodUnidMedTara = value;
 				}
 			}
@@ -773,7 +773,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodUnidPesoBruto) {
-					CodUnidPesoBruto = 0;
+					m_CodUnidPesoBruto = 0;
 					m_IsValidCodUnidPesoBruto = value;
 				}
 			}
@@ -833,7 +833,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodUnidPesoNeto) {
-					CodUnidPesoNeto = 0;
+					m_CodUnidPesoNeto = 0;
 					m_IsValidCodUnidPesoNeto = value;
 				}
 			}
@@ -863,7 +863,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidTotItems) {
-					TotItems = 0;
+					m_TotItems = 0;
 					m_IsValidTotItems = value;
 				}
 			}
@@ -893,7 +893,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidTotBultos) {
-					TotBultos = 0;
+					m_TotBultos = 0;
 					m_IsValidTotBultos = value;
 				}
 			}
@@ -931,7 +931,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidMntFlete) {
-					MntFlete = 0;
+					m_MntFlete = 0;
 					m_IsValidMntFlete = value;
 				}
 			}
@@ -961,7 +961,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidMntSeguro) {
-					MntSeguro = 0;
+					m_MntSeguro = 0;
 					m_IsValidMntSeguro = value;
 				}
 			}
@@ -991,7 +991,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodPaisRecep) {
-					CodPaisRecep = 0;
+					m_CodPaisRecep = 0;
 					m_IsValidCodPaisRecep = value;
 				}
 			}
@@ -1021,7 +1021,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {							
 				if (value != m_IsValidCodPaisDestin) {
-					CodPaisDestin = 0;
+					m_CodPaisDestin = 0;
 					m_IsValidCodPaisDestin = value;
 				}
 			}

@@ -164,7 +164,7 @@ namespace  DocumentoDTE.SiiDte
 				// true, then leaves it false.
 				if (value != m_IsValidCodModVenta)
 				{
-					CodModVenta = 0;
+					m_CodModVenta = 0;
 					m_IsValidCodModVenta = value; 
 				}
 			}
@@ -205,7 +205,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodClauVenta)
 				{
-					CodClauVenta = 0;
+					m_CodClauVenta = 0;
 					m_IsValidCodClauVenta = value; 
 				}
 			}
@@ -251,7 +251,7 @@ namespace  DocumentoDTE.SiiDte
 				{
 					// Toggling the flag in either direction zeroes the amount, so a value cannot
 					// survive being switched off and on again.
-					TotClauVenta = 0;
+					m_TotClauVenta = 0;
 					m_IsValidTotClauVenta = value; 
 				}
 			}
@@ -292,7 +292,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodViaTransp)
 				{
-					CodViaTransp = 0;
+					m_CodViaTransp = 0;
 					m_IsValidCodViaTransp = value; 
 				}
 			}
@@ -383,7 +383,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidRUTCiaTransp)
 				{
-					RUTCiaTransp = "";
+					m_RUTCiaTransp = "";
 					m_IsValidRUTCiaTransp = value; 
 				}
 			}
@@ -468,7 +468,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidIdAdicTransp)
 				{
-					IdAdicTransp = "";
+					m_IdAdicTransp = "";
 					m_IsValidIdAdicTransp = value; 
 				}
 			}
@@ -509,7 +509,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidBooking)
 				{
-					Booking = "";
+					m_Booking = "";
 					m_IsValidBooking = value; 
 				}
 			}
@@ -550,7 +550,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidOperador)
 				{
-					Operador = "";
+					m_Operador = "";
 					m_IsValidOperador = value; 
 				}
 			}
@@ -591,7 +591,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodPtoEmbarque)
 				{
-					CodPtoEmbarque = 0;
+					m_CodPtoEmbarque = 0;
 					m_IsValidCodPtoEmbarque = value; 
 				}
 			}
@@ -633,7 +633,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidIdAdicPtoEmb)
 				{
-					IdAdicPtoEmb = "";
+					m_IdAdicPtoEmb = "";
 					m_IsValidIdAdicPtoEmb = value; 
 				}
 			}
@@ -673,7 +673,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodPtoDesemb)
 				{
-					CodPtoDesemb = 0;
+					m_CodPtoDesemb = 0;
 					m_IsValidCodPtoDesemb = value; 
 				}
 			}
@@ -715,7 +715,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidIdAdicPtoDesemb)
 				{
-					IdAdicPtoDesemb = "";
+					m_IdAdicPtoDesemb = "";
 					m_IsValidIdAdicPtoDesemb = value; 
 				}
 			}
@@ -756,7 +756,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidTara)
 				{
-					Tara = 0;
+					m_Tara = 0;
 					m_IsValidTara = value; 
 				}
 			}
@@ -796,7 +796,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodUnidMedTara)
 				{
-					CodUnidMedTara = 0;
+					m_CodUnidMedTara = 0;
 					m_IsValidCodUnidMedTara = value; 
 				}
 			}
@@ -879,7 +879,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodUnidPesoBruto)
 				{
-					CodUnidPesoBruto = 0;
+					m_CodUnidPesoBruto = 0;
 					m_IsValidCodUnidPesoBruto = value; 
 				}
 			}
@@ -959,7 +959,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodUnidPesoNeto)
 				{
-					CodUnidPesoNeto = 0;
+					m_CodUnidPesoNeto = 0;
 					m_IsValidCodUnidPesoNeto = value; 
 				}
 			}
@@ -1000,7 +1000,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidTotItems)
 				{
-					TotItems = 0;
+					m_TotItems = 0;
 					m_IsValidTotItems = value; 
 				}
 			}
@@ -1041,7 +1041,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidTotBultos)
 				{
-					TotBultos = 0;
+					m_TotBultos = 0;
 					m_IsValidTotBultos = value; 
 				}
 			}
@@ -1098,7 +1098,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidMntFlete)
 				{
-					MntFlete = 0;
+					m_MntFlete = 0;
 					m_IsValidMntFlete = value; 
 				}
 			}
@@ -1138,7 +1138,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidMntSeguro)
 				{
-					MntSeguro = 0;
+					m_MntSeguro = 0;
 					m_IsValidMntSeguro = value; 
 				}
 			}
@@ -1178,7 +1178,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodPaisRecep)
 				{
-					CodPaisRecep = 0;
+					m_CodPaisRecep = 0;
 					m_IsValidCodPaisRecep = value; 
 				}
 			}
@@ -1220,7 +1220,7 @@ namespace  DocumentoDTE.SiiDte
 				{
 					// As with every flag, the reset to 0 runs through the setter, and the final
 					// flag assignment decides the state.
-					CodPaisDestin = 0;
+					m_CodPaisDestin = 0;
 					m_IsValidCodPaisDestin = value; 
 				}
 			}

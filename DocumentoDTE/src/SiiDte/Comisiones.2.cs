@@ -128,7 +128,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidTasaComision) 
                 {
-                    this.TasaComision = 0.0M;
+                    this.m_TasaComision = 0.0M;
                     this.m_IsValidTasaComision = value;
                 }
             }

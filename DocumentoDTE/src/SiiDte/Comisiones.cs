@@ -175,7 +175,7 @@ public  bool IsValidTasaComision
 	{
 		if ( value != m_IsValidTasaComision ) 
 		{
-			TasaComision = (decimal) 0;
+			m_TasaComision = (decimal) 0;
 			m_IsValidTasaComision = value; 
 		} 
 	}

@@ -148,7 +148,7 @@ public class ComisionesA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	}
 
 	[ElementInfoSeqPrimOptAttribute("TasaComision", "http://www.sii.cl/SiiDte", 
-	"IsValidTasaComision", null, Conversions.ConversionType.Double, 
+	"IsValidTasaComision", null, Conversions.ConversionType.Decimal, 
 	null, WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", "0.01", "999.99", "", "", "-1")]
 	public decimal TasaComision
 	{
@@ -183,7 +183,7 @@ public class ComisionesA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 			// stored, and the getter then throws.
 			if (value != m_IsValidTasaComision)
 			{
-				TasaComision = 0;
+				m_TasaComision = 0;
 				m_IsValidTasaComision = value;
 			}
 		}

@@ -105,7 +105,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidTpoCambio) {
-                    this.TpoCambio = 0M;
+                    this.m_TpoCambio = 0M;
                     this.m_IsValidTpoCambio = value;
                 }
             }
@@ -140,7 +140,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidMntExeOtrMnda) {
-                    this.MntExeOtrMnda = 0M;
+                    this.m_MntExeOtrMnda = 0M;
                     this.m_IsValidMntExeOtrMnda = value;
                 }
             }
@@ -315,7 +315,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidFctConv) {
-                    this.FctConv = 0M;
+                    this.m_FctConv = 0M;
                     this.m_IsValidFctConv = value;
                 }
             }
@@ -350,7 +350,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidDctoOtrMnda) {
-                    this.DctoOtrMnda = 0M;
+                    this.m_DctoOtrMnda = 0M;
                     this.m_IsValidDctoOtrMnda = value;
                 }
             }
@@ -385,7 +385,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidRecargoOtrMnda) {
-                    this.RecargoOtrMnda = 0M;
+                    this.m_RecargoOtrMnda = 0M;
                     this.m_IsValidRecargoOtrMnda = value;
                 }
             }
@@ -420,7 +420,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidMontoItemOtrMnda) {
-                    this.MontoItemOtrMnda = 0M;
+                    this.m_MontoItemOtrMnda = 0M;
                     this.m_IsValidMontoItemOtrMnda = value;
                 }
             }
@@ -575,7 +575,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidFctConv) {
-                    this.FctConv = 0M;
+                    this.m_FctConv = 0M;
                     this.m_IsValidFctConv = value;
                 }
             }
@@ -610,7 +610,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidDctoOtrMnda) {
-                    this.DctoOtrMnda = 0M;
+                    this.m_DctoOtrMnda = 0M;
                     this.m_IsValidDctoOtrMnda = value;
                 }
             }
@@ -645,7 +645,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != this.m_IsValidRecargoOtrMnda) {
-                    this.RecargoOtrMnda = 0M;
+                    this.m_RecargoOtrMnda = 0M;
                     this.m_IsValidRecargoOtrMnda = value;
                 }
             }

@@ -373,7 +373,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidQtyRef)
 		           {
-		               QtyRef = (decimal)0;
+		               m_QtyRef = (decimal)0;
 		               m_IsValidQtyRef = value;
 		           }
 		       }
@@ -466,7 +466,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidPrcRef)
 		           {
-		               PrcRef = (decimal)0;
+		               m_PrcRef = (decimal)0;
 		               m_IsValidPrcRef = value;
 		           }
 		       }
@@ -512,7 +512,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidQtyItem)
 		           {
-		               QtyItem = (decimal)0;
+		               m_QtyItem = (decimal)0;
 		               m_IsValidQtyItem = value;
 		           }
 		       }
@@ -570,7 +570,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidFchElabor)
 		           {
-		               FchElabor = new XmlDateTime( XmlDateTime.DateType.Date);
+		               m_FchElabor = new XmlDateTime( XmlDateTime.DateType.Date);
 		               m_IsValidFchElabor = value;
 		           }
 		       }
@@ -614,7 +614,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidFchVencim)
 		           {
-		               FchVencim = new XmlDateTime( XmlDateTime.DateType.Date);
+		               m_FchVencim = new XmlDateTime( XmlDateTime.DateType.Date);
 		               m_IsValidFchVencim = value;
 		           }
 		       }
@@ -707,7 +707,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidPrcItem)
 		           {
-		               PrcItem = (decimal)0;
+		               m_PrcItem = (decimal)0;
 		               m_IsValidPrcItem = value;
 		           }
 		       }
@@ -782,7 +782,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidDescuentoPct)
 		           {
-		               DescuentoPct = (decimal)0;
+		               m_DescuentoPct = (decimal)0;
 		               m_IsValidDescuentoPct = value;
 		           }
 		       }
@@ -826,7 +826,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidDescuentoMonto)
 		           {
-		               DescuentoMonto = (BigInteger)0;
+		               m_DescuentoMonto = (BigInteger)0;
 		               m_IsValidDescuentoMonto = value;
 		           }
 		       }
@@ -886,7 +886,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidRecargoPct)
 		           {
-		               RecargoPct = (decimal)0;
+		               m_RecargoPct = (decimal)0;
 		               m_IsValidRecargoPct = value;
 		           }
 		       }
@@ -930,7 +930,7 @@ namespace DocumentoDTE.SiiDte
 		       {
 		           if (value != m_IsValidRecargoMonto)
 		           {
-		               RecargoMonto = (BigInteger)0;
+		               m_RecargoMonto = (BigInteger)0;
 		               m_IsValidRecargoMonto = value;
 		           }
 		       }

@@ -401,7 +401,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Same reset pattern as IsValidDscItem: the value goes through the setter,
 					// then the flag takes the requested state.
-					this.QtyRef = 0;
+					this.m_QtyRef = 0;
 					this.m_IsValidQtyRef = value;
 				}
 			}
@@ -470,7 +470,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidPrcRef)
 				{
-					this.PrcRef = 0;
+					this.m_PrcRef = 0;
 					this.m_IsValidPrcRef = value;
 				}
 			}
@@ -504,7 +504,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidQtyItem)
 				{
-					this.QtyItem = 0;
+					this.m_QtyItem = 0;
 					this.m_IsValidQtyItem = value;
 				}
 			}
@@ -553,7 +553,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Resets through the setter with a new Date-typed value; the flag is written
 					// afterwards because the setter sets it true.
-					this.FchElabor = new XmlDateTime(XmlDateTime.DateType.Date);
+					this.m_FchElabor = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchElabor = value;
 				}
 			}
@@ -587,7 +587,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidFchVencim)
 				{
-					this.FchVencim = new XmlDateTime(XmlDateTime.DateType.Date);
+					this.m_FchVencim = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchVencim = value;
 				}
 			}
@@ -656,7 +656,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidPrcItem)
 				{
-					this.PrcItem = 0;
+					this.m_PrcItem = 0;
 					this.m_IsValidPrcItem = value;
 				}
 			}
@@ -715,7 +715,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidDescuentoPct)
 				{
-					this.DescuentoPct = 0;
+					this.m_DescuentoPct = 0;
 					this.m_IsValidDescuentoPct = value;
 				}
 			}
@@ -749,7 +749,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidDescuentoMonto)
 				{
-					this.DescuentoMonto = (BigInteger)0;
+					this.m_DescuentoMonto = (BigInteger)0;
 					this.m_IsValidDescuentoMonto = value;
 				}
 			}
@@ -794,7 +794,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidRecargoPct)
 				{
-					this.RecargoPct = 0;
+					this.m_RecargoPct = 0;
 					this.m_IsValidRecargoPct = value;
 				}
 			}
@@ -828,7 +828,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidRecargoMonto)
 				{
-					this.RecargoMonto = (BigInteger)0;
+					this.m_RecargoMonto = (BigInteger)0;
 					this.m_IsValidRecargoMonto = value;
 				}
 			}

@@ -325,7 +325,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidQtyRef) 
 				{
-					QtyRef = new System.Decimal(0);							
+					m_QtyRef = new System.Decimal(0);							
 					m_IsValidQtyRef = value;					
 				}
 			}
@@ -401,7 +401,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidPrcRef) 
 				{
-					PrcRef = new System.Decimal(0);							
+					m_PrcRef = new System.Decimal(0);							
 					m_IsValidPrcRef = value;					
 				}
 			}
@@ -438,7 +438,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidQtyItem) 
 				{
-					QtyItem = new System.Decimal(0);							
+					m_QtyItem = new System.Decimal(0);							
 					m_IsValidQtyItem = value;					
 				}
 			}
@@ -488,7 +488,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidFchElabor) 
 				{
-					FchElabor = new LiquidTechnologies.Runtime.Net20.XmlDateTime(XmlDateTime.DateType.Date);							
+					m_FchElabor = new LiquidTechnologies.Runtime.Net20.XmlDateTime(XmlDateTime.DateType.Date);							
 					m_IsValidFchElabor = value;					
 				}
 			}
@@ -526,7 +526,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidFchVencim) 
 				{
-					FchVencim = new LiquidTechnologies.Runtime.Net20.XmlDateTime(XmlDateTime.DateType.Date);							
+					m_FchVencim = new LiquidTechnologies.Runtime.Net20.XmlDateTime(XmlDateTime.DateType.Date);							
 					m_IsValidFchVencim = value;					
 				}
 			}
@@ -602,7 +602,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidPrcItem) 
 				{
-					PrcItem = new System.Decimal(0);							
+					m_PrcItem = new System.Decimal(0);							
 					m_IsValidPrcItem = value;					
 				}
 			}

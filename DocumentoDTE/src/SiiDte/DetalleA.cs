@@ -367,7 +367,7 @@ namespace DocumentoDTE.SiiDte {
 				{
 					// The reset value 0 goes through the QtyRef setter, and so through the same
 					// CheckElementRestriction(6, ...) as any caller value.
-					this.QtyRef = 0;
+					this.m_QtyRef = 0;
 					this.m_IsValidQtyRef = value;
 				}
 			}
@@ -440,7 +440,7 @@ namespace DocumentoDTE.SiiDte {
 			{
 				if(value != this.m_IsValidPrcRef)
 				{
-					this.PrcRef = 0;
+					this.m_PrcRef = 0;
 					this.m_IsValidPrcRef = value;
 				}
 			}
@@ -477,7 +477,7 @@ namespace DocumentoDTE.SiiDte {
 			{
 				if(value != this.m_IsValidQtyItem)
 				{
-					this.QtyItem = 0;
+					this.m_QtyItem = 0;
 					this.m_IsValidQtyItem = value;
 				}
 			}
@@ -529,7 +529,7 @@ namespace DocumentoDTE.SiiDte {
 					// A new Date-typed XmlDateTime is passed through the setter, so after the
 					// toggle the field holds that empty date and the flag holds the requested
 					// state.
-					this.FchElabor = new XmlDateTime(XmlDateTime.DateType.Date);
+					this.m_FchElabor = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchElabor = value;
 				}
 			}
@@ -568,7 +568,7 @@ namespace DocumentoDTE.SiiDte {
 				{
 					// Resets to an empty Date-typed value through the setter before the requested
 					// flag state is stored.
-					this.FchVencim = new XmlDateTime(XmlDateTime.DateType.Date);
+					this.m_FchVencim = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchVencim = value;
 				}
 			}
@@ -644,7 +644,7 @@ namespace DocumentoDTE.SiiDte {
 				{
 					// The reset value 0 passes through the PrcItem setter and its check, and only
 					// then is the flag overwritten.
-					this.PrcItem = 0;
+					this.m_PrcItem = 0;
 					this.m_IsValidPrcItem = value;
 				}
 			}

@@ -642,7 +642,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidQtyRef)
 			      { 
-			        this.QtyRef =0M;
+			        this.m_QtyRef =0M;
 			        m_IsValidQtyRef = value;
 			      }
 			    }
@@ -717,7 +717,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidPrcRef)
 			      { 
-			        this.PrcRef =0M;
+			        this.m_PrcRef =0M;
 			        m_IsValidPrcRef = value;
 			      }
 			    }
@@ -754,7 +754,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidQtyItem)
 			      { 
-			        this.QtyItem =0M;
+			        this.m_QtyItem =0M;
 			        m_IsValidQtyItem = value;
 			      }
 			    }
@@ -804,7 +804,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidFchElabor)
 			      { 
-			        this.FchElabor =new XmlDateTime((XmlDateTime.DateType)2);
+			        this.m_FchElabor =new XmlDateTime((XmlDateTime.DateType)2);
 			        m_IsValidFchElabor = value;
 			      }
 			    }
@@ -841,7 +841,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidFchVencim)
 			      { 
-			        this.FchVencim =new XmlDateTime((XmlDateTime.DateType)2);
+			        this.m_FchVencim =new XmlDateTime((XmlDateTime.DateType)2);
 			        m_IsValidFchVencim = value;
 			      }
 			    }
@@ -916,7 +916,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidPrcItem)
 			      { 
-			        this.PrcItem =0M;
+			        this.m_PrcItem =0M;
 			        m_IsValidPrcItem = value;
 			      }
 			    }
@@ -976,7 +976,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidDescuentoPct)
 			      { 
-			        this.DescuentoPct =0M;
+			        this.m_DescuentoPct =0M;
 			        m_IsValidDescuentoPct = value;
 			      }
 			    }
@@ -1013,7 +1013,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidDescuentoMonto)
 			      { 
-			        this.DescuentoMonto =(BigInteger)0;
+			        this.m_DescuentoMonto =(BigInteger)0;
 			        m_IsValidDescuentoMonto = value;
 			      }
 			    }
@@ -1063,7 +1063,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidRecargoPct)
 			      { 
-			        this.RecargoPct =0M;
+			        this.m_RecargoPct =0M;
 			        m_IsValidRecargoPct = value;
 			      }
 			    }
@@ -1100,7 +1100,7 @@ namespace DocumentoDTE.SiiDte
 			set { 
 			      if (value != m_IsValidRecargoMonto)
 			      { 
-			        this.RecargoMonto =(BigInteger)0;
+			        this.m_RecargoMonto =(BigInteger)0;
 			        m_IsValidRecargoMonto = value;
 			      }
 			    }

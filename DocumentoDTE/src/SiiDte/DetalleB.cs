@@ -372,7 +372,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidQtyRef; }
 			set {
 				if(value != m_IsValidQtyRef) {
-					QtyRef = 0;
+					m_QtyRef = 0;
 					m_IsValidQtyRef = value;
 				}
 			}
@@ -424,7 +424,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidPrcRef; }
 			set {
 				if(value != m_IsValidPrcRef) {
-					PrcRef = 0;
+					m_PrcRef = 0;
 					m_IsValidPrcRef = value;
 				}
 			}
@@ -449,7 +449,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidQtyItem; }
 			set {
 				if(value != m_IsValidQtyItem) {
-					QtyItem = 0;
+					m_QtyItem = 0;
 					m_IsValidQtyItem = value;
 				}
 			}
@@ -497,7 +497,7 @@ namespace DocumentoDTE.SiiDte
 				if(value != m_IsValidFchElabor) {
 					// Because this goes through the public setter, the empty date passes through
 					// CheckElementRestriction before the flag is set.
-					FchElabor = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_FchElabor = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchElabor = value;
 				}
 			}
@@ -526,7 +526,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidFchVencim; }
 			set {
 				if(value != m_IsValidFchVencim) {
-					FchVencim = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_FchVencim = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchVencim = value;
 				}
 			}
@@ -585,7 +585,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidPrcItem; }
 			set {
 				if(value != m_IsValidPrcItem) {
-					PrcItem = 0;
+					m_PrcItem = 0;
 					m_IsValidPrcItem = value;
 				}
 			}
@@ -635,7 +635,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidDescuentoPct; }
 			set {
 				if(value != m_IsValidDescuentoPct) {
-					DescuentoPct = 0;
+					m_DescuentoPct = 0;
 					m_IsValidDescuentoPct = value;
 				}
 			}
@@ -664,7 +664,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidDescuentoMonto; }
 			set {
 				if(value != m_IsValidDescuentoMonto) {
-					DescuentoMonto = 0;
+					m_DescuentoMonto = 0;
 					m_IsValidDescuentoMonto = value;
 				}
 			}
@@ -701,7 +701,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidRecargoPct; }
 			set {
 				if(value != m_IsValidRecargoPct) {
-					RecargoPct = 0;
+					m_RecargoPct = 0;
 					m_IsValidRecargoPct = value;
 				}
 			}
@@ -729,7 +729,7 @@ namespace DocumentoDTE.SiiDte
 			get { return m_IsValidRecargoMonto; }
 			set {
 				if(value != m_IsValidRecargoMonto) {
-					RecargoMonto = 0;
+					m_RecargoMonto = 0;
 					m_IsValidRecargoMonto = value;
 				}
 			}

@@ -549,7 +549,7 @@ namespace DocumentoDTE.SiiDte {
 			get { return m_IsValidTipCodSubQty; }
 			set {
 				if (value != m_IsValidTipCodSubQty) {
-					TipCodSubQty = "";
+					m_TipCodSubQty = "";
 					m_IsValidTipCodSubQty = value;
 				}
 			}

@@ -151,7 +151,7 @@ namespace DocumentoDTE.SiiDte {
 				// overwrites the flag. Example: with the value 2.5 present, setting false leaves 0
 				// and false; setting true afterwards leaves 0 and true. If the flag were stored
 				// before this call, the setter would force it back to true.
-				FctConv = System.Convert.ToDecimal(null);
+				m_FctConv = System.Convert.ToDecimal(null);
 				m_IsValidFctConv = value;
 				return;
 			}
@@ -182,7 +182,7 @@ namespace DocumentoDTE.SiiDte {
 				// Turning this flag on or off always leaves DctoOtrMnda at zero, as IsValidFctConv
 				// does. To give the element content, assign DctoOtrMnda itself.
 				if (value == m_IsValidDctoOtrMnda ) return;
-				DctoOtrMnda = System.Convert.ToDecimal(null);
+				m_DctoOtrMnda = System.Convert.ToDecimal(null);
 				m_IsValidDctoOtrMnda = value;
 				return;
 			}
@@ -213,7 +213,7 @@ namespace DocumentoDTE.SiiDte {
 				if (value == m_IsValidRecargoOtrMnda ) return;
 				// RecargoOtrMnda is reset to zero through its own setter before the requested flag
 				// value is stored.
-				RecargoOtrMnda = System.Convert.ToDecimal(null);
+				m_RecargoOtrMnda = System.Convert.ToDecimal(null);
 				m_IsValidRecargoOtrMnda = value;
 				return;
 			}
@@ -245,7 +245,7 @@ namespace DocumentoDTE.SiiDte {
 				if (value == m_IsValidMontoItemOtrMnda ) return;
 				// As with the other flags, the value is reset to zero before the flag is
 				// overwritten.
-				MontoItemOtrMnda = System.Convert.ToDecimal(null);
+				m_MontoItemOtrMnda = System.Convert.ToDecimal(null);
 				m_IsValidMontoItemOtrMnda = value;
 				return;
 			}
@@ -385,7 +385,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {
 				if (value == m_IsValidFctConv ) return;
-				FctConv = System.Convert.ToDecimal(null);
+				m_FctConv = System.Convert.ToDecimal(null);
 				m_IsValidFctConv = value;
 				return;
 			}
@@ -411,7 +411,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {
 				if (value == m_IsValidDctoOtrMnda ) return;
-				DctoOtrMnda = System.Convert.ToDecimal(null);
+				m_DctoOtrMnda = System.Convert.ToDecimal(null);
 				m_IsValidDctoOtrMnda = value;
 				return;
 			}
@@ -437,7 +437,7 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {
 				if (value == m_IsValidRecargoOtrMnda ) return;
-				RecargoOtrMnda = System.Convert.ToDecimal(null);
+				m_RecargoOtrMnda = System.Convert.ToDecimal(null);
 				m_IsValidRecargoOtrMnda = value;
 				return;
 			}

@@ -157,7 +157,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if(value != m_IsValidValorDROtrMnda)
 				{
-					ValorDROtrMnda = 0M; m_IsValidValorDROtrMnda = value;
+					m_ValorDROtrMnda = 0M; m_IsValidValorDROtrMnda = value;
 				}
 			}
 		}

@@ -286,7 +286,7 @@ using LiquidTechnologies.Runtime.Net20;
 					// The amount is reset through the ValorDROtrMnda setter, so 0 goes through the
 					// same check and turns the flag on. The next line then sets the flag to the
 					// requested state.
-					ValorDROtrMnda = 0 ;
+					m_ValorDROtrMnda = 0 ;
 					m_IsValidValorDROtrMnda = value ;
 				}
 			}

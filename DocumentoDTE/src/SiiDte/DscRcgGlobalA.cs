@@ -280,7 +280,7 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 				if(value != m_IsValidValorDROtrMnda){
 					// Zero is assigned through the setter, so it is checked and it turns the flag
 					// on before the flag takes the requested value.
-					ValorDROtrMnda = 0 ;
+					m_ValorDROtrMnda = 0 ;
 					m_IsValidValorDROtrMnda = value ;
 				}
 			}

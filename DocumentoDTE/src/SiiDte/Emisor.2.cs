@@ -236,7 +236,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != m_IsValidCdgSIISucur) {
-                    CdgSIISucur = (BigInteger)0;
+                    m_CdgSIISucur = (BigInteger)0;
                     m_IsValidCdgSIISucur = value;
                 }
             }
@@ -386,7 +386,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != m_IsValidIdAdicEmisor) {
-                    IdAdicEmisor = "";
+                    m_IdAdicEmisor = "";
                     m_IsValidIdAdicEmisor = value;
                 }
             }

@@ -369,7 +369,7 @@ namespace DocumentoDTE.SiiDte
 				// through the CdgSIISucur setter.
 				if( value != m_IsValidCdgSIISucur )
 				{
-					this.CdgSIISucur = 0; // Reset integer
+					this.m_CdgSIISucur = 0; // Reset integer
 					m_IsValidCdgSIISucur = value;
 				}
 			}
@@ -533,7 +533,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if( value != m_IsValidIdAdicEmisor )
 				{
-					this.IdAdicEmisor = ""; // Reset string
+					this.m_IdAdicEmisor = ""; // Reset string
 					m_IsValidIdAdicEmisor = value;
 				}
 			}

@@ -284,7 +284,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if ((value != m_IsValidCdgSIISucur)) {
-                    CdgSIISucur = LiquidTechnologies.Runtime.Net20.BigInteger.Parse("0");
+                    m_CdgSIISucur = LiquidTechnologies.Runtime.Net20.BigInteger.Parse("0");
                     m_IsValidCdgSIISucur = value;
                 }
             }

@@ -503,7 +503,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidCdgSIISucur)
 				{
 					//#EXMPL>> Modify the body of this set function as required
-					CdgSIISucur = 0;
+					m_CdgSIISucur = 0;
 					m_IsValidCdgSIISucur = value;
 					//#EXMPL<< end code section
 	

@@ -276,7 +276,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCdgSIISucur)
 				{
-					CdgSIISucur = 0;
+					m_CdgSIISucur = 0;
 					m_IsValidCdgSIISucur = value;
 				}
 			}
@@ -474,7 +474,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidIdAdicEmisor)
 				{
-					IdAdicEmisor = "";
+					m_IdAdicEmisor = "";
 					m_IsValidIdAdicEmisor = value;
 				}
 			}

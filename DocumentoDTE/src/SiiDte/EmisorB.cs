@@ -233,7 +233,7 @@ namespace DocumentoDTE.SiiDte {
 			m_IsValidCdgSIISucur = true;
 			m_CdgSIISucur = (LiquidTechnologies.Runtime.Net20.BigInteger)value; } }
 		public bool IsValidCdgSIISucur {	get { return m_IsValidCdgSIISucur; }
-			set { if (value != m_IsValidCdgSIISucur) { CdgSIISucur = (LiquidTechnologies.Runtime.Net20.BigInteger)0; m_IsValidCdgSIISucur = value; } } }
+			set { if (value != m_IsValidCdgSIISucur) { m_CdgSIISucur = (LiquidTechnologies.Runtime.Net20.BigInteger)0; m_IsValidCdgSIISucur = value; } } }
 
 
 		[ElementInfoSeqPrimOpt("CodAdicSucur", "http://www.sii.cl/SiiDte", "IsValidCodAdicSucur", null, Conversions.ConversionType.String, null, WhitespaceUtils.WhitespaceRule.Preserve, "", "-1", "20", "", "", "", "", "-1")]
@@ -296,7 +296,7 @@ namespace DocumentoDTE.SiiDte {
 			m_IsValidIdAdicEmisor = true;
 			m_IdAdicEmisor = (string)value; } }
 		public bool IsValidIdAdicEmisor {	get { return m_IsValidIdAdicEmisor; }
-			set { if (value != m_IsValidIdAdicEmisor) { IdAdicEmisor = ""; m_IsValidIdAdicEmisor = value; } } }
+			set { if (value != m_IsValidIdAdicEmisor) { m_IdAdicEmisor = ""; m_IsValidIdAdicEmisor = value; } } }
 
 
 									/// <summary>

@@ -174,7 +174,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidRUTMandante)
 				{
-					RUTMandante = "";
+					m_RUTMandante = "";
 					m_IsValidRUTMandante = value;
 				}
 			}
@@ -222,7 +222,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidRUTSolicita)
 				{
-					RUTSolicita = "";
+					m_RUTSolicita = "";
 					m_IsValidRUTSolicita = value;
 				}
 			}

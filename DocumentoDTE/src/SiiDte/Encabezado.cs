@@ -107,7 +107,7 @@ namespace DocumentoDTE.SiiDte {
 		/// value is cleared whichever way the flag moves.
 		/// </summary>
 		public bool IsValidRUTMandante {	get { return m_IsValidRUTMandante; }
-			set { if (value != m_IsValidRUTMandante) { RUTMandante = ""; m_IsValidRUTMandante = value; } } }
+			set { if (value != m_IsValidRUTMandante) { m_RUTMandante = ""; m_IsValidRUTMandante = value; } } }
 
 
 		[ElementInfoSeqClsMnd("Receptor", "http://www.sii.cl/SiiDte", LiquidTechnologies.Runtime.Net20.XmlObjectBase.XmlElementType.Element, typeof(DocumentoDTE.SiiDte.Receptor),true)]
@@ -122,7 +122,7 @@ namespace DocumentoDTE.SiiDte {
 			m_IsValidRUTSolicita = true;
 			m_RUTSolicita = (string)value; } }
 		public bool IsValidRUTSolicita {	get { return m_IsValidRUTSolicita; }
-			set { if (value != m_IsValidRUTSolicita) { RUTSolicita = ""; m_IsValidRUTSolicita = value; } } }
+			set { if (value != m_IsValidRUTSolicita) { m_RUTSolicita = ""; m_IsValidRUTSolicita = value; } } }
 
 
 		/// <summary>

@@ -262,7 +262,7 @@ namespace DocumentoDTE.SiiDte
 					// Goes through the OrdenSTI setter, which runs the index 2 check and sets the
 					// flag to true before the next line overwrites the flag with the requested
 					// value.
-					OrdenSTI = (BigInteger)0;
+					m_OrdenSTI = (BigInteger)0;
 					// Example: after OrdenSTI = 5, setting this to false writes 0 and then drops
 					// the flag, so the getter throws; setting it to true on a new object leaves
 					// the value at 0 and marks it present.
@@ -312,7 +312,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// As with OrdenSTI, clearing the amount goes through the SubTotNetoSTI setter,
 					// so the index 3 check also runs whenever this flag changes.
-					SubTotNetoSTI = 0M;
+					m_SubTotNetoSTI = 0M;
 					m_IsValidSubTotNetoSTI = value;
 				}
 			}
@@ -358,7 +358,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Writes 0M through the property setter, which briefly sets the flag true, and
 					// then the next line stores the requested state.
-					SubTotIVASTI = 0M;
+					m_SubTotIVASTI = 0M;
 					m_IsValidSubTotIVASTI = value;
 				}
 			}
@@ -401,7 +401,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotAdicSTI )
 				{
-					SubTotAdicSTI = 0M;
+					m_SubTotAdicSTI = 0M;
 					m_IsValidSubTotAdicSTI = value;
 				}
 			}
@@ -444,7 +444,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotExeSTI )
 				{
-					SubTotExeSTI = 0M;
+					m_SubTotExeSTI = 0M;
 					m_IsValidSubTotExeSTI = value;
 				}
 			}
@@ -490,7 +490,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Clearing follows the same path as the other flags: this runs the index 7
 					// check, then sets the flag to the requested value.
-					ValSubtotSTI = 0M;
+					m_ValSubtotSTI = 0M;
 					m_IsValidValSubtotSTI = value;
 				}
 			}
@@ -744,7 +744,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// This value setter call is why changing the flag also runs
 					// CheckElementRestriction for index 2.
-					OrdenSTI = (BigInteger)0;
+					m_OrdenSTI = (BigInteger)0;
 					m_IsValidOrdenSTI = value;
 				}
 			}
@@ -788,7 +788,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Clearing or raising this flag always leaves SubTotNetoSTI at 0M; a real
 					// amount must be set through SubTotNetoSTI.
-					SubTotNetoSTI = 0M;
+					m_SubTotNetoSTI = 0M;
 					m_IsValidSubTotNetoSTI = value;
 				}
 			}
@@ -832,7 +832,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotIVASTI )
 				{
-					SubTotIVASTI = 0M;
+					m_SubTotIVASTI = 0M;
 					m_IsValidSubTotIVASTI = value;
 				}
 			}
@@ -876,7 +876,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Passes 0M through the setter and then stores the requested flag, as for the
 					// other amounts.
-					SubTotAdicSTI = 0M;
+					m_SubTotAdicSTI = 0M;
 					m_IsValidSubTotAdicSTI = value;
 				}
 			}
@@ -920,7 +920,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// The same clearing path as above, through the SubTotExeSTI setter and its
 					// index 6 check.
-					SubTotExeSTI = 0M;
+					m_SubTotExeSTI = 0M;
 					m_IsValidSubTotExeSTI = value;
 				}
 			}
@@ -964,7 +964,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// After this call, reading ValSubtotSTI with the flag false throws, and with
 					// the flag true it returns 0M.
-					ValSubtotSTI = 0M;
+					m_ValSubtotSTI = 0M;
 					m_IsValidValSubtotSTI = value;
 				}
 			}

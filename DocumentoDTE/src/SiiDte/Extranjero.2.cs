@@ -65,7 +65,7 @@ namespace DocumentoDTE.SiiDte {
 				//If the field becomes valid (user set it explicitly) make sure its valid 
 				//If the field becomes invalid, set both the value and the bool value
 				if (value != m_IsValidNumId) {
-					NumId = "";
+					m_NumId = "";
 					m_IsValidNumId = value;
 				}
 			}
@@ -96,7 +96,7 @@ namespace DocumentoDTE.SiiDte {
 				//If the field becomes valid (user set it explicitly) make sure its valid 
 				//If the field becomes invalid, set both the value and the bool value
 				if (value != m_IsValidNacionalidad) {
-					Nacionalidad = "";
+					m_Nacionalidad = "";
 					m_IsValidNacionalidad = value;
 				}
 			}

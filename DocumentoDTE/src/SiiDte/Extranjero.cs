@@ -98,7 +98,7 @@ namespace DocumentoDTE.SiiDte
 				// the current value keeps the stored string.
 				if (value != m_IsValidNumId)
 				{
-					NumId = "";
+					m_NumId = "";
 					m_IsValidNumId = value;
 				}
 			}
@@ -137,7 +137,7 @@ namespace DocumentoDTE.SiiDte
 				// setter.
 				if (value != m_IsValidNacionalidad)
 				{
-					Nacionalidad = "";
+					m_Nacionalidad = "";
 					m_IsValidNacionalidad = value;
 				}
 			}

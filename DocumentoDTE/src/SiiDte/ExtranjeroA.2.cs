@@ -92,7 +92,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != m_IsValidNumId) 
                 {
-                    NumId = "";
+                    m_NumId = "";
                     m_IsValidNumId = value;
                 }
           
@@ -126,7 +126,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != m_IsValidNacionalidad) 
                 {
-                    Nacionalidad = "";
+                    m_Nacionalidad = "";
                     m_IsValidNacionalidad = value;
                 }
           
@@ -160,7 +160,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != m_IsValidIdAdicRecep) 
                 {
-                    IdAdicRecep = "";
+                    m_IdAdicRecep = "";
                     m_IsValidIdAdicRecep = value;
                 }
           

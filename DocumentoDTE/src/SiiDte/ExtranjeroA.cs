@@ -191,7 +191,7 @@ namespace DocumentoDTE.SiiDte
 				
 					// This prop should be nillable but is not set
 					
-					NumId = "";
+					m_NumId = "";
 					m_IsValidNumId = value;
 				}
 			}
@@ -258,7 +258,7 @@ namespace DocumentoDTE.SiiDte
 				
 					// This prop should be nillable but is not set
 					
-					Nacionalidad = "";
+					m_Nacionalidad = "";
 					m_IsValidNacionalidad = value;
 				}
 			}
@@ -326,7 +326,7 @@ namespace DocumentoDTE.SiiDte
 				
 					// This prop should be nillable but is not set
 					
-					IdAdicRecep = "";
+					m_IdAdicRecep = "";
 					m_IsValidIdAdicRecep = value;
 				}
 			}

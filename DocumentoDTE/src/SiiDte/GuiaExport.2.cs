@@ -157,7 +157,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != m_IsValidFchAut) 
                 {
-                    FchAut = new XmlDateTime(XmlDateTime.DateType.Xs_date);
+                    m_FchAut = new XmlDateTime(XmlDateTime.DateType.Xs_date);
                     m_IsValidFchAut = value;
                 }
           

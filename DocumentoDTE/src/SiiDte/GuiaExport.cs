@@ -316,7 +316,7 @@ namespace DocumentoDTE.SiiDte
 				
 					// This prop should be nillable but is not set
 					
-					FchAut = new LT.XmlDateTime(LT.XmlDateTime.DateType.Date);
+					m_FchAut = new LT.XmlDateTime(LT.XmlDateTime.DateType.Date);
 					m_IsValidFchAut = value;
 				}
 			}

@@ -489,7 +489,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidFmaPagExp)
 				{
-					FmaPagExp = LiquidTechnologies.Runtime.Net20.BigInteger.Zero;
+					m_FmaPagExp = LiquidTechnologies.Runtime.Net20.BigInteger.Zero;
 					m_IsValidFmaPagExp = value;
 				}
 			}
@@ -527,7 +527,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidFchCancel)
 				{
-					FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
+					m_FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
 					m_IsValidFchCancel = value;
 				}
 			}
@@ -653,7 +653,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidPeriodoDesde)
 				{
-					PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
+					m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
 					m_IsValidPeriodoDesde = value;
 				}
 			}
@@ -691,7 +691,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidPeriodoHasta)
 				{
-					PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
+					m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
 					m_IsValidPeriodoHasta = value;
 				}
 			}
@@ -959,7 +959,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidTermPagoDias)
 				{
-					TermPagoDias = LiquidTechnologies.Runtime.Net20.BigInteger.Zero;
+					m_TermPagoDias = LiquidTechnologies.Runtime.Net20.BigInteger.Zero;
 					m_IsValidTermPagoDias = value;
 				}
 			}
@@ -997,7 +997,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidFchVenc)
 				{
-					FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
+					m_FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
 					m_IsValidFchVenc = value;
 				}
 			}

@@ -617,7 +617,7 @@ namespace DocumentoDTE.SiiDte
 				// CheckElementRestriction(12, 0), before the requested flag is written.
 				if (m_IsValidFmaPagExp != value)
 				{
-					FmaPagExp = ((LiquidTechnologies.Runtime.Net20.BigInteger)0);
+					m_FmaPagExp = ((LiquidTechnologies.Runtime.Net20.BigInteger)0);
 					m_IsValidFmaPagExp = value;
 				}
 			}
@@ -657,7 +657,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// The empty date passed here is copied into the stored object, not kept, so
 					// the field still refers to the instance created in Init.
-					FchCancel = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_FchCancel = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchCancel = value;
 				}
 			}
@@ -782,7 +782,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (m_IsValidPeriodoDesde != value)
 				{
-					PeriodoDesde = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_PeriodoDesde = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidPeriodoDesde = value;
 				}
 			}
@@ -818,7 +818,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (m_IsValidPeriodoHasta != value)
 				{
-					PeriodoHasta = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_PeriodoHasta = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidPeriodoHasta = value;
 				}
 			}
@@ -1077,7 +1077,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (m_IsValidTermPagoDias != value)
 				{
-					TermPagoDias = ((LiquidTechnologies.Runtime.Net20.BigInteger)0);
+					m_TermPagoDias = ((LiquidTechnologies.Runtime.Net20.BigInteger)0);
 					m_IsValidTermPagoDias = value;
 				}
 			}
@@ -1115,7 +1115,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// As with the other dates, the fresh empty date is copied into the stored
 					// instance, and the requested flag is written afterwards.
-					FchVenc = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_FchVenc = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchVenc = value;
 				}
 			}

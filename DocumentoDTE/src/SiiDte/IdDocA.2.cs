@@ -236,7 +236,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidFchCancel
 	{
 		get { return m_IsValidFchCancel;} 
-		set { if (value != m_IsValidFchCancel) {FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidFchCancel = value; } }
+		set { if (value != m_IsValidFchCancel) {m_FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidFchCancel = value; } }
 	}
 	
 	// MntCancel is an optional field of the struct IdDocA
@@ -287,7 +287,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidPeriodoDesde
 	{
 		get { return m_IsValidPeriodoDesde;} 
-		set { if (value != m_IsValidPeriodoDesde) {PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidPeriodoDesde = value; } }
+		set { if (value != m_IsValidPeriodoDesde) {m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidPeriodoDesde = value; } }
 	}
 	
 	// PeriodoHasta is an optional field of the struct IdDocA
@@ -303,7 +303,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidPeriodoHasta
 	{
 		get { return m_IsValidPeriodoHasta;} 
-		set { if (value != m_IsValidPeriodoHasta) {PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidPeriodoHasta = value; } }
+		set { if (value != m_IsValidPeriodoHasta) {m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidPeriodoHasta = value; } }
 	}
 	
 	// MedioPago is an optional field of the struct IdDocA
@@ -408,7 +408,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidTermPagoDias
 	{
 		get { return m_IsValidTermPagoDias;} 
-		set { if (value != m_IsValidTermPagoDias) {TermPagoDias = (BigInteger)0; m_IsValidTermPagoDias = value; } }
+		set { if (value != m_IsValidTermPagoDias) {m_TermPagoDias = (BigInteger)0; m_IsValidTermPagoDias = value; } }
 	}
 	
 	// FchVenc is an optional field of the struct IdDocA
@@ -424,7 +424,7 @@ public class IdDocA : XmlCommonBase
 	public bool IsValidFchVenc
 	{
 		get { return m_IsValidFchVenc;} 
-		set { if (value != m_IsValidFchVenc) {FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidFchVenc = value; } }
+		set { if (value != m_IsValidFchVenc) {m_FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);; m_IsValidFchVenc = value; } }
 	}
 	
 	public override string Namespace

@@ -448,7 +448,7 @@ namespace DocumentoDTE.SiiDte
                     // Turning the flag on or off assigns a new empty Date through the public
                     // setter, so that value also passes CheckElementRestriction before the flag is
                     // applied.
-                    this.FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
+                    this.m_FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
                     m_IsValidFchCancel = value;
                 }
             }
@@ -586,7 +586,7 @@ namespace DocumentoDTE.SiiDte
                 if (value != m_IsValidPeriodoDesde)
                 {
 
-                    this.PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
+                    this.m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
                     m_IsValidPeriodoDesde = value;
                 }
             }
@@ -626,7 +626,7 @@ namespace DocumentoDTE.SiiDte
                 if (value != m_IsValidPeriodoHasta)
                 {
 
-                    this.PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
+                    this.m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
                     m_IsValidPeriodoHasta = value;
                 }
             }
@@ -922,7 +922,7 @@ namespace DocumentoDTE.SiiDte
 
                     // The reset value 0 goes through the setter above and its
                     // CheckElementRestriction call before the flag is applied.
-                    this.TermPagoDias = 0;
+                    this.m_TermPagoDias = 0;
                     m_IsValidTermPagoDias = value;
                 }
             }
@@ -966,7 +966,7 @@ namespace DocumentoDTE.SiiDte
 
                     // The same toggle as the other dates: a new empty Date goes through the
                     // checked setter, then the requested flag is stored.
-                    this.FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
+                    this.m_FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
                     m_IsValidFchVenc = value;
                 }
             }

@@ -350,7 +350,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidFmaPagExp)
                 {
-                    FmaPagExp = (BigInteger)0;
+                    m_FmaPagExp = (BigInteger)0;
                     this.m_IsValidFmaPagExp = value;
                 }
             }
@@ -390,7 +390,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidFchCancel)
                 {
-                    FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
+                    m_FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
                     this.m_IsValidFchCancel = value;
                 }
             }
@@ -520,7 +520,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidPeriodoDesde)
                 {
-                    PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
+                    m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.Date);
                     this.m_IsValidPeriodoDesde = value;
                 }
             }
@@ -560,7 +560,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidPeriodoHasta)
                 {
-                    PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
+                    m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.Date);
                     this.m_IsValidPeriodoHasta = value;
                 }
             }
@@ -842,7 +842,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidTermPagoDias)
                 {
-                    TermPagoDias = (BigInteger)0;
+                    m_TermPagoDias = (BigInteger)0;
                     this.m_IsValidTermPagoDias = value;
                 }
             }
@@ -882,7 +882,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidFchVenc)
                 {
-                    FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
+                    m_FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
                     this.m_IsValidFchVenc = value;
                 }
             }

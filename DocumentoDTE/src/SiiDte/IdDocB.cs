@@ -534,7 +534,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             {
                 // The reset passes through the FmaPagExp setter, so its restriction check also
                 // runs on the zero default.
-                FmaPagExp = BigInteger.Parse("0");
+                m_FmaPagExp = BigInteger.Parse("0");
                 this.m_IsValidFmaPagExp = value;
             }
         }
@@ -574,7 +574,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             {
                 // A fresh XmlDateTime is passed through the setter, so the held instance is
                 // overwritten in place rather than replaced.
-                FchCancel = new XmlDateTime(XmlDateTime.DateType.DateTime);
+                m_FchCancel = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidFchCancel = value;
             }
         }
@@ -693,7 +693,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             {
                 // Any change of the flag replaces the date with a fresh DateTime-type value
                 // through the setter before the flag takes the requested state.
-                PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.DateTime);
+                m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidPeriodoDesde = value;
             }
         }
@@ -728,7 +728,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             {
                 // Turning the flag off keeps the object but resets its content, so a later get
                 // after turning it back on returns the default date.
-                PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.DateTime);
+                m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidPeriodoHasta = value;
             }
         }
@@ -980,7 +980,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             {
                 // The zero reset runs through the setter's restriction check before the flag is
                 // overwritten.
-                TermPagoDias = BigInteger.Parse("0");
+                m_TermPagoDias = BigInteger.Parse("0");
                 this.m_IsValidTermPagoDias = value;
             }
         }
@@ -1017,7 +1017,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             {
                 // Last optional element; it resets like the other dates, with a fresh
                 // DateTime-type value written in place.
-                FchVenc = new XmlDateTime(XmlDateTime.DateType.DateTime);
+                m_FchVenc = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidFchVenc = value;
             }
         }

@@ -99,7 +99,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidTasaImpOtrMnda)
                 {
-                    this.TasaImpOtrMnda = 0;
+                    this.m_TasaImpOtrMnda = 0;
                     m_IsValidTasaImpOtrMnda = value;
                 }
             }

@@ -116,7 +116,7 @@ namespace DocumentoDTE.SiiDte
 					// Assigning through the property also sets the flag to true, so the requested
 					// flag value is written after it and is the value that stays. Nothing happens
 					// when the flag already matches.
-					this.TasaImpOtrMnda = 0;
+					this.m_TasaImpOtrMnda = 0;
 					this.m_IsValidTasaImpOtrMnda = value; 
 				}
 			}

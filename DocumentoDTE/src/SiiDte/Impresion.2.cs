@@ -1061,7 +1061,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != m_IsValidPersonalizado_27) {
-                    this.Personalizado_27 = new XmlDateTime(XmlDateTime.DateType.DateOnly);
+                    this.m_Personalizado_27 = new XmlDateTime(XmlDateTime.DateType.DateOnly);
                     m_IsValidPersonalizado_27 = value;
                 }
             }
@@ -1090,7 +1090,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != m_IsValidPersonalizado_28) {
-                    this.Personalizado_28 = new XmlDateTime(XmlDateTime.DateType.DateOnly);
+                    this.m_Personalizado_28 = new XmlDateTime(XmlDateTime.DateType.DateOnly);
                     m_IsValidPersonalizado_28 = value;
                 }
             }
@@ -1119,7 +1119,7 @@ namespace DocumentoDTE.SiiDte {
             }
             set {
                 if (value != m_IsValidPersonalizado_29) {
-                    this.Personalizado_29 = new XmlDateTime(XmlDateTime.DateType.DateOnly);
+                    this.m_Personalizado_29 = new XmlDateTime(XmlDateTime.DateType.DateOnly);
                     m_IsValidPersonalizado_29 = value;
                 }
             }

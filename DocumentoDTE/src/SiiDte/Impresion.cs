@@ -1302,7 +1302,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_27)
 				{ 
 					// Force new default value to be set
-					Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					// Overwrites the true that the setter call just left. Without this write,
 					// switching presence off would not take effect.
 					m_IsValidPersonalizado_27 = value;
@@ -1340,7 +1340,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_28)
 				{ 
 					// Force new default value to be set
-					Personalizado_28 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_Personalizado_28 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidPersonalizado_28 = value;
 				}
 			}
@@ -1378,7 +1378,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_29)
 				{ 
 					// Force new default value to be set
-					Personalizado_29 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+					m_Personalizado_29 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidPersonalizado_29 = value;
 				}
 			}

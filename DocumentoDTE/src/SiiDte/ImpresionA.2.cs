@@ -1496,7 +1496,7 @@ namespace DocumentoDTE.SiiDte {
             set {
                 if (value != m_IsValidPersonalizado_27) {
 
-                   Personalizado_27 = new global::LiquidTechnologies.Runtime.Net20.XmlDateTime(global::LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+                   m_Personalizado_27 = new global::LiquidTechnologies.Runtime.Net20.XmlDateTime(global::LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 
                    m_IsValidPersonalizado_27  = value;
                 }
@@ -1533,7 +1533,7 @@ namespace DocumentoDTE.SiiDte {
             set {
                 if (value != m_IsValidPersonalizado_28) {
 
-                   Personalizado_28 = new global::LiquidTechnologies.Runtime.Net20.XmlDateTime(global::LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+                   m_Personalizado_28 = new global::LiquidTechnologies.Runtime.Net20.XmlDateTime(global::LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 
                    m_IsValidPersonalizado_28  = value;
                 }
@@ -1570,7 +1570,7 @@ namespace DocumentoDTE.SiiDte {
             set {
                 if (value != m_IsValidPersonalizado_29) {
 
-                   Personalizado_29 = new global::LiquidTechnologies.Runtime.Net20.XmlDateTime(global::LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
+                   m_Personalizado_29 = new global::LiquidTechnologies.Runtime.Net20.XmlDateTime(global::LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 
                    m_IsValidPersonalizado_29  = value;
                 }

@@ -1228,10 +1228,10 @@ namespace DocumentoDTE.SiiDte
 
 
 		/// <summary>
-		/// The FLOAT conversion is declared here while the property holds a decimal. The COLLAPSE
+		/// The Decimal conversion matches the decimal the property holds. The COLLAPSE
 		/// rule matches the other non-text elements.
 		/// </summary>
-		[ElementInfoSeqPrimOpt("Personalizado_24", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_24", null, Conversions.ConversionType.FLOAT, null, WhitespaceUtils.WhitespaceRule.COLLAPSE, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("Personalizado_24", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_24", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.COLLAPSE, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Personalizado_24
 		{
 			// Property Getter for element Personalizado_24 of type decimal 
@@ -1271,7 +1271,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimOpt("Personalizado_25", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_25", null, Conversions.ConversionType.FLOAT, null, WhitespaceUtils.WhitespaceRule.COLLAPSE, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("Personalizado_25", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_25", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.COLLAPSE, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Personalizado_25
 		{
 			// Property Getter for element Personalizado_25 of type decimal 
@@ -1309,7 +1309,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqPrimOpt("Personalizado_26", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_26", null, Conversions.ConversionType.FLOAT, null, WhitespaceUtils.WhitespaceRule.COLLAPSE, "", "-1", "-1", "", "", "", "", "-1")]
+		[ElementInfoSeqPrimOpt("Personalizado_26", "http://www.sii.cl/SiiDte", "IsValidPersonalizado_26", null, Conversions.ConversionType.Decimal, null, WhitespaceUtils.WhitespaceRule.COLLAPSE, "", "-1", "-1", "", "", "", "", "-1")]
 		public decimal Personalizado_26
 		{
 			// Property Getter for element Personalizado_26 of type decimal 
@@ -1390,7 +1390,7 @@ namespace DocumentoDTE.SiiDte
 					// A blank XSDDATE object goes through the setter, so the held date is
 					// overwritten with it. The flag then takes the requested value, so turning it
 					// on gives a present element with a blank date.
-					Personalizado_27 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
+					m_Personalizado_27 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
 					m_IsValidPersonalizado_27 = value;
 				}
 			}
@@ -1431,7 +1431,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// The same reset as the other dates: the value is blanked through the setter
 					// before the flag is stored.
-					Personalizado_28 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
+					m_Personalizado_28 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
 					m_IsValidPersonalizado_28 = value;
 				}
 			}
@@ -1471,7 +1471,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// This blanks the last date. After this step, each of the twenty-nine IsValid
 					// setters has reset its own value the same way.
-					Personalizado_29 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
+					m_Personalizado_29 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
 					m_IsValidPersonalizado_29 = value;
 				}
 			}

@@ -1039,7 +1039,7 @@ public class ImpresionDetalle : EnvioDTE_v10Lib.XmlCommonBase
 		{
 			if (value != this.m_IsValidDetPersonFEC_01)
 			{
-				this.DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
+				this.m_DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
 				this.m_IsValidDetPersonFEC_01 = value;
 			}
 		}
@@ -1079,7 +1079,7 @@ public class ImpresionDetalle : EnvioDTE_v10Lib.XmlCommonBase
 		{
 			if (value != this.m_IsValidDetPersonFEC_02)
 			{
-				this.DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.Date);
+				this.m_DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.Date);
 				this.m_IsValidDetPersonFEC_02 = value;
 			}
 		}

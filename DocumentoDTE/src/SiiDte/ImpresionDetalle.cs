@@ -940,7 +940,7 @@ namespace DocumentoDTE.SiiDte
          {
             // The reset builds a fresh Date-typed instance and passes it through the setter, which
             // copies its value into the existing field object.
-            DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
+            m_DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
             m_IsValidDetPersonFEC_01 = value;
          }
       }
@@ -980,7 +980,7 @@ namespace DocumentoDTE.SiiDte
          // Date-typed instance, not the date held before the flag was turned off.
          if(value != m_IsValidDetPersonFEC_02)
          {
-            DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.Date);
+            m_DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.Date);
             m_IsValidDetPersonFEC_02 = value;
          }
       }

@@ -774,7 +774,7 @@ namespace DocumentoDTE.SiiDte
                   }
                   set {
                      if (value != m_IsValidDetPersonFEC_01){
-                        DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
+                        m_DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
                         m_IsValidDetPersonFEC_01 = value;
                      }
                   }
@@ -803,7 +803,7 @@ namespace DocumentoDTE.SiiDte
                   }
                   set {
                      if (value != m_IsValidDetPersonFEC_02){
-                        DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.Date);
+                        m_DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.Date);
                         m_IsValidDetPersonFEC_02 = value;
                      }
                   }

@@ -867,7 +867,7 @@ namespace DocumentoDTE.SiiDte {
                     // The reset passes a fresh date-type instance through the setter, which runs
                     // the index 19 check and sets the flag to true. The next line then stores the
                     // requested flag.
-                    DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.XmlDate);
+                    m_DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.XmlDate);
                     m_IsValidDetPersonFEC_01 = value;
                 }
             }
@@ -903,7 +903,7 @@ namespace DocumentoDTE.SiiDte {
                 {
                     // Turning this element off or on always leaves a fresh date-type value stored,
                     // never the previous date.
-                    DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.XmlDate);
+                    m_DetPersonFEC_02 = new XmlDateTime(XmlDateTime.DateType.XmlDate);
                     m_IsValidDetPersonFEC_02 = value;
                 }
             }

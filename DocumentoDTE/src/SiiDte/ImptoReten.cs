@@ -111,7 +111,7 @@ namespace DocumentoDTE.SiiDte
 					// The property setter sets the flag to true, so the requested flag value is
 					// written afterwards and wins. A repeated request with the same value changes
 					// nothing.
-					this.TasaImp = 0;
+					this.m_TasaImp = 0;
 					this.m_IsValidTasaImp = value; 
 				}
 			}

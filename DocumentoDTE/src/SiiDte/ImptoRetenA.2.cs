@@ -99,7 +99,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if(value != m_IsValidTasaImp)
                 {
-                    this.TasaImp = 0;
+                    this.m_TasaImp = 0;
                     m_IsValidTasaImp = value;
                 }
             }

@@ -111,7 +111,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// The assignment above raises the flag, so this line then stores the requested
 					// state.
-					this.TasaImp = 0;
+					this.m_TasaImp = 0;
 					this.m_IsValidTasaImp = value; 
 				}
 			}

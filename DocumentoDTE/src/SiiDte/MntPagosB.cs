@@ -209,7 +209,7 @@ namespace DocumentoDTE.SiiDte
 					// through the setter, and that setter raises the flag. The flag is assigned
 					// afterwards so that the requested value wins. Setting the flag to its current
 					// value changes nothing.
-					GlosaPagos = "";
+					m_GlosaPagos = "";
 					m_IsValidGlosaPagos = value;
 				}
 			}

@@ -209,7 +209,7 @@ namespace DocumentoDTE.SiiDte
 					// setter, which runs the check and raises the flag. The next line then
 					// overwrites the flag with the requested value, so these two lines must stay
 					// in this order.
-					TpoCambio = 0;
+					m_TpoCambio = 0;
 					m_IsValidTpoCambio = value;
 				}
 			}
@@ -267,7 +267,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Same reset as IsValidTpoCambio: the value becomes 0, and the flag ends at
 					// the value passed in.
-					MntNetoOtrMnda = 0;
+					m_MntNetoOtrMnda = 0;
 					m_IsValidMntNetoOtrMnda = value;
 				}
 			}
@@ -320,7 +320,7 @@ namespace DocumentoDTE.SiiDte
 				if (! (value == m_IsValidMntExeOtrMnda))
 				{
 					// Writes 0 through the setter, then leaves the flag at the requested value.
-					MntExeOtrMnda = 0;
+					m_MntExeOtrMnda = 0;
 					m_IsValidMntExeOtrMnda = value;
 				}
 			}
@@ -373,7 +373,7 @@ namespace DocumentoDTE.SiiDte
 				if (! (value == m_IsValidMntFaeCarneOtrMnda))
 				{
 					// Writes 0 through the setter, then leaves the flag at the requested value.
-					MntFaeCarneOtrMnda = 0;
+					m_MntFaeCarneOtrMnda = 0;
 					m_IsValidMntFaeCarneOtrMnda = value;
 				}
 			}
@@ -426,7 +426,7 @@ namespace DocumentoDTE.SiiDte
 				if (! (value == m_IsValidMntMargComOtrMnda))
 				{
 					// Writes 0 through the setter, then leaves the flag at the requested value.
-					MntMargComOtrMnda = 0;
+					m_MntMargComOtrMnda = 0;
 					m_IsValidMntMargComOtrMnda = value;
 				}
 			}
@@ -479,7 +479,7 @@ namespace DocumentoDTE.SiiDte
 				if (! (value == m_IsValidIVAOtrMnda))
 				{
 					// Writes 0 through the setter, then leaves the flag at the requested value.
-					IVAOtrMnda = 0;
+					m_IVAOtrMnda = 0;
 					m_IsValidIVAOtrMnda = value;
 				}
 			}
@@ -546,7 +546,7 @@ namespace DocumentoDTE.SiiDte
 				if (! (value == m_IsValidIVANoRetOtrMnda))
 				{
 					// Writes 0 through the setter, then leaves the flag at the requested value.
-					IVANoRetOtrMnda = 0;
+					m_IVANoRetOtrMnda = 0;
 					m_IsValidIVANoRetOtrMnda = value;
 				}
 			}

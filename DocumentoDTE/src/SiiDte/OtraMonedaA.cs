@@ -157,7 +157,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// A change of the flag in either direction stores 0 through the setter, which
 					// raises the flag; the next line then sets the flag to the requested value.
-					TpoCambio = 0;
+					m_TpoCambio = 0;
 					m_IsValidTpoCambio = value;
 				}
 			}
@@ -214,7 +214,7 @@ namespace DocumentoDTE.SiiDte
 				if (! (value == m_IsValidMntExeOtrMnda))
 				{
 					// Writes 0 through the setter, then leaves the flag at the requested value.
-					MntExeOtrMnda = 0;
+					m_MntExeOtrMnda = 0;
 					m_IsValidMntExeOtrMnda = value;
 				}
 			}

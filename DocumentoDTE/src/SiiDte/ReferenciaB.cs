@@ -211,7 +211,7 @@ namespace DocumentoDTE.SiiDte
             // before the flag takes the requested value.
             if (value != m_IsValidRUTOtr)
             {
-               RUTOtr = "";
+               m_RUTOtr = "";
                m_IsValidRUTOtr = value;
             }
          }
@@ -244,7 +244,7 @@ namespace DocumentoDTE.SiiDte
             // the flag is then overwritten with the requested value.
             if (value != m_IsValidIdAdicOtr)
             {
-               IdAdicOtr = "";
+               m_IdAdicOtr = "";
                m_IsValidIdAdicOtr = value;
             }
          }

@@ -171,7 +171,7 @@ namespace DocumentoDTE.SiiDte
       {
         if( value != m_IsValidRUTOtr )
         {
-          RUTOtr = "";
+          m_RUTOtr = "";
           m_IsValidRUTOtr = value;
         }
       }
@@ -673,7 +673,7 @@ namespace DocumentoDTE.SiiDte
       {
         if( value != m_IsValidRUTOtr )
         {
-          RUTOtr = "";
+          m_RUTOtr = "";
           m_IsValidRUTOtr = value;
         }
       }
@@ -709,7 +709,7 @@ namespace DocumentoDTE.SiiDte
       {
         if( value != m_IsValidIdAdicOtr )
         {
-          IdAdicOtr = "";
+          m_IdAdicOtr = "";
           m_IsValidIdAdicOtr = value;
         }
       }

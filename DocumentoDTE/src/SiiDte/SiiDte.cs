@@ -167,7 +167,7 @@ namespace DocumentoDTE.SiiDte {
 
       set {
         if ((value != this.m_IsValidValorDROtrMnda)) {
-          this.ValorDROtrMnda = (decimal)0;
+          this.m_ValorDROtrMnda = (decimal)0;
           this.m_IsValidValorDROtrMnda = value;
         }
       }

@@ -526,7 +526,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidTpoCambio)
                 {
-                    this.TpoCambio = 0M;
+                    this.m_TpoCambio = 0M;
                     this.m_IsValidTpoCambio = value;
                 }
             }
@@ -568,7 +568,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidMntNetoOtrMnda)
                 {
-                    this.MntNetoOtrMnda = 0M;
+                    this.m_MntNetoOtrMnda = 0M;
                     this.m_IsValidMntNetoOtrMnda = value;
                 }
             }
@@ -610,7 +610,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidMntExeOtrMnda)
                 {
-                    this.MntExeOtrMnda = 0M;
+                    this.m_MntExeOtrMnda = 0M;
                     this.m_IsValidMntExeOtrMnda = value;
                 }
             }
@@ -652,7 +652,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidMntFaeCarneOtrMnda)
                 {
-                    this.MntFaeCarneOtrMnda = 0M;
+                    this.m_MntFaeCarneOtrMnda = 0M;
                     this.m_IsValidMntFaeCarneOtrMnda = value;
                 }
             }
@@ -694,7 +694,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidMntMargComOtrMnda)
                 {
-                    this.MntMargComOtrMnda = 0M;
+                    this.m_MntMargComOtrMnda = 0M;
                     this.m_IsValidMntMargComOtrMnda = value;
                 }
             }
@@ -736,7 +736,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidIVAOtrMnda)
                 {
-                    this.IVAOtrMnda = 0M;
+                    this.m_IVAOtrMnda = 0M;
                     this.m_IsValidIVAOtrMnda = value;
                 }
             }
@@ -789,7 +789,7 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != this.m_IsValidIVANoRetOtrMnda)
                 {
-                    this.IVANoRetOtrMnda = 0M;
+                    this.m_IVANoRetOtrMnda = 0M;
                     this.m_IsValidIVANoRetOtrMnda = value;
                 }
             }

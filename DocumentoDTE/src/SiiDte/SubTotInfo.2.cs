@@ -140,7 +140,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidOrdenSTI)
 				{
-					OrdenSTI = (LiquidTechnologies.Runtime.Net20.BigInteger)0;
+					m_OrdenSTI = (LiquidTechnologies.Runtime.Net20.BigInteger)0;
 					m_IsValidOrdenSTI = value;
 				}
 			}
@@ -173,7 +173,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotNetoSTI)
 				{
-					SubTotNetoSTI = decimal.Zero;
+					m_SubTotNetoSTI = decimal.Zero;
 					m_IsValidSubTotNetoSTI = value;
 				}
 			}
@@ -206,7 +206,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotIVASTI)
 				{
-					SubTotIVASTI = decimal.Zero;
+					m_SubTotIVASTI = decimal.Zero;
 					m_IsValidSubTotIVASTI = value;
 				}
 			}
@@ -239,7 +239,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotAdicSTI)
 				{
-					SubTotAdicSTI = decimal.Zero;
+					m_SubTotAdicSTI = decimal.Zero;
 					m_IsValidSubTotAdicSTI = value;
 				}
 			}
@@ -272,7 +272,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotExeSTI)
 				{
-					SubTotExeSTI = decimal.Zero;
+					m_SubTotExeSTI = decimal.Zero;
 					m_IsValidSubTotExeSTI = value;
 				}
 			}
@@ -305,7 +305,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidValSubtotSTI)
 				{
-					ValSubtotSTI = decimal.Zero;
+					m_ValSubtotSTI = decimal.Zero;
 					m_IsValidValSubtotSTI = value;
 				}
 			}

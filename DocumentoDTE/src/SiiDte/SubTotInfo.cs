@@ -231,7 +231,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidOrdenSTI)
 				{
-					OrdenSTI = 0;
+					m_OrdenSTI = 0;
 					m_IsValidOrdenSTI = value;
 				}
 			}
@@ -274,7 +274,7 @@ namespace DocumentoDTE.SiiDte
 					// Resetting through the setter zeroes the amount. The next line decides the
 					// final flag, so turning the flag on yields 0 and turning it off hides the
 					// value again.
-					SubTotNetoSTI = 0m;
+					m_SubTotNetoSTI = 0m;
 					m_IsValidSubTotNetoSTI = value;
 				}
 			}
@@ -316,7 +316,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// Only a change of state resets the value, so setting the flag to its current
 					// value keeps the stored amount.
-					SubTotIVASTI = 0m;
+					m_SubTotIVASTI = 0m;
 					m_IsValidSubTotIVASTI = value;
 				}
 			}
@@ -357,7 +357,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// As with the other flags, the value is cleared through the setter, then the
 					// flag is written last.
-					SubTotAdicSTI = 0m;
+					m_SubTotAdicSTI = 0m;
 					m_IsValidSubTotAdicSTI = value;
 				}
 			}
@@ -399,7 +399,7 @@ namespace DocumentoDTE.SiiDte
 				{
 					// The flag is written after the reset so the reset's own flag change does not
 					// stick.
-					SubTotExeSTI = 0m;
+					m_SubTotExeSTI = 0m;
 					m_IsValidSubTotExeSTI = value;
 				}
 			}
@@ -440,7 +440,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidValSubtotSTI)
 				{
 					// Same reset-then-flag order as the other optional amounts.
-					ValSubtotSTI = 0m;
+					m_ValSubtotSTI = 0m;
 					m_IsValidValSubtotSTI = value;
 				}
 			}

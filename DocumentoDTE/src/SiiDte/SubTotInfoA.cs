@@ -186,7 +186,7 @@ namespace DocumentoDTE.SiiDte
       // Acts only when the flag actually changes. It first stores 0 through the OrdenSTI setter,
       // which also raises the flag, and then overwrites the flag with the requested value. For
       // example, setting false on a true flag leaves OrdenSTI at 0 with its flag false.
-      set { if (value != m_IsValidOrdenSTI) { OrdenSTI = 0; m_IsValidOrdenSTI = value; } }
+      set { if (value != m_IsValidOrdenSTI) { m_OrdenSTI = 0; m_IsValidOrdenSTI = value; } }
     }
     // Property for element SubTotNetoSTI
     // Path to element/attribute: http://www.sii.cl/SiiDte:SubTotInfo (L:192 C:11)
@@ -205,7 +205,7 @@ namespace DocumentoDTE.SiiDte
       get { return m_IsValidSubTotNetoSTI; }
       // The same reset-then-assign order as IsValidOrdenSTI: the stored amount becomes 0 whether
       // the flag is turned on or off.
-      set { if (value != m_IsValidSubTotNetoSTI) { SubTotNetoSTI = 0; m_IsValidSubTotNetoSTI = value; } }
+      set { if (value != m_IsValidSubTotNetoSTI) { m_SubTotNetoSTI = 0; m_IsValidSubTotNetoSTI = value; } }
     }
     // Property for element SubTotIVASTI
     // Path to element/attribute: http://www.sii.cl/SiiDte:SubTotInfo (L:192 C:11)
@@ -224,7 +224,7 @@ namespace DocumentoDTE.SiiDte
       get { return m_IsValidSubTotIVASTI; }
       // Turning the flag on without a later assignment leaves the tax amount present with the
       // value 0.
-      set { if (value != m_IsValidSubTotIVASTI) { SubTotIVASTI = 0; m_IsValidSubTotIVASTI = value; } }
+      set { if (value != m_IsValidSubTotIVASTI) { m_SubTotIVASTI = 0; m_IsValidSubTotIVASTI = value; } }
     }
     // Property for element SubTotAdicSTI
     // Path to element/attribute: http://www.sii.cl/SiiDte:SubTotInfo (L:192 C:11)
@@ -243,7 +243,7 @@ namespace DocumentoDTE.SiiDte
       get { return m_IsValidSubTotAdicSTI; }
       // Clearing this flag removes the additional amount from the section and resets its stored
       // value to 0.
-      set { if (value != m_IsValidSubTotAdicSTI) { SubTotAdicSTI = 0; m_IsValidSubTotAdicSTI = value; } }
+      set { if (value != m_IsValidSubTotAdicSTI) { m_SubTotAdicSTI = 0; m_IsValidSubTotAdicSTI = value; } }
     }
     // Property for element SubTotExeSTI
     // Path to element/attribute: http://www.sii.cl/SiiDte:SubTotInfo (L:192 C:11)
@@ -261,7 +261,7 @@ namespace DocumentoDTE.SiiDte
     {
       get { return m_IsValidSubTotExeSTI; }
       // The same pattern applies to the exempt amount, with restriction index 6.
-      set { if (value != m_IsValidSubTotExeSTI) { SubTotExeSTI = 0; m_IsValidSubTotExeSTI = value; } }
+      set { if (value != m_IsValidSubTotExeSTI) { m_SubTotExeSTI = 0; m_IsValidSubTotExeSTI = value; } }
     }
     // Property for element ValSubtotSTI
     // Path to element/attribute: http://www.sii.cl/SiiDte:SubTotInfo (L:192 C:11)
@@ -280,7 +280,7 @@ namespace DocumentoDTE.SiiDte
     {
       get { return m_IsValidValSubtotSTI; }
       // After the flag is cleared, reading ValSubtotSTI throws until a new value is assigned.
-      set { if (value != m_IsValidValSubtotSTI) { ValSubtotSTI = 0; m_IsValidValSubtotSTI = value; } }
+      set { if (value != m_IsValidValSubtotSTI) { m_ValSubtotSTI = 0; m_IsValidValSubtotSTI = value; } }
     }
     // Property for element LineasDeta
     // Path to element/attribute: http://www.sii.cl/SiiDte:SubTotInfo (L:192 C:11)

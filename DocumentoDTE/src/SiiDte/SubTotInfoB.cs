@@ -184,7 +184,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidOrdenSTI)
 				{
-					OrdenSTI = 0;
+					m_OrdenSTI = 0;
 					m_IsValidOrdenSTI = value;
 				}
 			}
@@ -217,7 +217,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotNetoSTI)
 				{
-					SubTotNetoSTI = 0.0M;
+					m_SubTotNetoSTI = 0.0M;
 					m_IsValidSubTotNetoSTI = value;
 				}
 			}
@@ -250,7 +250,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotIVASTI)
 				{
-					SubTotIVASTI = 0.0M;
+					m_SubTotIVASTI = 0.0M;
 					m_IsValidSubTotIVASTI = value;
 				}
 			}
@@ -283,7 +283,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotAdicSTI)
 				{
-					SubTotAdicSTI = 0.0M;
+					m_SubTotAdicSTI = 0.0M;
 					m_IsValidSubTotAdicSTI = value;
 				}
 			}
@@ -316,7 +316,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotExeSTI)
 				{
-					SubTotExeSTI = 0.0M;
+					m_SubTotExeSTI = 0.0M;
 					m_IsValidSubTotExeSTI = value;
 				}
 			}
@@ -349,7 +349,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidValSubtotSTI)
 				{
-					ValSubtotSTI = 0.0M;
+					m_ValSubtotSTI = 0.0M;
 					m_IsValidValSubtotSTI = value;
 				}
 			}

@@ -136,7 +136,7 @@ namespace DocumentoDTE.SiiDte
         // true makes it present with value 0.
         if (value != this.m_IsValidCodTpoBultos)
         {
-          this.CodTpoBultos = (BigInteger)0;
+          this.m_CodTpoBultos = (BigInteger)0;
           this.m_IsValidCodTpoBultos = value;
         }
       }
@@ -171,7 +171,7 @@ namespace DocumentoDTE.SiiDte
       {
         if (value != this.m_IsValidCantBultos)
         {
-          this.CantBultos = (BigInteger)0;
+          this.m_CantBultos = (BigInteger)0;
           this.m_IsValidCantBultos = value;
         }
       }

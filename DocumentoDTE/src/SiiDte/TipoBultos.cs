@@ -159,7 +159,7 @@ namespace DocumentoDTE.SiiDte
                 // Example: flag true with value 7, then set false: value 0, flag false.
                 if (value != m_IsValidCodTpoBultos)
                 {
-                    CodTpoBultos = 0L;
+                    m_CodTpoBultos = 0L;
                     m_IsValidCodTpoBultos = value;
                 }
             }
@@ -198,7 +198,7 @@ namespace DocumentoDTE.SiiDte
                 {
                     // Same reset path as IsValidCodTpoBultos: the zero goes through the index 1
                     // check before the flag takes its new state.
-                    CantBultos = 0L;
+                    m_CantBultos = 0L;
                     m_IsValidCantBultos = value;
                 }
             }

@@ -129,7 +129,7 @@ namespace DocumentoDTE.SiiDte
         // flag with the requested value.
         if (value != this.m_IsValidCodTpoBultos)
         {
-          this.CodTpoBultos = (BigInteger)0;
+          this.m_CodTpoBultos = (BigInteger)0;
           this.m_IsValidCodTpoBultos = value;
         }
       }
@@ -164,7 +164,7 @@ namespace DocumentoDTE.SiiDte
       {
         if (value != this.m_IsValidCantBultos)
         {
-          this.CantBultos = (BigInteger)0;
+          this.m_CantBultos = (BigInteger)0;
           this.m_IsValidCantBultos = value;
         }
       }

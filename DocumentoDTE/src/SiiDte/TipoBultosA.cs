@@ -153,7 +153,7 @@ namespace DocumentoDTE.SiiDte
                 // with 12, set false: 0 stored, flag false.
                 if (value != m_IsValidCodTpoBultos)
                 {
-                    CodTpoBultos = 0L;
+                    m_CodTpoBultos = 0L;
                     m_IsValidCodTpoBultos = value;
                 }
             }
@@ -192,7 +192,7 @@ namespace DocumentoDTE.SiiDte
                 {
                     // Resets through CantBultos, so the zero is checked at index 1 before the flag
                     // changes.
-                    CantBultos = 0L;
+                    m_CantBultos = 0L;
                     m_IsValidCantBultos = value;
                 }
             }

@@ -471,7 +471,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 				// Resets with a decimal zero to match the field's type. As with the integer
 				// amounts, the zero passes through the checked setter before the flag is
 				// overwritten.
-				TasaIVA = 0m;
+				m_TasaIVA = 0m;
 				m_IsValidTasaIVA = value ;
 			}
 		}
@@ -655,7 +655,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 			if( value != m_IsValidIVANoRet)
 			{
 				// Turning IVANoRet off stores 0 through the checked setter, then clears the flag.
-				IVANoRet = 0;
+				m_IVANoRet = 0;
 				m_IsValidIVANoRet = value ;
 			}
 		}

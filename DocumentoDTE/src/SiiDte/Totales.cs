@@ -309,7 +309,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 			{ 
 				// Resets with a decimal zero, which goes through the same index 4 check as any
 				// value a caller assigns.
-				TasaIVA = 0.0M;
+				m_TasaIVA = 0.0M;
 				m_IsValidTasaIVA = value;
 			}
 		}
@@ -451,7 +451,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 		{ 
 			if (value != m_IsValidIVANoRet)
 			{ 
-				IVANoRet = (BigInteger)0;
+				m_IVANoRet = (BigInteger)0;
 				m_IsValidIVANoRet = value;
 			}
 		}

@@ -278,7 +278,7 @@ namespace DocumentoDTE.SiiDte
             { 
                 if (value != m_IsValidTasaIVA)
                 {
-                    TasaIVA = 0;
+                    m_TasaIVA = 0;
                     m_IsValidTasaIVA = value;
                 }
             }

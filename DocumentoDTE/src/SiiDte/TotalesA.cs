@@ -230,7 +230,7 @@ namespace DocumentoDTE.SiiDte
 			{ 
 				if ( value != m_IsValidTasaIVA ) 
 				{
-					TasaIVA = (decimal)0;
+					m_TasaIVA = (decimal)0;
 					m_IsValidTasaIVA = value;
 				}
 			}

@@ -189,7 +189,7 @@ namespace DocumentoDTE.SiiDte {
             set {
                 // Clearing the flag blanks the value the same way as IsValidPatente does.
                 if ((value != m_IsValidRUTTrans)) {
-                    RUTTrans = ("");
+                    m_RUTTrans = ("");
                     m_IsValidRUTTrans = value;
                 }
             }

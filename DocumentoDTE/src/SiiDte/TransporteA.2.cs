@@ -152,7 +152,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if(value != m_IsValidRUTTrans)
 				{
-					RUTTrans = "";
+					m_RUTTrans = "";
 					m_IsValidRUTTrans = value;
 				}
 			}		

@@ -228,7 +228,7 @@ namespace DocumentoDTE.SiiDte
 				// setter, including its restriction check at index 1.
 				if ((value != m_IsValidRUTTrans))
 				{
-					RUTTrans = "";
+					m_RUTTrans = "";
 					m_IsValidRUTTrans = value;
 				}
 			}

@@ -810,7 +810,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidFchDoc) 
 				{
-					this.FchDoc = new XmlDateTime(XmlDateTime.DateType.Date);
+					this.m_FchDoc = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchDoc = value;
 				}
 			}
@@ -853,7 +853,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidCdgSIISucur) 
 				{
-					this.CdgSIISucur = 0;
+					this.m_CdgSIISucur = 0;
 					this.m_IsValidCdgSIISucur = value;
 				}
 			}
@@ -897,7 +897,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidRUTDoc) 
 				{
-					this.RUTDoc = "";
+					this.m_RUTDoc = "";
 					this.m_IsValidRUTDoc = value;
 				}
 			}
@@ -1050,7 +1050,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidFolioDocRef) 
 				{
-					this.FolioDocRef = 0;
+					this.m_FolioDocRef = 0;
 					this.m_IsValidFolioDocRef = value;
 				}
 			}

@@ -248,7 +248,7 @@ namespace LibCV.SiiDte
 			{
 			    if	(value != m_IsValidNumId)
 			    {
-			        NumId ="";
+			        m_NumId ="";
 			        m_IsValidNumId  = value;
 			    }
 			}
@@ -296,7 +296,7 @@ namespace LibCV.SiiDte
 			{
 			    if	(value != m_IsValidNacionalidad)
 			    {
-			        Nacionalidad ="";
+			        m_Nacionalidad ="";
 			        m_IsValidNacionalidad  = value;
 			    }
 			}

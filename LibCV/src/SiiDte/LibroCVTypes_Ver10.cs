@@ -315,7 +315,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidTotOpIVANoRec)
 				{
-					this.TotOpIVANoRec = (LiquidTechnologies.Runtime.Net20.BigInteger)0;
+					this.m_TotOpIVANoRec = (LiquidTechnologies.Runtime.Net20.BigInteger)0;
 					this.m_IsValidTotOpIVANoRec = value;
 				}
 			}
@@ -1121,7 +1121,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != this.m_IsValidFctImpAdic)
 				{
-					this.FctImpAdic = new decimal();
+					this.m_FctImpAdic = new decimal();
 					this.m_IsValidFctImpAdic = value;
 				}
 			}

@@ -296,7 +296,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotAnulado)
 				{
-					TotAnulado = (BigInteger)0;
+					m_TotAnulado = (BigInteger)0;
 					m_IsValidTotAnulado = value;
 				}
 			}
@@ -336,7 +336,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpExe)
 				{
-					TotOpExe = (BigInteger)0;
+					m_TotOpExe = (BigInteger)0;
 					m_IsValidTotOpExe = value;
 				}
 			}
@@ -404,7 +404,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpIVARec)
 				{
-					TotOpIVARec = (BigInteger)0;
+					m_TotOpIVARec = (BigInteger)0;
 					m_IsValidTotOpIVARec = value;
 				}
 			}
@@ -458,7 +458,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpActivoFijo)
 				{
-					TotOpActivoFijo = (BigInteger)0;
+					m_TotOpActivoFijo = (BigInteger)0;
 					m_IsValidTotOpActivoFijo = value;
 				}
 			}
@@ -587,7 +587,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpIVAUsoComun)
 				{
-					TotOpIVAUsoComun = (BigInteger)0;
+					m_TotOpIVAUsoComun = (BigInteger)0;
 					m_IsValidTotOpIVAUsoComun = value;
 				}
 			}
@@ -667,7 +667,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidFctProp)
 				{
-					FctProp = (decimal)0;
+					m_FctProp = (decimal)0;
 					m_IsValidFctProp = value;
 				}
 			}
@@ -956,7 +956,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpIVARetTotal)
 				{
-					TotOpIVARetTotal = (BigInteger)0;
+					m_TotOpIVARetTotal = (BigInteger)0;
 					m_IsValidTotOpIVARetTotal = value;
 				}
 			}
@@ -1036,7 +1036,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpIVARetParcial)
 				{
-					TotOpIVARetParcial = (BigInteger)0;
+					m_TotOpIVARetParcial = (BigInteger)0;
 					m_IsValidTotOpIVARetParcial = value;
 				}
 			}
@@ -1231,7 +1231,7 @@ namespace LibCV.SiiDte
 			{
 				if (value != m_IsValidTotOpIVANoRetenido)
 				{
-					TotOpIVANoRetenido = (BigInteger)0;
+					m_TotOpIVANoRetenido = (BigInteger)0;
 					m_IsValidTotOpIVANoRetenido = value;
 				}
 			}

@@ -256,7 +256,7 @@ namespace LibCV.SiiDte
 			{
 				if(value != m_IsValidNroSegmento)
 				{
-					NroSegmento = (BigInteger) 0;
+					m_NroSegmento = (BigInteger) 0;
 					m_IsValidNroSegmento = value;
 				}
 			}
@@ -294,7 +294,7 @@ namespace LibCV.SiiDte
 			{
 				if(value != m_IsValidFolioNotificacion)
 				{
-					FolioNotificacion = (BigInteger) 0;
+					m_FolioNotificacion = (BigInteger) 0;
 					m_IsValidFolioNotificacion = value;
 				}
 			}
