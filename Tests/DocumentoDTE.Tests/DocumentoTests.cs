@@ -195,6 +195,14 @@ namespace DocumentoDTE.Tests
         {
             Receptor re = new Receptor();
             Assert.Throws<LtInvalidStateException>(() => re.GiroRecep);
+            // the presence flag turns on and off even where the empty value breaks the facets
+            IdDoc id = new IdDoc();
+            id.IsValidFmaPagExp = true;
+            id.IsValidFmaPagExp = false;
+            Assert.Throws<LtInvalidStateException>(() => id.FmaPagExp);
+            Referencia rf = new Referencia();
+            rf.IsValidRUTOtr = true;
+            Assert.True(rf.IsValidRUTOtr);
         }
 
         [Fact]

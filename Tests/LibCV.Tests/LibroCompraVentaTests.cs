@@ -64,6 +64,8 @@ namespace LibCV.Tests
             Assert.Equal(Enumerations.Caratula_TipoOperacion.COMPRA, c.TipoOperacion);
             Assert.Equal(Enumerations.Caratula_TipoEnvio.TOTAL, c.TipoEnvio);
             Assert.False(c.IsValidNroSegmento);
+            c.IsValidNroSegmento = true;
+            Assert.True(c.IsValidNroSegmento);
 
             TotalesPeriodo t = Assert.Single(envio.ResumenPeriodo.TotalesPeriodo);
             Assert.Equal(Enumerations.DoctoType.n61, t.TpoDoc);
