@@ -285,8 +285,8 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidCodModVenta
 	{
 		get { return m_IsValidCodModVenta; }
-		// Changing the flag goes through the value setter first. Going from false to true stores 0
-		// and marks it present. Going from true to false stores 0, then clears the flag. Assigning
+		// Changing the flag first stores 0 straight in the field, with no check. Going from false to
+		// true leaves 0 present. Going from true to false stores 0, then clears the flag. Assigning
 		// the flag the value it already has changes nothing, so an existing value is kept.
 		set { if (value != m_IsValidCodModVenta) { m_CodModVenta = 0; m_IsValidCodModVenta = value; } }
 	}
@@ -345,8 +345,8 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidTotClauVenta
 	{
 		get { return m_IsValidTotClauVenta; }
-		// The reset goes through the setter with default(decimal), which is 0m. The index 2 check
-		// therefore sees 0 before the flag takes its new value.
+		// The reset writes default(decimal), which is 0m, straight to the field. The index 2 check
+		// does not run, so 0 is stored before the flag takes its new value.
 		set { if (value != m_IsValidTotClauVenta) { m_TotClauVenta = default(decimal); m_IsValidTotClauVenta = value; } }
 	}
 
@@ -434,8 +434,8 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidRUTCiaTransp
 	{
 		get { return m_IsValidRUTCiaTransp; }
-		// Toggling the flag stores "" through the setter, and the check at index 5 sees that empty
-		// string first.
+		// Toggling the flag stores "" straight in the field, and the check at index 5 never sees
+		// that empty string.
 		set { if (value != m_IsValidRUTCiaTransp) { m_RUTCiaTransp = ""; m_IsValidRUTCiaTransp = value; } }
 	}
 
@@ -913,7 +913,7 @@ get { return  "http://www.sii.cl/SiiDte";}
 	public bool IsValidMntSeguro
 	{
 		get { return m_IsValidMntSeguro; }
-		// Dropping the amount resets it to 0m through the setter before the flag is cleared.
+		// Dropping the amount resets its field to 0m directly before the flag is cleared.
 		set { if (value != m_IsValidMntSeguro) { m_MntSeguro = default(decimal); m_IsValidMntSeguro = value; } }
 	}
 

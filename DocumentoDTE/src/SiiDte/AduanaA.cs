@@ -3,7 +3,7 @@
  * Aduana element in the SII namespace. Each optional scalar is a pair of a value field and a flag.
  * A setter passes the value to CheckElementRestriction with its sequence index, stores it and
  * raises the flag. A getter throws LtInvalidStateException while the flag is down, and the IsValid
- * properties move that flag after resetting the value through the public setter. Init returns
+ * properties move that flag after resetting the value, directly or through the setter. Init returns
  * every pair to its default with the flag down and builds an empty package collection; Clone
  * rebuilds a new instance field by field.
  */
@@ -158,10 +158,10 @@ namespace  DocumentoDTE.SiiDte
 			}
 			set
 			{
-				// The reset goes through the public setter, which forces the flag true and also
-				// runs the restriction check on 0. The flag is therefore written last, so it wins.
-				// Example: setting false on a present value 5 stores 0, briefly sets the flag
-				// true, then leaves it false.
+				// The reset writes 0 straight to the field, so no restriction check runs and the
+				// flag is untouched until the assignment after it sets the requested value.
+				// Example: setting false on a present value 5 stores 0, then leaves the flag
+				// false.
 				if (value != m_IsValidCodModVenta)
 				{
 					m_CodModVenta = 0;
@@ -1218,7 +1218,7 @@ namespace  DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidCodPaisDestin)
 				{
-					// As with every flag, the reset to 0 runs through the setter, and the final
+					// The reset writes 0 straight to the field, skipping the setter, and the final
 					// flag assignment decides the state.
 					m_CodPaisDestin = 0;
 					m_IsValidCodPaisDestin = value; 

@@ -178,8 +178,8 @@ public class ComisionesA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 		}
 		set
 		{
-			// Only a real change acts. The rate is reset to 0 through its setter, which marks it
-			// present, so the flag is written last. For example, changing true to false leaves 0
+			// Only a real change acts. The rate field is reset to 0 directly, without the check,
+			// and then the flag takes the new value. For example, changing true to false leaves 0
 			// stored, and the getter then throws.
 			if (value != m_IsValidTasaComision)
 			{
@@ -250,7 +250,7 @@ public class ComisionesA : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 		}
 		set
 		{
-			// Same reset pattern, applied to the tax amount.
+			// Same toggle, but the tax amount is reset through its setter, so the flag is written last.
 			if (value != m_IsValidValComIVA)
 			{
 				ValComIVA = 0;

@@ -399,8 +399,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidQtyRef)
 				{
-					// Same reset pattern as IsValidDscItem: the value goes through the setter,
-					// then the flag takes the requested state.
+					// Unlike IsValidDscItem, 0 is written straight to the field, not through the
+					// setter, then the flag takes the requested state.
 					this.m_QtyRef = 0;
 					this.m_IsValidQtyRef = value;
 				}
@@ -551,8 +551,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != this.m_IsValidFchElabor)
 				{
-					// Resets through the setter with a new Date-typed value; the flag is written
-					// afterwards because the setter sets it true.
+					// Stores a new Date-typed value straight in the field, without the setter;
+					// the flag is then written with the requested state.
 					this.m_FchElabor = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchElabor = value;
 				}

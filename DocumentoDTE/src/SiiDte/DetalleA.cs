@@ -365,8 +365,8 @@ namespace DocumentoDTE.SiiDte {
 			{
 				if(value != this.m_IsValidQtyRef)
 				{
-					// The reset value 0 goes through the QtyRef setter, and so through the same
-					// CheckElementRestriction(6, ...) as any caller value.
+					// The reset value 0 is written straight to the field, so it skips the QtyRef
+					// setter and the CheckElementRestriction(6, ...) that caller values go through.
 					this.m_QtyRef = 0;
 					this.m_IsValidQtyRef = value;
 				}
@@ -526,7 +526,7 @@ namespace DocumentoDTE.SiiDte {
 			{
 				if(value != this.m_IsValidFchElabor)
 				{
-					// A new Date-typed XmlDateTime is passed through the setter, so after the
+					// A new Date-typed XmlDateTime is stored directly in the field, so after the
 					// toggle the field holds that empty date and the flag holds the requested
 					// state.
 					this.m_FchElabor = new XmlDateTime(XmlDateTime.DateType.Date);
@@ -549,8 +549,8 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set
 			{
-        // Same pattern as FchElabor, with index 12. The field instance is never replaced, which
-        // Clone relies on when it clones m_FchVencim.
+        // Same pattern as FchElabor, with index 12. The setter never replaces the field instance,
+        // though IsValidFchVencim does, and Clone clones whichever one m_FchVencim holds.
         CheckElementRestriction(12, value);
 				this.m_IsValidFchVencim = true;
 				this.m_FchVencim.SetDateTime(value, this.m_FchVencim.Type);
@@ -566,8 +566,8 @@ namespace DocumentoDTE.SiiDte {
 			{
 				if(value != this.m_IsValidFchVencim)
 				{
-					// Resets to an empty Date-typed value through the setter before the requested
-					// flag state is stored.
+					// Resets to an empty Date-typed value in the field itself, not through the
+					// setter, before the requested flag state is stored.
 					this.m_FchVencim = new XmlDateTime(XmlDateTime.DateType.Date);
 					this.m_IsValidFchVencim = value;
 				}
@@ -642,8 +642,8 @@ namespace DocumentoDTE.SiiDte {
 			{
 				if(value != this.m_IsValidPrcItem)
 				{
-					// The reset value 0 passes through the PrcItem setter and its check, and only
-					// then is the flag overwritten.
+					// The reset value 0 is written straight to the field, not through the PrcItem
+					// setter or its check, and then the flag takes the requested state.
 					this.m_PrcItem = 0;
 					this.m_IsValidPrcItem = value;
 				}

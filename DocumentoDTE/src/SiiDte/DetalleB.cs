@@ -362,10 +362,10 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 		/// <summary>
-		/// Worked case: with the flag false, setting it true runs QtyRef = 0, which checks 0,
-		/// raises the flag and stores 0, and then the flag is set true again. Setting it false
-		/// later stores 0 the same way and then lowers the flag. If the flag already holds the
-		/// requested value, a stored 3.5 is left untouched.
+		/// Worked case: with the flag false, setting it true stores 0 straight in m_QtyRef, with
+		/// no check, and then sets the flag true. Setting it false later stores 0 the same way
+		/// and then lowers the flag. If the flag already holds the requested value, a stored 3.5
+		/// is left untouched.
 		/// </summary>
 		public bool IsValidQtyRef
 		{
@@ -487,15 +487,15 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 		/// <summary>
-		/// Toggling runs an empty Date value through the setter and then applies the requested
-		/// flag. Both turning the flag on and turning it off leave an empty date.
+		/// Toggling stores a new empty Date value straight in the field and then applies the
+		/// requested flag. Both turning the flag on and turning it off leave an empty date.
 		/// </summary>
 		public bool IsValidFchElabor
 		{
 			get { return m_IsValidFchElabor; }
 			set {
 				if(value != m_IsValidFchElabor) {
-					// Because this goes through the public setter, the empty date passes through
+					// Because this writes the field directly, the empty date never passes through
 					// CheckElementRestriction before the flag is set.
 					m_FchElabor = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchElabor = value;

@@ -146,11 +146,10 @@ namespace DocumentoDTE.SiiDte {
 				// Nothing happens when the flag already has the requested value, so the current
 				// value survives.
 				if (value == m_IsValidFctConv ) return;
-				// Convert.ToDecimal of null gives 0, and that zero goes through the FctConv
-				// setter, which runs the check and sets the flag true. The next line then
-				// overwrites the flag. Example: with the value 2.5 present, setting false leaves 0
-				// and false; setting true afterwards leaves 0 and true. If the flag were stored
-				// before this call, the setter would force it back to true.
+				// Convert.ToDecimal of null gives 0, and that zero is written straight to the
+				// field, so no check runs and the flag is untouched. The next line then sets
+				// the flag. Example: with the value 2.5 present, setting false leaves 0
+				// and false; setting true afterwards leaves 0 and true.
 				m_FctConv = System.Convert.ToDecimal(null);
 				m_IsValidFctConv = value;
 				return;
@@ -211,8 +210,8 @@ namespace DocumentoDTE.SiiDte {
 			}
 			set {
 				if (value == m_IsValidRecargoOtrMnda ) return;
-				// RecargoOtrMnda is reset to zero through its own setter before the requested flag
-				// value is stored.
+				// RecargoOtrMnda is reset to zero in its field, bypassing its setter, before the
+				// requested flag value is stored.
 				m_RecargoOtrMnda = System.Convert.ToDecimal(null);
 				m_IsValidRecargoOtrMnda = value;
 				return;

@@ -283,9 +283,9 @@ using LiquidTechnologies.Runtime.Net20;
 			}
 			set{
 				if(value != m_IsValidValorDROtrMnda){
-					// The amount is reset through the ValorDROtrMnda setter, so 0 goes through the
-					// same check and turns the flag on. The next line then sets the flag to the
-					// requested state.
+					// The amount is reset by writing 0 to the field, so the ValorDROtrMnda check
+					// does not run and the flag is untouched. The next line then sets the flag to
+					// the requested state.
 					m_ValorDROtrMnda = 0 ;
 					m_IsValidValorDROtrMnda = value ;
 				}

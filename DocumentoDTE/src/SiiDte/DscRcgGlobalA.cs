@@ -278,8 +278,8 @@ using DocumentoDTE.EnvioDTE_v10Lib;
 			}
 			set{
 				if(value != m_IsValidValorDROtrMnda){
-					// Zero is assigned through the setter, so it is checked and it turns the flag
-					// on before the flag takes the requested value.
+					// Zero is written straight to the field, so it is not checked and the flag
+					// then takes the requested value.
 					m_ValorDROtrMnda = 0 ;
 					m_IsValidValorDROtrMnda = value ;
 				}

@@ -365,8 +365,8 @@ namespace DocumentoDTE.SiiDte
 		{
 			set 
 			{
-				// Same toggle as IsValidCorreoEmisor, but the cleared value is 0 and it is passed
-				// through the CdgSIISucur setter.
+				// Same toggle as IsValidCorreoEmisor, but the cleared value is 0 and it is written
+				// straight to the field, without the CdgSIISucur setter.
 				if( value != m_IsValidCdgSIISucur )
 				{
 					this.m_CdgSIISucur = 0; // Reset integer
@@ -524,8 +524,8 @@ namespace DocumentoDTE.SiiDte
 		}
 		
 		/// <summary>
-		/// Same toggle as the other IsValid properties; it runs the IdAdicEmisor setter with "", so
-		/// the reset goes through the same CheckElementRestriction call as a normal assignment.
+		/// Same toggle as the other IsValid properties, but it writes "" straight to the field, so
+		/// the reset skips the CheckElementRestriction call that a normal assignment runs.
 		/// </summary>
 		public bool IsValidIdAdicEmisor
 		{

@@ -55,8 +55,8 @@ namespace DocumentoDTE.SiiDte
 		protected string m_Sucursal;
 		protected bool m_IsValidCdgSIISucur;
 		/// <summary>
-		/// Optional positive integer. The 0 set in Init only marks the unset state, because the
-		/// flag stays false until the setter runs.
+		/// Optional positive integer. The 0 set in Init marks the unset state while the flag is
+		/// false; setting IsValidCdgSIISucur true leaves that 0 readable.
 		/// </summary>
 		protected BigInteger m_CdgSIISucur;
 		protected string m_DirOrigen;

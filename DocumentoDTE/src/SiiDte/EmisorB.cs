@@ -4,9 +4,9 @@
  * apply whitespace handling and then a positional restriction check before storing. Optional
  * setters check, store and raise their flag, and their getters throw until that flag is set.
  * Clearing or raising a flag through its IsValid property first resets the value to empty or zero
- * through the value setter. Init sets up the empty state that both constructors and Clone start
- * from, and the attributes on each property declare its element name, namespace, conversion and
- * restriction values.
+ * through the value setter (CdgSIISucur and IdAdicEmisor write the field directly). Init sets up
+ * the empty state that both constructors and Clone start from, and the attributes on each property
+ * declare its element name, namespace, conversion and restriction values.
  */
 #pragma warning disable 0108
 using System;

@@ -103,7 +103,7 @@ namespace DocumentoDTE.SiiDte {
 			m_IsValidRUTMandante = true;
 			m_RUTMandante = (string)value; } }
 		/// <summary>
-		/// A toggle assigns an empty string through the setter before storing the new flag, so the
+		/// A toggle writes "" straight to the field before storing the new flag, so the
 		/// value is cleared whichever way the flag moves.
 		/// </summary>
 		public bool IsValidRUTMandante {	get { return m_IsValidRUTMandante; }

@@ -3,7 +3,7 @@
  * and each maps one "SubTotInfo" element in the SiiDte namespace to typed fields. Each required
  * value (NroSTI, GlosaSTI) is a plain field behind a setter that runs CheckElementRestriction
  * before storing. Each optional value pairs a field with an IsValid flag: the value setter raises
- * the flag, the getter throws while it is down, and the flag setter clears the value through the
+ * the flag, the getter throws while it is down, and the flag setter clears the value without the
  * value setter. Init resets every field and builds the LineasDeta collection, so both constructors
  * and Clone depend on it running first.
  */
@@ -255,12 +255,12 @@ namespace DocumentoDTE.SiiDte
 			}
 			set
 			{
-				// Only a real change does anything: setting false while already false makes no
-				// call, and the stored value stays as it is.
+				// Only a real change does anything: setting false while already false writes
+				// nothing, and the stored value stays as it is.
 				if ( value != m_IsValidOrdenSTI )
 				{
-					// Goes through the OrdenSTI setter, which runs the index 2 check and sets the
-					// flag to true before the next line overwrites the flag with the requested
+					// Writes 0 straight to the field, so the index 2 check does not run and the
+					// flag is untouched until the next line stores the requested
 					// value.
 					m_OrdenSTI = (BigInteger)0;
 					// Example: after OrdenSTI = 5, setting this to false writes 0 and then drops
@@ -310,8 +310,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotNetoSTI )
 				{
-					// As with OrdenSTI, clearing the amount goes through the SubTotNetoSTI setter,
-					// so the index 3 check also runs whenever this flag changes.
+					// As with OrdenSTI, clearing the amount skips the SubTotNetoSTI setter, so
+					// the index 3 check does not run when this flag changes.
 					m_SubTotNetoSTI = 0M;
 					m_IsValidSubTotNetoSTI = value;
 				}
@@ -356,7 +356,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotIVASTI )
 				{
-					// Writes 0M through the property setter, which briefly sets the flag true, and
+					// Writes 0M straight to the field, leaving the flag alone, and
 					// then the next line stores the requested state.
 					m_SubTotIVASTI = 0M;
 					m_IsValidSubTotIVASTI = value;
@@ -488,7 +488,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidValSubtotSTI )
 				{
-					// Clearing follows the same path as the other flags: this runs the index 7
+					// Clearing follows the same path as the other flags: this skips the index 7
 					// check, then sets the flag to the requested value.
 					m_ValSubtotSTI = 0M;
 					m_IsValidValSubtotSTI = value;
@@ -742,7 +742,7 @@ namespace DocumentoDTE.SiiDte
 				// not reset an existing value.
 				if ( value != m_IsValidOrdenSTI )
 				{
-					// This value setter call is why changing the flag also runs
+					// This direct field write is why changing the flag does not run
 					// CheckElementRestriction for index 2.
 					m_OrdenSTI = (BigInteger)0;
 					m_IsValidOrdenSTI = value;
@@ -874,8 +874,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotAdicSTI )
 				{
-					// Passes 0M through the setter and then stores the requested flag, as for the
-					// other amounts.
+					// Writes 0M to the field, not through the setter, and then stores the
+					// requested flag, as for the other amounts.
 					m_SubTotAdicSTI = 0M;
 					m_IsValidSubTotAdicSTI = value;
 				}
@@ -918,7 +918,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidSubTotExeSTI )
 				{
-					// The same clearing path as above, through the SubTotExeSTI setter and its
+					// The same clearing path as above, bypassing the SubTotExeSTI setter and its
 					// index 6 check.
 					m_SubTotExeSTI = 0M;
 					m_IsValidSubTotExeSTI = value;
@@ -962,7 +962,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if ( value != m_IsValidValSubtotSTI )
 				{
-					// After this call, reading ValSubtotSTI with the flag false throws, and with
+					// After this write, reading ValSubtotSTI with the flag false throws, and with
 					// the flag true it returns 0M.
 					m_ValSubtotSTI = 0M;
 					m_IsValidValSubtotSTI = value;

@@ -92,8 +92,8 @@ namespace DocumentoDTE.SiiDte
 			}
 			set
 			{
-				// Only a change acts. The value is first reset to "" through the NumId setter,
-				// which raises the flag, and then the flag takes the requested value. Setting true
+				// Only a change acts. The value is first reset to "" in the field directly, not
+				// through the NumId setter, then the flag takes the requested value. Setting true
 				// therefore leaves an empty string, setting false hides the element, and setting
 				// the current value keeps the stored string.
 				if (value != m_IsValidNumId)
@@ -133,8 +133,8 @@ namespace DocumentoDTE.SiiDte
 			}
 			set
 			{
-				// Same sequence as IsValidNumId, with Nacionalidad reset to "" through its own
-				// setter.
+				// Same sequence as IsValidNumId, with Nacionalidad reset to "" directly in its
+				// field rather than through its setter.
 				if (value != m_IsValidNacionalidad)
 				{
 					m_Nacionalidad = "";

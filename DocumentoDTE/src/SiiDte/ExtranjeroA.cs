@@ -183,10 +183,10 @@ namespace DocumentoDTE.SiiDte
 				return m_IsValidNumId;
 			}  
 			set {
-				// Assigning the current flag value does nothing. A real change assigns "" to NumId
-				// through its setter, which runs the check and forces the flag true, so the flag
-				// assignment must stay after that call. Example: true to false leaves m_NumId as
-				// "" with the flag false; false to true leaves "" with the flag true.
+				// Assigning the current flag value does nothing. A real change writes "" straight
+				// to m_NumId, with no check and no change to the flag, and then the flag takes
+				// the requested value. Example: true to false leaves m_NumId as "" with the flag
+				// false; false to true leaves "" with the flag true.
 				if(value != m_IsValidNumId) {
 				
 					// This prop should be nillable but is not set
@@ -252,8 +252,8 @@ namespace DocumentoDTE.SiiDte
 				return m_IsValidNacionalidad;
 			}  
 			set {
-				// Same toggle as IsValidNumId: Nacionalidad is reset to "" through its checked
-				// setter, and only then does the flag take the requested value.
+				// Same toggle as IsValidNumId: m_Nacionalidad is reset to "" directly, without the
+				// check, and then the flag takes the requested value.
 				if(value != m_IsValidNacionalidad) {
 				
 					// This prop should be nillable but is not set
@@ -320,8 +320,8 @@ namespace DocumentoDTE.SiiDte
 				return m_IsValidIdAdicRecep;
 			}  
 			set {
-				// A flag change resets IdAdicRecep to "" through the setter, which raises the
-				// flag; the following assignment then leaves the flag at the requested value.
+				// A flag change resets m_IdAdicRecep to "" directly, without the setter or its
+				// check; the following assignment then sets the flag to the requested value.
 				if(value != m_IsValidIdAdicRecep) {
 				
 					// This prop should be nillable but is not set

@@ -309,8 +309,8 @@ namespace DocumentoDTE.SiiDte
 				return m_IsValidFchAut;
 			}  
 			set {
-				// A flag change passes a fresh DATE-kind XmlDateTime through the checked setter,
-				// which copies its value into the stored object, and then the flag takes the
+				// A flag change stores a fresh DATE-kind XmlDateTime straight in m_FchAut,
+				// without the checked setter or its check, and then the flag takes the
 				// requested value.
 				if(value != m_IsValidFchAut) {
 				

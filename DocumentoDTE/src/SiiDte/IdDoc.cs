@@ -613,8 +613,8 @@ namespace DocumentoDTE.SiiDte
 		{
 			set
 			{
-				// Changing the flag routes 0 through the setter above, and so through
-				// CheckElementRestriction(12, 0), before the requested flag is written.
+				// Changing the flag writes 0 straight to the field, bypassing the setter above and
+				// its CheckElementRestriction(12, ...), before the requested flag is written.
 				if (m_IsValidFmaPagExp != value)
 				{
 					m_FmaPagExp = ((LiquidTechnologies.Runtime.Net20.BigInteger)0);
@@ -627,8 +627,8 @@ namespace DocumentoDTE.SiiDte
 			}
 		}
 		/// <summary>
-		/// An optional date with the same 2000-01-01 to 2050-12-31 bounds as FchEmis. It is marked
-		/// present only after the check passes.
+		/// An optional date with the same 2000-01-01 to 2050-12-31 bounds as FchEmis. Its setter
+		/// marks it present only after the check passes.
 		/// </summary>
 		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("FchCancel", "http://www.sii.cl/SiiDte", "IsValidFchCancel", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.Date, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"2000-01-01", @"2050-12-31", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.XmlDateTime FchCancel
@@ -643,7 +643,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				CheckElementRestriction(13, value);
 				m_IsValidFchCancel = true;
-				// The date is copied into the existing object that Init created, keeping
+				// The date is copied into the object the field already holds, keeping
 				// DateType.Date, rather than replacing the reference.
 				m_FchCancel.SetDateTime(value, m_FchCancel.Type);
 			}
@@ -655,8 +655,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (m_IsValidFchCancel != value)
 				{
-					// The empty date passed here is copied into the stored object, not kept, so
-					// the field still refers to the instance created in Init.
+					// The empty date created here replaces the stored object, so the field no
+					// longer refers to the instance created in Init.
 					m_FchCancel = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchCancel = value;
 				}
@@ -1052,7 +1052,7 @@ namespace DocumentoDTE.SiiDte
 		}
 		/// <summary>
 		/// An optional integer whose attribute carries 1 as its lower bound. It is reset to 0
-		/// through the setter when IsValidTermPagoDias changes.
+		/// directly in the field, without the setter's check, when IsValidTermPagoDias changes.
 		/// </summary>
 		[LiquidTechnologies.Runtime.Net20.ElementInfoSeqPrimOpt("TermPagoDias", "http://www.sii.cl/SiiDte", "IsValidTermPagoDias", null, LiquidTechnologies.Runtime.Net20.Conversions.ConversionType.type_integer, null, LiquidTechnologies.Runtime.Net20.WhitespaceUtils.WhitespaceRule.Collapse, "", "-1", "-1", @"1", @"", @"", @"", "-1")]
 		public LiquidTechnologies.Runtime.Net20.BigInteger TermPagoDias
@@ -1113,7 +1113,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (m_IsValidFchVenc != value)
 				{
-					// As with the other dates, the fresh empty date is copied into the stored
+					// As with the other dates, the fresh empty date replaces the stored
 					// instance, and the requested flag is written afterwards.
 					m_FchVenc = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
 					m_IsValidFchVenc = value;

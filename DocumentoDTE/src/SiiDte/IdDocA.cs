@@ -445,8 +445,8 @@ namespace DocumentoDTE.SiiDte
                 if (value != m_IsValidFchCancel)
                 {
 
-                    // Turning the flag on or off assigns a new empty Date through the public
-                    // setter, so that value also passes CheckElementRestriction before the flag is
+                    // Turning the flag on or off assigns a new empty Date straight to the field,
+                    // so that value skips the setter and CheckElementRestriction before the flag is
                     // applied.
                     this.m_FchCancel = new XmlDateTime(XmlDateTime.DateType.Date);
                     m_IsValidFchCancel = value;
@@ -920,8 +920,8 @@ namespace DocumentoDTE.SiiDte
                 if (value != m_IsValidTermPagoDias)
                 {
 
-                    // The reset value 0 goes through the setter above and its
-                    // CheckElementRestriction call before the flag is applied.
+                    // The reset value 0 is written to the field directly, skipping the setter
+                    // above and its CheckElementRestriction call, before the flag is applied.
                     this.m_TermPagoDias = 0;
                     m_IsValidTermPagoDias = value;
                 }
@@ -964,8 +964,8 @@ namespace DocumentoDTE.SiiDte
                 if (value != m_IsValidFchVenc)
                 {
 
-                    // The same toggle as the other dates: a new empty Date goes through the
-                    // checked setter, then the requested flag is stored.
+                    // The same toggle as the other dates: a new empty Date goes straight into the
+                    // field, unchecked, then the requested flag is stored.
                     this.m_FchVenc = new XmlDateTime(XmlDateTime.DateType.Date);
                     m_IsValidFchVenc = value;
                 }

@@ -532,8 +532,8 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         {
             if (value != this.m_IsValidFmaPagExp)
             {
-                // The reset passes through the FmaPagExp setter, so its restriction check also
-                // runs on the zero default.
+                // The reset writes the field directly, so the FmaPagExp restriction check does
+                // not run on the zero default.
                 m_FmaPagExp = BigInteger.Parse("0");
                 this.m_IsValidFmaPagExp = value;
             }
@@ -556,8 +556,8 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         {
             base.CheckElementRestriction(8, value);
             this.m_IsValidFchCancel = true;
-            // Copies into the instance made in Init and keeps its DateType, so callers who kept a
-            // reference from an earlier get see the new date.
+            // Copies into the held instance and keeps its DateType, so callers who kept a
+            // reference from a get since the last flag change see the new date.
             this.m_FchCancel.SetDateTime(value, this.m_FchCancel.Type);
         }
     }
@@ -572,8 +572,8 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         {
             if (value != this.m_IsValidFchCancel)
             {
-                // A fresh XmlDateTime is passed through the setter, so the held instance is
-                // overwritten in place rather than replaced.
+                // A fresh XmlDateTime is stored directly, bypassing the setter, so the held
+                // instance is replaced rather than overwritten in place.
                 m_FchCancel = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidFchCancel = value;
             }
@@ -691,8 +691,8 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         {
             if (value != this.m_IsValidPeriodoDesde)
             {
-                // Any change of the flag replaces the date with a fresh DateTime-type value
-                // through the setter before the flag takes the requested state.
+                // Any change of the flag replaces the date with a fresh DateTime-type value,
+                // without the setter, before the flag takes the requested state.
                 m_PeriodoDesde = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidPeriodoDesde = value;
             }
@@ -726,8 +726,8 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         {
             if (value != this.m_IsValidPeriodoHasta)
             {
-                // Turning the flag off keeps the object but resets its content, so a later get
-                // after turning it back on returns the default date.
+                // Turning the flag off replaces the object with a fresh default one, so a later
+                // get after turning it back on returns the default date.
                 m_PeriodoHasta = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidPeriodoHasta = value;
             }
@@ -978,8 +978,8 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
         {
             if (value != this.m_IsValidTermPagoDias)
             {
-                // The zero reset runs through the setter's restriction check before the flag is
-                // overwritten.
+                // The zero reset is stored without the setter's restriction check before the
+                // flag is written.
                 m_TermPagoDias = BigInteger.Parse("0");
                 this.m_IsValidTermPagoDias = value;
             }
@@ -1016,7 +1016,7 @@ public class IdDocB : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
             if (value != this.m_IsValidFchVenc)
             {
                 // Last optional element; it resets like the other dates, with a fresh
-                // DateTime-type value written in place.
+                // DateTime-type value replacing the held one.
                 m_FchVenc = new XmlDateTime(XmlDateTime.DateType.DateTime);
                 this.m_IsValidFchVenc = value;
             }

@@ -113,8 +113,8 @@ namespace DocumentoDTE.SiiDte
 			{	
 				if(value != m_IsValidTasaImpOtrMnda)
 				{
-					// Assigning through the property also sets the flag to true, so the requested
-					// flag value is written after it and is the value that stays. Nothing happens
+					// Writing the field directly runs no check and leaves the flag alone, so the
+					// requested flag value written next is the value that stays. Nothing happens
 					// when the flag already matches.
 					this.m_TasaImpOtrMnda = 0;
 					this.m_IsValidTasaImpOtrMnda = value; 

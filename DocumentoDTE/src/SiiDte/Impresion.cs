@@ -88,8 +88,8 @@ namespace DocumentoDTE.SiiDte
 		protected bool m_IsValidPersonalizado_26 = false;
 		protected decimal m_Personalizado_26;
 		/// <summary>
-		/// Fields 27 to 29 hold XmlDateTime objects that only Init and Clone assign. The setters
-		/// update the stored object through SetDateTime and never replace it.
+		/// Fields 27 to 29 hold XmlDateTime objects that only Init, Clone and the IsValid setters
+		/// replace. The value setters update the stored object in place through SetDateTime.
 		/// </summary>
 		protected bool m_IsValidPersonalizado_27 = false;
 		protected LiquidTechnologies.Runtime.Net20.XmlDateTime m_Personalizado_27;
@@ -1296,14 +1296,14 @@ namespace DocumentoDTE.SiiDte
 
 			set 
 			{ 
-				// A real change sends a fresh cNoneSet object through the setter above. The stored
-				// object is updated from it rather than swapped, and the flag is then set to the
+				// A real change stores a fresh empty Date object straight in the field, replacing
+				// the old one without the setter's check, and the flag is then set to the
 				// requested value.
 				if (value != m_IsValidPersonalizado_27)
 				{ 
 					// Force new default value to be set
 					m_Personalizado_27 = new LiquidTechnologies.Runtime.Net20.XmlDateTime(LiquidTechnologies.Runtime.Net20.XmlDateTime.DateType.Date);
-					// Overwrites the true that the setter call just left. Without this write,
+					// The field write above leaves the flag as it was. Without this write,
 					// switching presence off would not take effect.
 					m_IsValidPersonalizado_27 = value;
 				}

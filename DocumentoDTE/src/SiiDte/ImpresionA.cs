@@ -4,8 +4,8 @@
  * constructors set the element name and then call Init, which empties every value and clears every
  * flag. Clone reuses that path and then copies each pair across. Each value property's getter
  * throws while its flag is false, and its setter runs CheckElementRestriction before storing the
- * value and raising the flag. Each IsValid property resets its value through that same setter
- * whenever the flag changes.
+ * value and raising the flag. Each IsValid property resets its value whenever the flag changes,
+ * through that same setter except for the three dates.
  */
 using System;
 using DocumentoDTE;
@@ -80,7 +80,7 @@ namespace DocumentoDTE.SiiDte
 		protected bool m_IsValidPersonalizado_23 = false;
 		protected BigInteger m_Personalizado_23;
 		/// <summary>
-		/// These are the three decimal fields, although their attributes give them the FLOAT
+		/// These are the three decimal fields, and their attributes give them the Decimal
 		/// conversion. As with the other value types, a stored zero does not mean the element is
 		/// present; only the flag decides that.
 		/// </summary>
@@ -91,9 +91,9 @@ namespace DocumentoDTE.SiiDte
 		protected bool m_IsValidPersonalizado_26 = false;
 		protected decimal m_Personalizado_26;
 		/// <summary>
-		/// The three XmlDateTime fields are created once in Init. After that the setters write into
-		/// these same objects through SetDateTime instead of replacing them, so each field keeps
-		/// the XSDDATE type it was created with.
+		/// The three XmlDateTime fields are created in Init, and anew when their flags change. The
+		/// value setters write into the held objects through SetDateTime instead of replacing
+		/// them, so each field keeps the XSDDATE type it was created with.
 		/// </summary>
 		protected bool m_IsValidPersonalizado_27 = false;
 		protected XmlDateTime m_Personalizado_27;
@@ -1387,8 +1387,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidPersonalizado_27)
 				{
-					// A blank XSDDATE object goes through the setter, so the held date is
-					// overwritten with it. The flag then takes the requested value, so turning it
+					// A blank XSDDATE object is stored directly, not through the setter, replacing
+					// the held date. The flag then takes the requested value, so turning it
 					// on gives a present element with a blank date.
 					m_Personalizado_27 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
 					m_IsValidPersonalizado_27 = value;
@@ -1411,7 +1411,7 @@ namespace DocumentoDTE.SiiDte
 			set
 			{
 				// Index 27 for Personalizado_28. As with the other dates, SetDateTime on the next
-				// lines writes into the object Init created.
+				// lines writes into the held object.
 				CheckElementRestriction(27, value);
 				m_IsValidPersonalizado_28 = true;
 				m_Personalizado_28.SetDateTime( value, m_Personalizado_28.Type ); // set the value
@@ -1429,7 +1429,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidPersonalizado_28)
 				{
-					// The same reset as the other dates: the value is blanked through the setter
+					// The same reset as the other dates: a blank date is stored without the setter
 					// before the flag is stored.
 					m_Personalizado_28 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
 					m_IsValidPersonalizado_28 = value;
@@ -1470,7 +1470,7 @@ namespace DocumentoDTE.SiiDte
 				if (value != m_IsValidPersonalizado_29)
 				{
 					// This blanks the last date. After this step, each of the twenty-nine IsValid
-					// setters has reset its own value the same way.
+					// setters has reset its own value to its default.
 					m_Personalizado_29 = new XmlDateTime(XmlDateTime.DateType.XSDDATE);
 					m_IsValidPersonalizado_29 = value;
 				}

@@ -4,9 +4,9 @@
  * says whether it is present. Every optional value goes through the same cycle: Init sets it to a
  * default with the flag false, the setter runs CheckElementRestriction and then stores the value
  * and raises the flag, and the getter throws LtInvalidStateException while the flag is false.
- * Turning a flag on or off through its IsValid property resets the value to its default by calling
- * that same setter. Clone builds a fresh instance and copies every value and flag across, and the
- * attributes tie each property to a named element in one namespace.
+ * Turning a flag on or off through its IsValid property resets the value to its default, through
+ * that setter or, for the dates, by storing a new empty date. Clone builds a fresh instance and
+ * copies every value and flag; attributes tie each property to a named element in one namespace.
  */
 namespace DocumentoDTE.SiiDte
 {
@@ -938,8 +938,8 @@ namespace DocumentoDTE.SiiDte
       {
          if(value != m_IsValidDetPersonFEC_01)
          {
-            // The reset builds a fresh Date-typed instance and passes it through the setter, which
-            // copies its value into the existing field object.
+            // The reset builds a fresh Date-typed instance and stores it directly in the field,
+            // replacing the existing field object.
             m_DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.Date);
             m_IsValidDetPersonFEC_01 = value;
          }

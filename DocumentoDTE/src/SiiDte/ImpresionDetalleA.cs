@@ -80,7 +80,7 @@ namespace DocumentoDTE.SiiDte {
         protected bool m_IsValidDetPersonFEC_01;
         /// <summary>
         /// The date elements are always kept as non-null XmlDateTime instances of date type. Their
-        /// setters write into these instances and never replace them.
+        /// value setters write into these instances and never replace them.
         /// </summary>
         protected XmlDateTime m_DetPersonFEC_01;
         protected bool m_IsValidDetPersonFEC_02;
@@ -864,9 +864,9 @@ namespace DocumentoDTE.SiiDte {
             set {
                 if (value != m_IsValidDetPersonFEC_01) 
                 {
-                    // The reset passes a fresh date-type instance through the setter, which runs
-                    // the index 19 check and sets the flag to true. The next line then stores the
-                    // requested flag.
+                    // The reset stores a fresh date-type instance straight in the field, without
+                    // the index 19 check and without touching the flag. The next line then stores
+                    // the requested flag.
                     m_DetPersonFEC_01 = new XmlDateTime(XmlDateTime.DateType.XmlDate);
                     m_IsValidDetPersonFEC_01 = value;
                 }

@@ -1,7 +1,7 @@
 /*
  * Holds one retained tax line: a type code, an optional rate guarded by a validity flag, and a
  * mandatory whole-number amount, tied to the ImptoReten element. Init sets defaults and leaves the
- * rate absent, so reading TasaImp before it is assigned throws. Each setter passes the value and
+ * rate absent, so TasaImp throws until it or its flag is set. Each setter passes the value and
  * the element's place in the sequence to CheckElementRestriction before storing it. Clone copies
  * all fields, including the flag, into a new instance with the same element name.
  */
@@ -21,7 +21,7 @@ namespace DocumentoDTE.SiiDte
 
 		protected Enumerations.ImpAdicDTEType m_TipoImp;
 		/// <summary>
-		/// False until TasaImp is assigned. The getter throws while it is false.
+		/// False until TasaImp is assigned or the flag is set true. The getter throws while it is false.
 		/// </summary>
 		protected Boolean m_IsValidTasaImp;
 		protected Decimal m_TasaImp;
@@ -108,9 +108,9 @@ namespace DocumentoDTE.SiiDte
 			{	
 				if(value != m_IsValidTasaImp)
 				{
-					// The property setter sets the flag to true, so the requested flag value is
-					// written afterwards and wins. A repeated request with the same value changes
-					// nothing.
+					// The rate is reset in its field, bypassing the checked property setter, and
+					// the requested flag value is written afterwards. A repeated request with the
+					// same value changes nothing.
 					this.m_TasaImp = 0;
 					this.m_IsValidTasaImp = value; 
 				}

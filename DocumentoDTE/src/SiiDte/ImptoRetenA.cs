@@ -109,8 +109,8 @@ namespace DocumentoDTE.SiiDte
 			{	
 				if(value != m_IsValidTasaImp)
 				{
-					// The assignment above raises the flag, so this line then stores the requested
-					// state.
+					// The reset writes the field directly and leaves the flag alone; the next line
+					// then stores the requested state.
 					this.m_TasaImp = 0;
 					this.m_IsValidTasaImp = value; 
 				}

@@ -205,9 +205,9 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidGlosaPagos))
 				{
-					// A change of the flag in either direction resets the note to the empty string
-					// through the setter, and that setter raises the flag. The flag is assigned
-					// afterwards so that the requested value wins. Setting the flag to its current
+					// A change of the flag in either direction writes the empty string straight to
+					// the note's field, so the setter's check does not run and the flag is not raised.
+					// The flag is then assigned the requested value. Setting the flag to its current
 					// value changes nothing.
 					m_GlosaPagos = "";
 					m_IsValidGlosaPagos = value;

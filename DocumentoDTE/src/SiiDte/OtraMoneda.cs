@@ -205,10 +205,10 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidTpoCambio))
 				{
-					// A change of the flag in either direction writes 0 through the TpoCambio
-					// setter, which runs the check and raises the flag. The next line then
-					// overwrites the flag with the requested value, so these two lines must stay
-					// in this order.
+					// A change of the flag in either direction writes 0 straight to the
+					// m_TpoCambio field, not through the TpoCambio setter, so the check does not
+					// run and the flag is not raised. The next line then sets the flag to the
+					// requested value.
 					m_TpoCambio = 0;
 					m_IsValidTpoCambio = value;
 				}
@@ -319,7 +319,7 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidMntExeOtrMnda))
 				{
-					// Writes 0 through the setter, then leaves the flag at the requested value.
+					// Writes 0 straight to the field, then leaves the flag at the requested value.
 					m_MntExeOtrMnda = 0;
 					m_IsValidMntExeOtrMnda = value;
 				}
@@ -372,7 +372,7 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidMntFaeCarneOtrMnda))
 				{
-					// Writes 0 through the setter, then leaves the flag at the requested value.
+					// Writes 0 straight to the field, then leaves the flag at the requested value.
 					m_MntFaeCarneOtrMnda = 0;
 					m_IsValidMntFaeCarneOtrMnda = value;
 				}
@@ -425,7 +425,7 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidMntMargComOtrMnda))
 				{
-					// Writes 0 through the setter, then leaves the flag at the requested value.
+					// Writes 0 straight to the field, then leaves the flag at the requested value.
 					m_MntMargComOtrMnda = 0;
 					m_IsValidMntMargComOtrMnda = value;
 				}
@@ -478,7 +478,7 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidIVAOtrMnda))
 				{
-					// Writes 0 through the setter, then leaves the flag at the requested value.
+					// Writes 0 straight to the field, then leaves the flag at the requested value.
 					m_IVAOtrMnda = 0;
 					m_IsValidIVAOtrMnda = value;
 				}
@@ -545,7 +545,7 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidIVANoRetOtrMnda))
 				{
-					// Writes 0 through the setter, then leaves the flag at the requested value.
+					// Writes 0 straight to the field, then leaves the flag at the requested value.
 					m_IVANoRetOtrMnda = 0;
 					m_IsValidIVANoRetOtrMnda = value;
 				}

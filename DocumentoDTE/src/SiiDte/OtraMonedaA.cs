@@ -155,8 +155,8 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidTpoCambio))
 				{
-					// A change of the flag in either direction stores 0 through the setter, which
-					// raises the flag; the next line then sets the flag to the requested value.
+					// A change of the flag in either direction stores 0 straight in the field, with
+					// no check; the next line then sets the flag to the requested value.
 					m_TpoCambio = 0;
 					m_IsValidTpoCambio = value;
 				}
@@ -213,7 +213,7 @@ namespace DocumentoDTE.SiiDte
 				// Blank string if going from validate to nonvalid
 				if (! (value == m_IsValidMntExeOtrMnda))
 				{
-					// Writes 0 through the setter, then leaves the flag at the requested value.
+					// Writes 0 straight to the field, then sets the flag to the requested value.
 					m_MntExeOtrMnda = 0;
 					m_IsValidMntExeOtrMnda = value;
 				}

@@ -207,8 +207,8 @@ namespace DocumentoDTE.SiiDte
          get { return m_IsValidRUTOtr; }
          set
          {
-            // Assigning "" runs through the RUTOtr setter and its CheckElementRestriction call
-            // before the flag takes the requested value.
+            // "" is written to the field, skipping the RUTOtr setter and its
+            // CheckElementRestriction call, before the flag takes the requested value.
             if (value != m_IsValidRUTOtr)
             {
                m_RUTOtr = "";
@@ -240,8 +240,8 @@ namespace DocumentoDTE.SiiDte
          get { return m_IsValidIdAdicOtr; }
          set
          {
-            // Resetting to "" passes through the IdAdicOtr setter and its restriction check, and
-            // the flag is then overwritten with the requested value.
+            // Resetting to "" bypasses the IdAdicOtr setter and its restriction check, and
+            // the flag is then set to the requested value.
             if (value != m_IsValidIdAdicOtr)
             {
                m_IdAdicOtr = "";

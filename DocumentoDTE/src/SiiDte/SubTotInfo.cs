@@ -271,8 +271,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotNetoSTI)
 				{
-					// Resetting through the setter zeroes the amount. The next line decides the
-					// final flag, so turning the flag on yields 0 and turning it off hides the
+					// Writing the field directly zeroes the amount. The next line sets the
+					// flag, so turning the flag on yields 0 and turning it off hides the
 					// value again.
 					m_SubTotNetoSTI = 0m;
 					m_IsValidSubTotNetoSTI = value;
@@ -355,8 +355,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotAdicSTI)
 				{
-					// As with the other flags, the value is cleared through the setter, then the
-					// flag is written last.
+					// As with the other flags, the value is cleared in the field directly, then
+					// the flag is written.
 					m_SubTotAdicSTI = 0m;
 					m_IsValidSubTotAdicSTI = value;
 				}
@@ -397,8 +397,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				if (value != m_IsValidSubTotExeSTI)
 				{
-					// The flag is written after the reset so the reset's own flag change does not
-					// stick.
+					// The reset writes only the field and leaves the flag alone; the next line sets
+					// the flag.
 					m_SubTotExeSTI = 0m;
 					m_IsValidSubTotExeSTI = value;
 				}

@@ -183,8 +183,8 @@ namespace DocumentoDTE.SiiDte
     public bool IsValidOrdenSTI
     {
       get { return m_IsValidOrdenSTI; }
-      // Acts only when the flag actually changes. It first stores 0 through the OrdenSTI setter,
-      // which also raises the flag, and then overwrites the flag with the requested value. For
+      // Acts only when the flag actually changes. It first stores 0 straight in the field, without
+      // the OrdenSTI setter or its check, and then sets the flag to the requested value. For
       // example, setting false on a true flag leaves OrdenSTI at 0 with its flag false.
       set { if (value != m_IsValidOrdenSTI) { m_OrdenSTI = 0; m_IsValidOrdenSTI = value; } }
     }
@@ -279,7 +279,7 @@ namespace DocumentoDTE.SiiDte
     public bool IsValidValSubtotSTI
     {
       get { return m_IsValidValSubtotSTI; }
-      // After the flag is cleared, reading ValSubtotSTI throws until a new value is assigned.
+      // After the flag is cleared, reading ValSubtotSTI throws until a value or the flag is set.
       set { if (value != m_IsValidValSubtotSTI) { m_ValSubtotSTI = 0; m_IsValidValSubtotSTI = value; } }
     }
     // Property for element LineasDeta

@@ -178,8 +178,8 @@ namespace DocumentoDTE.SiiDte
 				return m_IsValidOrdenSTI;
 			}
 			// Setting the flag to its current value does nothing and keeps the stored number.
-			// Otherwise the stored value is reset to 0 through the property setter, which also
-			// raises the flag, and the flag is then set to the requested state.
+			// Otherwise the stored value is reset to 0 directly in the field, without the setter's
+			// check, and the flag is then set to the requested state.
 			set
 			{
 				if (value != m_IsValidOrdenSTI)
@@ -211,8 +211,8 @@ namespace DocumentoDTE.SiiDte
 			{
 				return m_IsValidSubTotNetoSTI;
 			}
-			// Same pattern as IsValidOrdenSTI: a real change passes 0.0M through the SubTotNetoSTI
-			// setter, and then the flag is overwritten with the requested value.
+			// Same pattern as IsValidOrdenSTI: a real change writes 0.0M straight to the field, and
+			// then the flag is set to the requested value.
 			set
 			{
 				if (value != m_IsValidSubTotNetoSTI)
@@ -244,7 +244,7 @@ namespace DocumentoDTE.SiiDte
 			{
 				return m_IsValidSubTotIVASTI;
 			}
-			// A change of state resets the amount to 0.0M through the setter, and only then is the
+			// A change of state resets the amount to 0.0M in the field, and only then is the
 			// flag assigned, so the final flag is always the requested one.
 			set
 			{

@@ -131,8 +131,8 @@ namespace DocumentoDTE.SiiDte
       set
       {
         // Only a real change of state does anything; setting true while already true keeps the
-        // stored value. The reset goes through the CodTpoBultos setter, which forces the flag
-        // true, so the next line must come after it. Setting false clears the field, and setting
+        // stored value. The reset writes the field directly, skipping the CodTpoBultos setter and
+        // its check, and the next line sets the flag. Setting false clears the field, and setting
         // true makes it present with value 0.
         if (value != this.m_IsValidCodTpoBultos)
         {

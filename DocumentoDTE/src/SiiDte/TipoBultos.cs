@@ -154,8 +154,8 @@ namespace DocumentoDTE.SiiDte
             set
             {
                 // Only a change of state acts; assigning the current flag value keeps the stored
-                // number. On a change, the number returns to zero through the CodTpoBultos setter,
-                // which briefly raises the flag, and the next line sets the requested state.
+                // number. On a change, zero is written straight to the field, without the
+                // CodTpoBultos setter's check, and the next line sets the requested state.
                 // Example: flag true with value 7, then set false: value 0, flag false.
                 if (value != m_IsValidCodTpoBultos)
                 {
@@ -196,8 +196,8 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != m_IsValidCantBultos)
                 {
-                    // Same reset path as IsValidCodTpoBultos: the zero goes through the index 1
-                    // check before the flag takes its new state.
+                    // Same reset path as IsValidCodTpoBultos: the zero skips the index 1 check
+                    // and is stored before the flag takes its new state.
                     m_CantBultos = 0L;
                     m_IsValidCantBultos = value;
                 }

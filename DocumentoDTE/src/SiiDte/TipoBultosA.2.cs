@@ -124,9 +124,9 @@ namespace DocumentoDTE.SiiDte
       }
       set
       {
-        // The equality test makes repeated assignments of the same flag a no-op. Otherwise the
-        // setter stores 0, which sets the flag true, and the following line then overwrites the
-        // flag with the requested value.
+        // The equality test makes repeated assignments of the same flag a no-op. Otherwise 0 is
+        // stored straight in the field, skipping the setter's check, and the following line then
+        // sets the flag to the requested value.
         if (value != this.m_IsValidCodTpoBultos)
         {
           this.m_CodTpoBultos = (BigInteger)0;
@@ -234,8 +234,8 @@ namespace DocumentoDTE.SiiDte
       }
       set
       {
-        // Same reset sequence as the other flags: the empty string passes through the IdContainer
-        // setter before the flag is stored.
+        // Same reset sequence as the other string flags: the empty string passes through the
+        // IdContainer setter before the flag is stored.
         if (value != this.m_IsValidIdContainer)
         {
           this.IdContainer = "";

@@ -148,8 +148,8 @@ namespace DocumentoDTE.SiiDte
             set
             {
                 // Nothing happens when the requested state equals the current one. Otherwise the
-                // value is reset to zero through the property setter, which raises the flag on the
-                // way, and the next line leaves the flag at the requested state. Example: true
+                // value is reset to zero directly in the field, with no check and no flag change,
+                // and the next line sets the flag to the requested state. Example: true
                 // with 12, set false: 0 stored, flag false.
                 if (value != m_IsValidCodTpoBultos)
                 {
@@ -190,8 +190,8 @@ namespace DocumentoDTE.SiiDte
             {
                 if (value != m_IsValidCantBultos)
                 {
-                    // Resets through CantBultos, so the zero is checked at index 1 before the flag
-                    // changes.
+                    // Resets the field directly, so the zero skips the index 1 check before the
+                    // flag changes.
                     m_CantBultos = 0L;
                     m_IsValidCantBultos = value;
                 }

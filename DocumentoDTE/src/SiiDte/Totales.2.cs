@@ -468,9 +468,9 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 		{
 			if( value != m_IsValidTasaIVA)
 			{
-				// Resets with a decimal zero to match the field's type. As with the integer
-				// amounts, the zero passes through the checked setter before the flag is
-				// overwritten.
+				// Resets with a decimal zero to match the field's type. Unlike most integer
+				// amounts, the zero is stored directly, skipping the checked setter, before the
+				// flag is written.
 				m_TasaIVA = 0m;
 				m_IsValidTasaIVA = value ;
 			}
@@ -654,7 +654,7 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 		{
 			if( value != m_IsValidIVANoRet)
 			{
-				// Turning IVANoRet off stores 0 through the checked setter, then clears the flag.
+				// Turning IVANoRet off stores 0 without the checked setter, then clears the flag.
 				m_IVANoRet = 0;
 				m_IsValidIVANoRet = value ;
 			}

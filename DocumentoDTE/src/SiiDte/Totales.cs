@@ -307,8 +307,8 @@ public class Totales : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 		{ 
 			if (value != m_IsValidTasaIVA) 
 			{ 
-				// Resets with a decimal zero, which goes through the same index 4 check as any
-				// value a caller assigns.
+				// Resets with a decimal zero written straight to the field, skipping the index 4
+				// check that any value a caller assigns goes through.
 				m_TasaIVA = 0.0M;
 				m_IsValidTasaIVA = value;
 			}

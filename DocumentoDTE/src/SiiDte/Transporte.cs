@@ -187,7 +187,7 @@ namespace DocumentoDTE.SiiDte {
                 return m_IsValidRUTTrans;
             }
             set {
-                // Clearing the flag blanks the value the same way as IsValidPatente does.
+                // Clearing the flag blanks the value as IsValidPatente does, but skips the setter.
                 if ((value != m_IsValidRUTTrans)) {
                     m_RUTTrans = ("");
                     m_IsValidRUTTrans = value;

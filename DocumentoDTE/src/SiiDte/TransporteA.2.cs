@@ -140,7 +140,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 		 /// <summary>
-		 /// Bool that indicates if property RUTTrans is valid according to its element restrictions.
+		 /// Bool that indicates if property RUTTrans is present; changing it checks no restrictions.
 		 /// Set to true is data for this property is valid and can be read.
 		 /// Set to false to indicate that this property should not be included when the parent
 		 /// object is written - for example this sets a optional element to not exist.

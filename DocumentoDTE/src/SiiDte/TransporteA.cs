@@ -224,8 +224,8 @@ namespace DocumentoDTE.SiiDte
 			}
 			set
 			{
-				// Same toggle as IsValidPatente; the empty string goes through the RUTTrans
-				// setter, including its restriction check at index 1.
+				// Same toggle as IsValidPatente, but the empty string is written to the field
+				// directly, skipping the RUTTrans restriction check at index 1.
 				if ((value != m_IsValidRUTTrans))
 				{
 					m_RUTTrans = "";
