@@ -441,6 +441,7 @@ namespace LibCV.SiiDte
 
 namespace LibCV.ds
 {
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Sequence,XmlObjectBase.XmlElementType.Element,"KeyInfo","http://www.w3.org/2000/09/xmldsig#",true,false,Conversions.ConversionType.None,null,false)]
 	public  class KeyInfo : LibCV.LibroCV_v10Lib.XmlCommonBase
 	{
 	    #region Constructors and Init
