@@ -30,7 +30,7 @@ namespace DocumentoDTE.SiiDte
 	///			case "":			[do something]	break;
 	///		}
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.Pseudo, "DA0_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.PseudoElement, "DA0_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DA0_Choice : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 

@@ -31,7 +31,7 @@ namespace DocumentoDTE.SiiDte
 	///			case "":			[do something]	break;
 	///		}
 	/// </summary>
-	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.Pseudo, "DA1_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
+	[XmlObjectInfo(XmlObjectBase.XmlElementGroupType.Choice, XmlObjectBase.XmlElementType.PseudoElement, "DA1_Choice", "http://www.sii.cl/SiiDte", false, false, Conversions.ConversionType.None, null, false)]
 	public class DA1_Choice : DocumentoDTE.EnvioDTE_v10Lib.XmlCommonBase
 	{
 

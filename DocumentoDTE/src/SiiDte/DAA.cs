@@ -123,7 +123,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqClsMnd("DA0_Choice", "", XmlObjectBase.XmlElementType.Pseudo,  typeof(DA0_Choice), false)]
+		[ElementInfoSeqClsMnd("DA0_Choice", "", XmlObjectBase.XmlElementType.PseudoElement,  typeof(DA0_Choice), false)]
 		public DA0_Choice DA0_Choice
 		{
 			set

@@ -124,7 +124,7 @@ namespace DocumentoDTE.SiiDte
 		}
 
 
-		[ElementInfoSeqClsMnd("DA1_Choice", "", XmlObjectBase.XmlElementType.Pseudo,  typeof(DA1_Choice), false)]
+		[ElementInfoSeqClsMnd("DA1_Choice", "", XmlObjectBase.XmlElementType.PseudoElement,  typeof(DA1_Choice), false)]
 		public DA1_Choice DA1_Choice
 		{
 			set
